@@ -1,0 +1,52 @@
+Partial Class frmConfigBasic
+    Inherits GalnoZo.frm00ShowDialog
+
+    Friend WithEvents lvConfig As System.Windows.Forms.ListView
+    Friend WithEvents ColumnHeader1 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents pnlLockerList As RiverControl.RiverPanel
+    Friend WithEvents btnLockerRemove As RiverControl.RiverButton
+    Friend WithEvents btnLockerModify As RiverControl.RiverButton
+    Friend WithEvents lvLocker As RiverControl.RiverLsitView
+    Friend WithEvents ColumnHeader5 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader10 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader11 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader12 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader22 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents btnLockerAdd As RiverControl.RiverButton
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents pnlProductList As RiverControl.RiverPanel
+    Friend WithEvents btnProductGroupOrderDown As RiverControl.RiverButton
+    Friend WithEvents btnProductGroupOrderUp As RiverControl.RiverButton
+    Friend WithEvents btnProductGroupRemove As RiverControl.RiverButton
+    Friend WithEvents btnProductGroupModify As RiverControl.RiverButton
+    Friend WithEvents btnProductGroupAdd As RiverControl.RiverButton
+    Friend WithEvents lvProductGroup As RiverControl.RiverLsitView
+    Friend WithEvents ColumnHeader24 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents btnProductOrderDown As RiverControl.RiverButton
+    Friend WithEvents btnProductOrderUp As RiverControl.RiverButton
+    Friend WithEvents btnProductRemove As RiverControl.RiverButton
+    Friend WithEvents btnProductModify As RiverControl.RiverButton
+    Friend WithEvents lvProduct As RiverControl.RiverLsitView
+    Friend WithEvents ColumnHeader2 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader3 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader9 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader4 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents btnProductAdd As RiverControl.RiverButton
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents pnlGroupList As RiverControl.RiverPanel
+    Friend WithEvents btnLevelRemove As RiverControl.RiverButton
+    Friend WithEvents btnGroupModify As RiverControl.RiverButton
+    Friend WithEvents lvGroup As RiverControl.RiverLsitView
+    Friend WithEvents ColumnHeader13 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader25 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents btnGroupAdd As RiverControl.RiverButton
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents pnlBankList As RiverControl.RiverPanel
+    Friend WithEvents btnBankOrderDown As RiverControl.RiverButton
+    Friend WithEvents btnBankOrderUp As RiverControl.RiverButton
+    Friend WithEvents btnBankRemove As RiverControl.RiverButton
+    Friend WithEvents btnBankModify As RiverControl.RiverButton
+    Friend WithEvents lvBank As RiverControl.RiverLsitView
+    Friend WithEvents ColumnHeader14 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader15 As System.Windows.Forms.ColumnHeader
+End Class

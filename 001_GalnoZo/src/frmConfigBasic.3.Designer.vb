@@ -1,0 +1,52 @@
+Partial Class frmConfigBasic
+    Inherits GalnoZo.frm00ShowDialog
+
+    Friend WithEvents ColumnHeader16 As ColumnHeader
+    Friend WithEvents ColumnHeader17 As ColumnHeader
+    Friend WithEvents ColumnHeader18 As ColumnHeader
+    Friend WithEvents btnBankAdd As RiverControl.RiverButton
+    Friend WithEvents Label1 As Label
+    Friend WithEvents btnLockerDown As RiverControl.RiverButton
+    Friend WithEvents btnLockerUp As RiverControl.RiverButton
+    Friend WithEvents pnlWearList As RiverControl.RiverPanel
+    Friend WithEvents btnWearDown As RiverControl.RiverButton
+    Friend WithEvents btnWearUp As RiverControl.RiverButton
+    Friend WithEvents btnWearRemove As RiverControl.RiverButton
+    Friend WithEvents btnWearModify As RiverControl.RiverButton
+    Friend WithEvents lvWear As RiverControl.RiverLsitView
+    Friend WithEvents ColumnHeader6 As ColumnHeader
+    Friend WithEvents ColumnHeader7 As ColumnHeader
+    Friend WithEvents btnWearAdd As RiverControl.RiverButton
+    Friend WithEvents Label2 As Label
+    Friend WithEvents ColumnHeader19 As ColumnHeader
+    Friend WithEvents pnlDiscountList As RiverControl.RiverPanel
+    Friend WithEvents btnDiscountRemove As RiverControl.RiverButton
+    Friend WithEvents btnDiscountModify As RiverControl.RiverButton
+    Friend WithEvents lvDiscount As RiverControl.RiverLsitView
+    Friend WithEvents ColumnHeader20 As ColumnHeader
+    Friend WithEvents ColumnHeader21 As ColumnHeader
+    Friend WithEvents btnDiscountAdd As RiverControl.RiverButton
+    Friend WithEvents Label3 As Label
+    Friend WithEvents ColumnHeader23 As ColumnHeader
+    Friend WithEvents pnlRegReasonList As RiverControl.RiverPanel
+    Friend WithEvents btnRegReasonDown As RiverControl.RiverButton
+    Friend WithEvents btnRegReasonUp As RiverControl.RiverButton
+    Friend WithEvents btnRegReasonRemove As RiverControl.RiverButton
+    Friend WithEvents btnRegReasonModify As RiverControl.RiverButton
+    Friend WithEvents lvRegReason As RiverControl.RiverLsitView
+    Friend WithEvents ColumnHeader26 As ColumnHeader
+    Friend WithEvents btnRegReasonAdd As RiverControl.RiverButton
+    Friend WithEvents Label4 As Label
+    Friend WithEvents pnlAdverChannelList As RiverControl.RiverPanel
+    Friend WithEvents btnAdverChannelDown As RiverControl.RiverButton
+    Friend WithEvents btnAdverChannelUp As RiverControl.RiverButton
+    Friend WithEvents btnAdverChannelRemove As RiverControl.RiverButton
+    Friend WithEvents btnAdverChannelModify As RiverControl.RiverButton
+    Friend WithEvents lvAdverChannel As RiverControl.RiverLsitView
+    Friend WithEvents ColumnHeader27 As ColumnHeader
+    Friend WithEvents btnAdverChannelAdd As RiverControl.RiverButton
+    Friend WithEvents Label5 As Label
+    Friend WithEvents pnlCoachTemp As RiverControl.RiverPanel
+    Friend WithEvents btnCoachDivDown As RiverControl.RiverButton
+    Friend WithEvents btnCoachDivRemove As RiverControl.RiverButton
+End Class

@@ -1,0 +1,54 @@
+Partial Class ucCommunityList
+    Inherits GalnoZo.uc00UserControl
+
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents RiverPanel2 As RiverControl.RiverPanel
+    Public WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents chkShareTF As RiverControl.rcCheckBox
+    Friend WithEvents btnPlanSearch As RiverControl.RiverButton
+    Friend WithEvents txtPlanKeyword As RiverControl.RiverTextBox
+    Public WithEvents Panel3 As System.Windows.Forms.Panel
+    Public WithEvents btnPlanRefresh As RiverControl.RiverButtonTop
+    Public WithEvents btnPlanRemove As RiverControl.RiverButtonTop
+    Public WithEvents btnPlanModify As RiverControl.RiverButtonTop
+    Public WithEvents btnPlanAdd As RiverControl.RiverButtonTop
+    Friend WithEvents tabBizLog As System.Windows.Forms.TabPage
+    Friend WithEvents RiverPanel1 As RiverControl.RiverPanel
+    Friend WithEvents lvBizLog As RiverControl.RiverLsitView
+    Public WithEvents Panel1 As System.Windows.Forms.Panel
+    Public WithEvents btnBizLogRefresh As RiverControl.RiverButtonTop
+    Public WithEvents Label13 As System.Windows.Forms.Label
+    Public WithEvents btnBizLogRemove As RiverControl.RiverButtonTop
+    Public WithEvents btnBizLogModify As RiverControl.RiverButtonTop
+    Public WithEvents btnBizLogAdd As RiverControl.RiverButtonTop
+    Public WithEvents btnBizLogExcel As RiverControl.RiverButtonTop
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents RiverPanel3 As RiverControl.RiverPanel
+    Friend WithEvents txtMemoContents As System.Windows.Forms.TextBox
+    Friend WithEvents lvMemo As RiverControl.RiverLsitView
+    Friend WithEvents ColumnHeader20 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader21 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader22 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader23 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader24 As System.Windows.Forms.ColumnHeader
+    Public WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents btnMemoSearch As RiverControl.RiverButton
+    Friend WithEvents txtMemoKeyword As RiverControl.RiverTextBox
+    Public WithEvents Panel5 As System.Windows.Forms.Panel
+    Public WithEvents btnMemoRefresh As RiverControl.RiverButtonTop
+    Public WithEvents btnMemoRemove As RiverControl.RiverButtonTop
+    Public WithEvents btnMemoModify As RiverControl.RiverButtonTop
+    Public WithEvents btnMemoAdd As RiverControl.RiverButtonTop
+    Public WithEvents Label1 As System.Windows.Forms.Label
+    Public WithEvents btnMemoExcel As RiverControl.RiverButtonTop
+    Friend WithEvents BackgroundWorker1 As System.ComponentModel.BackgroundWorker
+    Public WithEvents pnlSearchOption As System.Windows.Forms.Panel
+    Friend WithEvents btnBizLogSearch As RiverControl.RiverButton
+    Friend WithEvents txtBizLogKeyword As RiverControl.RiverTextBox
+    Friend WithEvents ColumnHeader1 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader2 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader3 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader4 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader5 As System.Windows.Forms.ColumnHeader
+End Class

@@ -1,0 +1,57 @@
+Partial Class ucMemberInfoDetail
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents btnMemberCoachingRemove As RiverControl.RiverButton
+    Friend WithEvents btnMemberCoachingModify As RiverControl.RiverButton
+    Friend WithEvents lvMemberInfoCoaching As RiverControl.RiverLsitView
+    Friend WithEvents ColumnHeader51 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader52 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader53 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader54 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents tabMemberDelay As System.Windows.Forms.TabPage
+    Friend WithEvents btnMemberDelayExcel As RiverControl.RiverButton
+    Friend WithEvents btnMemberDelayRemove As RiverControl.RiverButton
+    Friend WithEvents btnMemberDelayModify As RiverControl.RiverButton
+    Friend WithEvents lvMemberInfoDelay As RiverControl.RiverLsitView
+    Friend WithEvents ColumnHeader43 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader44 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader48 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader45 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader46 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader49 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents tabMemberBody As System.Windows.Forms.TabPage
+    Friend WithEvents btnMemberBodyExcel As RiverControl.RiverButton
+    Friend WithEvents btnMemberBodyRemove As RiverControl.RiverButton
+    Friend WithEvents btnMemberBodyModify As RiverControl.RiverButton
+    Friend WithEvents lvMemberInfoBody As RiverControl.RiverLsitView
+    Friend WithEvents ColumnHeader50 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader3 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader4 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader47 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents tabMemberPoint As System.Windows.Forms.TabPage
+    Friend WithEvents btnMemberPointExcel As RiverControl.RiverButton
+    Friend WithEvents btnMemberPointRemove As RiverControl.RiverButton
+    Friend WithEvents btnMemberPointModify As RiverControl.RiverButton
+    Friend WithEvents lvMemberInfoPoint As RiverControl.RiverLsitView
+    Friend WithEvents ColumnHeader30 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader31 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader32 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader34 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents tabMemberSms As System.Windows.Forms.TabPage
+    Friend WithEvents btnMemberSmsDetail As RiverControl.RiverButton
+    Friend WithEvents lvMemberInfoSms As RiverControl.RiverLsitView
+    Friend WithEvents ColumnHeader33 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader1 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader36 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader37 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents txtMemberKey As System.Windows.Forms.Label
+    Friend WithEvents pnlCompanyInfo As System.Windows.Forms.Panel
+    Friend WithEvents btnCallCompanyTel As RiverControl.RiverButton
+    Friend WithEvents txtCompanyTel As RiverControl.RiverTextBox
+    Friend WithEvents RcDottedLine1 As RiverControl.rcDottedLine
+    Friend WithEvents txtCompanyFax As RiverControl.RiverTextBox
+    Friend WithEvents txtCompanyAddr As RiverControl.RiverTextBox
+    Friend WithEvents txtJobPart As RiverControl.RiverTextBox
+    Friend WithEvents txtJobPosition As RiverControl.RiverTextBox
+    Friend WithEvents txtJobName As RiverControl.RiverTextBox
+End Class

@@ -1,0 +1,53 @@
+Partial Class ucMemberInfoDetail
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents btnMemberPointPrint As RiverControl.RiverButton
+    Friend WithEvents chkMemberInfoPoint As RiverControl.rcCheckBox
+    Friend WithEvents RiverPanel11 As RiverControl.RiverPanel
+    Friend WithEvents stMemberInfoSms As RiverControl.rcStatusLabel
+    Public WithEvents Panel18 As System.Windows.Forms.Panel
+    Friend WithEvents btnMemberSmsPrint As RiverControl.RiverButton
+    Friend WithEvents btnMemberSmsExcel As RiverControl.RiverButton
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Public WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents ColumnHeader55 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader56 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents btnMemberProgramAdd As RiverControl.RiverButton
+    Friend WithEvents btnMemberPaymentAdd As RiverControl.RiverButton
+    Friend WithEvents btnMemberAttendAdd As RiverControl.RiverButton
+    Friend WithEvents btnMemberDelayAdd As RiverControl.RiverButton
+    Friend WithEvents btnMemberBodyAdd As RiverControl.RiverButton
+    Friend WithEvents btnMemberPointAdd2 As RiverControl.RiverButton
+    Friend WithEvents dtpMemberProgramDate As RiverControl.rcDateTermSearch
+    Friend WithEvents dtpMemberPaymentDate As RiverControl.rcDateTermSearch
+    Friend WithEvents dtpAttendDate As RiverControl.rcDateTermSearch
+    Friend WithEvents dtpMemberDelayDate As RiverControl.rcDateTermSearch
+    Friend WithEvents dtpMemberBodyDate As RiverControl.rcDateTermSearch
+    Friend WithEvents dtpMemberInfoPoint As RiverControl.rcDateTermSearch
+    Friend WithEvents dtpMemberSmsDate As RiverControl.rcDateTermSearch
+    Friend WithEvents RiverButton1 As RiverControl.RiverButton
+    Friend WithEvents pnlDetail As System.Windows.Forms.Panel
+    Friend WithEvents tabMemberTalk As System.Windows.Forms.TabPage
+    Friend WithEvents RiverPanel12 As RiverControl.RiverPanel
+    Friend WithEvents lvMemberInfoTalk As RiverControl.RiverLsitView
+    Friend WithEvents ColumnHeader58 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader59 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader60 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader61 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader63 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents stMemberInfoTalk As RiverControl.rcStatusLabel
+    Public WithEvents Panel20 As System.Windows.Forms.Panel
+    Friend WithEvents dtpMemberInfoTalk As RiverControl.rcDateTermSearch
+    Friend WithEvents btnMemberTalkPrint As RiverControl.RiverButton
+    Friend WithEvents btnMemberTalkExcel As RiverControl.RiverButton
+    Friend WithEvents btnMemberTalkDetail As RiverControl.RiverButton
+    Friend WithEvents tabMemberCall As System.Windows.Forms.TabPage
+    Friend WithEvents RiverPanel13 As RiverControl.RiverPanel
+    Friend WithEvents lvMemberInfoCall As RiverControl.RiverLsitView
+    Friend WithEvents ColumnHeader57 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader62 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader64 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader65 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader66 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader84 As System.Windows.Forms.ColumnHeader
+End Class

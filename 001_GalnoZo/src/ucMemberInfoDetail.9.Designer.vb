@@ -1,0 +1,55 @@
+Partial Class ucMemberInfoDetail
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents btnMemberPaymentRemove As RiverControl.RiverButton
+    Friend WithEvents btnMemberPaymentModify As RiverControl.RiverButton
+    Friend WithEvents lvMemberInfoPayment As RiverControl.RiverLsitView
+    Friend WithEvents ColumnHeader2 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader7 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader8 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader9 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader10 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader15 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader19 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader23 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader18 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents tabMemberAttend As System.Windows.Forms.TabPage
+    Friend WithEvents btnMemberAttendRemove As RiverControl.RiverButton
+    Friend WithEvents btnMemberAttendModify As RiverControl.RiverButton
+    Friend WithEvents rsAttendView As RiverControl.rcSwitch
+    Friend WithEvents calMemberAttend As RiverControl.rcCalendar
+    Friend WithEvents lvMemberInfoAttend As RiverControl.RiverLsitView
+    Friend WithEvents ColumnHeader35 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader38 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader39 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader40 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents tabMemberLocker As System.Windows.Forms.TabPage
+    Friend WithEvents btnMemberLockerRefund As RiverControl.RiverButton
+    Friend WithEvents btnMemberLockerAdd As RiverControl.RiverButton
+    Friend WithEvents btnMemberLockerRemove As RiverControl.RiverButton
+    Friend WithEvents btnMemberLockerModify As RiverControl.RiverButton
+    Friend WithEvents lvMemberInfoLocker As RiverControl.RiverLsitView
+    Friend WithEvents ColumnHeader11 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader12 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader22 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader24 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader25 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader20 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader26 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents tabMemberWear As System.Windows.Forms.TabPage
+    Friend WithEvents btnMemberWearRefund As RiverControl.RiverButton
+    Friend WithEvents btnMemberWearAdd As RiverControl.RiverButton
+    Friend WithEvents btnMemberWearRemove As RiverControl.RiverButton
+    Friend WithEvents btnMemberWearModify As RiverControl.RiverButton
+    Friend WithEvents lvMemberInfoWear As RiverControl.RiverLsitView
+    Friend WithEvents ColumnHeader21 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader27 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader28 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader29 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader41 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader42 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents tabMemberCoaching As System.Windows.Forms.TabPage
+    Friend WithEvents btnMemberCoachingInit As RiverControl.RiverButton
+    Friend WithEvents btnMemberCoachingAddAll As RiverControl.RiverButton
+    Friend WithEvents btnMemberCoachingAdd As RiverControl.RiverButton
+End Class

@@ -1,0 +1,54 @@
+Partial Class ucSms
+    Inherits uc00UserControl
+
+    Friend WithEvents btnSpCharAdd As RiverControl.RiverButton
+    Friend WithEvents btnKakaoTemplateSelect As RiverControl.RiverButton
+    Friend WithEvents btnAttachImage As RiverControl.RiverButton
+    Friend WithEvents txtSmsDiv As Label
+    Friend WithEvents Label25 As Label
+    Friend WithEvents Label26 As Label
+    Friend WithEvents clNoMoney As RiverControl.rcCommentLabel
+    Friend WithEvents RcDottedLine2 As RiverControl.rcDottedLine
+    Friend WithEvents rsMessageDiv As RiverControl.rcSwitch
+    Friend WithEvents statusCall As RiverControl.rcStatusLabel
+    Friend WithEvents ColumnHeader17 As ColumnHeader
+    Public WithEvents btnAutoReleaseDenyMarketing As RiverControl.RiverButtonTop
+    Public WithEvents btnAutoReleaseDeny As RiverControl.RiverButtonTop
+    Public WithEvents btnSmsCall As RiverControl.RiverButtonTop
+    Public WithEvents btnSmsSms As RiverControl.RiverButtonTop
+    Friend WithEvents tabRecordList As TabPage
+    Friend WithEvents RiverPanel13 As RiverControl.RiverPanel
+    Friend WithEvents lvRecordOn As RiverControl.RiverLsitView
+    Friend WithEvents ColumnHeader68 As ColumnHeader
+    Friend WithEvents ColumnHeader69 As ColumnHeader
+    Friend WithEvents ColumnHeader70 As ColumnHeader
+    Friend WithEvents ColumnHeader71 As ColumnHeader
+    Friend WithEvents ColumnHeader72 As ColumnHeader
+    Friend WithEvents ColumnHeader73 As ColumnHeader
+    Friend WithEvents ColumnHeader74 As ColumnHeader
+    Friend WithEvents ColumnHeader75 As ColumnHeader
+    Friend WithEvents ColumnHeader79 As ColumnHeader
+    Friend WithEvents statusRecord As RiverControl.rcStatusLabel
+    Public WithEvents Panel22 As Panel
+    Friend WithEvents chkMemberMatchTF As RiverControl.rcCheckBox
+    Friend WithEvents cboRecordRcvDiv As RiverControl.RiverCombo
+    Friend WithEvents RiverButton1 As RiverControl.RiverButton
+    Friend WithEvents txtRecordSearchKeyword As RiverControl.RiverTextBox
+    Friend WithEvents dtpRecordDate As RiverControl.rcDateTermSearch
+    Public WithEvents Panel23 As Panel
+    Public WithEvents btnRecordStop As RiverControl.RiverButtonTop
+    Public WithEvents Label34 As Label
+    Public WithEvents btnRecordDownload As RiverControl.RiverButtonTop
+    Public WithEvents btnRecordCall As RiverControl.RiverButtonTop
+    Public WithEvents btnRecordSms As RiverControl.RiverButtonTop
+    Public WithEvents Label32 As Label
+    Public WithEvents RiverButtonTop4 As RiverControl.RiverButtonTop
+    Public WithEvents btnRecordPlay As RiverControl.RiverButtonTop
+    Public WithEvents btnRecordRefresh As RiverControl.RiverButtonTop
+    Public WithEvents Label35 As Label
+    Public WithEvents btnRecordExcel As RiverControl.RiverButtonTop
+    Friend WithEvents rsShowDivTF As RiverControl.rcSwitch
+    Friend WithEvents rsTalkShowDivTF As RiverControl.rcSwitch
+    Friend WithEvents statusSms As RiverControl.rcStatusLabel
+    Public WithEvents btnMmsImageView As RiverControl.RiverButtonTop
+End Class

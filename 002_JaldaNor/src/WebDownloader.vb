@@ -1,0 +1,63 @@
+Imports System.Threading
+Public Class WebDownloader
+    Private Const BUFFERSIZE As Integer = 1024
+    Private Const OFFSET As Integer = 0
+
+    Private intReadByte As Integer = 0
+    Private intFileSize As Integer = 0
+    Private intAllFileSize As Integer = 0
+
+    Public Event DataReceived(ByVal ByteLen As Integer)
+
+    Public Function fnDownLoad(DownFilePath As String, DownFileName As String) As Integer
+        Dim fs As IO.FileStream
+        Dim Buffer() As Byte = New Byte(BUFFERSIZE) {}
+
+        Dim wReq As Net.WebResponse
+        Dim wStream As IO.Stream
+        Dim iReadByte As Integer = 0
+
+        Try
+            Dim strUpdateDir As String = IO.Path.GetFullPath(Application.StartupPath & "\Update\")
+            Dim strSavePath As String = IO.Path.GetFullPath(Application.StartupPath & "\Update\" & DownFileName)
+
+            If Not strSavePath.StartsWith(strUpdateDir, StringComparison.OrdinalIgnoreCase) OrElse strSavePath.Length = strUpdateDir.Length Then
+                Throw New IO.IOException("Invalid download file name: " & DownFileName)
+            End If
+
+            wReq = Net.WebRequest.Create(DownFilePath & DownFileName).GetResponse()        '다운로드 URL
+            wStream = wReq.GetResponseStream()
+
+            fs = New IO.FileStream(strSavePath, IO.FileMode.Create)      '저장 위치 , 옵션
+
+            intFileSize = 0
+
+            Do
+                iReadByte = wStream.Read(Buffer, 0, BUFFERSIZE)
+
+                fs.Write(Buffer, 0, iReadByte)
+                intFileSize += Math.Ceiling(iReadByte / BUFFERSIZE)
+                intAllFileSize += Math.Ceiling(iReadByte / BUFFERSIZE)
+
+                RaiseEvent DataReceived(Math.Ceiling(iReadByte / BUFFERSIZE))
+                Application.DoEvents()
+            Loop While iReadByte <> 0
+
+            fs.Close()
+            wStream.Close()
+            wReq.Close()
+            Thread.Sleep(50)
+
+        Catch ex As Exception
+            fnErrorReport("WebDownloader::fnDownLoad", ex)
+        End Try
+    End Function
+
+    Public Function fnGetFileSize() As Integer
+        fnGetFileSize = intFileSize
+    End Function
+
+    Public Function fnGetAllFileSize() As Integer
+        fnGetAllFileSize = intAllFileSize
+    End Function
+End Class

@@ -1,0 +1,61 @@
+Imports System.IO
+Imports System.Net
+
+
+Public Class WebDownloader
+    Const BUFFERSIZE As Integer = 1024  'Define Buffer size to 1024 B
+    Const OFFSET As Integer = 0         'Define file offset to 0
+
+    Dim intReadByte As Integer = 0      'Real read size
+    Dim intFileSize As Integer = 0      'File length
+    Dim intAllFileSize As Integer = 0
+
+    Event DataReceived(ByVal ByteLen As Integer) 'Declared Event (Return Data Length)
+
+    Public Function fnDownLoad(ByVal DownFilePath As String, ByVal DownFileName As String) As Integer
+
+        Dim DestFileStream As FileStream                                'Local FileStream
+        Dim DataBuffer(BUFFERSIZE) As Byte                              'Data Buffer
+        Dim requestSize As Integer = 0                                  'Real read size
+
+        Try
+            ' DownFilePath must end with a separator, because the name is appended directly.
+            Dim DataRq As WebRequest = WebRequest.Create(DownFilePath & DownFileName)   'Download file URL
+            Dim DataResp As WebResponse = DataRq.GetResponse()                          'Create response
+            Dim PutStream As Stream = DataResp.GetResponseStream                        'Remote FileStream
+
+            ' FileMode.Create overwrites any existing file. The KB folder must already exist, or
+            ' the exception goes to the error report.
+            DestFileStream = New FileStream(Application.StartupPath + "\KB\" + DownFileName, FileMode.Create)   'Create local file
+            intFileSize = 0
+
+            Do
+
+                requestSize = PutStream.Read(DataBuffer, OFFSET, BUFFERSIZE)            'Read Real bytes to Data Buffer
+                DestFileStream.Write(DataBuffer, OFFSET, requestSize)                   'Save content to file
+                ' Each non-empty read counts as one whole KB, rounded up. A 300-byte read adds 1,
+                ' and the final zero-byte read adds 0, so sizes are read counts rather than exact
+                ' kilobytes.
+                intFileSize += Math.Ceiling(requestSize / 1024)                         'Calculate save size
+                ' Never reset, so this total grows across every call.
+                intAllFileSize += Math.Ceiling(requestSize / 1024)
+                RaiseEvent DataReceived(Math.Ceiling(requestSize / 1024))               'Raised Event
+                ' Lets the form repaint while the download runs on the UI thread.
+                Application.DoEvents()                                                  'Process pending messages
+            Loop While requestSize <> 0                                                 'No Read bytes (File End)
+
+            DestFileStream.Close()
+            PutStream.Close()
+            DataResp.Close()
+            Threading.Thread.Sleep(50)
+        Catch ex As Exception
+            RcReport.fnErrorReportMyself("WebDownloader:fnDownLoad", ex, "")
+        End Try
+    End Function
+    Public Function fnGetFileSize() As Integer
+        Return intFileSize
+    End Function
+    Public Function fnGetAllFileSize() As Integer
+        Return intAllFileSize
+    End Function
+End Class
