@@ -1,0 +1,17 @@
+#!/usr/bin/env bash
+# Builds every project of GalnoZo.slnx and runs the VB tests under mono; prints "N passed, N failed".
+set -euo pipefail
+cd "$(dirname "$0")"
+dotnet build GalnoZo.slnx -nologo -v q -clp:ErrorsOnly
+export MONO_IOMAP=all
+runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe)
+set +e
+xvfb-run -a mono "$runner" tests/bin/Debug/Tests.dll -noshadow -xml tests/bin/results.xml | tee tests/bin/results.txt
+rc=${PIPESTATUS[0]}
+set -e
+python3 - <<'PY'
+import xml.etree.ElementTree as ET
+a = ET.parse("tests/bin/results.xml").getroot().find("assembly")
+print(f"{a.get('passed')} passed, {int(a.get('failed')) + int(a.get('errors') or 0)} failed")
+PY
+exit $rc
