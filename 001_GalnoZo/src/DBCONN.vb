@@ -11,6 +11,32 @@ Module DBCONN
     Public Const SV_MSG As Integer = 2
     Public Const SV_NOTIFY As Integer = 3
 
+    ' Other names the code uses for the same server indexes.
+    Public Const ProcNum0 As Integer = SV_MAIN
+    Public Enum DBENUM
+        Admin = SV_MAIN
+        Landelin = SV_ZENSATEC
+    End Enum
+    Public Enum DBCONN_ID
+        DSN0 = SV_MAIN
+    End Enum
+    Public Enum Connect_Type
+        MS_ENT = SV_MAIN
+        MS_SMS = SV_MSG
+    End Enum
+    Public Enum CONNECTION_TYPE
+        GalnoZo = SV_ZENSATEC
+    End Enum
+    ''' <summary>
+    ''' Constants, not an Enum: GalnoZo is also sent as a parameter value (@ProjectKey), and the
+    ''' HTTP path sends Value.ToString, which must be 31.
+    ''' </summary>
+    Public NotInheritable Class ProjectDiv
+        Public Const CoreServer As Integer = SV_MAIN
+        Public Const CalrofenService As Integer = SV_ZENSATEC
+        Public Const GalnoZo As Integer = 31
+    End Class
+
     Public Sub initServerInfo()
         Try
             Dim dtServer As DataTable = DBREQ.fnGetServerReqSelect("CS_DEF_SERVER_SELECT")
@@ -140,6 +166,13 @@ Module DBCONN
         End Try
 
         Return scalar
+    End Function
+
+    ''' <summary>
+    ''' 메시지 서버(CO_SMS.., CO_PG..) 프로시저를 실행한다.
+    ''' </summary>
+    Public Function fnGetExecProcSelectMsg(ByVal strProc As String, ByVal ParamArray pa() As SqlParameter) As DataTable
+        Return fnGetExecProcSelect(SV_MSG, strProc, pa)
     End Function
 
 End Module

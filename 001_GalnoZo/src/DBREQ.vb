@@ -81,6 +81,7 @@ Module DBREQ
                 Dim resStream As IO.Stream = res.GetResponseStream
                 Dim dsRes As New DataSet
                 dsRes.ReadXml(resStream)
+                res.Close()
 
                 '''' RESULT 체크
                 Try

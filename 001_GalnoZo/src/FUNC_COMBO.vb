@@ -331,18 +331,13 @@ Module FUNC_COMBO
     ''' <param name="cboTarget"></param>
     ''' <param name="strHeaderText"></param>
     Public Sub fnSetAutoComboCustomerBoardCategory(ByVal cboTarget As ComboBox, ByVal strHeaderText As String)
-        Dim cnn As New SqlClient.SqlConnection(DBCONN.ConnectionStringCsid)
-        Dim da As New SqlClient.SqlDataAdapter
         Dim dt As New DataTable
         Try
-            ' This list comes from another database through DBCONN.ConnectionStringCsid; the two
-            ' dots use that database's default schema. Fill opens and closes the connection
-            ' itself.
-            Dim myCmd As SqlClient.SqlDataAdapter = New SqlClient.SqlDataAdapter("CO_CALROFEN..CS_BOARD_DIV_SELECT", cnn)
-            myCmd.SelectCommand.CommandType = CommandType.StoredProcedure
-            myCmd.SelectCommand.Parameters.AddWithValue("@ProjectCode", "GalnoZo")
-            myCmd.SelectCommand.Parameters.AddWithValue("@UseTF", 1)
-            myCmd.Fill(dt)
+            ' This list comes from another database (CO_CALROFEN.., the Zensatec server); the two
+            ' dots use that database's default schema.
+            dt = DBCONN.fnGetExecProcSelect(SV_ZENSATEC, "CO_CALROFEN..CS_BOARD_DIV_SELECT",
+                                            New SqlClient.SqlParameter("@ProjectCode", "GalnoZo"),
+                                            New SqlClient.SqlParameter("@UseTF", 1))
 
             cboTarget.BeginUpdate()
             If strHeaderText.Length > 0 Then cboTarget.Items.Add(New RiverControl.RcCode(strHeaderText, {"0"}))

@@ -195,6 +195,24 @@ Module FUNC_COMMON
         End If
     End Function
 
+    ''' <summary>
+    ''' 나이 계산: blnKoreanAge = True 이면 한국 나이(연도만 필요), 아니면 만 나이(연월일 필요).
+    ''' 필요한 값이 0 이하이면 "" 를 반환한다.
+    ''' </summary>
+    Public Function fnCalcAge(year As Object, month As Object, day As Object, Optional blnKoreanAge As Boolean = False) As String
+        Dim intYear As Integer = CInt(year), intMonth As Integer = CInt(month), intDay As Integer = CInt(day)
+        If blnKoreanAge Then
+            If intYear <= 0 Then Return ""
+            Return (Today.Year - intYear + 1).ToString
+        End If
+
+        If intYear <= 0 Or intMonth <= 0 Or intDay <= 0 Then Return ""
+        Dim intAge As Integer = Today.Year - intYear
+        ' 올해 생일이 아직 지나지 않았으면 한 살을 뺀다.
+        If Today.Month < intMonth Or (Today.Month = intMonth And Today.Day < intDay) Then intAge -= 1
+        Return intAge.ToString
+    End Function
+
 
 #End Region
 

@@ -62,35 +62,28 @@ Module FUNC_SMS
         End Try
     End Sub
 
+    ''' <summary>
+    ''' These three sends go through DBCONN like every other call, so they reach the data service
+    ''' when no SQL server is configured. A call that brings back nothing counts as failed (-4).
+    ''' </summary>
     Public Function fnSmsSendAuto(MemberKey As Integer, SmsType As Integer,
                                   MacroDate As String, MacroTime As String, MacroPrice As String, MacroProduct As String) As Boolean
-        Dim objConn As New SqlConnection(ConnectionStringMain)
-        Dim objComm As SqlCommand = objConn.CreateCommand
         Dim blnTF As Boolean = False
 
         Try
-            objComm.CommandType = CommandType.StoredProcedure
-            objComm.CommandText = "CS_SMS_SEND_AUTO"
-
-            Dim param As SqlParameterCollection = objComm.Parameters
-            param.Clear()
-            param.Add("@UserKey", SqlDbType.Int).Value = VARS_LOGIN_USER_KEY
-            param.Add("@MemberKey", SqlDbType.Int).Value = MemberKey
-            param.Add("@SmsType", SqlDbType.VarChar).Value = SmsType
-            param.Add("@MacroDate", SqlDbType.VarChar).Value = MacroDate
-            param.Add("@MacroTime", SqlDbType.VarChar).Value = MacroTime
-            param.Add("@MacroPrice", SqlDbType.VarChar).Value = MacroPrice
-            param.Add("@MacroProduct", SqlDbType.VarChar).Value = MacroProduct
-
-            objConn.Open()
-            objComm.ExecuteNonQuery()
+            Call fnGetExecProcScalar(SV_MAIN, "CS_SMS_SEND_AUTO",
+                                     New SqlParameter("@UserKey", SqlDbType.Int) With {.Value = VARS_LOGIN_USER_KEY},
+                                     New SqlParameter("@MemberKey", SqlDbType.Int) With {.Value = MemberKey},
+                                     New SqlParameter("@SmsType", SqlDbType.VarChar) With {.Value = SmsType},
+                                     New SqlParameter("@MacroDate", SqlDbType.VarChar) With {.Value = MacroDate},
+                                     New SqlParameter("@MacroTime", SqlDbType.VarChar) With {.Value = MacroTime},
+                                     New SqlParameter("@MacroPrice", SqlDbType.VarChar) With {.Value = MacroPrice},
+                                     New SqlParameter("@MacroProduct", SqlDbType.VarChar) With {.Value = MacroProduct})
             blnTF = True
 
         Catch ex As Exception
             blnTF = False
             Call fnErrorReport("FUNC_SMS:fnSmsSend", ex)
-        Finally
-            objConn.Close()
         End Try
 
         Return blnTF
@@ -101,8 +94,6 @@ Module FUNC_SMS
                               SendDate As Date, MmsFile As String) As Integer
         If Phone.Length < 6 Then Return -3
 
-        Dim objConn As New SqlConnection(ConnectionStringMain)
-        Dim objComm As SqlCommand = objConn.CreateCommand
         Dim intResult As Integer = 0
         Dim strSendDiv As String = "S"
         Dim intByteCount As Integer = Encoding.Default.GetByteCount(Message)
@@ -110,28 +101,20 @@ Module FUNC_SMS
         If MmsFile.Length > 0 Then strSendDiv = "M"
 
         Try
-            objComm.CommandType = CommandType.StoredProcedure
-            objComm.CommandText = "CS_SMS_SEND"
-
-            Dim param As SqlParameterCollection = objComm.Parameters
-            param.Clear()
-            param.Add("@UserKey", SqlDbType.Int).Value = VARS_LOGIN_USER_KEY
-            param.Add("@Phone", SqlDbType.VarChar).Value = Phone
-            param.Add("@Sender", SqlDbType.VarChar).Value = Sender
-            param.Add("@Message", SqlDbType.VarChar).Value = Message
-            param.Add("@SendDiv", SqlDbType.VarChar).Value = strSendDiv
-            param.Add("@SendDate", SqlDbType.DateTime).Value = SendDate
-            param.Add("@MemberKey", SqlDbType.Int).Value = MemberKey
-            param.Add("@MsgDiv", SqlDbType.VarChar).Value = MsgDiv
-            param.Add("@MmsFile", SqlDbType.VarChar).Value = MmsFile
-
-            objConn.Open()
-            intResult = objComm.ExecuteScalar
+            Dim objResult As Object = fnGetExecProcScalar(SV_MAIN, "CS_SMS_SEND",
+                                     New SqlParameter("@UserKey", SqlDbType.Int) With {.Value = VARS_LOGIN_USER_KEY},
+                                     New SqlParameter("@Phone", SqlDbType.VarChar) With {.Value = Phone},
+                                     New SqlParameter("@Sender", SqlDbType.VarChar) With {.Value = Sender},
+                                     New SqlParameter("@Message", SqlDbType.VarChar) With {.Value = Message},
+                                     New SqlParameter("@SendDiv", SqlDbType.VarChar) With {.Value = strSendDiv},
+                                     New SqlParameter("@SendDate", SqlDbType.DateTime) With {.Value = SendDate},
+                                     New SqlParameter("@MemberKey", SqlDbType.Int) With {.Value = MemberKey},
+                                     New SqlParameter("@MsgDiv", SqlDbType.VarChar) With {.Value = MsgDiv},
+                                     New SqlParameter("@MmsFile", SqlDbType.VarChar) With {.Value = MmsFile})
+            If objResult Is Nothing Then intResult = -4 Else intResult = objResult
         Catch ex As Exception
             intResult = -4
             Call fnErrorReport("FUNC_SMS:fnSmsSend", ex)
-        Finally
-            objConn.Close()
         End Try
 
         Return intResult
@@ -143,36 +126,26 @@ Module FUNC_SMS
                               TempCode As String, AdverTF As Boolean) As Integer
         If Phone.Length < 6 Then Return -3
 
-        Dim objConn As New SqlConnection(ConnectionStringMain)
-        Dim objComm As SqlCommand = objConn.CreateCommand
         Dim intResult As Integer = 0
 
         Try
-            objComm.CommandType = CommandType.StoredProcedure
-            objComm.CommandText = "CS_TALK_SEND"
-
-            Dim param As SqlParameterCollection = objComm.Parameters
-            param.Clear()
-            param.Add("@UserKey", SqlDbType.Int).Value = VARS_LOGIN_USER_KEY
-            param.Add("@Phone", SqlDbType.VarChar).Value = Phone
-            param.Add("@Sender", SqlDbType.VarChar).Value = Sender
-            param.Add("@Message", SqlDbType.VarChar).Value = Message
-            param.Add("@SendDate", SqlDbType.DateTime).Value = SendDate
-            param.Add("@MsgDiv", SqlDbType.VarChar).Value = MsgDiv
-            param.Add("@MemberKey", SqlDbType.Int).Value = MemberKey
-            param.Add("@ButtonName", SqlDbType.VarChar).Value = ButtonName
-            param.Add("@ButtonUrl", SqlDbType.VarChar).Value = ButtonUrl
-            param.Add("@TempCode", SqlDbType.VarChar).Value = TempCode
-            param.Add("@AdverTF", SqlDbType.Bit).Value = AdverTF
-
-            objConn.Open()
-            intResult = objComm.ExecuteScalar
+            Dim objResult As Object = fnGetExecProcScalar(SV_MAIN, "CS_TALK_SEND",
+                                     New SqlParameter("@UserKey", SqlDbType.Int) With {.Value = VARS_LOGIN_USER_KEY},
+                                     New SqlParameter("@Phone", SqlDbType.VarChar) With {.Value = Phone},
+                                     New SqlParameter("@Sender", SqlDbType.VarChar) With {.Value = Sender},
+                                     New SqlParameter("@Message", SqlDbType.VarChar) With {.Value = Message},
+                                     New SqlParameter("@SendDate", SqlDbType.DateTime) With {.Value = SendDate},
+                                     New SqlParameter("@MsgDiv", SqlDbType.VarChar) With {.Value = MsgDiv},
+                                     New SqlParameter("@MemberKey", SqlDbType.Int) With {.Value = MemberKey},
+                                     New SqlParameter("@ButtonName", SqlDbType.VarChar) With {.Value = ButtonName},
+                                     New SqlParameter("@ButtonUrl", SqlDbType.VarChar) With {.Value = ButtonUrl},
+                                     New SqlParameter("@TempCode", SqlDbType.VarChar) With {.Value = TempCode},
+                                     New SqlParameter("@AdverTF", SqlDbType.Bit) With {.Value = AdverTF})
+            If objResult Is Nothing Then intResult = -4 Else intResult = objResult
         Catch ex As Exception
             intResult = -4
 
             Call fnErrorReport("FUNC_SMS:fnSmsSend", ex)
-        Finally
-            objConn.Close()
         End Try
 
         Return intResult

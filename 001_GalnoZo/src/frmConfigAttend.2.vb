@@ -1,11 +1,50 @@
 Imports FluentFTP
 Imports KTPCBizLib
 Imports RiverControl
+Imports RiverControl.RcCode
 Imports RiverControl.FUNC_COMMON
 Imports RiverControl.FUNC_MSGBOX
 
 Partial Public Class frmConfigAttend
     Inherits frm00ShowDialog
+
+    Public Sub New(Optional SeedMenu As String = "")
+        Call InitializeComponent()
+        strSeedMenu = SeedMenu
+    End Sub
+
+    Private Sub frmConfigAttend_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        lvConfig.Items.Add("기본 설정", 0).Tag = "A"
+        lvConfig.Items.Add("카드출석 설정", 0).Tag = "K"
+        lvConfig.Items.Add("키오스크 설정", 0).Tag = "C"
+        lvConfig.Items.Add("음성출력 설정", 0).Tag = "V"
+        lvConfig.Items.Add("어텐드앱 설정", 0).Tag = "P"
+
+        Call update_info()
+
+        lvConfig.Items(intDisplayIndex).Selected = True
+        If strSeedMenu.Length > 0 Then Call ViewPnlConfig(strSeedMenu)
+    End Sub
+
+    Private Sub lvConfig_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles lvConfig.SelectedIndexChanged
+        If lvConfig.SelectedItems.Count = 0 Then Exit Sub
+
+        strCurrentMenuIndex = lvConfig.SelectedItems(0).Tag.ToString()
+        pnlMain.Visible = (strCurrentMenuIndex = "A")
+        pnlCard.Visible = (strCurrentMenuIndex = "K")
+        pnlKiosk.Visible = (strCurrentMenuIndex = "C")
+        pnlVoice.Visible = (strCurrentMenuIndex = "V")
+        pnlApp.Visible = (strCurrentMenuIndex = "P")
+    End Sub
+
+    Private Sub ViewPnlConfig(ItemIndex As String)
+        For Each itemX As ListViewItem In lvConfig.Items
+            If itemX.Tag.ToString() = ItemIndex Then
+                itemX.Selected = True
+                Exit Sub
+            End If
+        Next
+    End Sub
 
 
     Private Sub update_info()

@@ -298,7 +298,7 @@ Partial Public Class frmConfigAttend
     ''' The alarm option depends on notification. Unchecking notification also clears the alarm, so
     ''' the alarm is never left on while notification is off.
     ''' </summary>
-    Private Sub chkAttendNotifyTF_CheckedChanged()
+    Private Sub chkAttendNotifyTF_CheckedChanged() Handles chkAttendNotifyTF.CheckedChanged
         If chkAttendNotifyTF.Checked Then
             chkAttendNotifyAlarmTF.Enabled = True
         Else

@@ -8,6 +8,7 @@ Public Class frmConfigAutoSmsEdit
     Private intSmsType As Integer = 0
     Private blnRealTimeSendTF As Boolean = False
     Private strDefaultMessage As String = ""
+    Private prsList As SqlParameter()
 
     Public Sub New(ByVal InSmsType As Integer)
         InitializeComponent()

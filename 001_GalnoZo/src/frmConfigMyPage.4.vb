@@ -32,7 +32,7 @@ Partial Public Class frmConfigMyPage
         End Try
     End Sub
 
-    Private Sub btnUserNameAuth_Click(sender As Object, e As EventArgs)
+    Private Sub btnUserNameAuth_Click(sender As Object, e As EventArgs) Handles btnUserNameAuth.Click
         If FUNC_SMS.fnAuthRealName(0, "") Then
             Call update_info()
         End If

@@ -103,7 +103,7 @@ Public Class frmConfigReserveTimeAdd
                         End If
                     Next
 
-                    cboReserveRoom.fnSetKey("", CStr(dr("ReserveRoomKey")))
+                    cboReserveRoom.fnSetKey("") = CStr(dr("ReserveRoomKey"))
                     cboReserveUserName.Text = CStr(dr("CoachUserName"))
                     txtGuestCount.SetMoneyValue = CStr(dr("MemberLimit"))
 
@@ -264,6 +264,14 @@ Public Class frmConfigReserveTimeAdd
             Me.Cursor = Cursors.Default
         End Try
 
+    End Sub
+
+    Private Sub block_form()
+        pnlMain.Enabled = False : btnOk.Enabled = False : btnCancel.Enabled = False
+    End Sub
+
+    Private Sub enable_form()
+        pnlMain.Enabled = True : btnOk.Enabled = True : btnCancel.Enabled = True
     End Sub
 
     Private Sub chkUnlimitTF_CheckedChanged() Handles chkUnlimitTF.CheckedChanged

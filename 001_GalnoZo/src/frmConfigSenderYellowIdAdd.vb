@@ -2,6 +2,7 @@ Imports Newtonsoft.Json
 Imports Newtonsoft.Json.Linq
 Imports System.Data.SqlClient
 Imports RiverControl
+Imports RiverControl.RcKakao
 Imports Newtonsoft
 
 Public Class frmConfigSenderYellowIdAdd

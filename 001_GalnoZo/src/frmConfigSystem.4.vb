@@ -108,7 +108,7 @@ Partial Public Class frmConfigSystem
                 Dim oFrmS2 As New frmSmsPayStep2("")
 
                 If oFrmS2.ShowDialog = DialogResult.OK Then
-                    Dim oFrm As New frmSmsPayStep3(VARS_LOGIN_USER_KEY, oFrmS2.fnGetUserName, oFrmS2.fnGetUserMobile, oFrmS2.fnGetUserEmail, "ksnet", "단말기", oFrm0.fnGetPayPrice <> 0)
+                    Dim oFrm As New frmSmsPayStep3(oFrmS2.fnGetUserName, oFrmS2.fnGetUserMobile, oFrmS2.fnGetUserEmail, "ksnet", "단말기", oFrm0.fnGetPayPrice)
                     oFrm.PayOption = oFrm0.fnGetPayOption
                     If oFrm.ShowDialog = DialogResult.OK Then
                         ' A payment method of exactly "무통장" takes the bank-transfer path. That
@@ -399,6 +399,10 @@ Partial Public Class frmConfigSystem
         txtUnRegSmsMessage.Enabled = (chkUnRegSmsSendTF.Checked And chkUnRegSmsSendTF.Enabled)
         cboUnRegSmsNumber.Enabled = (chkUnRegSmsSendTF.Checked And chkUnRegSmsSendTF.Enabled)
     End Sub
+    Private Sub btnUnRegSmsImage_Click(sender As Object, e As EventArgs) Handles btnUnRegSmsImage.Click
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then txtUnRegSmsImage.Text = OpenFileDialog1.FileName
+    End Sub
+
     ''' <summary>
     ''' The image field and button follow the same checked-and-enabled rule as the message and
     ''' number fields.

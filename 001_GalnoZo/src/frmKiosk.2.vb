@@ -4,9 +4,6 @@ Partial Public Class frmKiosk
 
     Public WithEvents imgAttendWeek As ImageList
 
-    '화면이동 하기 위해
-    Private Const WM_NCLBUTTONDOWN As Integer = &HA1
-
     Private Sub frmKiosk_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         pnlKiosk.Dock = DockStyle.Fill
         ' Order matters: the input panel is brought forward last, so the kiosk opens on number

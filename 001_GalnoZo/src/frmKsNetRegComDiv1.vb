@@ -22,7 +22,7 @@ Public Class frmKsNetRegComDiv1
 
     Private Sub frmKsNetRegComDiv1_Load(sender As Object, e As EventArgs) Handles Me.Load
 
-        cboKsComMobileCom.fnSetComboMobile("통신사")
+        Call RiverControl.RcCombo.fnSetComboMobile(cboKsComMobileCom, "통신사")
 
         txtImageCompany.Tag = ""
         txtImageId.Tag = ""

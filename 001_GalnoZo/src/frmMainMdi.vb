@@ -1645,6 +1645,8 @@ Public Class frmMainMdi
                         AddHandler axLG.SendChannelListEvent, AddressOf AxLGUBaseOpenApi1_SendChannelListEvent
                         AddHandler axLG.SendChannelOutEvent, AddressOf AxLGUBaseOpenApi1_SendChannelOutEvent
                         AddHandler axLG.SendSMSEvent, AddressOf AxLGUBaseOpenApi1_SendSmsEvent
+                        AddHandler axLG.SendCmdErrorEvent, AddressOf AxLGUBaseOpenApi1_SendCmdErrorEvent
+                        AddHandler axLG.SendCommandResultEvent, AddressOf AxLGUBaseOpenApi1_SendCommandResultEvent
                         Me.Controls.Add(axLG)
                         axLG.Visible = False
 

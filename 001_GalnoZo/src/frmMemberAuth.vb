@@ -1,4 +1,5 @@
 Imports RiverControl
+Imports RiverControl.RcCode
 
 Public Class frmMemberAuth
 

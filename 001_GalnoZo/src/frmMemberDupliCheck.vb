@@ -5,11 +5,27 @@ Public Class frmMemberDupliCheck
     Private strSeedName As String = ""
     Private strSeedMobile As String = ""
 
+    ''' <summary>
+    ''' The designer holds no select / not-duplicate buttons, so they are made here beside 창 닫기.
+    ''' </summary>
+    Private WithEvents btnMemberSelect As New RiverControl.RiverButton With {.Text = "회원 선택", .Name = "btnMemberSelect"}
+    Private WithEvents btnNoDuplicate As New RiverControl.RiverButton With {.Text = "중복 아님", .Name = "btnNoDuplicate"}
+
     Public Sub New(InSeedName As String, InSeedMobile As String)
         InitializeComponent()
 
         strSeedName = InSeedName
         strSeedMobile = InSeedMobile
+
+        For Each btn As RiverControl.RiverButton In {btnMemberSelect, btnNoDuplicate}
+            btn.SetButtonStyle = btnCancel.SetButtonStyle
+            btn.ForeColor = btnCancel.ForeColor
+            btn.Size = btnCancel.Size
+            btn.Anchor = btnCancel.Anchor
+            Me.Controls.Add(btn)
+        Next
+        btnMemberSelect.Location = New Point(btnCancel.Left - 192, btnCancel.Top)
+        btnNoDuplicate.Location = New Point(btnCancel.Left - 96, btnCancel.Top)
 
     End Sub
 
@@ -69,7 +85,7 @@ Public Class frmMemberDupliCheck
         End Try
 
     End Sub
-    Private Sub btnMemberSelect_Click(sender As Object, e As EventArgs)
+    Private Sub btnMemberSelect_Click(sender As Object, e As EventArgs) Handles btnMemberSelect.Click
         Call sbMemberSelect()
     End Sub
     Private Sub lvMember_DoubleClick(sender As Object, e As EventArgs) Handles lvMember.DoubleClick
@@ -88,7 +104,7 @@ Public Class frmMemberDupliCheck
         Me.DialogResult = DialogResult.OK
 
     End Sub
-    Private Sub btnNoDuplicate_Click(sender As Object, e As EventArgs)
+    Private Sub btnNoDuplicate_Click(sender As Object, e As EventArgs) Handles btnNoDuplicate.Click
         Me.DialogResult = DialogResult.Cancel
     End Sub
 

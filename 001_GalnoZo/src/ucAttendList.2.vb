@@ -19,7 +19,7 @@ Partial Public Class ucAttendList
     Public WithEvents btnAttendBoardCall As RiverControl.RiverButtonTop
     Public WithEvents btnCouponCall As RiverControl.RiverButtonTop
 
-    Private Sub ucSms_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub ucSms_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
 
         ' Each source combo must be filled before it is copied, so the matching filters on the

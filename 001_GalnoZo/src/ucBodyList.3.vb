@@ -358,7 +358,7 @@ Partial Public Class ucBodyList
         update_list()
     End Sub
 
-    Private Sub btnSearchKeyword_Click(sender As Object, e As EventArgs) Handles txtSearchKeyword.Click
+    Private Sub btnSearchKeyword_Click(sender As Object, e As EventArgs) Handles btnSearchKeyword.Click
         update_list()
     End Sub
 

@@ -174,13 +174,13 @@ Partial Public Class ucMemberInfoDetail
 #End Region
 
 #Region " dtpMemberCallDate_DateValueChanged "      '회원 정보 - 통화 : 날짜 변환시 업데이트
-    Private Sub dtpMemberCallDate_DateValueChanged(sender As Object, e As EventArgs)
+    Private Sub dtpMemberCallDate_DateValueChanged(sender As Object, e As EventArgs) Handles dtpMemberCallDate.DateValueChanged
         update_info_detail()
     End Sub
 #End Region
 
 #Region " btnMemberCallModify_Click "               '회원 정보 - 통화 : 수정 버튼 클릭시
-    Private Sub btnMemberCallModify_Click(sender As Object, e As EventArgs)
+    Private Sub btnMemberCallModify_Click(sender As Object, e As EventArgs) Handles btnMemberCallModify.Click
         sbMemberCallModify()
     End Sub
 #End Region
@@ -210,13 +210,13 @@ Partial Public Class ucMemberInfoDetail
 
 
 #Region " btnMemberCallExcel_Click "                '회원 정보 - 통화 : 목록 엑셀 변환
-    Private Sub btnMemberCallExcel_Click(sender As Object, e As EventArgs)
+    Private Sub btnMemberCallExcel_Click(sender As Object, e As EventArgs) Handles btnMemberCallExcel.Click
         RcExcel.fnExcelOutput(lvMemberInfoCall, txtMemberName.Text & "_통화", My.Settings.CONFIG_EXCEL_CODEPAGE)
     End Sub
 #End Region
 
 #Region " btnMemberCallPrint_Click "                ' 회원 정보 - 통화 : 리스트 프린트
-    Private Sub btnMemberCallPrint_Click(sender As Object, e As EventArgs)
+    Private Sub btnMemberCallPrint_Click(sender As Object, e As EventArgs) Handles btnMemberCallPrint.Click
         ' The call print uses the same layout as the talk print, with the call search's date
         ' range.
         Dim PrintObj As New RcPrintV2(lvMemberInfoCall, "통화", txtMemberName.Text, dtpMemberCallDate.fnGetPrintDate, "", lvMemberInfoCall.Items.Count & "건", VARS_LOGIN_COMPANY_TITLE, True)
@@ -317,7 +317,7 @@ Partial Public Class ucMemberInfoDetail
 #End Region
 
 #Region " Leave "                                   'Control : 메모 포커스 소실시, 메모 수정 패널 제거, 단, 저장 버튼 클릭시 예외처리 숙지
-    Private Sub txtMemberMemo_Leave(sender As Object, e As EventArgs) Handles txtMemberMemo.Leave
+    Private Sub txtMemberMemo_Leave(sender As Object, e As EventArgs) Handles txtMemberMemo.Leave, btnMemoSave.Leave
         '회원을 선택한 상황에서, 저장 버튼 클릭시 이벤트 중첩을 해결하기 위한 조건문 설정
         If intMemberKey > 0 Then
 

@@ -7,7 +7,7 @@ Imports Newtonsoft.Json.Linq
 Partial Public Class ucMemberInfoDetail
     Inherits System.Windows.Forms.UserControl
 
-    Private Sub ucMemberInfoDetail_Load(sender As Object, e As EventArgs)
+    Private Sub ucMemberInfoDetail_Load(sender As Object, e As EventArgs) Handles Me.Load
 
         ' Only the height comes from the setting; the designed width is kept.
         pnlBase.Size = New Size(pnlBase.Size.Width, My.Settings.CONFIG_MEMBERINFO_BASE_SIZE)

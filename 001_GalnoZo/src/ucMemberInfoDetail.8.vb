@@ -181,10 +181,10 @@ Partial Public Class ucMemberInfoDetail
         End If
     End Sub
 
-    Private Sub btnFaxSend_Click(sender As Object, e As EventArgs)
+    Private Sub btnFaxSend_Click(sender As Object, e As EventArgs) Handles btnFaxSend.Click
         Call sbFaxSend(Me.txtFaxNum.Text)
     End Sub
-    Private Sub btnFaxSendCompany_Click(sender As Object, e As EventArgs)
+    Private Sub btnFaxSendCompany_Click(sender As Object, e As EventArgs) Handles btnFaxSendCompany.Click
         Call sbFaxSend(Me.txtCompanyFax.Text)
     End Sub
     Private Sub sbFaxSend(strFaxNumber As String)
@@ -438,7 +438,7 @@ Partial Public Class ucMemberInfoDetail
 #Region "메모 변경"
 
 
-    Private Sub btnMemoSave_Click(sender As Object, e As EventArgs)
+    Private Sub btnMemoSave_Click(sender As Object, e As EventArgs) Handles btnMemoSave.Click
 
         If intMemberKey <> 0 Then
 
@@ -491,7 +491,7 @@ Partial Public Class ucMemberInfoDetail
 
 #Region "프로그램 폼"
 
-    Private Sub btnDetail_Click(sender As Object, e As EventArgs)
+    Private Sub btnDetail_Click(sender As Object, e As EventArgs) Handles btnDetail.Click
 
 
         ' btnDetail.Tag must hold a value CInt can convert, or this throws.
@@ -568,7 +568,7 @@ Partial Public Class ucMemberInfoDetail
 
     End Sub
     '양도
-    Private Sub btnMemberProgramTransfer_Click(sender As Object, e As EventArgs)
+    Private Sub btnMemberProgramTransfer_Click(sender As Object, e As EventArgs) Handles btnMemberProgramTransfer.Click
 
         ' Both checks are needed because intMemberDataKey can still hold a key set by the payment
         ' or reservation list while nothing is selected in the program list.
@@ -723,7 +723,7 @@ Partial Public Class ucMemberInfoDetail
         temp.sbPrintDocument()
     End Sub
 
-    Private Sub lvMemberInfoReserve_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub lvMemberInfoReserve_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lvMemberInfoReserve.SelectedIndexChanged
 
         If lvMemberInfoReserve.SelectedItems.Count = 0 Then
             intMemberDataKey = 0
@@ -745,12 +745,12 @@ Partial Public Class ucMemberInfoDetail
 
     End Sub
 
-    Private Sub chkMemberReserveDate_CheckedChanged()
+    Private Sub chkMemberReserveDate_CheckedChanged() Handles chkMemberReserveDate.CheckedChanged
         Me.dtpMemberReserveDate.Enabled = Me.chkMemberReserveDate.Checked
         Call update_info_detail()
     End Sub
 
-    Private Sub dtpMemberReserveDate_DateValueChanged(sender As Object, e As EventArgs)
+    Private Sub dtpMemberReserveDate_DateValueChanged(sender As Object, e As EventArgs) Handles dtpMemberReserveDate.DateValueChanged
         Call update_info_detail()
     End Sub
 

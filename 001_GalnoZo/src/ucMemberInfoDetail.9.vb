@@ -2,15 +2,15 @@ Partial Public Class ucMemberInfoDetail
     Inherits System.Windows.Forms.UserControl
 
 #Region "예약"
-    Private Sub btnMemberReserveAdd_Click(sender As Object, e As EventArgs)
+    Private Sub btnMemberReserveAdd_Click(sender As Object, e As EventArgs) Handles btnMemberReserveAdd.Click
         If FUNC_RESERVE.fnMemberReserveAdd(intMemberKey) Then
             update_info_detail()
         End If
     End Sub
-    Private Sub btnMemberReserveModify_Click(sender As Object, e As EventArgs)
+    Private Sub btnMemberReserveModify_Click(sender As Object, e As EventArgs) Handles btnMemberReserveModify.Click
         sbMemberReserveModify()
     End Sub
-    Private Sub lvMemberInfoReserve_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub lvMemberInfoReserve_DoubleClick(sender As Object, e As EventArgs) Handles lvMemberInfoReserve.DoubleClick
         sbMemberReserveModify()
     End Sub
     Private Sub sbMemberReserveModify()
@@ -19,7 +19,7 @@ Partial Public Class ucMemberInfoDetail
         End If
     End Sub
 
-    Private Sub btnMemberReserveRemove_Click(sender As Object, e As EventArgs)
+    Private Sub btnMemberReserveRemove_Click(sender As Object, e As EventArgs) Handles btnMemberReserveRemove.Click
         ' Deletion needs a selected row. The same 0 check guards every modify, return and delete
         ' below.
         If intMemberDataKey = 0 Then
@@ -43,13 +43,13 @@ Partial Public Class ucMemberInfoDetail
 
     End Sub
 
-    Private Sub btnMemberReserveExcel_Click(sender As Object, e As EventArgs)
+    Private Sub btnMemberReserveExcel_Click(sender As Object, e As EventArgs) Handles btnMemberReserveExcel.Click
         ' The file name is the member name shown in txtMemberName, followed by an underscore and
         ' the list title. The code page comes from the application settings.
         RiverControl.RcExcel.fnExcelOutput(lvMemberInfoReserve, txtMemberName.Text & "_예약", My.Settings.CONFIG_EXCEL_CODEPAGE)
     End Sub
 
-    Private Sub btnMemberReservePrint_Click(sender As Object, e As EventArgs)
+    Private Sub btnMemberReservePrint_Click(sender As Object, e As EventArgs) Handles btnMemberReservePrint.Click
         ' The third argument is the item count followed by "건". For example, 12 rows give "12건".
         ' The list itself is passed as the content to print.
         Dim rcTemp As New RiverControl.RcPrint("예약", "", lvMemberInfoReserve.Items.Count & "건", True, VARS.VARS_LOGIN_COMPANY_TITLE, lvMemberInfoReserve, 20)

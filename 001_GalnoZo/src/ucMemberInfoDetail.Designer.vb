@@ -1,6 +1,840 @@
 Partial Class ucMemberInfoDetail
     Inherits System.Windows.Forms.UserControl
 
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.btnMemberCoachingRemove = New RiverControl.RiverButton()
+        Me.btnMemberCoachingModify = New RiverControl.RiverButton()
+        Me.lvMemberInfoCoaching = New RiverControl.RiverLsitView()
+        Me.ColumnHeader51 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader52 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader53 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader54 = New System.Windows.Forms.ColumnHeader()
+        Me.tabMemberDelay = New System.Windows.Forms.TabPage()
+        Me.btnMemberDelayExcel = New RiverControl.RiverButton()
+        Me.btnMemberDelayRemove = New RiverControl.RiverButton()
+        Me.btnMemberDelayModify = New RiverControl.RiverButton()
+        Me.lvMemberInfoDelay = New RiverControl.RiverLsitView()
+        Me.ColumnHeader43 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader44 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader48 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader45 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader46 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader49 = New System.Windows.Forms.ColumnHeader()
+        Me.tabMemberBody = New System.Windows.Forms.TabPage()
+        Me.btnMemberBodyExcel = New RiverControl.RiverButton()
+        Me.btnMemberBodyRemove = New RiverControl.RiverButton()
+        Me.btnMemberBodyModify = New RiverControl.RiverButton()
+        Me.lvMemberInfoBody = New RiverControl.RiverLsitView()
+        Me.ColumnHeader50 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader3 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader4 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader47 = New System.Windows.Forms.ColumnHeader()
+        Me.tabMemberPoint = New System.Windows.Forms.TabPage()
+        Me.btnMemberPointExcel = New RiverControl.RiverButton()
+        Me.btnMemberPointRemove = New RiverControl.RiverButton()
+        Me.btnMemberPointModify = New RiverControl.RiverButton()
+        Me.lvMemberInfoPoint = New RiverControl.RiverLsitView()
+        Me.ColumnHeader30 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader31 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader32 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader34 = New System.Windows.Forms.ColumnHeader()
+        Me.tabMemberSms = New System.Windows.Forms.TabPage()
+        Me.btnMemberSmsDetail = New RiverControl.RiverButton()
+        Me.lvMemberInfoSms = New RiverControl.RiverLsitView()
+        Me.ColumnHeader33 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader1 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader36 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader37 = New System.Windows.Forms.ColumnHeader()
+        Me.txtMemberKey = New System.Windows.Forms.Label()
+        Me.pnlCompanyInfo = New System.Windows.Forms.Panel()
+        Me.btnCallCompanyTel = New RiverControl.RiverButton()
+        Me.txtCompanyTel = New RiverControl.RiverTextBox()
+        Me.RcDottedLine1 = New RiverControl.rcDottedLine()
+        Me.txtCompanyFax = New RiverControl.RiverTextBox()
+        Me.txtCompanyAddr = New RiverControl.RiverTextBox()
+        Me.txtJobPart = New RiverControl.RiverTextBox()
+        Me.txtJobPosition = New RiverControl.RiverTextBox()
+        Me.txtJobName = New RiverControl.RiverTextBox()
+        Me.txtCompanyTitle = New RiverControl.RiverTextBox()
+        Me.Label50 = New System.Windows.Forms.Label()
+        Me.RiverButton3 = New RiverControl.RiverButton()
+        Me.Label51 = New System.Windows.Forms.Label()
+        Me.Label52 = New System.Windows.Forms.Label()
+        Me.Label53 = New System.Windows.Forms.Label()
+        Me.Label54 = New System.Windows.Forms.Label()
+        Me.Label55 = New System.Windows.Forms.Label()
+        Me.Label56 = New System.Windows.Forms.Label()
+        Me.BackgroundWorker1 = New System.ComponentModel.BackgroundWorker()
+        Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
+        Me.RiverPanel8 = New RiverControl.RiverPanel()
+        Me.stMemberInfoProgram = New RiverControl.rcStatusLabel()
+        Me.Panel3 = New System.Windows.Forms.Panel()
+        Me.btnMemberProgramPrint = New RiverControl.RiverButton()
+        Me.chkMemberInfoProgram = New RiverControl.rcCheckBox()
+        Me.btnCallTel = New RiverControl.RiverButton()
+        Me.btnCallMobile1 = New RiverControl.RiverButton()
+        Me.RiverPanel1 = New RiverControl.RiverPanel()
+        Me.stMemberInfoPayment = New RiverControl.rcStatusLabel()
+        Me.btnMemberPaymentPrint = New RiverControl.RiverButton()
+        Me.chkMemberPaymentDate = New RiverControl.rcCheckBox()
+        Me.RiverPanel2 = New RiverControl.RiverPanel()
+        Me.stMemberInfoAttend = New RiverControl.rcStatusLabel()
+        Me.Panel4 = New System.Windows.Forms.Panel()
+        Me.btnMemberAttendPrint = New RiverControl.RiverButton()
+        Me.btnMemberAttendExcel = New RiverControl.RiverButton()
+        Me.RiverPanel3 = New RiverControl.RiverPanel()
+        Me.stMemberInfoLocker = New RiverControl.rcStatusLabel()
+        Me.Panel12 = New System.Windows.Forms.Panel()
+        Me.btnMemberLockerPrint = New RiverControl.RiverButton()
+        Me.btnMemberLockerExccel = New RiverControl.RiverButton()
+        Me.RiverPanel4 = New RiverControl.RiverPanel()
+        Me.stMemberInfoWear = New RiverControl.rcStatusLabel()
+        Me.Panel13 = New System.Windows.Forms.Panel()
+        Me.btnMemberWearPrint = New RiverControl.RiverButton()
+        Me.btnMemberWearExcel = New RiverControl.RiverButton()
+        Me.RiverPanel5 = New RiverControl.RiverPanel()
+        Me.stMemberInfoCoaching = New RiverControl.rcStatusLabel()
+        Me.Panel14 = New System.Windows.Forms.Panel()
+        Me.btnMemberCoachingPrint = New RiverControl.RiverButton()
+        Me.btnMemberCoachingExcel = New RiverControl.RiverButton()
+        Me.RiverPanel6 = New RiverControl.RiverPanel()
+        Me.stMemberInfoDelay = New RiverControl.rcStatusLabel()
+        Me.Panel15 = New System.Windows.Forms.Panel()
+        Me.btnMemberDelayPrint = New RiverControl.RiverButton()
+        Me.chkMemberDelayDate = New RiverControl.rcCheckBox()
+        Me.RiverPanel7 = New RiverControl.RiverPanel()
+        Me.stMemberInfoBody = New RiverControl.rcStatusLabel()
+        Me.Panel16 = New System.Windows.Forms.Panel()
+        Me.btnMemberBodyPrint = New RiverControl.RiverButton()
+        Me.chkMemberBodyDate = New RiverControl.rcCheckBox()
+        Me.RiverPanel9 = New RiverControl.RiverPanel()
+        Me.stMemberInfoPoint = New RiverControl.rcStatusLabel()
+        Me.Panel17 = New System.Windows.Forms.Panel()
+        Me.btnMemberPointPrint = New RiverControl.RiverButton()
+        Me.chkMemberInfoPoint = New RiverControl.rcCheckBox()
+        Me.RiverPanel11 = New RiverControl.RiverPanel()
+        Me.stMemberInfoSms = New RiverControl.rcStatusLabel()
+        Me.Panel18 = New System.Windows.Forms.Panel()
+        Me.btnMemberSmsPrint = New RiverControl.RiverButton()
+        Me.btnMemberSmsExcel = New RiverControl.RiverButton()
+        Me.Panel2 = New System.Windows.Forms.Panel()
+        Me.Panel1 = New System.Windows.Forms.Panel()
+        Me.ColumnHeader55 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader56 = New System.Windows.Forms.ColumnHeader()
+        Me.btnMemberProgramAdd = New RiverControl.RiverButton()
+        Me.btnMemberPaymentAdd = New RiverControl.RiverButton()
+        Me.btnMemberAttendAdd = New RiverControl.RiverButton()
+        Me.btnMemberDelayAdd = New RiverControl.RiverButton()
+        Me.btnMemberBodyAdd = New RiverControl.RiverButton()
+        Me.btnMemberPointAdd2 = New RiverControl.RiverButton()
+        Me.dtpMemberProgramDate = New RiverControl.rcDateTermSearch()
+        Me.dtpMemberPaymentDate = New RiverControl.rcDateTermSearch()
+        Me.dtpAttendDate = New RiverControl.rcDateTermSearch()
+        Me.dtpMemberDelayDate = New RiverControl.rcDateTermSearch()
+        Me.dtpMemberBodyDate = New RiverControl.rcDateTermSearch()
+        Me.dtpMemberInfoPoint = New RiverControl.rcDateTermSearch()
+        Me.dtpMemberSmsDate = New RiverControl.rcDateTermSearch()
+        Me.RiverButton1 = New RiverControl.RiverButton()
+        Me.pnlDetail = New System.Windows.Forms.Panel()
+        Me.tabMemberTalk = New System.Windows.Forms.TabPage()
+        Me.RiverPanel12 = New RiverControl.RiverPanel()
+        Me.lvMemberInfoTalk = New RiverControl.RiverLsitView()
+        Me.ColumnHeader58 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader59 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader60 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader61 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader63 = New System.Windows.Forms.ColumnHeader()
+        Me.stMemberInfoTalk = New RiverControl.rcStatusLabel()
+        Me.Panel20 = New System.Windows.Forms.Panel()
+        Me.dtpMemberInfoTalk = New RiverControl.rcDateTermSearch()
+        Me.btnMemberTalkPrint = New RiverControl.RiverButton()
+        Me.btnMemberTalkExcel = New RiverControl.RiverButton()
+        Me.btnMemberTalkDetail = New RiverControl.RiverButton()
+        Me.tabMemberCall = New System.Windows.Forms.TabPage()
+        Me.RiverPanel13 = New RiverControl.RiverPanel()
+        Me.lvMemberInfoCall = New RiverControl.RiverLsitView()
+        Me.ColumnHeader57 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader62 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader64 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader65 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader66 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader84 = New System.Windows.Forms.ColumnHeader()
+        Me.Panel21 = New System.Windows.Forms.Panel()
+        Me.Panel19 = New System.Windows.Forms.Panel()
+        Me.pnlBase = New System.Windows.Forms.Panel()
+        Me.Splitter2 = New System.Windows.Forms.Splitter()
+        Me.txtMemberMemo = New RiverControl.RiverTextBox()
+        Me.RiverPanel10 = New RiverControl.RiverPanel()
+        Me.txtMemberName = New System.Windows.Forms.Label()
+        Me.btnMemberPhotoRemove = New System.Windows.Forms.Label()
+        Me.btnMemberPhotoModify = New System.Windows.Forms.Label()
+        Me.Label9 = New System.Windows.Forms.Label()
+        Me.txtMemberNo = New RiverControl.RiverTextBox()
+        Me.txtNickName = New RiverControl.RiverTextBox()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.txtGenderAge = New RiverControl.RiverTextBox()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.txtMemberGroup = New RiverControl.RiverTextBox()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.txtUserName = New RiverControl.RiverTextBox()
+        Me.Label30 = New System.Windows.Forms.Label()
+        Me.txtMemberStatus = New System.Windows.Forms.Label()
+        Me.Label21 = New System.Windows.Forms.Label()
+        Me.Label7 = New System.Windows.Forms.Label()
+        Me.txtFaxNum = New RiverControl.RiverTextBox()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.txtTelNum = New RiverControl.RiverTextBox()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.txtMobile1 = New RiverControl.RiverTextBox()
+        Me.txtWearInfo = New RiverControl.RiverTextBox()
+        Me.Label20 = New System.Windows.Forms.Label()
+        Me.btnMemberPointAdd = New RiverControl.RiverButton()
+        Me.btnCardModify = New RiverControl.RiverButton()
+        Me.lblLockerInfo = New System.Windows.Forms.Label()
+        Me.txtLockerInfo = New RiverControl.RiverTextBox()
+        Me.lblCardNumber = New System.Windows.Forms.Label()
+        Me.txtCardNumber = New RiverControl.RiverTextBox()
+        Me.Label18 = New System.Windows.Forms.Label()
+        Me.txtMemberPoint = New RiverControl.RiverTextBox()
+        Me.txtEmail = New RiverControl.RiverTextBox()
+        Me.Label10 = New System.Windows.Forms.Label()
+        Me.txtHomepage = New RiverControl.RiverTextBox()
+        Me.Label11 = New System.Windows.Forms.Label()
+        Me.txtBirthday = New RiverControl.RiverTextBox()
+        Me.Label14 = New System.Windows.Forms.Label()
+        Me.txtWeddingDay = New RiverControl.RiverTextBox()
+        Me.Label27 = New System.Windows.Forms.Label()
+        Me.txtRegReason = New RiverControl.RiverTextBox()
+        Me.Label15 = New System.Windows.Forms.Label()
+        Me.txtAdverChannel = New RiverControl.RiverTextBox()
+        Me.Label8 = New System.Windows.Forms.Label()
+        Me.txtCarInfo = New RiverControl.RiverTextBox()
+        Me.Label28 = New System.Windows.Forms.Label()
+        Me.btnMapView = New RiverControl.RiverButton()
+        Me.txtMemberAddr = New RiverControl.RiverTextBox()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.txtSmsTF = New RiverControl.RiverButton()
+        Me.Label12 = New System.Windows.Forms.Label()
+        Me.btnHomepageView = New RiverControl.RiverButton()
+        Me.txtEtcInfo1 = New RiverControl.RiverTextBox()
+        Me.lblEtc1 = New System.Windows.Forms.Label()
+        Me.txtEtcInfo2 = New RiverControl.RiverTextBox()
+        Me.lblEtc2 = New System.Windows.Forms.Label()
+        Me.txtBodyCheckDay = New RiverControl.RiverTextBox()
+        Me.Label16 = New System.Windows.Forms.Label()
+        Me.txtEndDate = New RiverControl.RiverTextBox()
+        Me.Label13 = New System.Windows.Forms.Label()
+        Me.txtRegDate = New RiverControl.RiverTextBox()
+        Me.Label17 = New System.Windows.Forms.Label()
+        Me.txtProgramPeriod = New RiverControl.RiverTextBox()
+        Me.Label22 = New System.Windows.Forms.Label()
+        Me.txtMemberPaySum = New RiverControl.RiverTextBox()
+        Me.Label19 = New System.Windows.Forms.Label()
+        Me.imgAttend = New System.Windows.Forms.ImageList(Me.components)
+        Me.imgIcon = New System.Windows.Forms.ImageList(Me.components)
+        Me.imgAttendWeek = New System.Windows.Forms.ImageList(Me.components)
+        Me.TabControl1 = New System.Windows.Forms.TabControl()
+        Me.tabSummary = New System.Windows.Forms.TabPage()
+        Me.pnlSummaryProgram = New RiverControl.RiverPanel()
+        Me.Label32 = New System.Windows.Forms.Label()
+        Me.lblSummaryProgram = New System.Windows.Forms.Label()
+        Me.txtSummaryRecentPay = New System.Windows.Forms.Label()
+        Me.Label23 = New System.Windows.Forms.Label()
+        Me.txtSummaryProgramName = New System.Windows.Forms.Label()
+        Me.Label24 = New System.Windows.Forms.Label()
+        Me.txtSummaryProgramEndDate = New System.Windows.Forms.Label()
+        Me.pnlSummaryCoaching = New RiverControl.RiverPanel()
+        Me.Label25 = New System.Windows.Forms.Label()
+        Me.txtTodayHealth = New RiverControl.RiverTextBox()
+        Me.Label26 = New System.Windows.Forms.Label()
+        Me.txtSummaryTodayOut = New System.Windows.Forms.Label()
+        Me.lblSummaryCoaching = New System.Windows.Forms.Label()
+        Me.txtSummaryTodayIn = New System.Windows.Forms.Label()
+        Me.pnlSummaryAttend = New RiverControl.RiverPanel()
+        Me.TableLayoutPanel1 = New System.Windows.Forms.TableLayoutPanel()
+        Me.Panel11 = New System.Windows.Forms.Panel()
+        Me.Label38 = New System.Windows.Forms.Label()
+        Me.imgAttSum = New System.Windows.Forms.Label()
+        Me.Panel10 = New System.Windows.Forms.Panel()
+        Me.imgAttSat = New System.Windows.Forms.Label()
+        Me.Label37 = New System.Windows.Forms.Label()
+        Me.Panel9 = New System.Windows.Forms.Panel()
+        Me.imgAttFri = New System.Windows.Forms.Label()
+        Me.Label36 = New System.Windows.Forms.Label()
+        Me.Panel8 = New System.Windows.Forms.Panel()
+        Me.imgAttThu = New System.Windows.Forms.Label()
+        Me.Label35 = New System.Windows.Forms.Label()
+        Me.Panel7 = New System.Windows.Forms.Panel()
+        Me.imgAttWed = New System.Windows.Forms.Label()
+        Me.Label34 = New System.Windows.Forms.Label()
+        Me.Panel6 = New System.Windows.Forms.Panel()
+        Me.imgAttTue = New System.Windows.Forms.Label()
+        Me.Label33 = New System.Windows.Forms.Label()
+        Me.Panel5 = New System.Windows.Forms.Panel()
+        Me.imgAttMon = New System.Windows.Forms.Label()
+        Me.Label31 = New System.Windows.Forms.Label()
+        Me.imgAttSun = New System.Windows.Forms.Label()
+        Me.Label29 = New System.Windows.Forms.Label()
+        Me.lblSummaryAttend = New System.Windows.Forms.Label()
+        Me.tabMemberProgram = New System.Windows.Forms.TabPage()
+        Me.btnMemberProgramExcel = New RiverControl.RiverButton()
+        Me.btnMemberProgramRemove = New RiverControl.RiverButton()
+        Me.btnMemberProgramModify = New RiverControl.RiverButton()
+        Me.lvMemberInfoProgram = New RiverControl.RiverLsitView()
+        Me.ColumnHeader5 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader6 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader13 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader14 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader16 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader17 = New System.Windows.Forms.ColumnHeader()
+        Me.tabMemberPayment = New System.Windows.Forms.TabPage()
+        Me.btnMemberPaymentExcel = New RiverControl.RiverButton()
+        Me.btnMemberPaymentRemove = New RiverControl.RiverButton()
+        Me.btnMemberPaymentModify = New RiverControl.RiverButton()
+        Me.lvMemberInfoPayment = New RiverControl.RiverLsitView()
+        Me.ColumnHeader2 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader7 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader8 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader9 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader10 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader15 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader19 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader23 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader18 = New System.Windows.Forms.ColumnHeader()
+        Me.tabMemberAttend = New System.Windows.Forms.TabPage()
+        Me.btnMemberAttendRemove = New RiverControl.RiverButton()
+        Me.btnMemberAttendModify = New RiverControl.RiverButton()
+        Me.rsAttendView = New RiverControl.rcSwitch()
+        Me.calMemberAttend = New RiverControl.rcCalendar()
+        Me.lvMemberInfoAttend = New RiverControl.RiverLsitView()
+        Me.ColumnHeader35 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader38 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader39 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader40 = New System.Windows.Forms.ColumnHeader()
+        Me.tabMemberLocker = New System.Windows.Forms.TabPage()
+        Me.btnMemberLockerRefund = New RiverControl.RiverButton()
+        Me.btnMemberLockerAdd = New RiverControl.RiverButton()
+        Me.btnMemberLockerRemove = New RiverControl.RiverButton()
+        Me.btnMemberLockerModify = New RiverControl.RiverButton()
+        Me.lvMemberInfoLocker = New RiverControl.RiverLsitView()
+        Me.ColumnHeader11 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader12 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader22 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader24 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader25 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader20 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader26 = New System.Windows.Forms.ColumnHeader()
+        Me.tabMemberWear = New System.Windows.Forms.TabPage()
+        Me.btnMemberWearRefund = New RiverControl.RiverButton()
+        Me.btnMemberWearAdd = New RiverControl.RiverButton()
+        Me.btnMemberWearRemove = New RiverControl.RiverButton()
+        Me.btnMemberWearModify = New RiverControl.RiverButton()
+        Me.lvMemberInfoWear = New RiverControl.RiverLsitView()
+        Me.ColumnHeader21 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader27 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader28 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader29 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader41 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader42 = New System.Windows.Forms.ColumnHeader()
+        Me.tabMemberCoaching = New System.Windows.Forms.TabPage()
+        Me.btnMemberCoachingInit = New RiverControl.RiverButton()
+        Me.btnMemberCoachingAddAll = New RiverControl.RiverButton()
+        Me.btnMemberCoachingAdd = New RiverControl.RiverButton()
+        Me.ColumnHeader67 = New System.Windows.Forms.ColumnHeader()
+        Me.stMemberInfoCall = New RiverControl.rcStatusLabel()
+        Me.dtpMemberCallDate = New RiverControl.rcDateTermSearch()
+        Me.btnMemberCallPrint = New RiverControl.RiverButton()
+        Me.btnMemberCallExcel = New RiverControl.RiverButton()
+        Me.btnMemberCallModify = New RiverControl.RiverButton()
+        Me.btnFaxSend = New RiverControl.RiverButton()
+        Me.btnFaxSendCompany = New RiverControl.RiverButton()
+        Me.pnlMemberMemoModify = New RiverControl.RiverPanel()
+        Me.txtMemoStatus = New System.Windows.Forms.Label()
+        Me.btnMemoSave = New RiverControl.RiverButton()
+        Me.pnlMemberMemo = New RiverControl.RiverPanel()
+        Me.ColumnHeader68 = New System.Windows.Forms.ColumnHeader()
+        Me.tabMemberReserve = New System.Windows.Forms.TabPage()
+        Me.RiverPanel14 = New RiverControl.RiverPanel()
+        Me.lvMemberInfoReserve = New RiverControl.RiverLsitView()
+        Me.ColumnHeader69 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader70 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader71 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader72 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader73 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader74 = New System.Windows.Forms.ColumnHeader()
+        Me.stMemberInfoReserve = New RiverControl.rcStatusLabel()
+        Me.dtpMemberReserveDate = New RiverControl.rcDateTermSearch()
+        Me.btnMemberReserveAdd = New RiverControl.RiverButton()
+        Me.btnMemberReservePrint = New RiverControl.RiverButton()
+        Me.btnMemberReserveExcel = New RiverControl.RiverButton()
+        Me.chkMemberReserveDate = New RiverControl.rcCheckBox()
+        Me.btnMemberReserveRemove = New RiverControl.RiverButton()
+        Me.btnMemberReserveModify = New RiverControl.RiverButton()
+        Me.ColumnHeader75 = New System.Windows.Forms.ColumnHeader()
+        Me.Label39 = New System.Windows.Forms.Label()
+        Me.txtSummaryUncollect = New System.Windows.Forms.Label()
+        Me.UcMemberPhoto1 = New GalnoZo.ucMemberPhoto()
+        Me.btnMemberProgramTransfer = New RiverControl.RiverButton()
+        Me.ColumnHeader76 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader77 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader78 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader79 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader80 = New System.Windows.Forms.ColumnHeader()
+        Me.btnDetail = New RiverControl.RiverButton()
+        Me.ProgressBar1 = New System.Windows.Forms.ProgressBar()
+        Me.tabMemberDelay.SuspendLayout()
+        Me.tabMemberBody.SuspendLayout()
+        Me.tabMemberPoint.SuspendLayout()
+        Me.tabMemberSms.SuspendLayout()
+        Me.pnlCompanyInfo.SuspendLayout()
+        Me.RiverPanel8.SuspendLayout()
+        Me.Panel3.SuspendLayout()
+        Me.RiverPanel1.SuspendLayout()
+        Me.RiverPanel2.SuspendLayout()
+        Me.Panel4.SuspendLayout()
+        Me.RiverPanel3.SuspendLayout()
+        Me.Panel12.SuspendLayout()
+        Me.RiverPanel4.SuspendLayout()
+        Me.Panel13.SuspendLayout()
+        Me.RiverPanel5.SuspendLayout()
+        Me.Panel14.SuspendLayout()
+        Me.RiverPanel6.SuspendLayout()
+        Me.Panel15.SuspendLayout()
+        Me.RiverPanel7.SuspendLayout()
+        Me.Panel16.SuspendLayout()
+        Me.RiverPanel9.SuspendLayout()
+        Me.Panel17.SuspendLayout()
+        Me.RiverPanel11.SuspendLayout()
+        Me.Panel18.SuspendLayout()
+        Me.Panel2.SuspendLayout()
+        Me.Panel1.SuspendLayout()
+        Me.pnlDetail.SuspendLayout()
+        Me.tabMemberTalk.SuspendLayout()
+        Me.RiverPanel12.SuspendLayout()
+        Me.Panel20.SuspendLayout()
+        Me.tabMemberCall.SuspendLayout()
+        Me.RiverPanel13.SuspendLayout()
+        Me.Panel21.SuspendLayout()
+        Me.Panel19.SuspendLayout()
+        Me.pnlBase.SuspendLayout()
+        Me.RiverPanel10.SuspendLayout()
+        Me.TabControl1.SuspendLayout()
+        Me.tabSummary.SuspendLayout()
+        Me.pnlSummaryProgram.SuspendLayout()
+        Me.pnlSummaryCoaching.SuspendLayout()
+        Me.pnlSummaryAttend.SuspendLayout()
+        Me.TableLayoutPanel1.SuspendLayout()
+        Me.Panel11.SuspendLayout()
+        Me.Panel10.SuspendLayout()
+        Me.Panel9.SuspendLayout()
+        Me.Panel8.SuspendLayout()
+        Me.Panel7.SuspendLayout()
+        Me.Panel6.SuspendLayout()
+        Me.Panel5.SuspendLayout()
+        Me.tabMemberProgram.SuspendLayout()
+        Me.tabMemberPayment.SuspendLayout()
+        Me.tabMemberAttend.SuspendLayout()
+        Me.tabMemberLocker.SuspendLayout()
+        Me.tabMemberWear.SuspendLayout()
+        Me.tabMemberCoaching.SuspendLayout()
+        Me.pnlMemberMemoModify.SuspendLayout()
+        Me.pnlMemberMemo.SuspendLayout()
+        Me.tabMemberReserve.SuspendLayout()
+        Me.RiverPanel14.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'pnlBase
+        '
+        Me.pnlBase.BackColor = System.Drawing.Color.White
+        Me.pnlBase.Controls.Add(Me.pnlCompanyInfo)
+        Me.pnlBase.Controls.Add(Me.btnCallTel)
+        Me.pnlBase.Controls.Add(Me.btnCallMobile1)
+        Me.pnlBase.Controls.Add(Me.RiverButton1)
+        Me.pnlBase.Controls.Add(Me.RiverPanel10)
+        Me.pnlBase.Controls.Add(Me.btnMemberPhotoRemove)
+        Me.pnlBase.Controls.Add(Me.btnMemberPhotoModify)
+        Me.pnlBase.Controls.Add(Me.Label9)
+        Me.pnlBase.Controls.Add(Me.txtMemberNo)
+        Me.pnlBase.Controls.Add(Me.txtNickName)
+        Me.pnlBase.Controls.Add(Me.Label1)
+        Me.pnlBase.Controls.Add(Me.txtGenderAge)
+        Me.pnlBase.Controls.Add(Me.Label3)
+        Me.pnlBase.Controls.Add(Me.txtMemberGroup)
+        Me.pnlBase.Controls.Add(Me.Label4)
+        Me.pnlBase.Controls.Add(Me.txtUserName)
+        Me.pnlBase.Controls.Add(Me.Label30)
+        Me.pnlBase.Controls.Add(Me.txtMemberStatus)
+        Me.pnlBase.Controls.Add(Me.Label21)
+        Me.pnlBase.Controls.Add(Me.Label7)
+        Me.pnlBase.Controls.Add(Me.txtFaxNum)
+        Me.pnlBase.Controls.Add(Me.Label5)
+        Me.pnlBase.Controls.Add(Me.txtTelNum)
+        Me.pnlBase.Controls.Add(Me.Label6)
+        Me.pnlBase.Controls.Add(Me.txtMobile1)
+        Me.pnlBase.Controls.Add(Me.txtWearInfo)
+        Me.pnlBase.Controls.Add(Me.Label20)
+        Me.pnlBase.Controls.Add(Me.btnMemberPointAdd)
+        Me.pnlBase.Controls.Add(Me.btnCardModify)
+        Me.pnlBase.Controls.Add(Me.lblLockerInfo)
+        Me.pnlBase.Controls.Add(Me.txtLockerInfo)
+        Me.pnlBase.Controls.Add(Me.lblCardNumber)
+        Me.pnlBase.Controls.Add(Me.txtCardNumber)
+        Me.pnlBase.Controls.Add(Me.Label18)
+        Me.pnlBase.Controls.Add(Me.txtMemberPoint)
+        Me.pnlBase.Controls.Add(Me.txtEmail)
+        Me.pnlBase.Controls.Add(Me.Label10)
+        Me.pnlBase.Controls.Add(Me.txtHomepage)
+        Me.pnlBase.Controls.Add(Me.Label11)
+        Me.pnlBase.Controls.Add(Me.txtBirthday)
+        Me.pnlBase.Controls.Add(Me.Label14)
+        Me.pnlBase.Controls.Add(Me.txtWeddingDay)
+        Me.pnlBase.Controls.Add(Me.Label27)
+        Me.pnlBase.Controls.Add(Me.txtRegReason)
+        Me.pnlBase.Controls.Add(Me.Label15)
+        Me.pnlBase.Controls.Add(Me.txtAdverChannel)
+        Me.pnlBase.Controls.Add(Me.Label8)
+        Me.pnlBase.Controls.Add(Me.txtCarInfo)
+        Me.pnlBase.Controls.Add(Me.Label28)
+        Me.pnlBase.Controls.Add(Me.btnMapView)
+        Me.pnlBase.Controls.Add(Me.txtMemberAddr)
+        Me.pnlBase.Controls.Add(Me.Label2)
+        Me.pnlBase.Controls.Add(Me.txtSmsTF)
+        Me.pnlBase.Controls.Add(Me.Label12)
+        Me.pnlBase.Controls.Add(Me.btnHomepageView)
+        Me.pnlBase.Controls.Add(Me.txtEtcInfo1)
+        Me.pnlBase.Controls.Add(Me.lblEtc1)
+        Me.pnlBase.Controls.Add(Me.txtEtcInfo2)
+        Me.pnlBase.Controls.Add(Me.lblEtc2)
+        Me.pnlBase.Controls.Add(Me.txtBodyCheckDay)
+        Me.pnlBase.Controls.Add(Me.Label16)
+        Me.pnlBase.Controls.Add(Me.txtEndDate)
+        Me.pnlBase.Controls.Add(Me.Label13)
+        Me.pnlBase.Controls.Add(Me.txtRegDate)
+        Me.pnlBase.Controls.Add(Me.Label17)
+        Me.pnlBase.Controls.Add(Me.txtProgramPeriod)
+        Me.pnlBase.Controls.Add(Me.Label22)
+        Me.pnlBase.Controls.Add(Me.txtMemberPaySum)
+        Me.pnlBase.Controls.Add(Me.Label19)
+        Me.pnlBase.Controls.Add(Me.btnFaxSend)
+        Me.pnlBase.Controls.Add(Me.pnlMemberMemo)
+        Me.pnlBase.Controls.Add(Me.UcMemberPhoto1)
+        Me.pnlBase.Controls.Add(Me.ProgressBar1)
+        Me.pnlBase.Controls.Add(Me.pnlMemberMemoModify)
+        Me.pnlBase.Dock = System.Windows.Forms.DockStyle.Top
+        Me.pnlBase.Location = New System.Drawing.Point(0, 0)
+        Me.pnlBase.Name = "pnlBase"
+        Me.pnlBase.Size = New System.Drawing.Size(1024, 440)
+        Me.pnlBase.TabIndex = 0
+        Me.RiverPanel10.Controls.Add(Me.txtMemberKey)
+        '
+        'txtMemberKey
+        '
+        Me.txtMemberKey.Dock = System.Windows.Forms.DockStyle.Right
+        Me.txtMemberKey.Location = New System.Drawing.Point(134, 1)
+        Me.txtMemberKey.Name = "txtMemberKey"
+        Me.txtMemberKey.Size = New System.Drawing.Size(56, 39)
+        Me.txtMemberKey.TabIndex = 1
+        Me.txtMemberKey.Text = ""
+        Me.txtMemberKey.ForeColor = System.Drawing.Color.Silver
+        Me.txtMemberKey.TextAlign = System.Drawing.ContentAlignment.BottomRight
+        '
+        'btnCallMobile1
+        '
+        Me.btnCallMobile1.BackColor = System.Drawing.Color.White
+        Me.btnCallMobile1.ForeColor = System.Drawing.Color.Black
+        Me.btnCallMobile1.Location = New System.Drawing.Point(696, 8)
+        Me.btnCallMobile1.Name = "btnCallMobile1"
+        Me.btnCallMobile1.SetButtonStyle = RiverControl.RiverButton.ButtonColorStyle.Single
+        Me.btnCallMobile1.SetFlatColorClick = System.Drawing.Color.FromArgb(CType(CType(29, Byte), Integer), CType(CType(99, Byte), Integer), CType(CType(164, Byte), Integer))
+        Me.btnCallMobile1.SetFlatColorNormal = System.Drawing.Color.FromArgb(CType(CType(42, Byte), Integer), CType(CType(42, Byte), Integer), CType(CType(42, Byte), Integer))
+        Me.btnCallMobile1.SetFlatColorOutline = System.Drawing.Color.FromArgb(CType(CType(204, Byte), Integer), CType(CType(204, Byte), Integer), CType(CType(204, Byte), Integer))
+        Me.btnCallMobile1.SetFlatColorOver = System.Drawing.Color.FromArgb(CType(CType(70, Byte), Integer), CType(CType(146, Byte), Integer), CType(CType(216, Byte), Integer))
+        Me.btnCallMobile1.SetFocusMark = True
+        Me.btnCallMobile1.SetLeftRounding = True
+        Me.btnCallMobile1.SetOnOff = True
+        Me.btnCallMobile1.SetRightRounding = True
+        Me.btnCallMobile1.Size = New System.Drawing.Size(48, 24)
+        Me.btnCallMobile1.TabIndex = 0
+        Me.btnCallMobile1.Text = "전화"
+        Me.btnCallMobile1.UseVisualStyleBackColor = False
+        '
+        'btnCallTel
+        '
+        Me.btnCallTel.BackColor = System.Drawing.Color.White
+        Me.btnCallTel.ForeColor = System.Drawing.Color.Black
+        Me.btnCallTel.Location = New System.Drawing.Point(696, 40)
+        Me.btnCallTel.Name = "btnCallTel"
+        Me.btnCallTel.SetButtonStyle = RiverControl.RiverButton.ButtonColorStyle.Single
+        Me.btnCallTel.SetFlatColorClick = System.Drawing.Color.FromArgb(CType(CType(29, Byte), Integer), CType(CType(99, Byte), Integer), CType(CType(164, Byte), Integer))
+        Me.btnCallTel.SetFlatColorNormal = System.Drawing.Color.FromArgb(CType(CType(42, Byte), Integer), CType(CType(42, Byte), Integer), CType(CType(42, Byte), Integer))
+        Me.btnCallTel.SetFlatColorOutline = System.Drawing.Color.FromArgb(CType(CType(204, Byte), Integer), CType(CType(204, Byte), Integer), CType(CType(204, Byte), Integer))
+        Me.btnCallTel.SetFlatColorOver = System.Drawing.Color.FromArgb(CType(CType(70, Byte), Integer), CType(CType(146, Byte), Integer), CType(CType(216, Byte), Integer))
+        Me.btnCallTel.SetFocusMark = True
+        Me.btnCallTel.SetLeftRounding = True
+        Me.btnCallTel.SetOnOff = True
+        Me.btnCallTel.SetRightRounding = True
+        Me.btnCallTel.Size = New System.Drawing.Size(48, 24)
+        Me.btnCallTel.TabIndex = 0
+        Me.btnCallTel.Text = "전화"
+        Me.btnCallTel.UseVisualStyleBackColor = False
+        '
+        'btnFaxSend
+        '
+        Me.btnFaxSend.BackColor = System.Drawing.Color.White
+        Me.btnFaxSend.ForeColor = System.Drawing.Color.Black
+        Me.btnFaxSend.Location = New System.Drawing.Point(696, 72)
+        Me.btnFaxSend.Name = "btnFaxSend"
+        Me.btnFaxSend.SetButtonStyle = RiverControl.RiverButton.ButtonColorStyle.Single
+        Me.btnFaxSend.SetFlatColorClick = System.Drawing.Color.FromArgb(CType(CType(29, Byte), Integer), CType(CType(99, Byte), Integer), CType(CType(164, Byte), Integer))
+        Me.btnFaxSend.SetFlatColorNormal = System.Drawing.Color.FromArgb(CType(CType(42, Byte), Integer), CType(CType(42, Byte), Integer), CType(CType(42, Byte), Integer))
+        Me.btnFaxSend.SetFlatColorOutline = System.Drawing.Color.FromArgb(CType(CType(204, Byte), Integer), CType(CType(204, Byte), Integer), CType(CType(204, Byte), Integer))
+        Me.btnFaxSend.SetFlatColorOver = System.Drawing.Color.FromArgb(CType(CType(70, Byte), Integer), CType(CType(146, Byte), Integer), CType(CType(216, Byte), Integer))
+        Me.btnFaxSend.SetFocusMark = True
+        Me.btnFaxSend.SetLeftRounding = True
+        Me.btnFaxSend.SetOnOff = True
+        Me.btnFaxSend.SetRightRounding = True
+        Me.btnFaxSend.Size = New System.Drawing.Size(48, 24)
+        Me.btnFaxSend.TabIndex = 0
+        Me.btnFaxSend.Text = "팩스"
+        Me.btnFaxSend.UseVisualStyleBackColor = False
+        '
+        'RiverButton1
+        '
+        Me.RiverButton1.BackColor = System.Drawing.Color.White
+        Me.RiverButton1.ForeColor = System.Drawing.Color.Black
+        Me.RiverButton1.Location = New System.Drawing.Point(696, 104)
+        Me.RiverButton1.Name = "RiverButton1"
+        Me.RiverButton1.SetButtonStyle = RiverControl.RiverButton.ButtonColorStyle.Single
+        Me.RiverButton1.SetFlatColorClick = System.Drawing.Color.FromArgb(CType(CType(29, Byte), Integer), CType(CType(99, Byte), Integer), CType(CType(164, Byte), Integer))
+        Me.RiverButton1.SetFlatColorNormal = System.Drawing.Color.FromArgb(CType(CType(42, Byte), Integer), CType(CType(42, Byte), Integer), CType(CType(42, Byte), Integer))
+        Me.RiverButton1.SetFlatColorOutline = System.Drawing.Color.FromArgb(CType(CType(204, Byte), Integer), CType(CType(204, Byte), Integer), CType(CType(204, Byte), Integer))
+        Me.RiverButton1.SetFlatColorOver = System.Drawing.Color.FromArgb(CType(CType(70, Byte), Integer), CType(CType(146, Byte), Integer), CType(CType(216, Byte), Integer))
+        Me.RiverButton1.SetFocusMark = True
+        Me.RiverButton1.SetLeftRounding = True
+        Me.RiverButton1.SetOnOff = True
+        Me.RiverButton1.SetRightRounding = True
+        Me.RiverButton1.Size = New System.Drawing.Size(48, 24)
+        Me.RiverButton1.TabIndex = 0
+        Me.RiverButton1.Text = ""
+        Me.RiverButton1.UseVisualStyleBackColor = False
+        Me.RiverButton1.Visible = False
+        '
+        'pnlCompanyInfo
+        '
+        Me.pnlCompanyInfo.BackColor = System.Drawing.Color.White
+        Me.pnlCompanyInfo.Controls.Add(Me.RcDottedLine1)
+        Me.pnlCompanyInfo.Controls.Add(Me.Label50)
+        Me.pnlCompanyInfo.Controls.Add(Me.txtJobName)
+        Me.pnlCompanyInfo.Controls.Add(Me.Label53)
+        Me.pnlCompanyInfo.Controls.Add(Me.txtJobPart)
+        Me.pnlCompanyInfo.Controls.Add(Me.Label54)
+        Me.pnlCompanyInfo.Controls.Add(Me.txtCompanyTel)
+        Me.pnlCompanyInfo.Controls.Add(Me.btnCallCompanyTel)
+        Me.pnlCompanyInfo.Controls.Add(Me.Label51)
+        Me.pnlCompanyInfo.Controls.Add(Me.txtCompanyTitle)
+        Me.pnlCompanyInfo.Controls.Add(Me.Label52)
+        Me.pnlCompanyInfo.Controls.Add(Me.txtJobPosition)
+        Me.pnlCompanyInfo.Controls.Add(Me.Label55)
+        Me.pnlCompanyInfo.Controls.Add(Me.txtCompanyFax)
+        Me.pnlCompanyInfo.Controls.Add(Me.btnFaxSendCompany)
+        Me.pnlCompanyInfo.Controls.Add(Me.Label56)
+        Me.pnlCompanyInfo.Controls.Add(Me.txtCompanyAddr)
+        Me.pnlCompanyInfo.Controls.Add(Me.RiverButton3)
+        Me.pnlCompanyInfo.Location = New System.Drawing.Point(200, 320)
+        Me.pnlCompanyInfo.Name = "pnlCompanyInfo"
+        Me.pnlCompanyInfo.Size = New System.Drawing.Size(824, 120)
+        Me.pnlCompanyInfo.TabIndex = 50
+        '
+        'RcDottedLine1
+        '
+        Me.RcDottedLine1.Location = New System.Drawing.Point(8, 8)
+        Me.RcDottedLine1.Name = "RcDottedLine1"
+        Me.RcDottedLine1.Size = New System.Drawing.Size(808, 8)
+        Me.RcDottedLine1.TabIndex = 0
+        '
+        'txtJobName
+        '
+        Me.txtJobName.BackColor = System.Drawing.Color.White
+        Me.txtJobName.ForeColor = System.Drawing.Color.Black
+        Me.txtJobName.Location = New System.Drawing.Point(80, 25)
+        Me.txtJobName.MaxLength = 40
+        Me.txtJobName.Name = "txtJobName"
+        Me.txtJobName.ReadOnly = True
+        Me.txtJobName.Size = New System.Drawing.Size(136, 23)
+        Me.txtJobName.TabIndex = 2
+        '
+        'txtJobPart
+        '
+        Me.txtJobPart.BackColor = System.Drawing.Color.White
+        Me.txtJobPart.ForeColor = System.Drawing.Color.Black
+        Me.txtJobPart.Location = New System.Drawing.Point(352, 25)
+        Me.txtJobPart.MaxLength = 40
+        Me.txtJobPart.Name = "txtJobPart"
+        Me.txtJobPart.ReadOnly = True
+        Me.txtJobPart.Size = New System.Drawing.Size(136, 23)
+        Me.txtJobPart.TabIndex = 4
+        '
+        'txtCompanyTel
+        '
+        Me.txtCompanyTel.BackColor = System.Drawing.Color.White
+        Me.txtCompanyTel.ForeColor = System.Drawing.Color.Black
+        Me.txtCompanyTel.Location = New System.Drawing.Point(624, 25)
+        Me.txtCompanyTel.MaxLength = 40
+        Me.txtCompanyTel.Name = "txtCompanyTel"
+        Me.txtCompanyTel.ReadOnly = True
+        Me.txtCompanyTel.Size = New System.Drawing.Size(136, 23)
+        Me.txtCompanyTel.TabIndex = 6
+        '
+        'btnCallCompanyTel
+        '
+        Me.btnCallCompanyTel.BackColor = System.Drawing.Color.White
+        Me.btnCallCompanyTel.ForeColor = System.Drawing.Color.Black
+        Me.btnCallCompanyTel.Location = New System.Drawing.Point(768, 24)
+        Me.btnCallCompanyTel.Name = "btnCallCompanyTel"
+        Me.btnCallCompanyTel.SetButtonStyle = RiverControl.RiverButton.ButtonColorStyle.Single
+        Me.btnCallCompanyTel.SetFlatColorClick = System.Drawing.Color.FromArgb(CType(CType(29, Byte), Integer), CType(CType(99, Byte), Integer), CType(CType(164, Byte), Integer))
+        Me.btnCallCompanyTel.SetFlatColorNormal = System.Drawing.Color.FromArgb(CType(CType(42, Byte), Integer), CType(CType(42, Byte), Integer), CType(CType(42, Byte), Integer))
+        Me.btnCallCompanyTel.SetFlatColorOutline = System.Drawing.Color.FromArgb(CType(CType(204, Byte), Integer), CType(CType(204, Byte), Integer), CType(CType(204, Byte), Integer))
+        Me.btnCallCompanyTel.SetFlatColorOver = System.Drawing.Color.FromArgb(CType(CType(70, Byte), Integer), CType(CType(146, Byte), Integer), CType(CType(216, Byte), Integer))
+        Me.btnCallCompanyTel.SetFocusMark = True
+        Me.btnCallCompanyTel.SetLeftRounding = True
+        Me.btnCallCompanyTel.SetOnOff = True
+        Me.btnCallCompanyTel.SetRightRounding = True
+        Me.btnCallCompanyTel.Size = New System.Drawing.Size(48, 24)
+        Me.btnCallCompanyTel.TabIndex = 7
+        Me.btnCallCompanyTel.Text = "전화"
+        Me.btnCallCompanyTel.UseVisualStyleBackColor = False
+        Me.txtCompanyTitle.Size = New System.Drawing.Size(136, 23)
+        '
+        'txtJobPosition
+        '
+        Me.txtJobPosition.BackColor = System.Drawing.Color.White
+        Me.txtJobPosition.ForeColor = System.Drawing.Color.Black
+        Me.txtJobPosition.Location = New System.Drawing.Point(352, 57)
+        Me.txtJobPosition.MaxLength = 40
+        Me.txtJobPosition.Name = "txtJobPosition"
+        Me.txtJobPosition.ReadOnly = True
+        Me.txtJobPosition.Size = New System.Drawing.Size(136, 23)
+        Me.txtJobPosition.TabIndex = 11
+        '
+        'txtCompanyFax
+        '
+        Me.txtCompanyFax.BackColor = System.Drawing.Color.White
+        Me.txtCompanyFax.ForeColor = System.Drawing.Color.Black
+        Me.txtCompanyFax.Location = New System.Drawing.Point(624, 57)
+        Me.txtCompanyFax.MaxLength = 40
+        Me.txtCompanyFax.Name = "txtCompanyFax"
+        Me.txtCompanyFax.ReadOnly = True
+        Me.txtCompanyFax.Size = New System.Drawing.Size(136, 23)
+        Me.txtCompanyFax.TabIndex = 13
+        '
+        'btnFaxSendCompany
+        '
+        Me.btnFaxSendCompany.BackColor = System.Drawing.Color.White
+        Me.btnFaxSendCompany.ForeColor = System.Drawing.Color.Black
+        Me.btnFaxSendCompany.Location = New System.Drawing.Point(768, 56)
+        Me.btnFaxSendCompany.Name = "btnFaxSendCompany"
+        Me.btnFaxSendCompany.SetButtonStyle = RiverControl.RiverButton.ButtonColorStyle.Single
+        Me.btnFaxSendCompany.SetFlatColorClick = System.Drawing.Color.FromArgb(CType(CType(29, Byte), Integer), CType(CType(99, Byte), Integer), CType(CType(164, Byte), Integer))
+        Me.btnFaxSendCompany.SetFlatColorNormal = System.Drawing.Color.FromArgb(CType(CType(42, Byte), Integer), CType(CType(42, Byte), Integer), CType(CType(42, Byte), Integer))
+        Me.btnFaxSendCompany.SetFlatColorOutline = System.Drawing.Color.FromArgb(CType(CType(204, Byte), Integer), CType(CType(204, Byte), Integer), CType(CType(204, Byte), Integer))
+        Me.btnFaxSendCompany.SetFlatColorOver = System.Drawing.Color.FromArgb(CType(CType(70, Byte), Integer), CType(CType(146, Byte), Integer), CType(CType(216, Byte), Integer))
+        Me.btnFaxSendCompany.SetFocusMark = True
+        Me.btnFaxSendCompany.SetLeftRounding = True
+        Me.btnFaxSendCompany.SetOnOff = True
+        Me.btnFaxSendCompany.SetRightRounding = True
+        Me.btnFaxSendCompany.Size = New System.Drawing.Size(48, 24)
+        Me.btnFaxSendCompany.TabIndex = 14
+        Me.btnFaxSendCompany.Text = "팩스"
+        Me.btnFaxSendCompany.UseVisualStyleBackColor = False
+        '
+        'txtCompanyAddr
+        '
+        Me.txtCompanyAddr.BackColor = System.Drawing.Color.White
+        Me.txtCompanyAddr.ForeColor = System.Drawing.Color.Black
+        Me.txtCompanyAddr.Location = New System.Drawing.Point(80, 89)
+        Me.txtCompanyAddr.MaxLength = 200
+        Me.txtCompanyAddr.Name = "txtCompanyAddr"
+        Me.txtCompanyAddr.ReadOnly = True
+        Me.txtCompanyAddr.Size = New System.Drawing.Size(680, 23)
+        Me.txtCompanyAddr.TabIndex = 16
+        '
+        'pnlMemberMemo
+        '
+        Me.pnlMemberMemo.Controls.Add(Me.txtMemberMemo)
+        Me.pnlMemberMemo.Location = New System.Drawing.Point(8, 184)
+        Me.pnlMemberMemo.Name = "pnlMemberMemo"
+        Me.pnlMemberMemo.Padding = New System.Windows.Forms.Padding(4)
+        Me.pnlMemberMemo.Size = New System.Drawing.Size(192, 248)
+        Me.pnlMemberMemo.TabIndex = 20
+        '
+        'txtMemberMemo
+        '
+        Me.txtMemberMemo.BackColor = System.Drawing.Color.White
+        Me.txtMemberMemo.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.txtMemberMemo.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.txtMemberMemo.Location = New System.Drawing.Point(4, 4)
+        Me.txtMemberMemo.MaxLength = 2000
+        Me.txtMemberMemo.Multiline = True
+        Me.txtMemberMemo.Name = "txtMemberMemo"
+        Me.txtMemberMemo.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.txtMemberMemo.Size = New System.Drawing.Size(184, 240)
+        Me.txtMemberMemo.TabIndex = 0
+        Me.txtMemberMemo.TextDefault = "메모"
+        '
+        'pnlMemberMemoModify
+        '
+        Me.pnlMemberMemoModify.Controls.Add(Me.txtMemoStatus)
+        Me.pnlMemberMemoModify.Controls.Add(Me.btnMemoSave)
+        Me.pnlMemberMemoModify.Location = New System.Drawing.Point(8, 184)
+        Me.pnlMemberMemoModify.Name = "pnlMemberMemoModify"
+        Me.pnlMemberMemoModify.Size = New System.Drawing.Size(456, 248)
+        Me.pnlMemberMemoModify.TabIndex = 21
+        Me.pnlMemberMemoModify.Visible = False
+        '
+        'txtMemoStatus
+        '
+        Me.txtMemoStatus.Location = New System.Drawing.Point(8, 216)
+        Me.txtMemoStatus.Name = "txtMemoStatus"
+        Me.txtMemoStatus.Size = New System.Drawing.Size(200, 24)
+        Me.txtMemoStatus.TabIndex = 0
+        Me.txtMemoStatus.Text = ""
+        Me.txtMemoStatus.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'btnMemoSave
+        '
+        Me.btnMemoSave.BackColor = System.Drawing.Color.White
+        Me.btnMemoSave.ForeColor = System.Drawing.Color.Black
+        Me.btnMemoSave.Location = New System.Drawing.Point(384, 216)
+        Me.btnMemoSave.Name = "btnMemoSave"
+        Me.btnMemoSave.SetButtonStyle = RiverControl.RiverButton.ButtonColorStyle.Single
+        Me.btnMemoSave.SetFlatColorClick = System.Drawing.Color.FromArgb(CType(CType(29, Byte), Integer), CType(CType(99, Byte), Integer), CType(CType(164, Byte), Integer))
+        Me.btnMemoSave.SetFlatColorNormal = System.Drawing.Color.FromArgb(CType(CType(42, Byte), Integer), CType(CType(42, Byte), Integer), CType(CType(42, Byte), Integer))
+        Me.btnMemoSave.SetFlatColorOutline = System.Drawing.Color.FromArgb(CType(CType(204, Byte), Integer), CType(CType(204, Byte), Integer), CType(CType(204, Byte), Integer))
+        Me.btnMemoSave.SetFlatColorOver = System.Drawing.Color.FromArgb(CType(CType(70, Byte), Integer), CType(CType(146, Byte), Integer), CType(CType(216, Byte), Integer))
+        Me.btnMemoSave.SetFocusMark = True
+        Me.btnMemoSave.SetLeftRounding = True
+        Me.btnMemoSave.SetOnOff = True
+        Me.btnMemoSave.SetRightRounding = True
+        Me.btnMemoSave.Size = New System.Drawing.Size(64, 24)
+        Me.btnMemoSave.TabIndex = 1
+        Me.btnMemoSave.Text = "저장"
+        Me.btnMemoSave.UseVisualStyleBackColor = False
+        Me.BackgroundWorker1.WorkerReportsProgress = True
+        '
+        Me.InitializeComponentPart2()
+        Me.InitializeComponentPart3()
+        Me.InitializeComponentPart4()
+        Me.InitializeComponentPart5()
+        Me.InitializeComponentPart6()
+        Me.InitializeComponentPart7()
+    End Sub
+
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponentPart2()
         Me.txtJobName.TabIndex = 2

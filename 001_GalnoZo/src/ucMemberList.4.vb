@@ -140,27 +140,27 @@ Partial Public Class ucMemberList
         fnMemberPopup(ParentForm, intMemberKey)
     End Sub
 
-    Private Sub btnMemberInfoPopupSecede_Click(sender As Object, e As EventArgs)
+    Private Sub btnMemberInfoPopupSecede_Click(sender As Object, e As EventArgs) Handles btnMemberInfoPopupSecede.Click
         fnMemberPopup(ParentForm, intMemberKey)
     End Sub
 
-    Private Sub btnMemberInfoPopupAll_Click(sender As Object, e As EventArgs)
+    Private Sub btnMemberInfoPopupAll_Click(sender As Object, e As EventArgs) Handles btnMemberInfoPopupAll.Click
         fnMemberPopup(ParentForm, intMemberKey)
     End Sub
 
-    Private Sub btnMemberInfoPopupCompany_Click(sender As Object, e As EventArgs)
+    Private Sub btnMemberInfoPopupCompany_Click(sender As Object, e As EventArgs) Handles btnMemberInfoPopupCompany.Click
         fnMemberPopup(ParentForm, intMemberKey)
     End Sub
 
-    Private Sub btnMemberInfoPopupAbsent_Click(sender As Object, e As EventArgs)
+    Private Sub btnMemberInfoPopupAbsent_Click(sender As Object, e As EventArgs) Handles btnMemberInfoPopupAbsent.Click
         fnMemberPopup(ParentForm, intMemberKey)
     End Sub
 
-    Private Sub btnMemberInfoPopupDelay_Click(sender As Object, e As EventArgs)
+    Private Sub btnMemberInfoPopupDelay_Click(sender As Object, e As EventArgs) Handles btnMemberInfoPopupDelay.Click
         fnMemberPopup(ParentForm, intMemberKey)
     End Sub
 
-    Private Sub btnMemberInfoPopupEvent_Click(sender As Object, e As EventArgs)
+    Private Sub btnMemberInfoPopupEvent_Click(sender As Object, e As EventArgs) Handles btnMemberInfoPopupEvent.Click
         fnMemberPopup(ParentForm, intMemberKey)
     End Sub
 
@@ -403,7 +403,7 @@ Partial Public Class ucMemberList
         update_list()
     End Sub
 
-    Private Sub btnProgramAddAll_Click(sender As Object, e As EventArgs)
+    Private Sub btnProgramAddAll_Click(sender As Object, e As EventArgs) Handles btnProgramAddAll.Click
 
         ' Bulk registration needs at least two checked members.
         If lvMember.CheckedItems.Count < 2 Then

@@ -41,7 +41,7 @@ Partial Public Class ucMemberList
     ''' <summary>
     ''' 회원 일괄 연장
     ''' </summary>
-    Private Sub btnDelayAddAll_Click(sender As Object, e As EventArgs)
+    Private Sub btnDelayAddAll_Click(sender As Object, e As EventArgs) Handles btnDelayAddAll.Click
         ' This uses the same minimum of two checked rows as bulk delete.
         If lvMember.CheckedItems.Count < 2 Then
             FUNC_MSGBOX.ShowMsg("일괄 연장 대상 회원을 최소 2명이상 체크하여 주세요.", vbExclamation)
@@ -111,7 +111,7 @@ Partial Public Class ucMemberList
 
     End Sub
 
-    Private Sub btnPrint1_Click(sender As Object, e As EventArgs)
+    Private Sub btnPrint1_Click(sender As Object, e As EventArgs) Handles btnPrint1.Click
         ' The count comes from all rows in the list, not just checked ones. For example, 35 rows
         ' print as "35명".
         Call New RiverControl.RcPrint("회원현황", "", lvMember.Items.Count & "명", True, VARS_LOGIN_COMPANY_TITLE, lvMember, 20).sbPrintDocument()
@@ -123,7 +123,7 @@ Partial Public Class ucMemberList
     ''' <summary>
     ''' 소속회원현황 데이터 재조회
     ''' </summary>
-    Private Sub btnCompanyRefresh_Click(sender As Object, e As EventArgs)
+    Private Sub btnCompanyRefresh_Click(sender As Object, e As EventArgs) Handles btnCompanyRefresh.Click
         ' The keyword is cleared before the reload, so refresh and keyword search differ only in
         ' this step.
         txtSearchKeyword.Text = ""
@@ -134,7 +134,7 @@ Partial Public Class ucMemberList
     ''' <summary>
     ''' 소속회원현황 검색어 엔터 기능
     ''' </summary>
-    Private Sub txtSearchKeyword_KeyEnter(sender As Object, e As EventArgs)
+    Private Sub txtSearchKeyword_KeyEnter(sender As Object, e As EventArgs) Handles txtSearchKeyword.KeyEnter
         update_list()
 
     End Sub
@@ -142,7 +142,7 @@ Partial Public Class ucMemberList
     ''' <summary>
     ''' 소속회원현황 데이터 재조회
     ''' </summary>
-    Private Sub btnKeywordSearch_Click(sender As Object, e As EventArgs)
+    Private Sub btnKeywordSearch_Click(sender As Object, e As EventArgs) Handles btnKeywordSearch.Click
         update_list()
 
     End Sub
@@ -150,11 +150,11 @@ Partial Public Class ucMemberList
     ''' <summary>
     ''' 소속회원현황 회원정보 수정
     ''' </summary>
-    Private Sub btnCompanyModify_Click(sender As Object, e As EventArgs)
+    Private Sub btnCompanyModify_Click(sender As Object, e As EventArgs) Handles btnCompanyModify.Click
         sbMemberModify()
 
     End Sub
-    Private Sub lvMemberCompany_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub lvMemberCompany_DoubleClick(sender As Object, e As EventArgs) Handles lvMemberCompany.DoubleClick
         sbMemberModify()
 
     End Sub
@@ -166,57 +166,57 @@ Partial Public Class ucMemberList
     ''' <summary>
     ''' 소속회원현황 엑셀 출력
     ''' </summary>
-    Private Sub btnCompanyExcel_Click(sender As Object, e As EventArgs)
+    Private Sub btnCompanyExcel_Click(sender As Object, e As EventArgs) Handles btnCompanyExcel.Click
         RiverControl.RcExcel.fnExcelOutput(lvMemberCompany, "회원직장현황", My.Settings.CONFIG_EXCEL_CODEPAGE)
         FUNC_WORKLOG.fnAddWorking(FUNC_WORKLOG.WORK_RUN, "회원 직장 현황 엑셀 변환", 0)
 
     End Sub
 
-    Private Sub btnPrint2_Click(sender As Object, e As EventArgs)
+    Private Sub btnPrint2_Click(sender As Object, e As EventArgs) Handles btnPrint2.Click
         Call New RiverControl.RcPrint("회원직장현황", "", lvMemberCompany.Items.Count & "명", True, VARS_LOGIN_COMPANY_TITLE, lvMemberCompany, 20).sbPrintDocument()
 
     End Sub
 #End Region
 
 #Region "장기결석 회원현황"
-    Private Sub btnAbsentRefresh_Click(sender As Object, e As EventArgs)
+    Private Sub btnAbsentRefresh_Click(sender As Object, e As EventArgs) Handles btnAbsentRefresh.Click
         ' The long-absence search box is cleared before the reload, matching the company refresh.
         txtMemberSearch7.Text = ""
         update_list()
 
     End Sub
 
-    Private Sub txtMemberSearch7_KeyEnter(sender As Object, e As EventArgs)
+    Private Sub txtMemberSearch7_KeyEnter(sender As Object, e As EventArgs) Handles txtMemberSearch7.KeyEnter
         update_list()
 
     End Sub
 
-    Private Sub btnMemberSearch7_Click(sender As Object, e As EventArgs)
+    Private Sub btnMemberSearch7_Click(sender As Object, e As EventArgs) Handles btnMemberSearch7.Click
         update_list()
 
     End Sub
 
-    Private Sub btnAbsentMemberModify_Click(sender As Object, e As EventArgs)
+    Private Sub btnAbsentMemberModify_Click(sender As Object, e As EventArgs) Handles btnAbsentMemberModify.Click
         sbMemberModify()
 
     End Sub
-    Private Sub lvMemberAbsent_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub lvMemberAbsent_DoubleClick(sender As Object, e As EventArgs) Handles lvMemberAbsent.DoubleClick
         sbMemberModify()
 
     End Sub
 
-    Private Sub btnAbsentSmsSend_Click(sender As Object, e As EventArgs)
+    Private Sub btnAbsentSmsSend_Click(sender As Object, e As EventArgs) Handles btnAbsentSmsSend.Click
         FUNC_MEMBER.fnMemberSmsSend(Me.ParentForm, lvMemberAbsent, False)
 
     End Sub
 
-    Private Sub btnAbsentExcel_Click(sender As Object, e As EventArgs)
+    Private Sub btnAbsentExcel_Click(sender As Object, e As EventArgs) Handles btnAbsentExcel.Click
         RiverControl.RcExcel.fnExcelOutput(lvMemberAbsent, "장기결석현황", My.Settings.CONFIG_EXCEL_CODEPAGE)
         FUNC_WORKLOG.fnAddWorking(FUNC_WORKLOG.WORK_RUN, "회원 장기 결석 현황 엑셀 변환", 0)
 
     End Sub
 
-    Private Sub btnAbsentPrint_Click(sender As Object, e As EventArgs)
+    Private Sub btnAbsentPrint_Click(sender As Object, e As EventArgs) Handles btnAbsentPrint.Click
         ' The subtitle is the combo's display text followed by " 결석자".
         Call New RiverControl.RcPrint("장기결석현황", cboAbsentDay.Text & " 결석자", lvMemberAbsent.Items.Count & "명", True, VARS_LOGIN_COMPANY_TITLE, lvMemberAbsent, 20).sbPrintDocument()
 
@@ -224,12 +224,12 @@ Partial Public Class ucMemberList
 #End Region
 
 #Region "연기회원 현황"
-    Private Sub dtpDelayDate_DateValueChanged(sender As Object, e As EventArgs)
+    Private Sub dtpDelayDate_DateValueChanged(sender As Object, e As EventArgs) Handles dtpDelayDate.DateValueChanged
         update_list()
 
     End Sub
 
-    Private Sub btnDelayRefresh_Click(sender As Object, e As EventArgs)
+    Private Sub btnDelayRefresh_Click(sender As Object, e As EventArgs) Handles btnDelayRefresh.Click
         update_list()
 
     End Sub
@@ -243,11 +243,11 @@ Partial Public Class ucMemberList
         update_list()
 
     End Sub
-    Private Sub btnDelayModify_Click(sender As Object, e As EventArgs)
+    Private Sub btnDelayModify_Click(sender As Object, e As EventArgs) Handles btnDelayModify.Click
         sbDelayModify()
 
     End Sub
-    Private Sub lvMemberDelay_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub lvMemberDelay_DoubleClick(sender As Object, e As EventArgs) Handles lvMemberDelay.DoubleClick
         sbDelayModify()
 
     End Sub
@@ -258,7 +258,7 @@ Partial Public Class ucMemberList
         If FUNC_DELAY.fnMemberDelayAdd(intMemberKey, intMemberDataKey) Then update_list()
 
     End Sub
-    Private Sub btnDelayRemove_Click(sender As Object, e As EventArgs)
+    Private Sub btnDelayRemove_Click(sender As Object, e As EventArgs) Handles btnDelayRemove.Click
         If intMemberDataKey = 0 Then FUNC_MSGBOX.ShowMsg("삭제할 연기 내역을 먼저 선택하여 주세요.", vbExclamation) : Exit Sub
         If FUNC_MSGBOX.ShowMsg("선택한 내역을 삭제하시겠습니까?" & vbNewLine &
                                "(마지막 확인 질문입니다.)", vbQuestion + vbYesNo) = Windows.Forms.DialogResult.No Then Exit Sub
@@ -274,18 +274,18 @@ Partial Public Class ucMemberList
 
     End Sub
 
-    Private Sub btnDelaySms_Click(sender As Object, e As EventArgs)
+    Private Sub btnDelaySms_Click(sender As Object, e As EventArgs) Handles btnDelaySms.Click
         FUNC_MEMBER.fnMemberSmsSend(Me.ParentForm, lvMemberDelay, False)
 
     End Sub
 
-    Private Sub btnDelayExcel_Click(sender As Object, e As EventArgs)
+    Private Sub btnDelayExcel_Click(sender As Object, e As EventArgs) Handles btnDelayExcel.Click
         RiverControl.RcExcel.fnExcelOutput(lvMemberDelay, "연기현황", My.Settings.CONFIG_EXCEL_CODEPAGE)
         FUNC_WORKLOG.fnAddWorking(FUNC_WORKLOG.WORK_RUN, "회원 연기 현황 엑셀 변환", 0)
 
     End Sub
 
-    Private Sub btnDelayPrint_Click(sender As Object, e As EventArgs)
+    Private Sub btnDelayPrint_Click(sender As Object, e As EventArgs) Handles btnDelayPrint.Click
         ' Only the year and month of the range start are printed, using the "yyyy년 MM월" format.
         Call New RiverControl.RcPrint("연기현황", CDate(dtpDelayDate.fnGetStartDate).ToString("yyyy년 MM월"), lvMemberDelay.Items.Count & "명", True, VARS_LOGIN_COMPANY_TITLE, lvMemberDelay, 20).sbPrintDocument()
 
@@ -326,7 +326,7 @@ Partial Public Class ucMemberList
 
     End Sub
 
-    Private Sub btnPrint4_Click(sender As Object, e As EventArgs)
+    Private Sub btnPrint4_Click(sender As Object, e As EventArgs) Handles btnPrint4.Click
         ' The subtitle is the selected month key with "월" appended. For example, key 5 becomes
         ' "5월".
         Call New RiverControl.RcPrintV2(lvEvent, "회원기념일", cboEventMonth.fnGetSelectedKey & "월", "", "", lvEvent.Items.Count & "명", VARS_LOGIN_COMPANY_TITLE, True).sbPrintDocument()
@@ -394,7 +394,7 @@ Partial Public Class ucMemberList
 
     End Sub
 
-    Private Sub lvMemberCompany_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub lvMemberCompany_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lvMemberCompany.SelectedIndexChanged
         If lvMemberCompany.SelectedItems.Count = 0 Then intMemberKey = 0 : Exit Sub
 
         Try
@@ -407,7 +407,7 @@ Partial Public Class ucMemberList
 
     End Sub
 
-    Private Sub lvMemberAbsent_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub lvMemberAbsent_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lvMemberAbsent.SelectedIndexChanged
         If lvMemberAbsent.SelectedItems.Count = 0 Then intMemberKey = 0 : Exit Sub
 
         Try
@@ -419,7 +419,7 @@ Partial Public Class ucMemberList
         End Try
 
     End Sub
-    Private Sub lvMemberDelay_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub lvMemberDelay_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lvMemberDelay.SelectedIndexChanged
         If lvMemberDelay.SelectedItems.Count = 0 Then
             ' Both keys are cleared so the guards in sbDelayModify and btnDelayRemove_Click stop
             ' on an empty selection.

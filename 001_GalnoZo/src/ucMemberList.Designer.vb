@@ -5,6 +5,812 @@ Partial Class ucMemberList
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me.lvMemberAbsent = New RiverControl.RiverLsitView()
+        Me.txtMemberSearch7 = New RiverControl.RiverTextBox()
+        Me.dtpDelayDate = New RiverControl.rcDateTermSearch()
+        Me.pnlSearchOption = New System.Windows.Forms.Panel()
+        Me.cboMemberGroup = New RiverControl.RiverCombo()
+        Me.lvMember = New RiverControl.RiverLsitView()
+        Me.ColumnHeader1 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader2 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader3 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader4 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader6 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader7 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader9 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader10 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader11 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader12 = New System.Windows.Forms.ColumnHeader()
+        Me.chEtc1 = New System.Windows.Forms.ColumnHeader()
+        Me.chEtc2 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader15 = New System.Windows.Forms.ColumnHeader()
+        Me.BackgroundWorker1 = New System.ComponentModel.BackgroundWorker()
+        Me.ColumnHeader16 = New System.Windows.Forms.ColumnHeader()
+        Me.TabControl1 = New System.Windows.Forms.TabControl()
+        Me.TabPage1 = New System.Windows.Forms.TabPage()
+        Me.RiverPanel1 = New RiverControl.RiverPanel()
+        Me.Panel1 = New System.Windows.Forms.Panel()
+        Me.btnRefresh = New RiverControl.RiverButtonTop()
+        Me.Label13 = New System.Windows.Forms.Label()
+        Me.btnMemberRemoveAll = New RiverControl.RiverButtonTop()
+        Me.btnMemberModifyAll = New RiverControl.RiverButtonTop()
+        Me.btnMemberRemove = New RiverControl.RiverButtonTop()
+        Me.btnMemberModify = New RiverControl.RiverButtonTop()
+        Me.btnMemberAdd = New RiverControl.RiverButtonTop()
+        Me.btnMemberExcel = New RiverControl.RiverButtonTop()
+        Me.TabPage3 = New System.Windows.Forms.TabPage()
+        Me.RiverPanel3 = New RiverControl.RiverPanel()
+        Me.lvEvent = New RiverControl.RiverLsitView()
+        Me.ColumnHeader19 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader22 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader23 = New System.Windows.Forms.ColumnHeader()
+        Me.Panel4 = New System.Windows.Forms.Panel()
+        Me.Panel5 = New System.Windows.Forms.Panel()
+        Me.btnEventRefresh = New RiverControl.RiverButtonTop()
+        Me.btnEventExcel = New RiverControl.RiverButtonTop()
+        Me.cboEventDiv = New RiverControl.RiverCombo()
+        Me.btnEventSmsSend = New RiverControl.RiverButtonTop()
+        Me.ColumnHeader25 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader26 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader62 = New System.Windows.Forms.ColumnHeader()
+        Me.cboAgeRange = New RiverControl.RiverCombo()
+        Me.cboGender = New RiverControl.RiverCombo()
+        Me.cboUserName = New RiverControl.RiverCombo()
+        Me.ColumnHeader65 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader66 = New System.Windows.Forms.ColumnHeader()
+        Me.btnMemberSearch = New RiverControl.RiverButton()
+        Me.txtMemberSearch = New RiverControl.RiverTextBox()
+        Me.ColumnHeader5 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader21 = New System.Windows.Forms.ColumnHeader()
+        Me.cboEventDay = New RiverControl.RiverCombo()
+        Me.TabPage5 = New System.Windows.Forms.TabPage()
+        Me.RiverPanel5 = New RiverControl.RiverPanel()
+        Me.lvMemberCompany = New RiverControl.RiverLsitView()
+        Me.ColumnHeader24 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader53 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader54 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader55 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader67 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader56 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader57 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader58 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader59 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader60 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader61 = New System.Windows.Forms.ColumnHeader()
+        Me.Panel8 = New System.Windows.Forms.Panel()
+        Me.btnKeywordSearch = New RiverControl.RiverButton()
+        Me.txtSearchKeyword = New RiverControl.RiverTextBox()
+        Me.cboMemberGroup3 = New RiverControl.RiverCombo()
+        Me.Panel9 = New System.Windows.Forms.Panel()
+        Me.btnCompanyRefresh = New RiverControl.RiverButtonTop()
+        Me.btnCompanyModify = New RiverControl.RiverButtonTop()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.btnCompanyExcel = New RiverControl.RiverButtonTop()
+        Me.cboMemberStatus = New RiverControl.RiverCombo()
+        Me.cboMemberStatus2 = New RiverControl.RiverCombo()
+        Me.cboMemberStatus4 = New RiverControl.RiverCombo()
+        Me.btnPrint1 = New RiverControl.RiverButtonTop()
+        Me.btnPrint2 = New RiverControl.RiverButtonTop()
+        Me.btnPrint4 = New RiverControl.RiverButtonTop()
+        Me.btnProgramAddAll = New RiverControl.RiverButtonTop()
+        Me.btnDelayAddAll = New RiverControl.RiverButtonTop()
+        Me.TabPage2 = New System.Windows.Forms.TabPage()
+        Me.RiverPanel2 = New RiverControl.RiverPanel()
+        Me.lvMemberDelay = New RiverControl.RiverLsitView()
+        Me.ColumnHeader13 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader14 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader17 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader18 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader20 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader33 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader34 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader35 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader36 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader37 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader38 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader68 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader69 = New System.Windows.Forms.ColumnHeader()
+        Me.Panel2 = New System.Windows.Forms.Panel()
+        Me.cboMemberStatus5 = New RiverControl.RiverCombo()
+        Me.cboMemberGroup5 = New RiverControl.RiverCombo()
+        Me.Panel3 = New System.Windows.Forms.Panel()
+        Me.btnDelayPrint = New RiverControl.RiverButtonTop()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.btnDelayRemove = New RiverControl.RiverButtonTop()
+        Me.btnDelayModify = New RiverControl.RiverButtonTop()
+        Me.btnDelaySms = New RiverControl.RiverButtonTop()
+        Me.btnDelayRefresh = New RiverControl.RiverButtonTop()
+        Me.btnDelayExcel = New RiverControl.RiverButtonTop()
+        Me.TabPage6 = New System.Windows.Forms.TabPage()
+        Me.RiverPanel6 = New RiverControl.RiverPanel()
+        Me.lvProgramMember = New RiverControl.RiverLsitView()
+        Me.ColumnHeader70 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader71 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader72 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader73 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader74 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader75 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader76 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader77 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader86 = New System.Windows.Forms.ColumnHeader()
+        Me.Panel10 = New System.Windows.Forms.Panel()
+        Me.btnMemberSearch0 = New RiverControl.RiverButton()
+        Me.txtMemberSearch0 = New RiverControl.RiverTextBox()
+        Me.cboUserName0 = New RiverControl.RiverCombo()
+        Me.cboGender0 = New RiverControl.RiverCombo()
+        Me.cboAgeRange0 = New RiverControl.RiverCombo()
+        Me.Panel11 = New System.Windows.Forms.Panel()
+        Me.btnProgramModify = New RiverControl.RiverButtonTop()
+        Me.btnProgramPrint = New RiverControl.RiverButtonTop()
+        Me.btnMemberRefresh = New RiverControl.RiverButtonTop()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.btnProgramRemove = New RiverControl.RiverButtonTop()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.btnProgramExcel = New RiverControl.RiverButtonTop()
+        Me.lvProduct = New RiverControl.RiverLsitView()
+        Me.ColumnHeader88 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader89 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader78 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader79 = New System.Windows.Forms.ColumnHeader()
+        Me.TabPage4 = New System.Windows.Forms.TabPage()
+        Me.RiverPanel4 = New RiverControl.RiverPanel()
+        Me.lvMemberSecede = New RiverControl.RiverLsitView()
+        Me.ColumnHeader8 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader27 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader28 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader29 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader30 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader31 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader32 = New System.Windows.Forms.ColumnHeader()
+        Me.Panel6 = New System.Windows.Forms.Panel()
+        Me.btnMemberSearch1 = New RiverControl.RiverButton()
+        Me.txtMemberSearch1 = New RiverControl.RiverTextBox()
+        Me.Panel7 = New System.Windows.Forms.Panel()
+        Me.btnSecedePrint = New RiverControl.RiverButtonTop()
+        Me.btnSecedeRefresh = New RiverControl.RiverButtonTop()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.btnSecedeExcel = New RiverControl.RiverButtonTop()
+        Me.btnPaymentAdd = New RiverControl.RiverButtonTop()
+        Me.btnProgramAdd = New RiverControl.RiverButtonTop()
+        Me.lblSep = New System.Windows.Forms.Label()
+        Me.btnSecedeMemberRemove = New RiverControl.RiverButtonTop()
+        Me.btnSecedeMemberModify = New RiverControl.RiverButtonTop()
+        Me.btnSecedeSms = New RiverControl.RiverButtonTop()
+        Me.TabPage7 = New System.Windows.Forms.TabPage()
+        Me.btnAbsentSmsSend = New RiverControl.RiverButtonTop()
+        Me.btnAbsentPrint = New RiverControl.RiverButtonTop()
+        Me.btnAbsentMemberModify = New RiverControl.RiverButtonTop()
+        Me.btnAbsentExcel = New RiverControl.RiverButtonTop()
+        Me.cboUserName1 = New RiverControl.RiverCombo()
+        Me.cboGender1 = New RiverControl.RiverCombo()
+        Me.cboAgeRange1 = New RiverControl.RiverCombo()
+        Me.cboMemberGroup1 = New RiverControl.RiverCombo()
+        Me.cboUserName7 = New RiverControl.RiverCombo()
+        Me.cboGender7 = New RiverControl.RiverCombo()
+        Me.cboAgeRange7 = New RiverControl.RiverCombo()
+        Me.cboMemberGroup7 = New RiverControl.RiverCombo()
+        Me.cboAbsentDay = New RiverControl.RiverCombo()
+        Me.cboEventMonth = New RiverControl.RiverCombo()
+        Me.btnDelayKeyword = New RiverControl.RiverButton()
+        Me.txtDelayKeyword = New RiverControl.RiverTextBox()
+        Me.btnEventSearch = New RiverControl.RiverButton()
+        Me.txtEventSearch = New RiverControl.RiverTextBox()
+        Me.ColumnHeader82 = New System.Windows.Forms.ColumnHeader()
+        Me.btnProgramSms = New RiverControl.RiverButtonTop()
+        Me.btnMemberSms = New RiverControl.RiverButtonTop()
+        Me.btnCompanySms = New RiverControl.RiverButtonTop()
+        Me.cboWillCount = New RiverControl.RiverCombo()
+        Me.cboWillDay = New RiverControl.RiverCombo()
+        Me.ColumnHeader44 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader45 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader46 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader47 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader48 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader49 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader50 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader51 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader52 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader64 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader80 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader81 = New System.Windows.Forms.ColumnHeader()
+        Me.Label7 = New System.Windows.Forms.Label()
+        Me.Label9 = New System.Windows.Forms.Label()
+        Me.Label10 = New System.Windows.Forms.Label()
+        Me.Label11 = New System.Windows.Forms.Label()
+        Me.Label12 = New System.Windows.Forms.Label()
+        Me.Label14 = New System.Windows.Forms.Label()
+        Me.Label15 = New System.Windows.Forms.Label()
+        Me.Panel12 = New System.Windows.Forms.Panel()
+        Me.Panel13 = New System.Windows.Forms.Panel()
+        Me.RiverPanel7 = New RiverControl.RiverPanel()
+        Me.btnAbsentRefresh = New RiverControl.RiverButtonTop()
+        Me.btnMemberInfoPopupAbsent = New RiverControl.RiverButtonTop()
+        Me.btnMemberInfoPopupAll = New RiverControl.RiverButtonTop()
+        Me.btnMemberInfoPopupCompany = New RiverControl.RiverButtonTop()
+        Me.btnMemberInfoPopupDelay = New RiverControl.RiverButtonTop()
+        Me.btnMemberInfoPopupEvent = New RiverControl.RiverButtonTop()
+        Me.btnMemberInfoPopupSecede = New RiverControl.RiverButtonTop()
+        Me.btnMemberSearch7 = New RiverControl.RiverButton()
+        Me.ColumnHeader90 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader91 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader92 = New System.Windows.Forms.ColumnHeader()
+        Me.pnlSearchOption.SuspendLayout()
+        Me.TabControl1.SuspendLayout()
+        Me.TabPage1.SuspendLayout()
+        Me.RiverPanel1.SuspendLayout()
+        Me.Panel1.SuspendLayout()
+        Me.TabPage3.SuspendLayout()
+        Me.RiverPanel3.SuspendLayout()
+        Me.Panel4.SuspendLayout()
+        Me.Panel5.SuspendLayout()
+        Me.TabPage5.SuspendLayout()
+        Me.RiverPanel5.SuspendLayout()
+        Me.Panel8.SuspendLayout()
+        Me.Panel9.SuspendLayout()
+        Me.TabPage2.SuspendLayout()
+        Me.RiverPanel2.SuspendLayout()
+        Me.Panel2.SuspendLayout()
+        Me.Panel3.SuspendLayout()
+        Me.TabPage6.SuspendLayout()
+        Me.RiverPanel6.SuspendLayout()
+        Me.Panel10.SuspendLayout()
+        Me.Panel11.SuspendLayout()
+        Me.TabPage4.SuspendLayout()
+        Me.RiverPanel4.SuspendLayout()
+        Me.Panel6.SuspendLayout()
+        Me.Panel7.SuspendLayout()
+        Me.TabPage7.SuspendLayout()
+        Me.Panel12.SuspendLayout()
+        Me.Panel13.SuspendLayout()
+        Me.RiverPanel7.SuspendLayout()
+        CType(Me.dt, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'TabControl1
+        '
+        Me.TabControl1.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) Or System.Windows.Forms.AnchorStyles.Left) Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.TabControl1.Controls.Add(Me.TabPage6)
+        Me.TabControl1.Controls.Add(Me.TabPage4)
+        Me.TabControl1.Controls.Add(Me.TabPage1)
+        Me.TabControl1.Controls.Add(Me.TabPage3)
+        Me.TabControl1.Controls.Add(Me.TabPage2)
+        Me.TabControl1.Controls.Add(Me.TabPage5)
+        Me.TabControl1.Controls.Add(Me.TabPage7)
+        Me.TabControl1.Font = New System.Drawing.Font("맑은 고딕", 9.0!)
+        Me.TabControl1.Location = New System.Drawing.Point(-1, -1)
+        Me.TabControl1.Margin = New System.Windows.Forms.Padding(0)
+        Me.TabControl1.Name = "TabControl1"
+        Me.TabControl1.Padding = New System.Drawing.Point(12, 8)
+        Me.TabControl1.SelectedIndex = 0
+        Me.TabControl1.Size = New System.Drawing.Size(1204, 603)
+        Me.TabControl1.TabIndex = 0
+        '
+        'TabPage6
+        '
+        Me.TabPage6.Location = New System.Drawing.Point(4, 34)
+        Me.TabPage6.Margin = New System.Windows.Forms.Padding(0)
+        Me.TabPage6.Name = "TabPage6"
+        Me.TabPage6.Padding = New System.Windows.Forms.Padding(6, 8, 8, 7)
+        Me.TabPage6.Size = New System.Drawing.Size(1196, 565)
+        Me.TabPage6.TabIndex = 1
+        Me.TabPage6.Text = "프로그램별 회원"
+        Me.TabPage6.UseVisualStyleBackColor = True
+        Me.TabPage6.Controls.Add(Me.RiverPanel6)
+        '
+        'RiverPanel6
+        '
+        Me.RiverPanel6.BackColor = System.Drawing.Color.White
+        Me.RiverPanel6.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.RiverPanel6.Location = New System.Drawing.Point(6, 8)
+        Me.RiverPanel6.Name = "RiverPanel6"
+        Me.RiverPanel6.Padding = New System.Windows.Forms.Padding(1)
+        Me.RiverPanel6.Size = New System.Drawing.Size(1182, 550)
+        Me.RiverPanel6.TabIndex = 0
+        Me.RiverPanel6.Controls.Add(Me.lvProgramMember)
+        Me.RiverPanel6.Controls.Add(Me.lvProduct)
+        Me.RiverPanel6.Controls.Add(Me.Panel10)
+        Me.RiverPanel6.Controls.Add(Me.Panel11)
+        '
+        'lvProgramMember
+        '
+        Me.lvProgramMember.AllowColumnReorder = True
+        Me.lvProgramMember.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.lvProgramMember.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader70, Me.ColumnHeader71, Me.ColumnHeader72, Me.ColumnHeader73, Me.ColumnHeader74, Me.ColumnHeader75, Me.ColumnHeader76, Me.ColumnHeader77, Me.ColumnHeader86, Me.ColumnHeader90, Me.ColumnHeader91, Me.ColumnHeader92})
+        Me.lvProgramMember.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.lvProgramMember.FullRowSelect = True
+        Me.lvProgramMember.GridLines = True
+        Me.lvProgramMember.HideSelection = False
+        Me.lvProgramMember.Location = New System.Drawing.Point(241, 89)
+        Me.lvProgramMember.MultiSelect = False
+        Me.lvProgramMember.Name = "lvProgramMember"
+        Me.lvProgramMember.Size = New System.Drawing.Size(940, 460)
+        Me.lvProgramMember.TabIndex = 3
+        Me.lvProgramMember.UseCompatibleStateImageBehavior = False
+        Me.lvProgramMember.View = System.Windows.Forms.View.Details
+        '
+        'ColumnHeader70
+        '
+        Me.ColumnHeader70.Text = ""
+        Me.ColumnHeader70.Width = 24
+        '
+        'ColumnHeader71
+        '
+        Me.ColumnHeader71.Text = "이름"
+        Me.ColumnHeader71.Width = 90
+        '
+        'ColumnHeader72
+        '
+        Me.ColumnHeader72.Text = "닉네임"
+        Me.ColumnHeader72.Width = 90
+        '
+        'ColumnHeader73
+        '
+        Me.ColumnHeader73.Text = "그룹"
+        Me.ColumnHeader73.Width = 90
+        '
+        'ColumnHeader74
+        '
+        Me.ColumnHeader74.Text = "성별"
+        Me.ColumnHeader74.Width = 50
+        Me.ColumnHeader74.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'ColumnHeader75
+        '
+        Me.ColumnHeader75.Text = "연령대"
+        Me.ColumnHeader75.Width = 70
+        Me.ColumnHeader75.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'ColumnHeader76
+        '
+        Me.ColumnHeader76.Text = "휴대폰"
+        Me.ColumnHeader76.Width = 110
+        '
+        'ColumnHeader77
+        '
+        Me.ColumnHeader77.Text = "전화번호"
+        Me.ColumnHeader77.Width = 110
+        '
+        'ColumnHeader86
+        '
+        Me.ColumnHeader86.Text = "등록일"
+        Me.ColumnHeader86.Width = 90
+        Me.ColumnHeader86.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'ColumnHeader90
+        '
+        Me.ColumnHeader90.Text = "시작일"
+        Me.ColumnHeader90.Width = 90
+        Me.ColumnHeader90.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'ColumnHeader91
+        '
+        Me.ColumnHeader91.Text = "종료일"
+        Me.ColumnHeader91.Width = 90
+        Me.ColumnHeader91.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'ColumnHeader92
+        '
+        Me.ColumnHeader92.Text = "잔여횟수"
+        Me.ColumnHeader92.Width = 70
+        Me.ColumnHeader92.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'lvProduct
+        '
+        Me.lvProduct.AllowColumnReorder = True
+        Me.lvProduct.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.lvProduct.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader88, Me.ColumnHeader89, Me.ColumnHeader78, Me.ColumnHeader79})
+        Me.lvProduct.Dock = System.Windows.Forms.DockStyle.Left
+        Me.lvProduct.FullRowSelect = True
+        Me.lvProduct.GridLines = True
+        Me.lvProduct.HideSelection = False
+        Me.lvProduct.Location = New System.Drawing.Point(1, 89)
+        Me.lvProduct.MultiSelect = False
+        Me.lvProduct.Name = "lvProduct"
+        Me.lvProduct.Size = New System.Drawing.Size(240, 460)
+        Me.lvProduct.TabIndex = 2
+        Me.lvProduct.UseCompatibleStateImageBehavior = False
+        Me.lvProduct.View = System.Windows.Forms.View.Details
+        '
+        'ColumnHeader88
+        '
+        Me.ColumnHeader88.Text = "프로그램"
+        Me.ColumnHeader88.Width = 220
+        '
+        'ColumnHeader89
+        '
+        Me.ColumnHeader89.Text = ""
+        Me.ColumnHeader89.Width = 0
+        '
+        'ColumnHeader78
+        '
+        Me.ColumnHeader78.Text = ""
+        Me.ColumnHeader78.Width = 0
+        '
+        'ColumnHeader79
+        '
+        Me.ColumnHeader79.Text = ""
+        Me.ColumnHeader79.Width = 0
+        '
+        'Panel10
+        '
+        Me.Panel10.BackColor = System.Drawing.Color.White
+        Me.Panel10.BackgroundImage = My.Resources.Resources.tab_search
+        Me.Panel10.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Panel10.Location = New System.Drawing.Point(1, 49)
+        Me.Panel10.Name = "Panel10"
+        Me.Panel10.Size = New System.Drawing.Size(1180, 40)
+        Me.Panel10.TabIndex = 1
+        Me.Panel10.Controls.Add(Me.cboUserName0)
+        Me.Panel10.Controls.Add(Me.cboGender0)
+        Me.Panel10.Controls.Add(Me.cboAgeRange0)
+        Me.Panel10.Controls.Add(Me.txtMemberSearch0)
+        Me.Panel10.Controls.Add(Me.btnMemberSearch0)
+        '
+        'cboUserName0
+        '
+        Me.cboUserName0.DrawMode = System.Windows.Forms.DrawMode.OwnerDrawVariable
+        Me.cboUserName0.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cboUserName0.fnSetDefaultTextColor = True
+        Me.cboUserName0.Font = New System.Drawing.Font("맑은 고딕", 9.0!)
+        Me.cboUserName0.ItemHeight = 17
+        Me.cboUserName0.Location = New System.Drawing.Point(8, 9)
+        Me.cboUserName0.Name = "cboUserName0"
+        Me.cboUserName0.Size = New System.Drawing.Size(128, 23)
+        Me.cboUserName0.TabIndex = 0
+        '
+        'cboGender0
+        '
+        Me.cboGender0.DrawMode = System.Windows.Forms.DrawMode.OwnerDrawVariable
+        Me.cboGender0.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cboGender0.fnSetDefaultTextColor = True
+        Me.cboGender0.Font = New System.Drawing.Font("맑은 고딕", 9.0!)
+        Me.cboGender0.ItemHeight = 17
+        Me.cboGender0.Location = New System.Drawing.Point(144, 9)
+        Me.cboGender0.Name = "cboGender0"
+        Me.cboGender0.Size = New System.Drawing.Size(128, 23)
+        Me.cboGender0.TabIndex = 1
+        '
+        'cboAgeRange0
+        '
+        Me.cboAgeRange0.DrawMode = System.Windows.Forms.DrawMode.OwnerDrawVariable
+        Me.cboAgeRange0.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cboAgeRange0.fnSetDefaultTextColor = True
+        Me.cboAgeRange0.Font = New System.Drawing.Font("맑은 고딕", 9.0!)
+        Me.cboAgeRange0.ItemHeight = 17
+        Me.cboAgeRange0.Location = New System.Drawing.Point(280, 9)
+        Me.cboAgeRange0.Name = "cboAgeRange0"
+        Me.cboAgeRange0.Size = New System.Drawing.Size(128, 23)
+        Me.cboAgeRange0.TabIndex = 2
+        '
+        'txtMemberSearch0
+        '
+        Me.txtMemberSearch0.BackColor = System.Drawing.Color.White
+        Me.txtMemberSearch0.ForeColor = System.Drawing.Color.Black
+        Me.txtMemberSearch0.Location = New System.Drawing.Point(416, 9)
+        Me.txtMemberSearch0.MaxLength = 40
+        Me.txtMemberSearch0.Name = "txtMemberSearch0"
+        Me.txtMemberSearch0.Size = New System.Drawing.Size(128, 23)
+        Me.txtMemberSearch0.TabIndex = 3
+        Me.txtMemberSearch0.TextDefault = "검색어"
+        '
+        'btnMemberSearch0
+        '
+        Me.btnMemberSearch0.BackColor = System.Drawing.Color.White
+        Me.btnMemberSearch0.ForeColor = System.Drawing.Color.Black
+        Me.btnMemberSearch0.Image = My.Resources.Resources.magnifier
+        Me.btnMemberSearch0.Location = New System.Drawing.Point(552, 8)
+        Me.btnMemberSearch0.Name = "btnMemberSearch0"
+        Me.btnMemberSearch0.SetButtonStyle = RiverControl.RiverButton.ButtonColorStyle.Single
+        Me.btnMemberSearch0.SetFlatColorClick = System.Drawing.Color.FromArgb(CType(CType(29, Byte), Integer), CType(CType(99, Byte), Integer), CType(CType(164, Byte), Integer))
+        Me.btnMemberSearch0.SetFlatColorNormal = System.Drawing.Color.FromArgb(CType(CType(42, Byte), Integer), CType(CType(42, Byte), Integer), CType(CType(42, Byte), Integer))
+        Me.btnMemberSearch0.SetFlatColorOutline = System.Drawing.Color.FromArgb(CType(CType(204, Byte), Integer), CType(CType(204, Byte), Integer), CType(CType(204, Byte), Integer))
+        Me.btnMemberSearch0.SetFlatColorOver = System.Drawing.Color.FromArgb(CType(CType(70, Byte), Integer), CType(CType(146, Byte), Integer), CType(CType(216, Byte), Integer))
+        Me.btnMemberSearch0.SetFocusMark = True
+        Me.btnMemberSearch0.SetLeftRounding = True
+        Me.btnMemberSearch0.SetOnOff = True
+        Me.btnMemberSearch0.SetRightRounding = True
+        Me.btnMemberSearch0.Size = New System.Drawing.Size(64, 24)
+        Me.btnMemberSearch0.TabIndex = 4
+        Me.btnMemberSearch0.Text = "찾기"
+        Me.btnMemberSearch0.UseVisualStyleBackColor = False
+        '
+        'Panel11
+        '
+        Me.Panel11.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.Panel11.BackgroundImage = My.Resources.Resources.back_buttons
+        Me.Panel11.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Panel11.Location = New System.Drawing.Point(1, 1)
+        Me.Panel11.Name = "Panel11"
+        Me.Panel11.Size = New System.Drawing.Size(1180, 48)
+        Me.Panel11.TabIndex = 0
+        Me.Panel11.Controls.Add(Me.btnMemberRefresh)
+        Me.Panel11.Controls.Add(Me.btnMemberAdd)
+        Me.Panel11.Controls.Add(Me.btnMemberModify)
+        Me.Panel11.Controls.Add(Me.btnMemberRemove)
+        Me.Panel11.Controls.Add(Me.Label3)
+        Me.Panel11.Controls.Add(Me.btnProgramModify)
+        Me.Panel11.Controls.Add(Me.btnProgramRemove)
+        Me.Panel11.Controls.Add(Me.Label6)
+        Me.Panel11.Controls.Add(Me.btnProgramSms)
+        Me.Panel11.Controls.Add(Me.btnProgramExcel)
+        Me.Panel11.Controls.Add(Me.btnProgramPrint)
+        '
+        'btnMemberRefresh
+        '
+        Me.btnMemberRefresh.fnButtonStyle = RiverControl.RiverButtonTop.ButtonStyle.btnOrange
+        Me.btnMemberRefresh.fnHelpButton = False
+        Me.btnMemberRefresh.fnRightPadding = 0
+        Me.btnMemberRefresh.fnSoftButton = True
+        Me.btnMemberRefresh.Location = New System.Drawing.Point(8, 8)
+        Me.btnMemberRefresh.Name = "btnMemberRefresh"
+        Me.btnMemberRefresh.Size = New System.Drawing.Size(32, 32)
+        Me.btnMemberRefresh.TabIndex = 0
+        Me.btnMemberRefresh.Text = " "
+        '
+        'btnMemberAdd
+        '
+        Me.btnMemberAdd.fnButtonStyle = RiverControl.RiverButtonTop.ButtonStyle.btnDefault
+        Me.btnMemberAdd.fnHelpButton = False
+        Me.btnMemberAdd.fnRightPadding = 0
+        Me.btnMemberAdd.fnSoftButton = True
+        Me.btnMemberAdd.Location = New System.Drawing.Point(48, 8)
+        Me.btnMemberAdd.Name = "btnMemberAdd"
+        Me.btnMemberAdd.Size = New System.Drawing.Size(72, 32)
+        Me.btnMemberAdd.TabIndex = 1
+        Me.btnMemberAdd.Text = "회원 등록"
+        '
+        'btnMemberModify
+        '
+        Me.btnMemberModify.fnButtonStyle = RiverControl.RiverButtonTop.ButtonStyle.btnDefault
+        Me.btnMemberModify.fnHelpButton = False
+        Me.btnMemberModify.fnRightPadding = 0
+        Me.btnMemberModify.fnSoftButton = True
+        Me.btnMemberModify.Location = New System.Drawing.Point(128, 8)
+        Me.btnMemberModify.Name = "btnMemberModify"
+        Me.btnMemberModify.Size = New System.Drawing.Size(72, 32)
+        Me.btnMemberModify.TabIndex = 2
+        Me.btnMemberModify.Text = "정보 수정"
+        '
+        'btnMemberRemove
+        '
+        Me.btnMemberRemove.fnButtonStyle = RiverControl.RiverButtonTop.ButtonStyle.btnDefault
+        Me.btnMemberRemove.fnHelpButton = False
+        Me.btnMemberRemove.fnRightPadding = 0
+        Me.btnMemberRemove.fnSoftButton = True
+        Me.btnMemberRemove.Location = New System.Drawing.Point(208, 8)
+        Me.btnMemberRemove.Name = "btnMemberRemove"
+        Me.btnMemberRemove.Size = New System.Drawing.Size(72, 32)
+        Me.btnMemberRemove.TabIndex = 3
+        Me.btnMemberRemove.Text = "회원 삭제"
+        '
+        'Label3
+        '
+        Me.Label3.Image = My.Resources.Resources.menu_div
+        Me.Label3.Location = New System.Drawing.Point(288, 8)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(8, 32)
+        Me.Label3.TabIndex = 4
+        '
+        'btnProgramModify
+        '
+        Me.btnProgramModify.fnButtonStyle = RiverControl.RiverButtonTop.ButtonStyle.btnDefault
+        Me.btnProgramModify.fnHelpButton = False
+        Me.btnProgramModify.fnRightPadding = 0
+        Me.btnProgramModify.fnSoftButton = True
+        Me.btnProgramModify.Location = New System.Drawing.Point(304, 8)
+        Me.btnProgramModify.Name = "btnProgramModify"
+        Me.btnProgramModify.Size = New System.Drawing.Size(96, 32)
+        Me.btnProgramModify.TabIndex = 5
+        Me.btnProgramModify.Text = "프로그램 수정"
+        '
+        'btnProgramRemove
+        '
+        Me.btnProgramRemove.fnButtonStyle = RiverControl.RiverButtonTop.ButtonStyle.btnDefault
+        Me.btnProgramRemove.fnHelpButton = False
+        Me.btnProgramRemove.fnRightPadding = 0
+        Me.btnProgramRemove.fnSoftButton = True
+        Me.btnProgramRemove.Location = New System.Drawing.Point(408, 8)
+        Me.btnProgramRemove.Name = "btnProgramRemove"
+        Me.btnProgramRemove.Size = New System.Drawing.Size(96, 32)
+        Me.btnProgramRemove.TabIndex = 6
+        Me.btnProgramRemove.Text = "프로그램 삭제"
+        '
+        'Label6
+        '
+        Me.Label6.Image = My.Resources.Resources.menu_div
+        Me.Label6.Location = New System.Drawing.Point(512, 8)
+        Me.Label6.Name = "Label6"
+        Me.Label6.Size = New System.Drawing.Size(8, 32)
+        Me.Label6.TabIndex = 7
+        '
+        'btnProgramSms
+        '
+        Me.btnProgramSms.fnButtonStyle = RiverControl.RiverButtonTop.ButtonStyle.btnDefault
+        Me.btnProgramSms.fnHelpButton = False
+        Me.btnProgramSms.fnRightPadding = 0
+        Me.btnProgramSms.fnSoftButton = True
+        Me.btnProgramSms.Location = New System.Drawing.Point(528, 8)
+        Me.btnProgramSms.Name = "btnProgramSms"
+        Me.btnProgramSms.Size = New System.Drawing.Size(72, 32)
+        Me.btnProgramSms.TabIndex = 8
+        Me.btnProgramSms.Text = "문자 전송"
+        '
+        'btnProgramExcel
+        '
+        Me.btnProgramExcel.fnButtonStyle = RiverControl.RiverButtonTop.ButtonStyle.btnGreenDark
+        Me.btnProgramExcel.fnHelpButton = False
+        Me.btnProgramExcel.fnRightPadding = 0
+        Me.btnProgramExcel.fnSoftButton = True
+        Me.btnProgramExcel.Location = New System.Drawing.Point(608, 8)
+        Me.btnProgramExcel.Name = "btnProgramExcel"
+        Me.btnProgramExcel.Size = New System.Drawing.Size(72, 32)
+        Me.btnProgramExcel.TabIndex = 9
+        Me.btnProgramExcel.Text = "엑셀"
+        '
+        'btnProgramPrint
+        '
+        Me.btnProgramPrint.fnButtonStyle = RiverControl.RiverButtonTop.ButtonStyle.btnGreenDark
+        Me.btnProgramPrint.fnHelpButton = False
+        Me.btnProgramPrint.fnRightPadding = 0
+        Me.btnProgramPrint.fnSoftButton = True
+        Me.btnProgramPrint.Location = New System.Drawing.Point(688, 8)
+        Me.btnProgramPrint.Name = "btnProgramPrint"
+        Me.btnProgramPrint.Size = New System.Drawing.Size(72, 32)
+        Me.btnProgramPrint.TabIndex = 10
+        Me.btnProgramPrint.Text = "출력"
+        '
+        'TabPage4
+        '
+        Me.TabPage4.Location = New System.Drawing.Point(4, 34)
+        Me.TabPage4.Margin = New System.Windows.Forms.Padding(0)
+        Me.TabPage4.Name = "TabPage4"
+        Me.TabPage4.Padding = New System.Windows.Forms.Padding(6, 8, 8, 7)
+        Me.TabPage4.Size = New System.Drawing.Size(1196, 565)
+        Me.TabPage4.TabIndex = 3
+        Me.TabPage4.Text = "만기 예정"
+        Me.TabPage4.UseVisualStyleBackColor = True
+        Me.TabPage4.Controls.Add(Me.RiverPanel4)
+        '
+        'RiverPanel4
+        '
+        Me.RiverPanel4.BackColor = System.Drawing.Color.White
+        Me.RiverPanel4.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.RiverPanel4.Location = New System.Drawing.Point(6, 8)
+        Me.RiverPanel4.Name = "RiverPanel4"
+        Me.RiverPanel4.Padding = New System.Windows.Forms.Padding(1)
+        Me.RiverPanel4.Size = New System.Drawing.Size(1182, 550)
+        Me.RiverPanel4.TabIndex = 0
+        Me.RiverPanel4.Controls.Add(Me.lvMemberSecede)
+        Me.RiverPanel4.Controls.Add(Me.Panel6)
+        Me.RiverPanel4.Controls.Add(Me.Panel7)
+        '
+        'lvMemberSecede
+        '
+        Me.lvMemberSecede.AllowColumnReorder = True
+        Me.lvMemberSecede.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.lvMemberSecede.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader8, Me.ColumnHeader27, Me.ColumnHeader28, Me.ColumnHeader29, Me.ColumnHeader30, Me.ColumnHeader31, Me.ColumnHeader32})
+        Me.lvMemberSecede.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.lvMemberSecede.FullRowSelect = True
+        Me.lvMemberSecede.GridLines = True
+        Me.lvMemberSecede.HideSelection = False
+        Me.lvMemberSecede.Location = New System.Drawing.Point(1, 89)
+        Me.lvMemberSecede.MultiSelect = False
+        Me.lvMemberSecede.Name = "lvMemberSecede"
+        Me.lvMemberSecede.Size = New System.Drawing.Size(1180, 460)
+        Me.lvMemberSecede.TabIndex = 2
+        Me.lvMemberSecede.UseCompatibleStateImageBehavior = False
+        Me.lvMemberSecede.View = System.Windows.Forms.View.Details
+        '
+        'ColumnHeader8
+        '
+        Me.ColumnHeader8.Text = ""
+        Me.ColumnHeader8.Width = 24
+        '
+        'ColumnHeader27
+        '
+        Me.ColumnHeader27.Text = "이름"
+        Me.ColumnHeader27.Width = 100
+        '
+        'ColumnHeader28
+        '
+        Me.ColumnHeader28.Text = "휴대폰"
+        Me.ColumnHeader28.Width = 120
+        '
+        'ColumnHeader29
+        '
+        Me.ColumnHeader29.Text = "프로그램"
+        Me.ColumnHeader29.Width = 200
+        '
+        'ColumnHeader30
+        '
+        Me.ColumnHeader30.Text = "종료일"
+        Me.ColumnHeader30.Width = 100
+        Me.ColumnHeader30.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'ColumnHeader31
+        '
+        Me.ColumnHeader31.Text = "잔여횟수"
+        Me.ColumnHeader31.Width = 80
+        Me.ColumnHeader31.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'ColumnHeader32
+        '
+        Me.ColumnHeader32.Text = "그룹"
+        Me.ColumnHeader32.Width = 100
+        '
+        'Panel6
+        '
+        Me.Panel6.BackColor = System.Drawing.Color.White
+        Me.Panel6.BackgroundImage = My.Resources.Resources.tab_search
+        Me.Panel6.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Panel6.Location = New System.Drawing.Point(1, 49)
+        Me.Panel6.Name = "Panel6"
+        Me.Panel6.Size = New System.Drawing.Size(1180, 40)
+        Me.Panel6.TabIndex = 1
+        Me.Panel6.Controls.Add(Me.cboMemberGroup1)
+        Me.Panel6.Controls.Add(Me.cboUserName1)
+        Me.Panel6.Controls.Add(Me.cboAgeRange1)
+        Me.Panel6.Controls.Add(Me.cboGender1)
+        Me.Panel6.Controls.Add(Me.cboWillDay)
+        Me.Panel6.Controls.Add(Me.cboWillCount)
+        Me.Panel6.Controls.Add(Me.txtMemberSearch1)
+        Me.Panel6.Controls.Add(Me.btnMemberSearch1)
+        Me.cboWillCount.DrawMode = System.Windows.Forms.DrawMode.OwnerDrawVariable
+        Me.cboWillCount.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cboWillCount.fnSetDefaultTextColor = True
+        Me.cboWillCount.Font = New System.Drawing.Font("맑은 고딕", 9.0!)
+        Me.cboWillCount.ItemHeight = 17
+        '
+        'ucMemberList
+        '
+        Me.Size = New System.Drawing.Size(1202, 601)
+        Me.BackgroundWorker1.WorkerReportsProgress = True
+        Me.BackgroundWorker1.WorkerSupportsCancellation = True
+        '
+        Me.InitializeComponentPart2()
+        Me.InitializeComponentPart3()
+        Me.InitializeComponentPart4()
+    End Sub
+    Friend WithEvents ColumnHeader44 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader45 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader46 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader47 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader48 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader49 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader50 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader51 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader52 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader64 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader80 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader81 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Panel12 As System.Windows.Forms.Panel
+    Friend WithEvents Panel13 As System.Windows.Forms.Panel
+    Friend WithEvents RiverPanel7 As RiverControl.RiverPanel
+    Friend WithEvents btnAbsentRefresh As RiverControl.RiverButtonTop
+    Friend WithEvents btnMemberInfoPopupAbsent As RiverControl.RiverButtonTop
+    Friend WithEvents btnMemberInfoPopupAll As RiverControl.RiverButtonTop
+    Friend WithEvents btnMemberInfoPopupCompany As RiverControl.RiverButtonTop
+    Friend WithEvents btnMemberInfoPopupDelay As RiverControl.RiverButtonTop
+    Friend WithEvents btnMemberInfoPopupEvent As RiverControl.RiverButtonTop
+    Friend WithEvents btnMemberInfoPopupSecede As RiverControl.RiverButtonTop
+    Friend WithEvents btnMemberSearch7 As RiverControl.RiverButton
+    Friend WithEvents ColumnHeader90 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader91 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader92 As System.Windows.Forms.ColumnHeader
+
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponentPart2()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(ucMemberList))
         Me.cboWillCount.Location = New System.Drawing.Point(688, 9)

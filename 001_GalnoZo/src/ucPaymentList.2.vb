@@ -14,7 +14,7 @@ Partial Public Class ucPaymentList
     Public WithEvents Label35 As Label
     Public WithEvents btnInnoPayRefresh As RiverControl.RiverButtonTop
 
-    Private Sub ucPaymentList_Load(sender As Object, e As EventArgs)
+    Private Sub ucPaymentList_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         '그룹 리스트
         Call FUNC_COMBO.fnSetAutoComboGroup(cboMemberGroup, "그룹 선택")
         ' Copies are made after the source combo is filled, so that filling step must come first.

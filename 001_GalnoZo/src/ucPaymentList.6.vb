@@ -79,6 +79,14 @@ Partial Public Class ucPaymentList
         sbKtCall(RcCode.fnCtype(lvPaymentMemberPoint.SelectedItems(0).Tag).fnCode("Mobile"))
 
     End Sub
+    Private Sub btnInnoPayCall_Click(sender As Object, e As EventArgs) Handles btnInnoPayCall.Click
+        If lvInnoPay.SelectedItems.Count = 0 Then
+            FUNC_MSGBOX.ShowMsg("회원을 먼저 선택하여주세요.", MsgBoxStyle.Exclamation)
+            Exit Sub
+        End If
+        sbKtCall(RcCode.fnCtype(lvInnoPay.SelectedItems(0).Tag).fnCode("Mobile"))
+
+    End Sub
 #End Region
 
 
@@ -233,6 +241,22 @@ Partial Public Class ucPaymentList
     Private Sub btnKsCatSms_Click(sender As Object, e As EventArgs) Handles btnKsCatSms.Click
         FUNC_MEMBER.fnMemberSmsSend(MyBase.ParentForm, lvKsCat, False)
 
+    End Sub
+
+    Private Sub btnPaymentSms_Click(sender As Object, e As EventArgs) Handles btnPaymentSms.Click
+        FUNC_MEMBER.fnMemberSmsSend(MyBase.ParentForm, lvPaymentPaymentList, False)
+    End Sub
+
+    Private Sub btnUnPaySms_Click(sender As Object, e As EventArgs) Handles btnUnPaySms.Click
+        FUNC_MEMBER.fnMemberSmsSend(MyBase.ParentForm, lvPaymentUnPay, False)
+    End Sub
+
+    Private Sub btnRefundSms_Click(sender As Object, e As EventArgs) Handles btnRefundSms.Click
+        FUNC_MEMBER.fnMemberSmsSend(MyBase.ParentForm, lvPaymentRefund, False)
+    End Sub
+
+    Private Sub btnPointSms_Click(sender As Object, e As EventArgs) Handles btnPointSms.Click
+        FUNC_MEMBER.fnMemberSmsSend(MyBase.ParentForm, lvPaymentMemberPoint, False)
     End Sub
 
     Private Sub btnKsCatExcel_Click(sender As Object, e As EventArgs) Handles btnKsCatExcel.Click

@@ -1,6 +1,784 @@
 Partial Class ucPaymentList
     Inherits GalnoZo.uc00UserControl
 
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me.Panel24 = New System.Windows.Forms.Panel()
+        Me.btnInnoPayLink = New RiverControl.RiverButtonTop()
+        Me.Label36 = New System.Windows.Forms.Label()
+        Me.btnInnoPayCall = New RiverControl.RiverButtonTop()
+        Me.btnInnoPayCancel = New RiverControl.RiverButtonTop()
+        Me.btnInnoPayPrint = New RiverControl.RiverButtonTop()
+        Me.Label34 = New System.Windows.Forms.Label()
+        Me.btnInnoPayMemberPopup = New RiverControl.RiverButtonTop()
+        Me.btnInnoPaySms = New RiverControl.RiverButtonTop()
+        Me.btnInnoPayExcel = New RiverControl.RiverButtonTop()
+        Me.Label35 = New System.Windows.Forms.Label()
+        Me.btnInnoPayRefresh = New RiverControl.RiverButtonTop()
+        Me.TabControl1 = New System.Windows.Forms.TabControl()
+        Me.tabTable = New System.Windows.Forms.TabPage()
+        Me.RiverPanel1 = New RiverControl.RiverPanel()
+        Me.lvPaymentPaymentList = New RiverControl.RiverLsitView()
+        Me.ColumnHeader1 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader2 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader3 = New System.Windows.Forms.ColumnHeader()
+        Me.Panel2 = New System.Windows.Forms.Panel()
+        Me.cboMemberGroup = New RiverControl.RiverCombo()
+        Me.Panel4 = New System.Windows.Forms.Panel()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.btnPaymentExcel = New RiverControl.RiverButtonTop()
+        Me.btnPaymentRemove = New RiverControl.RiverButtonTop()
+        Me.btnPaymentModify = New RiverControl.RiverButtonTop()
+        Me.btnPaymentRefresh = New RiverControl.RiverButtonTop()
+        Me.BackgroundWorker1 = New System.ComponentModel.BackgroundWorker()
+        Me.ColumnHeader4 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader7 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader8 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader9 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader10 = New System.Windows.Forms.ColumnHeader()
+        Me.cboProduct = New RiverControl.RiverCombo()
+        Me.cboPayMethod = New RiverControl.RiverCombo()
+        Me.lvStatus = New RiverControl.RiverLsitView()
+        Me.ColumnHeader19 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader20 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader21 = New System.Windows.Forms.ColumnHeader()
+        Me.imgStatus = New System.Windows.Forms.ImageList()
+        Me.ColumnHeader12 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader13 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader14 = New System.Windows.Forms.ColumnHeader()
+        Me.TabPage1 = New System.Windows.Forms.TabPage()
+        Me.RiverPanel2 = New RiverControl.RiverPanel()
+        Me.lvUnPayStatus = New RiverControl.RiverLsitView()
+        Me.ColumnHeader15 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader16 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader17 = New System.Windows.Forms.ColumnHeader()
+        Me.lvPaymentUnPay = New RiverControl.RiverLsitView()
+        Me.ColumnHeader18 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader22 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader23 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader25 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader27 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader28 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader29 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader30 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader33 = New System.Windows.Forms.ColumnHeader()
+        Me.Panel1 = New System.Windows.Forms.Panel()
+        Me.cboProduct2 = New RiverControl.RiverCombo()
+        Me.cboMemberGroup2 = New RiverControl.RiverCombo()
+        Me.Panel3 = New System.Windows.Forms.Panel()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.btnUnPayExcel = New RiverControl.RiverButtonTop()
+        Me.btnUnPayRemove = New RiverControl.RiverButtonTop()
+        Me.btnUnPayModify = New RiverControl.RiverButtonTop()
+        Me.btnUnPayRefresh = New RiverControl.RiverButtonTop()
+        Me.btnKeywordSearch = New RiverControl.RiverButton()
+        Me.txtSearchKeyword = New RiverControl.RiverTextBox()
+        Me.TabPage2 = New System.Windows.Forms.TabPage()
+        Me.RiverPanel3 = New RiverControl.RiverPanel()
+        Me.Chart1 = New System.Windows.Forms.DataVisualization.Charting.Chart()
+        Me.lvMonthlyPayment = New RiverControl.RiverLsitView()
+        Me.ColumnHeader32 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader34 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader35 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader36 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader37 = New System.Windows.Forms.ColumnHeader()
+        Me.Panel5 = New System.Windows.Forms.Panel()
+        Me.Panel6 = New System.Windows.Forms.Panel()
+        Me.btnMonthlyRefresh = New RiverControl.RiverButtonTop()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.btnMonthlyExcel = New RiverControl.RiverButtonTop()
+        Me.cboUserName = New RiverControl.RiverCombo()
+        Me.TabPage3 = New System.Windows.Forms.TabPage()
+        Me.RiverPanel5 = New RiverControl.RiverPanel()
+        Me.lvPaymentMemberPoint = New RiverControl.RiverLsitView()
+        Me.ColumnHeader42 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader44 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader38 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader39 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader40 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader41 = New System.Windows.Forms.ColumnHeader()
+        Me.lvPointStatus = New RiverControl.RiverLsitView()
+        Me.ColumnHeader46 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader47 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader48 = New System.Windows.Forms.ColumnHeader()
+        Me.Panel7 = New System.Windows.Forms.Panel()
+        Me.cboMemberGroup3 = New RiverControl.RiverCombo()
+        Me.cboPointDiv = New RiverControl.RiverCombo()
+        Me.Panel8 = New System.Windows.Forms.Panel()
+        Me.txtPointRefresh = New RiverControl.RiverButtonTop()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.txtPointExcel = New RiverControl.RiverButtonTop()
+        Me.ColumnHeader57 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader60 = New System.Windows.Forms.ColumnHeader()
+        Me.cboPayBank = New RiverControl.RiverCombo()
+        Me.ColumnHeader43 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader45 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader49 = New System.Windows.Forms.ColumnHeader()
+        Me.btnPaymentPrint = New RiverControl.RiverButtonTop()
+        Me.btnUnPayPrint = New RiverControl.RiverButtonTop()
+        Me.txtPointPrint = New RiverControl.RiverButtonTop()
+        Me.btnMonthlyPrint = New RiverControl.RiverButtonTop()
+        Me.ColumnHeader5 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader6 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader11 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader24 = New System.Windows.Forms.ColumnHeader()
+        Me.cboUserName2 = New RiverControl.RiverCombo()
+        Me.TabPage4 = New System.Windows.Forms.TabPage()
+        Me.RiverPanel6 = New RiverControl.RiverPanel()
+        Me.lvRefundStatus = New RiverControl.RiverLsitView()
+        Me.ColumnHeader26 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader31 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader50 = New System.Windows.Forms.ColumnHeader()
+        Me.lvPaymentRefund = New RiverControl.RiverLsitView()
+        Me.ColumnHeader51 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader52 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader53 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader54 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader55 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader56 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader58 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader61 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader62 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader63 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader64 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader66 = New System.Windows.Forms.ColumnHeader()
+        Me.Panel9 = New System.Windows.Forms.Panel()
+        Me.Panel10 = New System.Windows.Forms.Panel()
+        Me.btnRefundPrint = New RiverControl.RiverButtonTop()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.btnRefundExcel = New RiverControl.RiverButtonTop()
+        Me.btnRefundRefresh = New RiverControl.RiverButtonTop()
+        Me.chkRefundTF = New RiverControl.rcCheckBox()
+        Me.Label7 = New System.Windows.Forms.Label()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.Label8 = New System.Windows.Forms.Label()
+        Me.Label9 = New System.Windows.Forms.Label()
+        Me.Label10 = New System.Windows.Forms.Label()
+        Me.Label12 = New System.Windows.Forms.Label()
+        Me.Label11 = New System.Windows.Forms.Label()
+        Me.btnMemberInfoPopup = New RiverControl.RiverButtonTop()
+        Me.btnMemberInfoPopupUnPay = New RiverControl.RiverButtonTop()
+        Me.btnMemberInfoPopupRefund = New RiverControl.RiverButtonTop()
+        Me.btnMemberInfoPopupPoint = New RiverControl.RiverButtonTop()
+        Me.ColumnHeader59 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader65 = New System.Windows.Forms.ColumnHeader()
+        Me.dtpPaymentDate = New RiverControl.rcDateTermSearch()
+        Me.dtpRefundDate = New RiverControl.rcDateTermSearch()
+        Me.dtpPointDate = New RiverControl.rcDateTermSearch()
+        Me.dtpMonthlyDate = New RiverControl.rcDateTermSearch()
+        Me.btnPaymentSms = New RiverControl.RiverButtonTop()
+        Me.btnUnPaySms = New RiverControl.RiverButtonTop()
+        Me.btnRefundSms = New RiverControl.RiverButtonTop()
+        Me.btnPointSms = New RiverControl.RiverButtonTop()
+        Me.btnPaySearchKeyword = New RiverControl.RiverButton()
+        Me.txtPaySearchKeyword = New RiverControl.RiverTextBox()
+        Me.btnRefundSearchKeyword = New RiverControl.RiverButton()
+        Me.txtRefundSearchKeyword = New RiverControl.RiverTextBox()
+        Me.btnPointSearchKeyword = New RiverControl.RiverButton()
+        Me.txtPointSearchKeyword = New RiverControl.RiverTextBox()
+        Me.tabKsNet = New System.Windows.Forms.TabPage()
+        Me.RiverPanel4 = New RiverControl.RiverPanel()
+        Me.lvBuyList = New RiverControl.RiverLsitView()
+        Me.ColumnHeader67 = New System.Windows.Forms.ColumnHeader()
+        Me.lvKsCat = New RiverControl.RiverLsitView()
+        Me.ColumnHeader68 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader69 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader70 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader71 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader72 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader73 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader74 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader75 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader76 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader126 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader127 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader128 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader132 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader131 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader138 = New System.Windows.Forms.ColumnHeader()
+        Me.Label24 = New System.Windows.Forms.Label()
+        Me.lvKsCatStatus = New RiverControl.RiverLsitView()
+        Me.ColumnHeader84 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader88 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader125 = New System.Windows.Forms.ColumnHeader()
+        Me.Panel11 = New System.Windows.Forms.Panel()
+        Me.dtpKsCatDate = New RiverControl.rcDateTermSearch()
+        Me.btnKsCatKeyword = New RiverControl.RiverButton()
+        Me.txtKsCatKeyword = New RiverControl.RiverTextBox()
+        Me.cboResultDiv = New RiverControl.RiverCombo()
+        Me.cboMemberGroupKsCat = New RiverControl.RiverCombo()
+        Me.cboKsCodeDiv = New RiverControl.RiverCombo()
+        Me.Panel12 = New System.Windows.Forms.Panel()
+        Me.btnKsCatCall = New RiverControl.RiverButtonTop()
+        Me.btnKsCatPrintReceipt = New RiverControl.RiverButtonTop()
+        Me.btnKsCatCancel = New RiverControl.RiverButtonTop()
+        Me.btnKsCatPrint = New RiverControl.RiverButtonTop()
+        Me.Label15 = New System.Windows.Forms.Label()
+        Me.btnKsCatMemberPopup = New RiverControl.RiverButtonTop()
+        Me.btnKsCatSms = New RiverControl.RiverButtonTop()
+        Me.btnKsCatExcel = New RiverControl.RiverButtonTop()
+        Me.Label23 = New System.Windows.Forms.Label()
+        Me.btnKsCatRefresh = New RiverControl.RiverButtonTop()
+        Me.Label13 = New System.Windows.Forms.Label()
+        Me.btneReceiptCash = New RiverControl.RiverButtonTop()
+        Me.btnPaymentCall = New RiverControl.RiverButtonTop()
+        Me.btnUnPayCall = New RiverControl.RiverButtonTop()
+        Me.btnRefundCall = New RiverControl.RiverButtonTop()
+        Me.btnPointCall = New RiverControl.RiverButtonTop()
+        Me.btneReceipt = New RiverControl.RiverButtonTop()
+        Me.tabInnoPay = New System.Windows.Forms.TabPage()
+        Me.RiverPanel12 = New RiverControl.RiverPanel()
+        Me.lvInnoPay = New RiverControl.RiverLsitView()
+        Me.ColumnHeader162 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader163 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader164 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader165 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader244 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader166 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader167 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader168 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader169 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader170 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader171 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader172 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader237 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader239 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader238 = New System.Windows.Forms.ColumnHeader()
+        Me.Label32 = New System.Windows.Forms.Label()
+        Me.lvInnoPayStatus = New RiverControl.RiverLsitView()
+        Me.ColumnHeader241 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader242 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader243 = New System.Windows.Forms.ColumnHeader()
+        Me.Panel23 = New System.Windows.Forms.Panel()
+        Me.dtpInnoPayDate = New RiverControl.rcDateTermSearch()
+        Me.btnInnoPaySearch = New RiverControl.RiverButton()
+        Me.txtInnoPayKeyword = New RiverControl.RiverTextBox()
+        Me.Panel24.SuspendLayout()
+        Me.TabControl1.SuspendLayout()
+        Me.tabTable.SuspendLayout()
+        Me.RiverPanel1.SuspendLayout()
+        Me.Panel2.SuspendLayout()
+        Me.Panel4.SuspendLayout()
+        Me.TabPage1.SuspendLayout()
+        Me.RiverPanel2.SuspendLayout()
+        Me.Panel1.SuspendLayout()
+        Me.Panel3.SuspendLayout()
+        Me.TabPage2.SuspendLayout()
+        Me.RiverPanel3.SuspendLayout()
+        Me.Panel5.SuspendLayout()
+        Me.Panel6.SuspendLayout()
+        Me.TabPage3.SuspendLayout()
+        Me.RiverPanel5.SuspendLayout()
+        Me.Panel7.SuspendLayout()
+        Me.Panel8.SuspendLayout()
+        Me.TabPage4.SuspendLayout()
+        Me.RiverPanel6.SuspendLayout()
+        Me.Panel9.SuspendLayout()
+        Me.Panel10.SuspendLayout()
+        Me.tabKsNet.SuspendLayout()
+        Me.RiverPanel4.SuspendLayout()
+        Me.Panel11.SuspendLayout()
+        Me.Panel12.SuspendLayout()
+        Me.tabInnoPay.SuspendLayout()
+        Me.RiverPanel12.SuspendLayout()
+        Me.Panel23.SuspendLayout()
+        CType(Me.dt, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Chart1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'TabControl1
+        '
+        Me.TabControl1.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) Or System.Windows.Forms.AnchorStyles.Left) Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.TabControl1.Controls.Add(Me.tabTable)
+        Me.TabControl1.Controls.Add(Me.TabPage1)
+        Me.TabControl1.Controls.Add(Me.TabPage2)
+        Me.TabControl1.Controls.Add(Me.TabPage3)
+        Me.TabControl1.Controls.Add(Me.TabPage4)
+        Me.TabControl1.Controls.Add(Me.tabKsNet)
+        Me.TabControl1.Controls.Add(Me.tabInnoPay)
+        Me.TabControl1.Font = New System.Drawing.Font("맑은 고딕", 9.0!)
+        Me.TabControl1.Location = New System.Drawing.Point(-1, -1)
+        Me.TabControl1.Margin = New System.Windows.Forms.Padding(0)
+        Me.TabControl1.Name = "TabControl1"
+        Me.TabControl1.Padding = New System.Drawing.Point(12, 8)
+        Me.TabControl1.SelectedIndex = 0
+        Me.TabControl1.Size = New System.Drawing.Size(1404, 603)
+        Me.TabControl1.TabIndex = 0
+        '
+        'tabTable
+        '
+        Me.tabTable.Location = New System.Drawing.Point(4, 34)
+        Me.tabTable.Margin = New System.Windows.Forms.Padding(0)
+        Me.tabTable.Name = "tabTable"
+        Me.tabTable.Padding = New System.Windows.Forms.Padding(6, 8, 8, 7)
+        Me.tabTable.Size = New System.Drawing.Size(1396, 565)
+        Me.tabTable.TabIndex = 0
+        Me.tabTable.Text = "납부 현황"
+        Me.tabTable.UseVisualStyleBackColor = True
+        Me.tabTable.Controls.Add(Me.RiverPanel1)
+        '
+        'RiverPanel1
+        '
+        Me.RiverPanel1.BackColor = System.Drawing.Color.White
+        Me.RiverPanel1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.RiverPanel1.Location = New System.Drawing.Point(6, 8)
+        Me.RiverPanel1.Name = "RiverPanel1"
+        Me.RiverPanel1.Padding = New System.Windows.Forms.Padding(1)
+        Me.RiverPanel1.Size = New System.Drawing.Size(1382, 550)
+        Me.RiverPanel1.TabIndex = 0
+        Me.RiverPanel1.Controls.Add(Me.lvPaymentPaymentList)
+        Me.RiverPanel1.Controls.Add(Me.lvStatus)
+        Me.RiverPanel1.Controls.Add(Me.Panel2)
+        Me.RiverPanel1.Controls.Add(Me.Panel4)
+        '
+        'lvPaymentPaymentList
+        '
+        Me.lvPaymentPaymentList.AllowColumnReorder = True
+        Me.lvPaymentPaymentList.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.lvPaymentPaymentList.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader1, Me.ColumnHeader2, Me.ColumnHeader3, Me.ColumnHeader4, Me.ColumnHeader7, Me.ColumnHeader8, Me.ColumnHeader9, Me.ColumnHeader10, Me.ColumnHeader12, Me.ColumnHeader13, Me.ColumnHeader14, Me.ColumnHeader57, Me.ColumnHeader60, Me.ColumnHeader43, Me.ColumnHeader59, Me.ColumnHeader65})
+        Me.lvPaymentPaymentList.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.lvPaymentPaymentList.FullRowSelect = True
+        Me.lvPaymentPaymentList.GridLines = True
+        Me.lvPaymentPaymentList.HideSelection = False
+        Me.lvPaymentPaymentList.Location = New System.Drawing.Point(1, 89)
+        Me.lvPaymentPaymentList.MultiSelect = False
+        Me.lvPaymentPaymentList.Name = "lvPaymentPaymentList"
+        Me.lvPaymentPaymentList.Size = New System.Drawing.Size(1060, 460)
+        Me.lvPaymentPaymentList.TabIndex = 3
+        Me.lvPaymentPaymentList.UseCompatibleStateImageBehavior = False
+        Me.lvPaymentPaymentList.View = System.Windows.Forms.View.Details
+        '
+        'ColumnHeader1
+        '
+        Me.ColumnHeader1.Text = "회원번호"
+        Me.ColumnHeader1.Width = 70
+        '
+        'ColumnHeader2
+        '
+        Me.ColumnHeader2.Text = "이름"
+        Me.ColumnHeader2.Width = 80
+        '
+        'ColumnHeader3
+        '
+        Me.ColumnHeader3.Text = "닉네임"
+        Me.ColumnHeader3.Width = 80
+        '
+        'ColumnHeader4
+        '
+        Me.ColumnHeader4.Text = "휴대폰"
+        Me.ColumnHeader4.Width = 100
+        '
+        'ColumnHeader7
+        '
+        Me.ColumnHeader7.Text = "상품"
+        Me.ColumnHeader7.Width = 180
+        '
+        'ColumnHeader8
+        '
+        Me.ColumnHeader8.Text = "판매금액"
+        Me.ColumnHeader8.Width = 80
+        Me.ColumnHeader8.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'ColumnHeader9
+        '
+        Me.ColumnHeader9.Text = "납부금액"
+        Me.ColumnHeader9.Width = 80
+        Me.ColumnHeader9.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'ColumnHeader10
+        '
+        Me.ColumnHeader10.Text = "미납금액"
+        Me.ColumnHeader10.Width = 80
+        Me.ColumnHeader10.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'ColumnHeader12
+        '
+        Me.ColumnHeader12.Text = "결제방법"
+        Me.ColumnHeader12.Width = 70
+        Me.ColumnHeader12.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'ColumnHeader13
+        '
+        Me.ColumnHeader13.Text = "입금은행"
+        Me.ColumnHeader13.Width = 80
+        '
+        'ColumnHeader14
+        '
+        Me.ColumnHeader14.Text = "납부일"
+        Me.ColumnHeader14.Width = 90
+        Me.ColumnHeader14.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'ColumnHeader57
+        '
+        Me.ColumnHeader57.Text = "시작일"
+        Me.ColumnHeader57.Width = 90
+        Me.ColumnHeader57.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'ColumnHeader60
+        '
+        Me.ColumnHeader60.Text = "종료일"
+        Me.ColumnHeader60.Width = 90
+        Me.ColumnHeader60.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'ColumnHeader43
+        '
+        Me.ColumnHeader43.Text = "메모"
+        Me.ColumnHeader43.Width = 150
+        '
+        'ColumnHeader59
+        '
+        Me.ColumnHeader59.Text = "현금영수증"
+        Me.ColumnHeader59.Width = 70
+        Me.ColumnHeader59.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'ColumnHeader65
+        '
+        Me.ColumnHeader65.Text = "담당자"
+        Me.ColumnHeader65.Width = 70
+        '
+        'lvStatus
+        '
+        Me.lvStatus.AllowColumnReorder = True
+        Me.lvStatus.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.lvStatus.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader19, Me.ColumnHeader20, Me.ColumnHeader21})
+        Me.lvStatus.Dock = System.Windows.Forms.DockStyle.Right
+        Me.lvStatus.FullRowSelect = True
+        Me.lvStatus.GridLines = True
+        Me.lvStatus.HideSelection = False
+        Me.lvStatus.Location = New System.Drawing.Point(1061, 89)
+        Me.lvStatus.MultiSelect = False
+        Me.lvStatus.Name = "lvStatus"
+        Me.lvStatus.Size = New System.Drawing.Size(320, 460)
+        Me.lvStatus.TabIndex = 2
+        Me.lvStatus.UseCompatibleStateImageBehavior = False
+        Me.lvStatus.View = System.Windows.Forms.View.Details
+        '
+        'ColumnHeader19
+        '
+        Me.ColumnHeader19.Text = "구분"
+        Me.ColumnHeader19.Width = 120
+        '
+        'ColumnHeader20
+        '
+        Me.ColumnHeader20.Text = "건수"
+        Me.ColumnHeader20.Width = 60
+        Me.ColumnHeader20.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'ColumnHeader21
+        '
+        Me.ColumnHeader21.Text = "금액"
+        Me.ColumnHeader21.Width = 120
+        Me.ColumnHeader21.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.lvStatus.SmallImageList = Me.imgStatus
+        '
+        'Panel2
+        '
+        Me.Panel2.BackColor = System.Drawing.Color.White
+        Me.Panel2.BackgroundImage = My.Resources.Resources.tab_search
+        Me.Panel2.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Panel2.Location = New System.Drawing.Point(1, 49)
+        Me.Panel2.Name = "Panel2"
+        Me.Panel2.Size = New System.Drawing.Size(1380, 40)
+        Me.Panel2.TabIndex = 1
+        Me.Panel2.Controls.Add(Me.dtpPaymentDate)
+        Me.Panel2.Controls.Add(Me.cboMemberGroup)
+        Me.Panel2.Controls.Add(Me.cboUserName)
+        Me.Panel2.Controls.Add(Me.cboProduct)
+        Me.Panel2.Controls.Add(Me.cboPayMethod)
+        Me.Panel2.Controls.Add(Me.cboPayBank)
+        Me.Panel2.Controls.Add(Me.chkRefundTF)
+        Me.Panel2.Controls.Add(Me.txtPaySearchKeyword)
+        Me.Panel2.Controls.Add(Me.btnPaySearchKeyword)
+        '
+        'dtpPaymentDate
+        '
+        Me.dtpPaymentDate.BackColor = System.Drawing.Color.Transparent
+        Me.dtpPaymentDate.fnSetFastDateView = True
+        Me.dtpPaymentDate.fnSetViewMode = RiverControl.rcDateTermSearch.ViewMode.Terms
+        Me.dtpPaymentDate.Location = New System.Drawing.Point(8, 8)
+        Me.dtpPaymentDate.Name = "dtpPaymentDate"
+        Me.dtpPaymentDate.Size = New System.Drawing.Size(304, 25)
+        Me.dtpPaymentDate.TabIndex = 0
+        '
+        'cboMemberGroup
+        '
+        Me.cboMemberGroup.DrawMode = System.Windows.Forms.DrawMode.OwnerDrawVariable
+        Me.cboMemberGroup.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cboMemberGroup.fnSetDefaultTextColor = True
+        Me.cboMemberGroup.Font = New System.Drawing.Font("맑은 고딕", 9.0!)
+        Me.cboMemberGroup.ItemHeight = 17
+        Me.cboMemberGroup.Location = New System.Drawing.Point(320, 9)
+        Me.cboMemberGroup.Name = "cboMemberGroup"
+        Me.cboMemberGroup.Size = New System.Drawing.Size(120, 23)
+        Me.cboMemberGroup.TabIndex = 1
+        '
+        'cboUserName
+        '
+        Me.cboUserName.DrawMode = System.Windows.Forms.DrawMode.OwnerDrawVariable
+        Me.cboUserName.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cboUserName.fnSetDefaultTextColor = True
+        Me.cboUserName.Font = New System.Drawing.Font("맑은 고딕", 9.0!)
+        Me.cboUserName.ItemHeight = 17
+        Me.cboUserName.Location = New System.Drawing.Point(448, 9)
+        Me.cboUserName.Name = "cboUserName"
+        Me.cboUserName.Size = New System.Drawing.Size(120, 23)
+        Me.cboUserName.TabIndex = 2
+        '
+        'cboProduct
+        '
+        Me.cboProduct.DrawMode = System.Windows.Forms.DrawMode.OwnerDrawVariable
+        Me.cboProduct.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cboProduct.fnSetDefaultTextColor = True
+        Me.cboProduct.Font = New System.Drawing.Font("맑은 고딕", 9.0!)
+        Me.cboProduct.ItemHeight = 17
+        Me.cboProduct.Location = New System.Drawing.Point(576, 9)
+        Me.cboProduct.Name = "cboProduct"
+        Me.cboProduct.Size = New System.Drawing.Size(120, 23)
+        Me.cboProduct.TabIndex = 3
+        '
+        'cboPayMethod
+        '
+        Me.cboPayMethod.DrawMode = System.Windows.Forms.DrawMode.OwnerDrawVariable
+        Me.cboPayMethod.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cboPayMethod.fnSetDefaultTextColor = True
+        Me.cboPayMethod.Font = New System.Drawing.Font("맑은 고딕", 9.0!)
+        Me.cboPayMethod.ItemHeight = 17
+        Me.cboPayMethod.Location = New System.Drawing.Point(704, 9)
+        Me.cboPayMethod.Name = "cboPayMethod"
+        Me.cboPayMethod.Size = New System.Drawing.Size(120, 23)
+        Me.cboPayMethod.TabIndex = 4
+        '
+        'cboPayBank
+        '
+        Me.cboPayBank.DrawMode = System.Windows.Forms.DrawMode.OwnerDrawVariable
+        Me.cboPayBank.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cboPayBank.fnSetDefaultTextColor = True
+        Me.cboPayBank.Font = New System.Drawing.Font("맑은 고딕", 9.0!)
+        Me.cboPayBank.ItemHeight = 17
+        Me.cboPayBank.Location = New System.Drawing.Point(832, 9)
+        Me.cboPayBank.Name = "cboPayBank"
+        Me.cboPayBank.Size = New System.Drawing.Size(120, 23)
+        Me.cboPayBank.TabIndex = 5
+        '
+        'chkRefundTF
+        '
+        Me.chkRefundTF.BackColor = System.Drawing.Color.Transparent
+        Me.chkRefundTF.Checked = False
+        Me.chkRefundTF.EventEnabled = True
+        Me.chkRefundTF.Location = New System.Drawing.Point(960, 8)
+        Me.chkRefundTF.Name = "chkRefundTF"
+        Me.chkRefundTF.Size = New System.Drawing.Size(88, 24)
+        Me.chkRefundTF.TabIndex = 6
+        Me.chkRefundTF.fnGetText = "환불 포함"
+        '
+        'txtPaySearchKeyword
+        '
+        Me.txtPaySearchKeyword.BackColor = System.Drawing.Color.White
+        Me.txtPaySearchKeyword.ForeColor = System.Drawing.Color.Black
+        Me.txtPaySearchKeyword.Location = New System.Drawing.Point(1056, 9)
+        Me.txtPaySearchKeyword.MaxLength = 40
+        Me.txtPaySearchKeyword.Name = "txtPaySearchKeyword"
+        Me.txtPaySearchKeyword.Size = New System.Drawing.Size(120, 23)
+        Me.txtPaySearchKeyword.TabIndex = 7
+        Me.txtPaySearchKeyword.TextDefault = "검색어"
+        '
+        'btnPaySearchKeyword
+        '
+        Me.btnPaySearchKeyword.BackColor = System.Drawing.Color.White
+        Me.btnPaySearchKeyword.ForeColor = System.Drawing.Color.Black
+        Me.btnPaySearchKeyword.Image = My.Resources.Resources.magnifier
+        Me.btnPaySearchKeyword.Location = New System.Drawing.Point(1184, 8)
+        Me.btnPaySearchKeyword.Name = "btnPaySearchKeyword"
+        Me.btnPaySearchKeyword.SetButtonStyle = RiverControl.RiverButton.ButtonColorStyle.Single
+        Me.btnPaySearchKeyword.SetFlatColorClick = System.Drawing.Color.FromArgb(CType(CType(29, Byte), Integer), CType(CType(99, Byte), Integer), CType(CType(164, Byte), Integer))
+        Me.btnPaySearchKeyword.SetFlatColorNormal = System.Drawing.Color.FromArgb(CType(CType(42, Byte), Integer), CType(CType(42, Byte), Integer), CType(CType(42, Byte), Integer))
+        Me.btnPaySearchKeyword.SetFlatColorOutline = System.Drawing.Color.FromArgb(CType(CType(204, Byte), Integer), CType(CType(204, Byte), Integer), CType(CType(204, Byte), Integer))
+        Me.btnPaySearchKeyword.SetFlatColorOver = System.Drawing.Color.FromArgb(CType(CType(70, Byte), Integer), CType(CType(146, Byte), Integer), CType(CType(216, Byte), Integer))
+        Me.btnPaySearchKeyword.SetFocusMark = True
+        Me.btnPaySearchKeyword.SetLeftRounding = True
+        Me.btnPaySearchKeyword.SetOnOff = True
+        Me.btnPaySearchKeyword.SetRightRounding = True
+        Me.btnPaySearchKeyword.Size = New System.Drawing.Size(64, 24)
+        Me.btnPaySearchKeyword.TabIndex = 8
+        Me.btnPaySearchKeyword.Text = "찾기"
+        Me.btnPaySearchKeyword.UseVisualStyleBackColor = False
+        '
+        'Panel4
+        '
+        Me.Panel4.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.Panel4.BackgroundImage = My.Resources.Resources.back_buttons
+        Me.Panel4.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Panel4.Location = New System.Drawing.Point(1, 1)
+        Me.Panel4.Name = "Panel4"
+        Me.Panel4.Size = New System.Drawing.Size(1380, 48)
+        Me.Panel4.TabIndex = 0
+        Me.Panel4.Controls.Add(Me.btnPaymentRefresh)
+        Me.Panel4.Controls.Add(Me.btnMemberInfoPopup)
+        Me.Panel4.Controls.Add(Me.Label2)
+        Me.Panel4.Controls.Add(Me.btnPaymentModify)
+        Me.Panel4.Controls.Add(Me.btnPaymentRemove)
+        Me.Panel4.Controls.Add(Me.Label7)
+        Me.Panel4.Controls.Add(Me.btnPaymentSms)
+        Me.Panel4.Controls.Add(Me.btnPaymentCall)
+        Me.Panel4.Controls.Add(Me.Label12)
+        Me.Panel4.Controls.Add(Me.btneReceipt)
+        Me.Panel4.Controls.Add(Me.btneReceiptCash)
+        Me.Panel4.Controls.Add(Me.Label13)
+        Me.Panel4.Controls.Add(Me.btnPaymentExcel)
+        Me.Panel4.Controls.Add(Me.btnPaymentPrint)
+        Me.btnPaymentRefresh.fnButtonStyle = RiverControl.RiverButtonTop.ButtonStyle.btnOrange
+        Me.btnPaymentRefresh.Location = New System.Drawing.Point(8, 8)
+        Me.btnPaymentRefresh.Name = "btnPaymentRefresh"
+        '
+        'btnMemberInfoPopup
+        '
+        Me.btnMemberInfoPopup.fnButtonStyle = RiverControl.RiverButtonTop.ButtonStyle.btnDefault
+        Me.btnMemberInfoPopup.fnHelpButton = False
+        Me.btnMemberInfoPopup.fnRightPadding = 0
+        Me.btnMemberInfoPopup.fnSoftButton = True
+        Me.btnMemberInfoPopup.Location = New System.Drawing.Point(48, 8)
+        Me.btnMemberInfoPopup.Name = "btnMemberInfoPopup"
+        Me.btnMemberInfoPopup.Size = New System.Drawing.Size(88, 32)
+        Me.btnMemberInfoPopup.TabIndex = 1
+        Me.btnMemberInfoPopup.Text = "회원정보"
+        Me.btnMemberInfoPopup.Image = My.Resources.Resources.application_double
+        '
+        'Label2
+        '
+        Me.Label2.Image = My.Resources.Resources.menu_div
+        Me.Label2.Location = New System.Drawing.Point(144, 8)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(8, 32)
+        Me.Label2.TabIndex = 2
+        '
+        'btnPaymentModify
+        '
+        Me.btnPaymentModify.fnButtonStyle = RiverControl.RiverButtonTop.ButtonStyle.btnDefault
+        Me.btnPaymentModify.fnHelpButton = False
+        Me.btnPaymentModify.fnRightPadding = 0
+        Me.btnPaymentModify.fnSoftButton = True
+        Me.btnPaymentModify.Location = New System.Drawing.Point(160, 8)
+        Me.btnPaymentModify.Name = "btnPaymentModify"
+        Me.btnPaymentModify.Size = New System.Drawing.Size(72, 32)
+        Me.btnPaymentModify.TabIndex = 3
+        Me.btnPaymentModify.Text = "납부 수정"
+        '
+        'btnPaymentRemove
+        '
+        Me.btnPaymentRemove.fnButtonStyle = RiverControl.RiverButtonTop.ButtonStyle.btnDefault
+        Me.btnPaymentRemove.fnHelpButton = False
+        Me.btnPaymentRemove.fnRightPadding = 0
+        Me.btnPaymentRemove.fnSoftButton = True
+        Me.btnPaymentRemove.Location = New System.Drawing.Point(240, 8)
+        Me.btnPaymentRemove.Name = "btnPaymentRemove"
+        Me.btnPaymentRemove.Size = New System.Drawing.Size(72, 32)
+        Me.btnPaymentRemove.TabIndex = 4
+        Me.btnPaymentRemove.Text = "납부 삭제"
+        '
+        'Label7
+        '
+        Me.Label7.Image = My.Resources.Resources.menu_div
+        Me.Label7.Location = New System.Drawing.Point(320, 8)
+        Me.Label7.Name = "Label7"
+        Me.Label7.Size = New System.Drawing.Size(8, 32)
+        Me.Label7.TabIndex = 5
+        '
+        'btnPaymentSms
+        '
+        Me.btnPaymentSms.fnButtonStyle = RiverControl.RiverButtonTop.ButtonStyle.btnDefault
+        Me.btnPaymentSms.fnHelpButton = False
+        Me.btnPaymentSms.fnRightPadding = 0
+        Me.btnPaymentSms.fnSoftButton = True
+        Me.btnPaymentSms.Location = New System.Drawing.Point(336, 8)
+        Me.btnPaymentSms.Name = "btnPaymentSms"
+        Me.btnPaymentSms.Size = New System.Drawing.Size(72, 32)
+        Me.btnPaymentSms.TabIndex = 6
+        Me.btnPaymentSms.Text = "문자 전송"
+        '
+        'btnPaymentCall
+        '
+        Me.btnPaymentCall.fnButtonStyle = RiverControl.RiverButtonTop.ButtonStyle.btnDefault
+        Me.btnPaymentCall.fnHelpButton = False
+        Me.btnPaymentCall.fnRightPadding = 0
+        Me.btnPaymentCall.fnSoftButton = True
+        Me.btnPaymentCall.Location = New System.Drawing.Point(416, 8)
+        Me.btnPaymentCall.Name = "btnPaymentCall"
+        Me.btnPaymentCall.Size = New System.Drawing.Size(72, 32)
+        Me.btnPaymentCall.TabIndex = 7
+        Me.btnPaymentCall.Text = "전화 걸기"
+        '
+        'Label12
+        '
+        Me.Label12.Image = My.Resources.Resources.menu_div
+        Me.Label12.Location = New System.Drawing.Point(496, 8)
+        Me.Label12.Name = "Label12"
+        Me.Label12.Size = New System.Drawing.Size(8, 32)
+        Me.Label12.TabIndex = 8
+        '
+        'btneReceipt
+        '
+        Me.btneReceipt.fnButtonStyle = RiverControl.RiverButtonTop.ButtonStyle.btnDefault
+        Me.btneReceipt.fnHelpButton = False
+        Me.btneReceipt.fnRightPadding = 0
+        Me.btneReceipt.fnSoftButton = True
+        Me.btneReceipt.Location = New System.Drawing.Point(512, 8)
+        Me.btneReceipt.Name = "btneReceipt"
+        Me.btneReceipt.Size = New System.Drawing.Size(88, 32)
+        Me.btneReceipt.TabIndex = 9
+        Me.btneReceipt.Text = "카드 영수증"
+        '
+        'btneReceiptCash
+        '
+        Me.btneReceiptCash.fnButtonStyle = RiverControl.RiverButtonTop.ButtonStyle.btnDefault
+        Me.btneReceiptCash.fnHelpButton = False
+        Me.btneReceiptCash.fnRightPadding = 0
+        Me.btneReceiptCash.fnSoftButton = True
+        Me.btneReceiptCash.Location = New System.Drawing.Point(608, 8)
+        Me.btneReceiptCash.Name = "btneReceiptCash"
+        Me.btneReceiptCash.Size = New System.Drawing.Size(88, 32)
+        Me.btneReceiptCash.TabIndex = 10
+        Me.btneReceiptCash.Text = "현금 영수증"
+        '
+        'Label13
+        '
+        Me.Label13.Image = My.Resources.Resources.menu_div
+        Me.Label13.Location = New System.Drawing.Point(704, 8)
+        Me.Label13.Name = "Label13"
+        Me.Label13.Size = New System.Drawing.Size(8, 32)
+        Me.Label13.TabIndex = 11
+        '
+        'btnPaymentExcel
+        '
+        Me.btnPaymentExcel.fnButtonStyle = RiverControl.RiverButtonTop.ButtonStyle.btnGreenDark
+        Me.btnPaymentExcel.fnHelpButton = False
+        Me.btnPaymentExcel.fnRightPadding = 0
+        Me.btnPaymentExcel.fnSoftButton = True
+        Me.btnPaymentExcel.Location = New System.Drawing.Point(720, 8)
+        Me.btnPaymentExcel.Name = "btnPaymentExcel"
+        Me.btnPaymentExcel.Size = New System.Drawing.Size(72, 32)
+        Me.btnPaymentExcel.TabIndex = 12
+        Me.btnPaymentExcel.Text = "엑셀"
+        '
+        'btnPaymentPrint
+        '
+        Me.btnPaymentPrint.fnButtonStyle = RiverControl.RiverButtonTop.ButtonStyle.btnGreenDark
+        Me.btnPaymentPrint.fnHelpButton = False
+        Me.btnPaymentPrint.fnRightPadding = 0
+        Me.btnPaymentPrint.fnSoftButton = True
+        Me.btnPaymentPrint.Location = New System.Drawing.Point(800, 8)
+        Me.btnPaymentPrint.Name = "btnPaymentPrint"
+        Me.btnPaymentPrint.Size = New System.Drawing.Size(72, 32)
+        Me.btnPaymentPrint.TabIndex = 13
+        Me.btnPaymentPrint.Text = "출력"
+        '
+        Me.InitializeComponentPart2()
+        Me.InitializeComponentPart3()
+        Me.InitializeComponentPart4()
+    End Sub
+
     ' 참고: 다음 프로시저는 Windows Form 디자이너에 필요합니다.
     ' Windows Form 디자이너를 사용하여 수정할 수 있습니다.  
     ' 코드 편집기를 사용하여 수정하지 마십시오.

@@ -314,6 +314,10 @@ Public Class ucReserveList
         update_list()
     End Sub
 
+    Private Sub btnReserveSearchKeyword_Click(sender As Object, e As EventArgs) Handles btnReserveSearchKeyword.Click, txtReserveSearchKeyword.KeyEnter
+        update_list()
+    End Sub
+
     Private Sub btnTodayReserveAdd_Click(sender As Object, e As EventArgs) Handles btnTodayReserveAdd.Click
         ReserveAddAll()
     End Sub

@@ -136,12 +136,12 @@ Partial Public Class ucSms
     Private Sub sbInitCombo()
 
         '// 회원검색
-        Call fnSetAutoComboMemberStatus(Me.cboMemberStatus, , 0)
-        Call fnSetAutoComboGroup(Me.cboMemberGroup)
-        Call fnSetAutoComboLoginUserName(Me.cboUserName)
-        Call fnSetAutoComboLoginUserName(Me.cboRcvUserName)
-        Call fnSetAutoComboAgeRange(Me.cboAgeRange)
-        Call fnSetAutoComboGender(Me.cboGender)
+        Call fnSetAutoComboMemberStatus(Me.cboMemberStatus, "회원 등록 상태", 0)
+        Call fnSetAutoComboGroup(Me.cboMemberGroup, "그룹 선택")
+        Call fnSetAutoComboLoginUserName(Me.cboUserName, "코치 선택")
+        Call fnSetAutoComboLoginUserName(Me.cboRcvUserName, "수신자 선택")
+        Call fnSetAutoComboAgeRange(Me.cboAgeRange, "연령대 선택")
+        Call fnSetAutoComboGender(Me.cboGender, "성별 선택")
 
         '// 발송 설정 
         Me.chkAdverTF.Checked = My.Settings.SMS_SEND_ADVER_TF

@@ -271,7 +271,7 @@ Partial Public Class ucSms
         update_list()
     End Sub
 
-    Private Sub dtpFaxFade_DateValueChanged(sender As Object, e As EventArgs)
+    Private Sub dtpFaxFade_DateValueChanged(sender As Object, e As EventArgs) Handles dtpFaxFade.DateValueChanged
         update_list()
     End Sub
 
@@ -284,6 +284,10 @@ Partial Public Class ucSms
     End Sub
 
     Private Sub btnFaxMemberPopup_Click(sender As Object, e As EventArgs) Handles btnFaxMemberPopup.Click
+        fnMemberPopup(ParentForm, intMemberKey)
+    End Sub
+
+    Private Sub RiverButtonTop4_Click(sender As Object, e As EventArgs) Handles RiverButtonTop4.Click
         fnMemberPopup(ParentForm, intMemberKey)
     End Sub
 

@@ -1,6 +1,848 @@
 Partial Class ucSms
     Inherits uc00UserControl
 
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me.btnNoticeRefresh = New RiverControl.RiverButtonTop()
+        Me.tabSmsList = New System.Windows.Forms.TabPage()
+        Me.RiverPanel2 = New RiverControl.RiverPanel()
+        Me.lvSmsSmsList = New RiverControl.RiverLsitView()
+        Me.ColumnHeader9 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader10 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader11 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader12 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader13 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader14 = New System.Windows.Forms.ColumnHeader()
+        Me.Panel1 = New System.Windows.Forms.Panel()
+        Me.btnSmsSearch = New RiverControl.RiverButton()
+        Me.txtSmsKeyword = New RiverControl.RiverTextBox()
+        Me.Panel3 = New System.Windows.Forms.Panel()
+        Me.btnSmsRefresh = New RiverControl.RiverButtonTop()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.btnSmsExcel = New RiverControl.RiverButtonTop()
+        Me.btnSmsRecharge = New RiverControl.RiverButtonTop()
+        Me.BackgroundWorker1 = New System.ComponentModel.BackgroundWorker()
+        Me.dtpReserveDate = New System.Windows.Forms.DateTimePicker()
+        Me.chkReserveTF = New RiverControl.rcCheckBox()
+        Me.dtpReserveTime = New System.Windows.Forms.DateTimePicker()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.txtContents = New System.Windows.Forms.TextBox()
+        Me.TabControl1 = New System.Windows.Forms.TabControl()
+        Me.tabSmsSend = New System.Windows.Forms.TabPage()
+        Me.RiverPanel1 = New RiverControl.RiverPanel()
+        Me.lvSmsMember = New RiverControl.RiverLsitView()
+        Me.ColumnHeader1 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader3 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader8 = New System.Windows.Forms.ColumnHeader()
+        Me.Panel2 = New System.Windows.Forms.Panel()
+        Me.cboMemberGroup = New RiverControl.RiverCombo()
+        Me.Panel4 = New System.Windows.Forms.Panel()
+        Me.ColumnHeader6 = New System.Windows.Forms.ColumnHeader()
+        Me.txtMemberCount = New System.Windows.Forms.Label()
+        Me.Label13 = New System.Windows.Forms.Label()
+        Me.RiverPanel5 = New RiverControl.RiverPanel()
+        Me.pnlMmsImage = New System.Windows.Forms.Panel()
+        Me.picMmsImage = New System.Windows.Forms.PictureBox()
+        Me.txtMmsFileRemove = New System.Windows.Forms.Label()
+        Me.txtMmsFileName = New System.Windows.Forms.Label()
+        Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
+        Me.pbUpload = New System.Windows.Forms.ProgressBar()
+        Me.RcDottedLine1 = New RiverControl.rcDottedLine()
+        Me.Label12 = New System.Windows.Forms.Label()
+        Me.btnMemberModify = New RiverControl.RiverButtonTop()
+        Me.btnSmsCancel = New RiverControl.RiverButtonTop()
+        Me.ColumnHeader26 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader27 = New System.Windows.Forms.ColumnHeader()
+        Me.chEtcInfo1 = New System.Windows.Forms.ColumnHeader()
+        Me.chEtcInfo2 = New System.Windows.Forms.ColumnHeader()
+        Me.cboUserName = New RiverControl.RiverCombo()
+        Me.cboGender = New RiverControl.RiverCombo()
+        Me.cboAgeRange = New RiverControl.RiverCombo()
+        Me.ColumnHeader28 = New System.Windows.Forms.ColumnHeader()
+        Me.btnSmsDetail = New RiverControl.RiverButtonTop()
+        Me.ColumnHeader29 = New System.Windows.Forms.ColumnHeader()
+        Me.chkAdverTF = New RiverControl.rcCheckBox()
+        Me.chkDelayTF = New RiverControl.rcCheckBox()
+        Me.btnSaveMessage = New RiverControl.RiverButtonTop()
+        Me.Label9 = New System.Windows.Forms.Label()
+        Me.cboSender = New RiverControl.RiverCombo()
+        Me.btnSelectReverse = New RiverControl.RiverButtonTop()
+        Me.btnDeSelectAll = New RiverControl.RiverButtonTop()
+        Me.btnSelectAll = New RiverControl.RiverButtonTop()
+        Me.btnKeywordSearch = New RiverControl.RiverButton()
+        Me.txtSearchKeyword = New RiverControl.RiverTextBox()
+        Me.ColumnHeader2 = New System.Windows.Forms.ColumnHeader()
+        Me.cboMemberStatus = New RiverControl.RiverCombo()
+        Me.chkDupliCheckTF = New RiverControl.rcCheckBox()
+        Me.btnSenderList = New RiverControl.RiverButtonTop()
+        Me.tabCallList = New System.Windows.Forms.TabPage()
+        Me.RiverPanel6 = New RiverControl.RiverPanel()
+        Me.Panel5 = New System.Windows.Forms.Panel()
+        Me.btnCallSearch = New RiverControl.RiverButton()
+        Me.txtCallKeyword = New RiverControl.RiverTextBox()
+        Me.Panel8 = New System.Windows.Forms.Panel()
+        Me.Label22 = New System.Windows.Forms.Label()
+        Me.btnCallMemberPopup = New RiverControl.RiverButtonTop()
+        Me.btnMemberAdd = New RiverControl.RiverButtonTop()
+        Me.Label8 = New System.Windows.Forms.Label()
+        Me.btnCallModify = New RiverControl.RiverButtonTop()
+        Me.btnCallRefresh = New RiverControl.RiverButtonTop()
+        Me.Label7 = New System.Windows.Forms.Label()
+        Me.btnCallExcel = New RiverControl.RiverButtonTop()
+        Me.tabCallStatus = New System.Windows.Forms.TabPage()
+        Me.RiverPanel7 = New RiverControl.RiverPanel()
+        Me.Chart1 = New System.Windows.Forms.DataVisualization.Charting.Chart()
+        Me.Label17 = New System.Windows.Forms.Label()
+        Me.lvSmsCallStatus = New RiverControl.RiverLsitView()
+        Me.ColumnHeader36 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader37 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader38 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader39 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader40 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader41 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader42 = New System.Windows.Forms.ColumnHeader()
+        Me.Panel9 = New System.Windows.Forms.Panel()
+        Me.Panel10 = New System.Windows.Forms.Panel()
+        Me.Label10 = New System.Windows.Forms.Label()
+        Me.btnCallStatusExcel = New RiverControl.RiverButtonTop()
+        Me.btnCallStatusRefresh = New RiverControl.RiverButtonTop()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.Panel6 = New System.Windows.Forms.Panel()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.Label11 = New System.Windows.Forms.Label()
+        Me.btnCallCall = New RiverControl.RiverButtonTop()
+        Me.btnUsMemberCallList = New RiverControl.RiverButtonTop()
+        Me.lvSmsCallList = New RiverControl.RiverLsitView()
+        Me.ColumnHeader20 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader5 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader21 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader25 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader32 = New System.Windows.Forms.ColumnHeader()
+        Me.chMemberNameCall = New System.Windows.Forms.ColumnHeader()
+        Me.chNickNameCall = New System.Windows.Forms.ColumnHeader()
+        Me.chMemberGroupCall = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader61 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader62 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader4 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader63 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader64 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader65 = New System.Windows.Forms.ColumnHeader()
+        Me.btnCallSms = New RiverControl.RiverButtonTop()
+        Me.dtpCallStatusDate = New RiverControl.rcDateTermSearch()
+        Me.tabTalk = New System.Windows.Forms.TabPage()
+        Me.RiverPanel10 = New RiverControl.RiverPanel()
+        Me.lvSmsTalkList = New RiverControl.RiverLsitView()
+        Me.ColumnHeader51 = New System.Windows.Forms.ColumnHeader()
+        Me.chMemberNameTalk = New System.Windows.Forms.ColumnHeader()
+        Me.chMobile1Talk = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader60 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader55 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader56 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader57 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader54 = New System.Windows.Forms.ColumnHeader()
+        Me.statusTalk = New RiverControl.rcStatusLabel()
+        Me.Panel13 = New System.Windows.Forms.Panel()
+        Me.chkTalkSendingViewTF = New RiverControl.rcCheckBox()
+        Me.dtpTalkDate = New RiverControl.rcDateTermSearch()
+        Me.btnTalkSearch = New RiverControl.RiverButton()
+        Me.txtTalkKeyword = New RiverControl.RiverTextBox()
+        Me.Panel14 = New System.Windows.Forms.Panel()
+        Me.Label21 = New System.Windows.Forms.Label()
+        Me.btnTalkMemberPopup = New RiverControl.RiverButtonTop()
+        Me.btnTalkCancel = New RiverControl.RiverButtonTop()
+        Me.btnMemberModifyTalk = New RiverControl.RiverButtonTop()
+        Me.Label15 = New System.Windows.Forms.Label()
+        Me.btnTalkSendSms = New RiverControl.RiverButtonTop()
+        Me.btnTalkDetail = New RiverControl.RiverButtonTop()
+        Me.btnTalkRefresh = New RiverControl.RiverButtonTop()
+        Me.Label16 = New System.Windows.Forms.Label()
+        Me.btnTalkExcel = New RiverControl.RiverButtonTop()
+        Me.tabFaxList = New System.Windows.Forms.TabPage()
+        Me.RiverPanel9 = New RiverControl.RiverPanel()
+        Me.lvSmsFaxList = New RiverControl.RiverLsitView()
+        Me.ColumnHeader43 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader44 = New System.Windows.Forms.ColumnHeader()
+        Me.chMemberNameFax = New System.Windows.Forms.ColumnHeader()
+        Me.chFaxFax = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader46 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader47 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader50 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader49 = New System.Windows.Forms.ColumnHeader()
+        Me.statusFax = New RiverControl.rcStatusLabel()
+        Me.Panel11 = New System.Windows.Forms.Panel()
+        Me.dtpFaxFade = New RiverControl.rcDateTermSearch()
+        Me.btnFaxSearch = New RiverControl.RiverButton()
+        Me.txtFaxKeyword = New RiverControl.RiverTextBox()
+        Me.Panel12 = New System.Windows.Forms.Panel()
+        Me.btnFaxMemberPopup = New RiverControl.RiverButtonTop()
+        Me.Label24 = New System.Windows.Forms.Label()
+        Me.Label23 = New System.Windows.Forms.Label()
+        Me.btnFaxDetail = New RiverControl.RiverButtonTop()
+        Me.btnFaxCancel = New RiverControl.RiverButtonTop()
+        Me.btnFaxRefresh = New RiverControl.RiverButtonTop()
+        Me.btnFaxExcel = New RiverControl.RiverButtonTop()
+        Me.tab080Deny = New System.Windows.Forms.TabPage()
+        Me.RiverPanel3 = New RiverControl.RiverPanel()
+        Me.lvDenyList = New RiverControl.RiverLsitView()
+        Me.chMemberNoBank = New System.Windows.Forms.ColumnHeader()
+        Me.chMemberNameBank = New System.Windows.Forms.ColumnHeader()
+        Me.chNickNameBank = New System.Windows.Forms.ColumnHeader()
+        Me.chDenyMemberGroup = New System.Windows.Forms.ColumnHeader()
+        Me.chGenderBank = New System.Windows.Forms.ColumnHeader()
+        Me.chMobile1Bank = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader7 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader15 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader16 = New System.Windows.Forms.ColumnHeader()
+        Me.slDeny = New RiverControl.rcStatusLabel()
+        Me.Panel16 = New System.Windows.Forms.Panel()
+        Me.btnDenyKeyword = New RiverControl.RiverButton()
+        Me.txtDenyKeyword = New RiverControl.RiverTextBox()
+        Me.Panel17 = New System.Windows.Forms.Panel()
+        Me.btnDenyMemberModify = New RiverControl.RiverButtonTop()
+        Me.btnDenyCall = New RiverControl.RiverButtonTop()
+        Me.btnDenySms = New RiverControl.RiverButtonTop()
+        Me.Label27 = New System.Windows.Forms.Label()
+        Me.btnDenyMemberPopup = New RiverControl.RiverButtonTop()
+        Me.Label28 = New System.Windows.Forms.Label()
+        Me.btnDenyRefresh = New RiverControl.RiverButtonTop()
+        Me.btnDenyExcel = New RiverControl.RiverButtonTop()
+        Me.cboRcvUserName = New RiverControl.RiverCombo()
+        Me.dtpCallDate = New RiverControl.rcDateTermSearch()
+        Me.cboSendSender = New RiverControl.RiverCombo()
+        Me.dtpSendDate = New RiverControl.rcDateTermSearch()
+        Me.chkSendingViewTF = New RiverControl.rcCheckBox()
+        Me.btnNameAuth = New RiverControl.RiverButtonTop()
+        Me.btnMemberPopup = New RiverControl.RiverButtonTop()
+        Me.btnSmsSend = New RiverControl.RiverButton()
+        Me.lblAdverFooter = New System.Windows.Forms.Label()
+        Me.lblAdverHeader = New System.Windows.Forms.Label()
+        Me.pnlKakaoButton = New System.Windows.Forms.Panel()
+        Me.RiverPanel11 = New RiverControl.RiverPanel()
+        Me.txtKaKaoButton = New System.Windows.Forms.Label()
+        Me.lblKakaoTalk = New System.Windows.Forms.Label()
+        Me.slSmsMember = New RiverControl.rcStatusLabel()
+        Me.btnAttachLinkButton = New RiverControl.RiverButton()
+        Me.btnSpCharAdd = New RiverControl.RiverButton()
+        Me.btnKakaoTemplateSelect = New RiverControl.RiverButton()
+        Me.btnAttachImage = New RiverControl.RiverButton()
+        Me.txtSmsDiv = New System.Windows.Forms.Label()
+        Me.Label25 = New System.Windows.Forms.Label()
+        Me.Label26 = New System.Windows.Forms.Label()
+        Me.clNoMoney = New RiverControl.rcCommentLabel()
+        Me.RcDottedLine2 = New RiverControl.rcDottedLine()
+        Me.rsMessageDiv = New RiverControl.rcSwitch()
+        Me.statusCall = New RiverControl.rcStatusLabel()
+        Me.ColumnHeader17 = New System.Windows.Forms.ColumnHeader()
+        Me.btnAutoReleaseDenyMarketing = New RiverControl.RiverButtonTop()
+        Me.btnAutoReleaseDeny = New RiverControl.RiverButtonTop()
+        Me.btnSmsCall = New RiverControl.RiverButtonTop()
+        Me.btnSmsSms = New RiverControl.RiverButtonTop()
+        Me.tabRecordList = New System.Windows.Forms.TabPage()
+        Me.RiverPanel13 = New RiverControl.RiverPanel()
+        Me.lvRecordOn = New RiverControl.RiverLsitView()
+        Me.ColumnHeader68 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader69 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader70 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader71 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader72 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader73 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader74 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader75 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader79 = New System.Windows.Forms.ColumnHeader()
+        Me.statusRecord = New RiverControl.rcStatusLabel()
+        Me.Panel22 = New System.Windows.Forms.Panel()
+        Me.chkMemberMatchTF = New RiverControl.rcCheckBox()
+        Me.cboRecordRcvDiv = New RiverControl.RiverCombo()
+        Me.RiverButton1 = New RiverControl.RiverButton()
+        Me.txtRecordSearchKeyword = New RiverControl.RiverTextBox()
+        Me.dtpRecordDate = New RiverControl.rcDateTermSearch()
+        Me.Panel23 = New System.Windows.Forms.Panel()
+        Me.btnRecordStop = New RiverControl.RiverButtonTop()
+        Me.Label34 = New System.Windows.Forms.Label()
+        Me.btnRecordDownload = New RiverControl.RiverButtonTop()
+        Me.btnRecordCall = New RiverControl.RiverButtonTop()
+        Me.btnRecordSms = New RiverControl.RiverButtonTop()
+        Me.Label32 = New System.Windows.Forms.Label()
+        Me.RiverButtonTop4 = New RiverControl.RiverButtonTop()
+        Me.btnRecordPlay = New RiverControl.RiverButtonTop()
+        Me.btnRecordRefresh = New RiverControl.RiverButtonTop()
+        Me.Label35 = New System.Windows.Forms.Label()
+        Me.btnRecordExcel = New RiverControl.RiverButtonTop()
+        Me.rsShowDivTF = New RiverControl.rcSwitch()
+        Me.rsTalkShowDivTF = New RiverControl.rcSwitch()
+        Me.statusSms = New RiverControl.rcStatusLabel()
+        Me.btnMmsImageView = New RiverControl.RiverButtonTop()
+        Me.tabSmsList.SuspendLayout()
+        Me.RiverPanel2.SuspendLayout()
+        Me.Panel1.SuspendLayout()
+        Me.Panel3.SuspendLayout()
+        Me.TabControl1.SuspendLayout()
+        Me.tabSmsSend.SuspendLayout()
+        Me.RiverPanel1.SuspendLayout()
+        Me.Panel2.SuspendLayout()
+        Me.Panel4.SuspendLayout()
+        Me.RiverPanel5.SuspendLayout()
+        Me.pnlMmsImage.SuspendLayout()
+        Me.tabCallList.SuspendLayout()
+        Me.RiverPanel6.SuspendLayout()
+        Me.Panel5.SuspendLayout()
+        Me.Panel8.SuspendLayout()
+        Me.tabCallStatus.SuspendLayout()
+        Me.RiverPanel7.SuspendLayout()
+        Me.Panel9.SuspendLayout()
+        Me.Panel10.SuspendLayout()
+        Me.Panel6.SuspendLayout()
+        Me.tabTalk.SuspendLayout()
+        Me.RiverPanel10.SuspendLayout()
+        Me.Panel13.SuspendLayout()
+        Me.Panel14.SuspendLayout()
+        Me.tabFaxList.SuspendLayout()
+        Me.RiverPanel9.SuspendLayout()
+        Me.Panel11.SuspendLayout()
+        Me.Panel12.SuspendLayout()
+        Me.tab080Deny.SuspendLayout()
+        Me.RiverPanel3.SuspendLayout()
+        Me.Panel16.SuspendLayout()
+        Me.Panel17.SuspendLayout()
+        Me.pnlKakaoButton.SuspendLayout()
+        Me.RiverPanel11.SuspendLayout()
+        Me.tabRecordList.SuspendLayout()
+        Me.RiverPanel13.SuspendLayout()
+        Me.Panel22.SuspendLayout()
+        Me.Panel23.SuspendLayout()
+        CType(Me.dt, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.picMmsImage, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Chart1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'TabControl1
+        '
+        Me.TabControl1.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) Or System.Windows.Forms.AnchorStyles.Left) Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.TabControl1.Controls.Add(Me.tabSmsSend)
+        Me.TabControl1.Controls.Add(Me.tabSmsList)
+        Me.TabControl1.Controls.Add(Me.tabCallList)
+        Me.TabControl1.Controls.Add(Me.tabCallStatus)
+        Me.TabControl1.Controls.Add(Me.tabTalk)
+        Me.TabControl1.Controls.Add(Me.tabFaxList)
+        Me.TabControl1.Controls.Add(Me.tab080Deny)
+        Me.TabControl1.Controls.Add(Me.tabRecordList)
+        Me.TabControl1.Font = New System.Drawing.Font("맑은 고딕", 9.0!)
+        Me.TabControl1.Location = New System.Drawing.Point(-1, -1)
+        Me.TabControl1.Margin = New System.Windows.Forms.Padding(0)
+        Me.TabControl1.Name = "TabControl1"
+        Me.TabControl1.Padding = New System.Drawing.Point(12, 8)
+        Me.TabControl1.SelectedIndex = 0
+        Me.TabControl1.Size = New System.Drawing.Size(1416, 663)
+        Me.TabControl1.TabIndex = 0
+        '
+        'tabSmsSend
+        '
+        Me.tabSmsSend.Location = New System.Drawing.Point(4, 34)
+        Me.tabSmsSend.Margin = New System.Windows.Forms.Padding(0)
+        Me.tabSmsSend.Name = "tabSmsSend"
+        Me.tabSmsSend.Padding = New System.Windows.Forms.Padding(6, 8, 8, 7)
+        Me.tabSmsSend.Size = New System.Drawing.Size(1408, 625)
+        Me.tabSmsSend.TabIndex = 0
+        Me.tabSmsSend.Text = "문자 전송"
+        Me.tabSmsSend.UseVisualStyleBackColor = True
+        Me.tabSmsSend.Controls.Add(Me.RiverPanel1)
+        '
+        'RiverPanel1
+        '
+        Me.RiverPanel1.BackColor = System.Drawing.Color.White
+        Me.RiverPanel1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.RiverPanel1.Location = New System.Drawing.Point(6, 8)
+        Me.RiverPanel1.Name = "RiverPanel1"
+        Me.RiverPanel1.Padding = New System.Windows.Forms.Padding(1)
+        Me.RiverPanel1.Size = New System.Drawing.Size(1394, 610)
+        Me.RiverPanel1.TabIndex = 0
+        Me.RiverPanel1.Controls.Add(Me.lvSmsMember)
+        Me.RiverPanel1.Controls.Add(Me.Label6)
+        Me.RiverPanel1.Controls.Add(Me.Panel6)
+        Me.RiverPanel1.Controls.Add(Me.slSmsMember)
+        Me.RiverPanel1.Controls.Add(Me.Panel2)
+        Me.RiverPanel1.Controls.Add(Me.Panel4)
+        '
+        'lvSmsMember
+        '
+        Me.lvSmsMember.AllowColumnReorder = True
+        Me.lvSmsMember.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.lvSmsMember.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader1, Me.ColumnHeader3, Me.ColumnHeader8, Me.ColumnHeader6, Me.ColumnHeader26, Me.ColumnHeader27, Me.ColumnHeader28, Me.ColumnHeader29, Me.chEtcInfo1, Me.chEtcInfo2})
+        Me.lvSmsMember.CheckBoxes = True
+        Me.lvSmsMember.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.lvSmsMember.FullRowSelect = True
+        Me.lvSmsMember.GridLines = True
+        Me.lvSmsMember.HideSelection = False
+        Me.lvSmsMember.Location = New System.Drawing.Point(1, 89)
+        Me.lvSmsMember.MultiSelect = True
+        Me.lvSmsMember.Name = "lvSmsMember"
+        Me.lvSmsMember.Size = New System.Drawing.Size(1023, 497)
+        Me.lvSmsMember.TabIndex = 3
+        Me.lvSmsMember.UseCompatibleStateImageBehavior = False
+        Me.lvSmsMember.View = System.Windows.Forms.View.Details
+        '
+        'ColumnHeader1
+        '
+        Me.ColumnHeader1.Text = "회원번호"
+        Me.ColumnHeader1.Width = 70
+        '
+        'ColumnHeader3
+        '
+        Me.ColumnHeader3.Text = "이름"
+        Me.ColumnHeader3.Width = 90
+        '
+        'ColumnHeader8
+        '
+        Me.ColumnHeader8.Text = "닉네임"
+        Me.ColumnHeader8.Width = 90
+        '
+        'ColumnHeader6
+        '
+        Me.ColumnHeader6.Text = "휴대폰"
+        Me.ColumnHeader6.Width = 110
+        '
+        'ColumnHeader26
+        '
+        Me.ColumnHeader26.Text = "문자수신"
+        Me.ColumnHeader26.Width = 60
+        Me.ColumnHeader26.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'ColumnHeader27
+        '
+        Me.ColumnHeader27.Text = "광고수신"
+        Me.ColumnHeader27.Width = 60
+        Me.ColumnHeader27.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'ColumnHeader28
+        '
+        Me.ColumnHeader28.Text = "그룹"
+        Me.ColumnHeader28.Width = 90
+        '
+        'ColumnHeader29
+        '
+        Me.ColumnHeader29.Text = "포인트"
+        Me.ColumnHeader29.Width = 70
+        Me.ColumnHeader29.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'chEtcInfo1
+        '
+        Me.chEtcInfo1.Text = "기타1"
+        Me.chEtcInfo1.Width = 90
+        '
+        'chEtcInfo2
+        '
+        Me.chEtcInfo2.Text = "기타2"
+        Me.chEtcInfo2.Width = 90
+        '
+        'Label6
+        '
+        Me.Label6.Dock = System.Windows.Forms.DockStyle.Right
+        Me.Label6.Location = New System.Drawing.Point(1024, 89)
+        Me.Label6.Name = "Label6"
+        Me.Label6.Size = New System.Drawing.Size(1, 497)
+        Me.Label6.TabIndex = 4
+        Me.Label6.BackColor = System.Drawing.Color.Gainsboro
+        '
+        'Panel6
+        '
+        Me.Panel6.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.Panel6.Dock = System.Windows.Forms.DockStyle.Right
+        Me.Panel6.Controls.Add(Me.rsMessageDiv)
+        Me.Panel6.Controls.Add(Me.Label11)
+        Me.Panel6.Controls.Add(Me.RiverPanel5)
+        Me.Panel6.Controls.Add(Me.txtSmsDiv)
+        Me.Panel6.Controls.Add(Me.btnKakaoTemplateSelect)
+        Me.Panel6.Controls.Add(Me.btnAttachImage)
+        Me.Panel6.Controls.Add(Me.btnAttachLinkButton)
+        Me.Panel6.Controls.Add(Me.btnSpCharAdd)
+        Me.Panel6.Controls.Add(Me.RcDottedLine2)
+        Me.Panel6.Controls.Add(Me.Label13)
+        Me.Panel6.Controls.Add(Me.txtMemberCount)
+        Me.Panel6.Controls.Add(Me.clNoMoney)
+        Me.Panel6.Controls.Add(Me.Label5)
+        Me.Panel6.Controls.Add(Me.cboSender)
+        Me.Panel6.Controls.Add(Me.Label26)
+        Me.Panel6.Controls.Add(Me.chkReserveTF)
+        Me.Panel6.Controls.Add(Me.dtpReserveDate)
+        Me.Panel6.Controls.Add(Me.dtpReserveTime)
+        Me.Panel6.Controls.Add(Me.Label25)
+        Me.Panel6.Controls.Add(Me.chkAdverTF)
+        Me.Panel6.Controls.Add(Me.chkDelayTF)
+        Me.Panel6.Controls.Add(Me.chkDupliCheckTF)
+        Me.Panel6.Controls.Add(Me.btnSmsSend)
+        Me.Panel6.Location = New System.Drawing.Point(1025, 89)
+        Me.Panel6.Name = "Panel6"
+        Me.Panel6.Size = New System.Drawing.Size(368, 497)
+        Me.Panel6.TabIndex = 5
+        '
+        'rsMessageDiv
+        '
+        Me.rsMessageDiv.BackColor = System.Drawing.Color.Transparent
+        Me.rsMessageDiv.Checked = True
+        Me.rsMessageDiv.Location = New System.Drawing.Point(8, 8)
+        Me.rsMessageDiv.Name = "rsMessageDiv"
+        Me.rsMessageDiv.Size = New System.Drawing.Size(160, 24)
+        Me.rsMessageDiv.TabIndex = 0
+        Me.rsMessageDiv.fnChecked = True
+        Me.rsMessageDiv.fnSetOffText = "카카오톡"
+        Me.rsMessageDiv.fnSetOnText = "문자"
+        '
+        'Label11
+        '
+        Me.Label11.Location = New System.Drawing.Point(176, 8)
+        Me.Label11.Name = "Label11"
+        Me.Label11.Size = New System.Drawing.Size(184, 24)
+        Me.Label11.TabIndex = 1
+        Me.Label11.Text = "메시지 작성"
+        Me.Label11.ForeColor = System.Drawing.Color.DimGray
+        Me.Label11.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.dtpReserveDate.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.dtpReserveDate.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me.dtpReserveDate.Location = New System.Drawing.Point(148, 385)
+        Me.dtpReserveDate.Name = "dtpReserveDate"
+        '
+        'tabSmsList
+        '
+        Me.tabSmsList.Location = New System.Drawing.Point(4, 34)
+        Me.tabSmsList.Margin = New System.Windows.Forms.Padding(0)
+        Me.tabSmsList.Name = "tabSmsList"
+        Me.tabSmsList.Padding = New System.Windows.Forms.Padding(6, 8, 8, 7)
+        Me.tabSmsList.Size = New System.Drawing.Size(1408, 625)
+        Me.tabSmsList.TabIndex = 1
+        Me.tabSmsList.Text = "문자 내역"
+        Me.tabSmsList.UseVisualStyleBackColor = True
+        Me.tabSmsList.Controls.Add(Me.RiverPanel2)
+        '
+        'RiverPanel2
+        '
+        Me.RiverPanel2.BackColor = System.Drawing.Color.White
+        Me.RiverPanel2.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.RiverPanel2.Location = New System.Drawing.Point(6, 8)
+        Me.RiverPanel2.Name = "RiverPanel2"
+        Me.RiverPanel2.Padding = New System.Windows.Forms.Padding(1)
+        Me.RiverPanel2.Size = New System.Drawing.Size(1394, 610)
+        Me.RiverPanel2.TabIndex = 0
+        Me.RiverPanel2.Controls.Add(Me.lvSmsSmsList)
+        Me.RiverPanel2.Controls.Add(Me.statusSms)
+        Me.RiverPanel2.Controls.Add(Me.Panel1)
+        Me.RiverPanel2.Controls.Add(Me.Panel3)
+        '
+        'lvSmsSmsList
+        '
+        Me.lvSmsSmsList.AllowColumnReorder = True
+        Me.lvSmsSmsList.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.lvSmsSmsList.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader9, Me.ColumnHeader10, Me.ColumnHeader11, Me.ColumnHeader12, Me.ColumnHeader13, Me.ColumnHeader14, Me.ColumnHeader2, Me.ColumnHeader17})
+        Me.lvSmsSmsList.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.lvSmsSmsList.FullRowSelect = True
+        Me.lvSmsSmsList.GridLines = True
+        Me.lvSmsSmsList.HideSelection = False
+        Me.lvSmsSmsList.Location = New System.Drawing.Point(1, 89)
+        Me.lvSmsSmsList.MultiSelect = False
+        Me.lvSmsSmsList.Name = "lvSmsSmsList"
+        Me.lvSmsSmsList.Size = New System.Drawing.Size(1392, 497)
+        Me.lvSmsSmsList.TabIndex = 2
+        Me.lvSmsSmsList.UseCompatibleStateImageBehavior = False
+        Me.lvSmsSmsList.View = System.Windows.Forms.View.Details
+        '
+        'ColumnHeader9
+        '
+        Me.ColumnHeader9.Text = "전송일시"
+        Me.ColumnHeader9.Width = 90
+        Me.ColumnHeader9.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'ColumnHeader10
+        '
+        Me.ColumnHeader10.Text = "이름"
+        Me.ColumnHeader10.Width = 90
+        '
+        'ColumnHeader11
+        '
+        Me.ColumnHeader11.Text = "전화번호"
+        Me.ColumnHeader11.Width = 110
+        '
+        'ColumnHeader12
+        '
+        Me.ColumnHeader12.Text = "구분"
+        Me.ColumnHeader12.Width = 50
+        Me.ColumnHeader12.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'ColumnHeader13
+        '
+        Me.ColumnHeader13.Text = "예약일시"
+        Me.ColumnHeader13.Width = 100
+        Me.ColumnHeader13.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'ColumnHeader14
+        '
+        Me.ColumnHeader14.Text = "결과"
+        Me.ColumnHeader14.Width = 60
+        Me.ColumnHeader14.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'ColumnHeader2
+        '
+        Me.ColumnHeader2.Text = "메시지"
+        Me.ColumnHeader2.Width = 500
+        '
+        'ColumnHeader17
+        '
+        Me.ColumnHeader17.Text = "발신번호"
+        Me.ColumnHeader17.Width = 110
+        '
+        'statusSms
+        '
+        Me.statusSms.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.statusSms.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.statusSms.Location = New System.Drawing.Point(1, 586)
+        Me.statusSms.Name = "statusSms"
+        Me.statusSms.Size = New System.Drawing.Size(1392, 24)
+        Me.statusSms.TabIndex = 3
+        '
+        'Panel1
+        '
+        Me.Panel1.BackColor = System.Drawing.Color.White
+        Me.Panel1.BackgroundImage = My.Resources.Resources.tab_search
+        Me.Panel1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Panel1.Location = New System.Drawing.Point(1, 49)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(1392, 40)
+        Me.Panel1.TabIndex = 1
+        Me.Panel1.Controls.Add(Me.dtpSendDate)
+        Me.Panel1.Controls.Add(Me.rsShowDivTF)
+        Me.Panel1.Controls.Add(Me.cboSendSender)
+        Me.Panel1.Controls.Add(Me.chkSendingViewTF)
+        Me.Panel1.Controls.Add(Me.txtSmsKeyword)
+        Me.Panel1.Controls.Add(Me.btnSmsSearch)
+        '
+        'dtpSendDate
+        '
+        Me.dtpSendDate.BackColor = System.Drawing.Color.Transparent
+        Me.dtpSendDate.fnSetFastDateView = True
+        Me.dtpSendDate.fnSetViewMode = RiverControl.rcDateTermSearch.ViewMode.Month
+        Me.dtpSendDate.Location = New System.Drawing.Point(8, 8)
+        Me.dtpSendDate.Name = "dtpSendDate"
+        Me.dtpSendDate.Size = New System.Drawing.Size(304, 25)
+        Me.dtpSendDate.TabIndex = 0
+        '
+        'rsShowDivTF
+        '
+        Me.rsShowDivTF.BackColor = System.Drawing.Color.Transparent
+        Me.rsShowDivTF.Checked = False
+        Me.rsShowDivTF.Location = New System.Drawing.Point(320, 8)
+        Me.rsShowDivTF.Name = "rsShowDivTF"
+        Me.rsShowDivTF.Size = New System.Drawing.Size(160, 24)
+        Me.rsShowDivTF.TabIndex = 1
+        Me.rsShowDivTF.fnChecked = False
+        Me.rsShowDivTF.fnSetOffText = "월별"
+        Me.rsShowDivTF.fnSetOnText = "일별"
+        '
+        'cboSendSender
+        '
+        Me.cboSendSender.DrawMode = System.Windows.Forms.DrawMode.OwnerDrawVariable
+        Me.cboSendSender.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cboSendSender.fnSetDefaultTextColor = True
+        Me.cboSendSender.Font = New System.Drawing.Font("맑은 고딕", 9.0!)
+        Me.cboSendSender.ItemHeight = 17
+        Me.cboSendSender.Location = New System.Drawing.Point(488, 9)
+        Me.cboSendSender.Name = "cboSendSender"
+        Me.cboSendSender.Size = New System.Drawing.Size(128, 23)
+        Me.cboSendSender.TabIndex = 2
+        '
+        'chkSendingViewTF
+        '
+        Me.chkSendingViewTF.BackColor = System.Drawing.Color.Transparent
+        Me.chkSendingViewTF.Checked = False
+        Me.chkSendingViewTF.EventEnabled = True
+        Me.chkSendingViewTF.Location = New System.Drawing.Point(624, 8)
+        Me.chkSendingViewTF.Name = "chkSendingViewTF"
+        Me.chkSendingViewTF.Size = New System.Drawing.Size(104, 24)
+        Me.chkSendingViewTF.TabIndex = 3
+        Me.chkSendingViewTF.fnGetText = "전송중 포함"
+        '
+        'txtSmsKeyword
+        '
+        Me.txtSmsKeyword.BackColor = System.Drawing.Color.White
+        Me.txtSmsKeyword.ForeColor = System.Drawing.Color.Black
+        Me.txtSmsKeyword.Location = New System.Drawing.Point(736, 9)
+        Me.txtSmsKeyword.MaxLength = 40
+        Me.txtSmsKeyword.Name = "txtSmsKeyword"
+        Me.txtSmsKeyword.Size = New System.Drawing.Size(128, 23)
+        Me.txtSmsKeyword.TabIndex = 4
+        Me.txtSmsKeyword.TextDefault = "검색어"
+        '
+        'btnSmsSearch
+        '
+        Me.btnSmsSearch.BackColor = System.Drawing.Color.White
+        Me.btnSmsSearch.ForeColor = System.Drawing.Color.Black
+        Me.btnSmsSearch.Image = My.Resources.Resources.magnifier
+        Me.btnSmsSearch.Location = New System.Drawing.Point(872, 8)
+        Me.btnSmsSearch.Name = "btnSmsSearch"
+        Me.btnSmsSearch.SetButtonStyle = RiverControl.RiverButton.ButtonColorStyle.Single
+        Me.btnSmsSearch.SetFlatColorClick = System.Drawing.Color.FromArgb(CType(CType(29, Byte), Integer), CType(CType(99, Byte), Integer), CType(CType(164, Byte), Integer))
+        Me.btnSmsSearch.SetFlatColorNormal = System.Drawing.Color.FromArgb(CType(CType(42, Byte), Integer), CType(CType(42, Byte), Integer), CType(CType(42, Byte), Integer))
+        Me.btnSmsSearch.SetFlatColorOutline = System.Drawing.Color.FromArgb(CType(CType(204, Byte), Integer), CType(CType(204, Byte), Integer), CType(CType(204, Byte), Integer))
+        Me.btnSmsSearch.SetFlatColorOver = System.Drawing.Color.FromArgb(CType(CType(70, Byte), Integer), CType(CType(146, Byte), Integer), CType(CType(216, Byte), Integer))
+        Me.btnSmsSearch.SetFocusMark = True
+        Me.btnSmsSearch.SetLeftRounding = True
+        Me.btnSmsSearch.SetOnOff = True
+        Me.btnSmsSearch.SetRightRounding = True
+        Me.btnSmsSearch.Size = New System.Drawing.Size(64, 24)
+        Me.btnSmsSearch.TabIndex = 5
+        Me.btnSmsSearch.Text = "찾기"
+        Me.btnSmsSearch.UseVisualStyleBackColor = False
+        '
+        'Panel3
+        '
+        Me.Panel3.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.Panel3.BackgroundImage = My.Resources.Resources.back_buttons
+        Me.Panel3.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Panel3.Location = New System.Drawing.Point(1, 1)
+        Me.Panel3.Name = "Panel3"
+        Me.Panel3.Size = New System.Drawing.Size(1392, 48)
+        Me.Panel3.TabIndex = 0
+        Me.Panel3.Controls.Add(Me.btnSmsRefresh)
+        Me.Panel3.Controls.Add(Me.btnSmsDetail)
+        Me.Panel3.Controls.Add(Me.btnMmsImageView)
+        Me.Panel3.Controls.Add(Me.Label2)
+        Me.Panel3.Controls.Add(Me.btnMemberModify)
+        Me.Panel3.Controls.Add(Me.btnSmsCall)
+        Me.Panel3.Controls.Add(Me.btnSmsSms)
+        Me.Panel3.Controls.Add(Me.Label3)
+        Me.Panel3.Controls.Add(Me.btnSmsCancel)
+        Me.Panel3.Controls.Add(Me.Label12)
+        Me.Panel3.Controls.Add(Me.btnSmsExcel)
+        '
+        'btnSmsRefresh
+        '
+        Me.btnSmsRefresh.fnButtonStyle = RiverControl.RiverButtonTop.ButtonStyle.btnOrange
+        Me.btnSmsRefresh.fnHelpButton = False
+        Me.btnSmsRefresh.fnRightPadding = 0
+        Me.btnSmsRefresh.fnSoftButton = True
+        Me.btnSmsRefresh.Location = New System.Drawing.Point(8, 8)
+        Me.btnSmsRefresh.Name = "btnSmsRefresh"
+        Me.btnSmsRefresh.Size = New System.Drawing.Size(32, 32)
+        Me.btnSmsRefresh.TabIndex = 0
+        Me.btnSmsRefresh.Text = " "
+        '
+        'btnSmsDetail
+        '
+        Me.btnSmsDetail.fnButtonStyle = RiverControl.RiverButtonTop.ButtonStyle.btnDefault
+        Me.btnSmsDetail.fnHelpButton = False
+        Me.btnSmsDetail.fnRightPadding = 0
+        Me.btnSmsDetail.fnSoftButton = True
+        Me.btnSmsDetail.Location = New System.Drawing.Point(48, 8)
+        Me.btnSmsDetail.Name = "btnSmsDetail"
+        Me.btnSmsDetail.Size = New System.Drawing.Size(72, 32)
+        Me.btnSmsDetail.TabIndex = 1
+        Me.btnSmsDetail.Text = "상세 보기"
+        '
+        'btnMmsImageView
+        '
+        Me.btnMmsImageView.fnButtonStyle = RiverControl.RiverButtonTop.ButtonStyle.btnDefault
+        Me.btnMmsImageView.fnHelpButton = False
+        Me.btnMmsImageView.fnRightPadding = 0
+        Me.btnMmsImageView.fnSoftButton = True
+        Me.btnMmsImageView.Location = New System.Drawing.Point(128, 8)
+        Me.btnMmsImageView.Name = "btnMmsImageView"
+        Me.btnMmsImageView.Size = New System.Drawing.Size(88, 32)
+        Me.btnMmsImageView.TabIndex = 2
+        Me.btnMmsImageView.Text = "이미지 보기"
+        '
+        'Label2
+        '
+        Me.Label2.Image = My.Resources.Resources.menu_div
+        Me.Label2.Location = New System.Drawing.Point(224, 8)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(8, 32)
+        Me.Label2.TabIndex = 3
+        '
+        'btnMemberModify
+        '
+        Me.btnMemberModify.fnButtonStyle = RiverControl.RiverButtonTop.ButtonStyle.btnDefault
+        Me.btnMemberModify.fnHelpButton = False
+        Me.btnMemberModify.fnRightPadding = 0
+        Me.btnMemberModify.fnSoftButton = True
+        Me.btnMemberModify.Location = New System.Drawing.Point(240, 8)
+        Me.btnMemberModify.Name = "btnMemberModify"
+        Me.btnMemberModify.Size = New System.Drawing.Size(72, 32)
+        Me.btnMemberModify.TabIndex = 4
+        Me.btnMemberModify.Text = "회원 정보"
+        '
+        'btnSmsCall
+        '
+        Me.btnSmsCall.fnButtonStyle = RiverControl.RiverButtonTop.ButtonStyle.btnDefault
+        Me.btnSmsCall.fnHelpButton = False
+        Me.btnSmsCall.fnRightPadding = 0
+        Me.btnSmsCall.fnSoftButton = True
+        Me.btnSmsCall.Location = New System.Drawing.Point(320, 8)
+        Me.btnSmsCall.Name = "btnSmsCall"
+        Me.btnSmsCall.Size = New System.Drawing.Size(72, 32)
+        Me.btnSmsCall.TabIndex = 5
+        Me.btnSmsCall.Text = "전화 걸기"
+        '
+        'btnSmsSms
+        '
+        Me.btnSmsSms.fnButtonStyle = RiverControl.RiverButtonTop.ButtonStyle.btnDefault
+        Me.btnSmsSms.fnHelpButton = False
+        Me.btnSmsSms.fnRightPadding = 0
+        Me.btnSmsSms.fnSoftButton = True
+        Me.btnSmsSms.Location = New System.Drawing.Point(400, 8)
+        Me.btnSmsSms.Name = "btnSmsSms"
+        Me.btnSmsSms.Size = New System.Drawing.Size(72, 32)
+        Me.btnSmsSms.TabIndex = 6
+        Me.btnSmsSms.Text = "문자 전송"
+        '
+        'Label3
+        '
+        Me.Label3.Image = My.Resources.Resources.menu_div
+        Me.Label3.Location = New System.Drawing.Point(480, 8)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(8, 32)
+        Me.Label3.TabIndex = 7
+        '
+        'btnSmsCancel
+        '
+        Me.btnSmsCancel.fnButtonStyle = RiverControl.RiverButtonTop.ButtonStyle.btnDefault
+        Me.btnSmsCancel.fnHelpButton = False
+        Me.btnSmsCancel.fnRightPadding = 0
+        Me.btnSmsCancel.fnSoftButton = True
+        Me.btnSmsCancel.Location = New System.Drawing.Point(496, 8)
+        Me.btnSmsCancel.Name = "btnSmsCancel"
+        Me.btnSmsCancel.Size = New System.Drawing.Size(72, 32)
+        Me.btnSmsCancel.TabIndex = 8
+        Me.btnSmsCancel.Text = "예약 취소"
+        '
+        'Label12
+        '
+        Me.Label12.Image = My.Resources.Resources.menu_div
+        Me.Label12.Location = New System.Drawing.Point(576, 8)
+        Me.Label12.Name = "Label12"
+        Me.Label12.Size = New System.Drawing.Size(8, 32)
+        Me.Label12.TabIndex = 9
+        '
+        'btnSmsExcel
+        '
+        Me.btnSmsExcel.fnButtonStyle = RiverControl.RiverButtonTop.ButtonStyle.btnGreenDark
+        Me.btnSmsExcel.fnHelpButton = False
+        Me.btnSmsExcel.fnRightPadding = 0
+        Me.btnSmsExcel.fnSoftButton = True
+        Me.btnSmsExcel.Location = New System.Drawing.Point(592, 8)
+        Me.btnSmsExcel.Name = "btnSmsExcel"
+        Me.btnSmsExcel.Size = New System.Drawing.Size(72, 32)
+        Me.btnSmsExcel.TabIndex = 10
+        Me.btnSmsExcel.Text = "엑셀"
+        Me.BackgroundWorker1.WorkerReportsProgress = True
+        Me.BackgroundWorker1.WorkerSupportsCancellation = True
+        '
+        Me.InitializeComponentPart2()
+        Me.InitializeComponentPart3()
+        Me.InitializeComponentPart4()
+        Me.InitializeComponentPart5()
+    End Sub
+
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponentPart2()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(ucSms))

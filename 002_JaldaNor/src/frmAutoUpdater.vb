@@ -661,7 +661,7 @@ End Function
         Try
             If LAST_PROCESS.Length > 0 Then
                 If File.Exists(Application.StartupPath & "\" & LAST_PROCESS) Then
-                    Process.Start(Application.StartupPath & "\" & LAST_PROCESS, strETC_PARA)
+                    Process.Start(Path.Combine(Application.StartupPath, LAST_PROCESS), strETC_PARA)
                 Else
                     MsgBox(Application.StartupPath & "\" & LAST_PROCESS & " " & strETC_PARA)
                 End If

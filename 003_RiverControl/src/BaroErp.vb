@@ -1,4 +1,6 @@
 Imports Newtonsoft.Json
+Imports RiverControl.RcReport
+Imports RiverControl.RcDbConn
 
 ''' <summary>
 ''' Wraps the BaroERP.exe tool in the KB folder. Each request writes input.txt, starts the tool, and

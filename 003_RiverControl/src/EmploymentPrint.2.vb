@@ -1,6 +1,7 @@
 Imports System.Drawing.Printing
 Imports System.Drawing
 Imports System.Drawing.Text
+Imports RiverControl.RcReport
 
 Partial Public Class EmploymentPrint
     Public WriteOnly Property fnSetStaffName() As String
@@ -160,7 +161,7 @@ Partial Public Class EmploymentPrint
                 Exit Sub
             End If
 
-            Dim pdc As New PrintPreviewDialog()
+            Dim pdc As New RcPrintPreviewDialog()
             pds.DocumentName = strPrintTitle
             pds.DefaultPageSettings.Landscape = blnWayWidthTF
             ' An empty name leaves the system default printer selected.

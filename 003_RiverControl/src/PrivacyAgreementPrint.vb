@@ -193,7 +193,7 @@ Public Class PrivacyAgreementPrint
                 Exit Sub
             End If
             ' 인쇄미리보기를 수행하는 객체(PrintPreviewDialog)를 선언
-            Dim pdf As New System.Windows.Forms.PrintPreviewDialog
+            Dim pdf As New RcPrintPreviewDialog
 
             ' 문서명을 설정
             pd.DocumentName = strPrintTitle

@@ -104,7 +104,7 @@ Public Class RcCode
     Private intValue As Integer = 0
 
     Private aryItem As Hashtable
-    Public ReadOnly Property fnCode() As Hashtable
+    Public ReadOnly Property fnCodeTable() As Hashtable
         Get
             Return aryItem
         End Get
@@ -178,6 +178,15 @@ Public Class RcCode
             End If
         End Get
     End Property
+
+    ''' <summary>
+    ''' Code intIndex, or objDefault when that code is missing, Nothing, DBNull or empty text.
+    ''' </summary>
+    Public Function fnIf(ByVal intIndex As Integer, ByVal objDefault As Object) As Object
+        Dim objValue As Object = Me(intIndex)
+        If objValue Is Nothing OrElse IsDBNull(objValue) OrElse objValue.ToString.Length = 0 Then Return objDefault
+        Return objValue
+    End Function
 
     Private aryItemItemIndex As Hashtable
     ''' <summary>

@@ -94,6 +94,7 @@ Module RcDbReq
                 Dim responseStream As IO.Stream = httpResp.GetResponseStream()
                 Dim dsResult As New DataSet
                 dsResult.ReadXml(responseStream)
+                httpResp.Close()
                 Try
                     If dsResult.Tables.Contains("result") Then
                         VARS_DBREQ_ERROR_CODE = dsResult.Tables("result").Rows(0)("result_code").ToString

@@ -247,7 +247,7 @@ Public Class RcPrintV2
             RcReport.fnErrorReportMyself("PrintList:sbPrintDocument()", ex, "1")
         End Try
         Try
-            Dim PPD As New PrintPreviewDialog
+            Dim PPD As New RcPrintPreviewDialog
             pd.DocumentName = strTitle.Trim
             pd.DefaultPageSettings.Landscape = blnWayWidthTF
             If PrinterName.Length > 0 Then

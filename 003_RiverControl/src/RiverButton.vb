@@ -10,8 +10,8 @@ Public Class RiverButton
 
 #Region "Properties"
     ''' <summary>
-    ''' The value 3 is not defined. OnPaint handles only the names listed, so any other value leaves
-    ''' the face unpainted.
+    ''' The value 3 is not defined. The six first names have painters of their own; the names from 7
+    ''' on are painted by PaintNamedStyle with those painters, in the colours their names give.
     ''' </summary>
     Public Enum ButtonColorStyle
         Black = 0
@@ -20,6 +20,93 @@ Public Class RiverButton
         Popup = 4
         Tab = 5
         WhiteFlat = 6
+        AchromaticRf = 7
+        adornblueline = 8
+        BasicColor = 9
+        Blue = 10
+        Blue3D = 11
+        Blue_Change = 12
+        Blue_FLAT = 13
+        Blue_Line = 14
+        Blue_White = 15
+        BlueFlatStyle = 16
+        Bold = 17
+        Bright = 18
+        BtnColor_Type_LightSearchBlue = 19
+        BtnColor_Type_WhiteSideBoarder = 20
+        BtnFlat_6 = 21
+        BtnGray = 22
+        btRiver = 23
+        ButtonCircle = 24
+        ButtonFlatWhite = 25
+        ButtonImage = 26
+        ButtonOutLine = 27
+        Color2 = 28
+        COLOR_ONOFF_HW = 29
+        ColorType2 = 30
+        Custom1 = 31
+        [Default] = 32
+        File = 33
+        Flat3 = 34
+        Flat6 = 35
+        FLAT_SKY = 36
+        Flat_Style = 37
+        FlatColor = 38
+        FlatStyle = 39
+        GallatecStyle_White = 40
+        Gray = 41
+        GrayStyle = 42
+        Guide = 43
+        Htm = 44
+        HTML_Gray = 45
+        ImageChange = 46
+        L7Basic = 47
+        LIGHT_BLUE = 48
+        LineGreen = 49
+        LossBlue = 50
+        Mac = 51
+        Main = 52
+        MetroDark = 53
+        MonoSkyLine = 54
+        Navi = 55
+        NONE = 56
+        Normal = 57
+        Normal_LogOut = 58
+        NormalButtonStyle = 59
+        Office2013 = 60
+        OfficeBlue = 61
+        OUTLOOK_WHITE = 62
+        PointColorBlue = 63
+        POPO = 64
+        rbcFlat = 65
+        RiverColor = 66
+        Round = 67
+        RoundButtonStyle = 68
+        ShineSkyBlue = 69
+        SilverIcon = 70
+        [Single] = 71
+        Sky = 72
+        SkyBlue = 73
+        SlateGray = 74
+        SmallArrowsOnOff = 75
+        Snow = 76
+        Station = 77
+        Stretch = 78
+        Style4 = 79
+        Style6 = 80
+        style7 = 81
+        [Sub] = 82
+        TextBox = 83
+        TrueWhite = 84
+        TypeA = 85
+        TypeB = 86
+        TypeCustomizing = 87
+        TypeDefault = 88
+        TypeZ = 89
+        Vience = 90
+        VistaColor = 91
+        White3D = 92
+        winform_blue = 93
     End Enum
 
     Protected StyleType As ButtonColorStyle = ButtonColorStyle.Black
@@ -123,7 +210,7 @@ Public Class RiverButton
     Public Property SetFocusMark As Boolean = True
 
     ''' <summary>
-    ''' These colours are used by Flat and Tab: normal when idle, over on hover, click while
+    ''' These colours are used by Flat, Tab, Round and FlatStyle: normal when idle, over on hover, click while
     ''' pressed, and outline for the border. The setters do not repaint.
     ''' </summary>
     Public Property SetFlatColorNormal As Color
@@ -213,14 +300,63 @@ Public Class RiverButton
         ElseIf StyleType = ButtonColorStyle.White Then
             PaintWhite(e)
         ElseIf StyleType = ButtonColorStyle.Flat Then
-            PaintFlat(e)
+            PaintFlat(e, FlatColorNormal, FlatColorOver, FlatColorClick, FlatColorOutLine)
         ElseIf StyleType = ButtonColorStyle.Popup Then
             PaintPopup(e)
         ElseIf StyleType = ButtonColorStyle.Tab Then
             PaintTab(e)
         ElseIf StyleType = ButtonColorStyle.WhiteFlat Then
             PaintWhiteFlat(e)
+        Else
+            PaintNamedStyle(e)
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Dark names take the Black face, on/off names the Popup face, white, flat and round names the
+    ''' WhiteFlat face, colour names the Flat face in that colour (light fills, so the designers'
+    ''' dark text stays readable; white text on the blue ones), and Round the designer's own
+    ''' SetFlatColor* values. The remaining names (Normal, Default, Basic, 3D, Office and the like)
+    ''' say no colour and take the White face.
+    ''' </summary>
+    Private Sub PaintNamedStyle(e As PaintEventArgs)
+        Select Case StyleType
+            Case ButtonColorStyle.MetroDark
+                PaintBlack(e)
+            Case ButtonColorStyle.SmallArrowsOnOff, ButtonColorStyle.COLOR_ONOFF_HW
+                PaintPopup(e)
+            Case ButtonColorStyle.TrueWhite, ButtonColorStyle.ButtonFlatWhite, ButtonColorStyle.GallatecStyle_White,
+                 ButtonColorStyle.OUTLOOK_WHITE, ButtonColorStyle.BtnColor_Type_WhiteSideBoarder, ButtonColorStyle.Snow,
+                 ButtonColorStyle.TextBox, ButtonColorStyle.Flat3, ButtonColorStyle.Flat6, ButtonColorStyle.BtnFlat_6,
+                 ButtonColorStyle.FlatColor, ButtonColorStyle.Flat_Style, ButtonColorStyle.rbcFlat,
+                 ButtonColorStyle.ButtonCircle, ButtonColorStyle.RoundButtonStyle
+                PaintWhiteFlat(e)
+            Case ButtonColorStyle.Round, ButtonColorStyle.FlatStyle
+                PaintFlat(e, FlatColorNormal, FlatColorOver, FlatColorClick, FlatColorOutLine)
+            Case ButtonColorStyle.Blue3D, ButtonColorStyle.Blue_Change, ButtonColorStyle.Guide, ButtonColorStyle.Bright,
+                 ButtonColorStyle.Style4, ButtonColorStyle.TypeB
+                PaintFlat(e, Color.FromArgb(70, 146, 216), Color.FromArgb(52, 125, 195), Color.FromArgb(29, 99, 164), Color.FromArgb(39, 98, 153))
+            Case ButtonColorStyle.Blue, ButtonColorStyle.Blue_FLAT, ButtonColorStyle.BlueFlatStyle, ButtonColorStyle.Blue_White,
+                 ButtonColorStyle.winform_blue, ButtonColorStyle.OfficeBlue, ButtonColorStyle.PointColorBlue,
+                 ButtonColorStyle.LossBlue, ButtonColorStyle.RiverColor, ButtonColorStyle.btRiver
+                PaintFlat(e, Color.FromArgb(214, 232, 248), Color.FromArgb(194, 220, 244), Color.FromArgb(168, 204, 238), Color.FromArgb(120, 170, 220))
+            Case ButtonColorStyle.Sky, ButtonColorStyle.SkyBlue, ButtonColorStyle.ShineSkyBlue, ButtonColorStyle.FLAT_SKY,
+                 ButtonColorStyle.LIGHT_BLUE, ButtonColorStyle.BtnColor_Type_LightSearchBlue
+                PaintFlat(e, Color.FromArgb(235, 246, 253), Color.FromArgb(214, 236, 251), Color.FromArgb(190, 224, 248), Color.FromArgb(135, 196, 235))
+            Case ButtonColorStyle.Blue_Line, ButtonColorStyle.adornblueline, ButtonColorStyle.MonoSkyLine
+                PaintFlat(e, Color.White, Color.FromArgb(240, 247, 253), Color.FromArgb(224, 238, 251), Color.FromArgb(70, 146, 216))
+            Case ButtonColorStyle.LineGreen
+                PaintFlat(e, Color.White, Color.FromArgb(240, 250, 240), Color.FromArgb(222, 242, 222), Color.FromArgb(76, 175, 80))
+            Case ButtonColorStyle.ButtonOutLine
+                PaintFlat(e, Color.White, Color.FromArgb(245, 245, 245), Color.FromArgb(230, 230, 230), Color.FromArgb(150, 150, 150))
+            Case ButtonColorStyle.Gray, ButtonColorStyle.BtnGray, ButtonColorStyle.GrayStyle, ButtonColorStyle.HTML_Gray,
+                 ButtonColorStyle.SilverIcon, ButtonColorStyle.AchromaticRf
+                PaintFlat(e, Color.FromArgb(232, 232, 232), Color.FromArgb(218, 218, 218), Color.FromArgb(200, 200, 200), Color.FromArgb(170, 170, 170))
+            Case ButtonColorStyle.SlateGray
+                PaintFlat(e, Color.FromArgb(112, 128, 144), Color.FromArgb(128, 144, 160), Color.FromArgb(90, 104, 118), Color.FromArgb(70, 82, 94))
+            Case Else
+                PaintWhite(e)
+        End Select
     End Sub
 
 #Region "Private Paint"
@@ -637,11 +773,11 @@ Public Class RiverButton
         sb.Dispose()
     End Sub
 
-    Private Sub PaintFlat(e As PaintEventArgs)
+    Private Sub PaintFlat(e As PaintEventArgs, colNormal As Color, colOver As Color, colClick As Color, colOutLine As Color)
         Dim r As New Rectangle(
             New Point(0, 0), Me.Size)
-        Dim b As New SolidBrush(FlatColorNormal)
-        Dim pn As New Pen(FlatColorOutLine) '사각형 테두리선
+        Dim b As New SolidBrush(colNormal)
+        Dim pn As New Pen(colOutLine) '사각형 테두리선
         Dim pnW As New Pen(Color.White) '사각형 테두리선
         Dim norm As Boolean = False
         Dim over As Boolean = False
@@ -658,12 +794,12 @@ Public Class RiverButton
             If Me.PointToClient(MousePosition).X < r.Width And Me.PointToClient(MousePosition).Y < r.Height And Me.PointToClient(MousePosition).X > r.X And Me.PointToClient(MousePosition).Y > r.Y Then
                 If MouseButtons = Windows.Forms.MouseButtons.Left Then
                     over = True
-                    ' With the pointer outside, the brush keeps FlatColorNormal from its
+                    ' With the pointer outside, the brush keeps colNormal from its
                     ' constructor.
-                    b.Color = FlatColorClick
+                    b.Color = colClick
                 Else
                     norm = True
-                    b.Color = FlatColorOver
+                    b.Color = colOver
                 End If
             Else
             End If

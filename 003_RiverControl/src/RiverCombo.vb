@@ -33,7 +33,7 @@ Public Class RiverCombo
                 ' With duplicate codes the first matching entry wins because of Exit For.
                 For AA = 0 To Me.Items.Count - 1
                     ccTemp = RcCode.fnCtype(Items(AA))
-                    If blnNumericOnlyTF And IsNumeric(ccTemp.fnCode) Then
+                    If blnNumericOnlyTF And IsNumeric(ccTemp(0)) Then
                         ' CInt overflows for values past Integer range, such as "3000000000"; the
                         ' exception lands in the Catch and selects the first entry.
                         If CInt(ccTemp(0)) = CInt(value) Then Me.SelectedIndex = AA : Exit For

@@ -334,7 +334,7 @@ Public Class TranPrint
                 Return
             End If
 
-            Dim printPreview As New PrintPreviewDialog
+            Dim printPreview As New RcPrintPreviewDialog
             Dim retDialogResult As DialogResult
 
             '/*  문서 설정   */

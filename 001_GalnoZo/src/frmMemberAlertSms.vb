@@ -1,0 +1,52 @@
+Imports System.Data.SqlClient
+Imports RiverControl
+
+''' <summary>
+''' Toast for a text message received on the caller-ID line (frmMainMdi sbViewSmsAlert); the message
+''' is the call row's memo (FUNC_CID.fnPhoneInsertSms).
+''' </summary>
+Public Class frmMemberAlertSms
+    Private intCallKey As Integer = 0
+    Private intMemberKey As Integer = 0
+    Private strPhoneNumber As String = ""
+
+    Public Sub New(CallKey As Integer, PhoneNumber As String)
+        InitializeComponent()
+        intCallKey = CallKey
+        strPhoneNumber = PhoneNumber
+    End Sub
+
+    Private Sub frmMemberAlertSms_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        lblTitle.Text = " 문자 수신  " & RcUserLib.fnFormatPhoneNumber(strPhoneNumber)
+        Try
+            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_CALL_SELECT",
+                                            New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
+                                            New SqlParameter("@LoginUserKey", VARS_LOGIN_LOGINUSER_KEY),
+                                            New SqlParameter("@CallKey", intCallKey))
+            For Each r As DataRow In dt.Rows
+                intMemberKey = CInt(r("MemberKey"))
+                txtMessage.Text = r("CallEtcMemo").ToString
+                lblInfo.Text = IIf(intMemberKey > 0, r("MemberName").ToString, "등록되지 않은 번호입니다.") & vbCrLf & r("RegDate").ToString
+            Next
+        Catch ex As Exception
+            FUNC_COMMON.fnErrorReport(Me.Text, ex)
+        End Try
+        If intMemberKey = 0 Then btnMemberInfo.Text = "회원 등록"
+    End Sub
+
+    Private Sub btnMemberInfo_Click(sender As Object, e As EventArgs) Handles btnMemberInfo.Click
+        If intMemberKey > 0 Then
+            FUNC_MEMBER.fnMemberPopup(Me.Owner, intMemberKey)
+        ElseIf FUNC_MEMBER.fnMemberAdd(strPhoneNumber) Then
+            Me.Close()
+        End If
+    End Sub
+
+    Private Sub btnCallModify_Click(sender As Object, e As EventArgs) Handles btnCallModify.Click
+        Call New frmMemberCallModify(intMemberKey, intCallKey).ShowDialog()
+    End Sub
+
+    Private Sub btnCancel_Click(sender As Object, e As EventArgs) Handles btnCancel.Click
+        Me.Close()
+    End Sub
+End Class

@@ -1,0 +1,132 @@
+Imports System.Data.SqlClient
+Imports System.Reflection
+Imports Xunit
+
+''' <summary>
+''' Check-in at the kiosk, lockers and kiosk reservations through the program's own forms and
+''' modules, against the data server stand-in and its attendance account 130
+''' (stubs/DataServer/seed_attend.sql: out check off, expired members refused; 1303's program ended
+''' yesterday; today's one place of slot 1301 is taken by 1305). start.sh reloads that seed, so
+''' every run starts with no attendance, lockers or other bookings.
+''' </summary>
+<Collection("DataServer")>
+Public Class AttendJobTests
+    Private ReadOnly messages As New List(Of String)
+
+    Public Sub New()
+        GalnoZo.VARS.VARS_LOGIN_USER_KEY = 130
+    End Sub
+
+    Private Shared Sub sbClick(c As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    ' Runs the action while every dialog it opens is answered OK, keeping their texts.
+    Private Sub sbAnswering(action As Action)
+        Dim tmr As New Timer With {.Interval = 100}
+        AddHandler tmr.Tick, Sub()
+                                 For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
+                                     If f.Modal Then
+                                         messages.Add(f.Text & " " & String.Join(" ", f.Controls.Cast(Of Control).Select(Function(x) x.Text)))
+                                         f.DialogResult = DialogResult.OK
+                                     End If
+                                 Next
+                             End Sub
+        tmr.Start()
+        Try
+            action()
+        Finally
+            tmr.Stop()
+        End Try
+    End Sub
+
+    ' Types the digits after 010 on the kiosk's number pad and presses 확인, as a member does.
+    Private Sub sbKioskCheckIn(frm As GalnoZo.frmKiosk, strDigits As String)
+        sbClick(frm.btnBackToInput)
+        For Each ch As Char In strDigits
+            sbClick(CType(frm.GetType().GetProperty("btnNum" & ch, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(frm), Control))
+        Next
+        sbAnswering(Sub() sbClick(frm.btnConfirm))
+    End Sub
+
+    Private Shared Function fnTodayRows(intMemberKey As Integer) As DataTable
+        Return GalnoZo.DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_ATTEND_SELECT_TODAY",
+                                                  New SqlParameter("@UserKey", 130), New SqlParameter("@MemberKey", intMemberKey))
+    End Function
+
+    <Fact>
+    Public Sub KioskCheckInByPhoneNumberRecordsAnEntry()
+        Using frm As New GalnoZo.frmKiosk
+            frm.Show()
+            sbKioskCheckIn(frm, "77011301")
+            Assert.Equal("김출석님께서 입장하였습니다.", frm.txtAttendMessage.Text)
+            Assert.True(frm.pnlMemberInfo.Visible)
+        End Using
+        Dim dt As DataTable = fnTodayRows(1301)
+        Assert.Equal(1, dt.Rows.Count)
+        Assert.Equal(0, CInt(dt.Rows(0)("AttendType")))
+    End Sub
+
+    <Fact>
+    Public Sub KioskSecondCheckInTheSameDayIsRefusedAsAlreadyIn()
+        Using frm As New GalnoZo.frmKiosk
+            frm.Show()
+            sbKioskCheckIn(frm, "77011302")
+            Assert.Equal("이재입님께서 입장하였습니다.", frm.txtAttendMessage.Text)
+            sbKioskCheckIn(frm, "77011302")
+            Assert.Equal("이미 출입 등록을 하였습니다.", frm.txtMessage.Text)
+            Assert.False(frm.pnlMemberInfo.Visible)
+        End Using
+        Assert.Equal(1, fnTodayRows(1302).Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub KioskCheckInOfAnExpiredMemberIsRefused()
+        Using frm As New GalnoZo.frmKiosk
+            frm.Show()
+            sbKioskCheckIn(frm, "77011303")
+            Assert.Equal("박만기님은 만기회원입니다.", frm.txtAttendMessage.Text)
+        End Using
+        Assert.Equal(0, fnTodayRows(1303).Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub LockerIsAssignedHeldAgainstOthersAndReleased()
+        Dim intKey As Integer
+        Using frm As New GalnoZo.frmMemberLockerModify(1304, 0)
+            frm.Show()
+            Assert.Equal("A", frm.cboLocker.Text)
+            Assert.Equal("1", frm.cboLockerNumber.Text)
+            intKey = frm.fnSave(True)
+            Assert.True(intKey > 0, "CS_MEMBER_LOCKER_INSERT returned " & intKey)
+        End Using
+        Using frm As New GalnoZo.frmMemberLockerModify(1305, 0)
+            frm.Show()
+            Assert.Equal(-1, frm.fnSave(True))
+
+            Assert.True(GalnoZo.FUNC_LOCKER.fnMemberLockerRefund(intKey))
+            Dim dt As DataTable = GalnoZo.DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_LOCKER_SELECT",
+                                                                     New SqlParameter("@UserKey", 130), New SqlParameter("@MemberKey", 1304))
+            Assert.False(CBool(dt.Rows(0)("UseTF")))
+            Assert.True(CDate(dt.Rows(0)("EndDate")) <= Now)
+            Assert.True(frm.fnSave(True) > 0)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub KioskReservationOfAFullSlotIsRefused()
+        Using frm As New GalnoZo.frmKioskReserveAdd(1306)
+            frm.Show()
+            Dim item As ListViewItem = frm.lvReserveToday.Items(0)
+            Assert.Equal("1명", item.SubItems(4).Text)
+            Assert.Equal("마감", item.SubItems(7).Text)
+            item.Selected = True
+            sbAnswering(Sub() sbClick(frm.btnOk))
+            Assert.Equal("제한 인원이 모두 예약된 시간입니다.", frm.txtMessage.Text)
+            Assert.NotEqual(DialogResult.OK, frm.DialogResult)
+        End Using
+        Dim dt As DataTable = GalnoZo.DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_RESERVE_SELECT",
+                                                                 New SqlParameter("@UserKey", 130), New SqlParameter("@MemberKey", 1306))
+        Assert.Equal(0, dt.Rows.Count)
+    End Sub
+End Class

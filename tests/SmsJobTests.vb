@@ -1,0 +1,103 @@
+Imports System.Data.SqlClient
+Imports System.Reflection
+Imports Xunit
+
+''' <summary>
+''' Messaging jobs (gaps/jobs.md N) through the program's own code (FUNC_SMS, the credit-purchase forms,
+''' RcSms) against the data server stand-in and its messaging accounts (stubs/DataServer/seed_sms.sql,
+''' reset on each load): 140 with 1,000원, sender 0214000000 and members 1401/1402; 141 with 30원 and
+''' sender 0214100000. Prices: SMS 20원, LMS 50원, 알림톡 15원.
+''' </summary>
+<Collection("DataServer")>
+Public Class SmsJobTests
+    Private Const SENDER As String = "0214000000"
+
+    Private Shared Sub sbLogin(intUserKey As Integer)
+        GalnoZo.VARS.VARS_LOGIN_USER_KEY = intUserKey
+    End Sub
+
+    ' This month's text history of the account, as the SMS screen asks for it (ucSms.update_list).
+    Private Shared Function fnSmsHistory(strMessage As String) As DataRow()
+        Dim dt As DataTable = GalnoZo.DBCONN.fnGetExecProcSelect(2, "CO_SMS..SP_TRAN_SEL",
+                                New SqlParameter("@ProgramCode", "GalnoZo"), New SqlParameter("@UserKey", GalnoZo.VARS.VARS_LOGIN_USER_KEY),
+                                New SqlParameter("@MemberKey", 0), New SqlParameter("@SendDay", 0), New SqlParameter("@Sender", ""),
+                                New SqlParameter("@SendDate", Now.ToString("yyyyMM")), New SqlParameter("@Keyword", ""),
+                                New SqlParameter("@SendingViewTF", True))
+        Return dt.Select().Where(Function(r) r("Message").ToString() = strMessage).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub SmsToTwoMembersShowsInTheHistoryAndChargesTheBalance()
+        sbLogin(140)
+        Dim intBefore As Integer = GalnoZo.FUNC_SMS.fnGetSmsMoney()
+        Dim strMessage As String = "이번 주 휴관 안내 " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Assert.True(GalnoZo.FUNC_SMS.fnSmsSend("01014001401", SENDER, strMessage, 1401, "김문자", Now, "") > 0)
+        Assert.True(GalnoZo.FUNC_SMS.fnSmsSend("010-1400-1402", SENDER, strMessage, 1402, "이문자", Now, "") > 0)
+
+        Dim rows As DataRow() = fnSmsHistory(strMessage)
+        Assert.Equal({"김문자", "이문자"}, rows.Select(Function(r) r("MemberName").ToString()).OrderBy(Function(s) s).ToArray())
+        Assert.All(rows, Sub(r) Assert.Equal("-1", r("Result").ToString()))
+        Assert.Equal(intBefore - 2 * 20, GalnoZo.FUNC_SMS.fnGetSmsMoney())
+    End Sub
+
+    <Fact>
+    Public Sub SendWithAnEmptyMessageOrNoSenderNumberIsCaught()
+        sbLogin(140)
+        Dim intBefore As Integer = GalnoZo.FUNC_SMS.fnGetSmsMoney()
+        Assert.Equal(-2, GalnoZo.FUNC_SMS.fnSmsSend("01014001401", SENDER, "", 1401, "김문자", Now, ""))
+        Assert.Equal(-6, GalnoZo.FUNC_SMS.fnSmsSend("01014001401", "", "빈 발신번호", 1401, "김문자", Now, ""))
+        Assert.Equal(-6, GalnoZo.FUNC_SMS.fnSmsSend("01014001401", "0299990000", "등록 안 된 발신번호", 1401, "김문자", Now, ""))
+        Assert.Equal(intBefore, GalnoZo.FUNC_SMS.fnGetSmsMoney())
+    End Sub
+
+    <Fact>
+    Public Sub SendOverTheBalanceIsRefused()
+        sbLogin(141)
+        ' 30원 left: an LMS (over 80 bytes, 50원) is refused as 잔액부족 (-1) and charges nothing.
+        Dim strLong As String = New String("가"c, 30)
+        Assert.Equal(-1, GalnoZo.FUNC_SMS.fnSmsSend("01014001401", "0214100000", strLong, 0, "", Now, ""))
+        Assert.Equal(30, GalnoZo.FUNC_SMS.fnGetSmsMoney())
+        Assert.True(GalnoZo.FUNC_SMS.fnSmsSend("01014001401", "0214100000", "short", 0, "", Now, "") > 0)
+        Assert.Equal(10, GalnoZo.FUNC_SMS.fnGetSmsMoney())
+    End Sub
+
+    <Fact>
+    Public Sub KakaoMessageGoesToAnApprovedTemplateOnly()
+        sbLogin(140)
+        Dim intBefore As Integer = GalnoZo.FUNC_SMS.fnGetSmsMoney()
+        Assert.True(GalnoZo.FUNC_SMS.fnTalkSend("01014001401", SENDER, "[문자 시험 피트니스] 김문자님 인증번호는 [1234] 입니다.", 1401, "김문자",
+                                                Now, "", "", "C009A", False) > 0)
+        Assert.Equal(-2, GalnoZo.FUNC_SMS.fnTalkSend("01014001401", SENDER, "없는 템플릿", 1401, "김문자", Now, "", "", "NOPE", False))
+
+        Dim dt As DataTable = GalnoZo.DBCONN.fnGetExecProcSelect(2, "CO_SMS..SP_TALK_SEL",
+                                New SqlParameter("@ProgramCode", "GalnoZo"), New SqlParameter("@UserKey", 140), New SqlParameter("@MemberKey", 1401),
+                                New SqlParameter("@SendDate", Now.ToString("yyyyMM")), New SqlParameter("@Keyword", ""), New SqlParameter("@SendingViewTF", True))
+        Dim row As DataRow = dt.Select().Single(Function(r) r("TempCode").ToString() = "C009A")
+        Assert.Equal("1008", row("MsgType").ToString())
+        Assert.Equal(intBefore - 15, GalnoZo.FUNC_SMS.fnGetSmsMoney())
+    End Sub
+
+    <Fact>
+    Public Sub CreditPurchaseAnswersUnpaid()
+        sbLogin(140)
+        Dim intBefore As Integer = GalnoZo.FUNC_SMS.fnGetSmsMoney()
+        Using frmStep3 As New GalnoZo.frmSmsPayStep3("정문자", "01014000000", "", "sms", "메시지", 11000) With {.PayOption = "메시지"}
+            GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(frmStep3.btnOk, {EventArgs.Empty})
+            Assert.Equal(DialogResult.OK, frmStep3.DialogResult)
+            Assert.True(frmStep3.fnGetPayKey() > 0)
+
+            ' The result dialog's poll (Timer1_Tick) finds no payment: it stays open.
+            Using frmResult As New GalnoZo.frmSmsPayResult(frmStep3.fnGetPayKey(), "정문자", "01014000000", "메시지", 11000, frmStep3.fnGetPayReqUrl())
+                GetType(GalnoZo.frmSmsPayResult).GetMethod("Timer1_Tick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(frmResult, {Nothing, EventArgs.Empty})
+                Assert.NotEqual(DialogResult.OK, frmResult.DialogResult)
+            End Using
+        End Using
+        Assert.Equal(intBefore, GalnoZo.FUNC_SMS.fnGetSmsMoney())
+    End Sub
+
+    <Fact>
+    Public Sub SenderNumberVoiceCallIsPlacedThroughTheArsGateway()
+        Assert.True(RiverControl.RcSms.fnSmsArs("01014000000", "4821"))
+        Assert.False(RiverControl.RcSms.fnSmsArs("12", "4821"))
+    End Sub
+End Class
