@@ -110,6 +110,7 @@ End Class
 
 <Collection("DataService")>
 Public Class KsNetPrintTests
+    Implements IDisposable
     Private ReadOnly strLog As String = Path.Combine(Path.GetTempPath(), "ksnet_test_" & Guid.NewGuid().ToString("N") & ".log")
     Private ReadOnly strReceipt As String = Path.ChangeExtension(strLog, ".receipt.txt")
     Private ReadOnly messages As New List(Of String)
@@ -119,15 +120,29 @@ Public Class KsNetPrintTests
         Environment.SetEnvironmentVariable("KSNET_RECEIPT", strReceipt)
     End Sub
 
+    Public Sub Dispose() Implements IDisposable.Dispose
+        File.Delete(strLog)
+        File.Delete(strReceipt)
+    End Sub
+
     ' Data service rows: the first column is the scalar the code reads (slip count, new KSCAT key);
     ' the others are the company's receipt settings.
     Private Const REPLY As String = "<NewDataSet><item><Key>7</Key><KsComTitle>엔트로짐</KsComTitle><KsComName>홍길동</KsComName>" &
         "<KsComNum>123-45-67890</KsComNum><KsComTel>02-000-0000</KsComTel><KsComAddr>서울</KsComAddr><KsPrintRefundMent /><KsPrintReceiptMent />" &
         "<KsPrintComTF>False</KsPrintComTF><KsPrintMemberTF>False</KsPrintMemberTF><KsPrintPayServiceTF>False</KsPrintPayServiceTF>" &
-        "<KsPrintPointTF>False</KsPrintPointTF><KsPrintBarCodeTF>False</KsPrintBarCodeTF><KsPrintBarCodeType>0</KsPrintBarCodeType><KsSignType>X</KsSignType></item></NewDataSet>"
+        "<KsPrintPointTF>False</KsPrintPointTF><KsPrintBarCodeTF>False</KsPrintBarCodeTF><KsPrintBarCodeType>0</KsPrintBarCodeType><KsSignType>X</KsSignType>" &
+        "<MemberNo>1001</MemberNo><MemberName>김회원</MemberName><MemberPoint>0</MemberPoint><Mobile>01012345678</Mobile><CardNumber /></item></NewDataSet>"
 
-    ' Runs a request, answering (and keeping) every message box it opens.
     Private Function fnReq(ks As GalnoZo.KsNetPrint, blnReqDiv As Boolean, lngAmount As Long, Optional strAuthNum As String = "", Optional strAuthDate As String = "") As String
+        Return fnAnswering(Function() ks.fnKsNetReq(True, blnReqDiv, 0, 0, lngAmount, 0, strAuthNum, strAuthDate))
+    End Function
+
+    Private Function fnNewKsNetPrint() As GalnoZo.KsNetPrint
+        Return fnAnswering(Function() New GalnoZo.KsNetPrint(IntPtr.Zero, 0, "PT 10회", "관리자", 0, 0))
+    End Function
+
+    ' Runs the program's code, answering (and keeping) every message box it opens.
+    Private Function fnAnswering(Of T)(fn As Func(Of T)) As T
         Dim tmr As New Timer With {.Interval = 100}
         AddHandler tmr.Tick, Sub()
                                  For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
@@ -139,7 +154,7 @@ Public Class KsNetPrintTests
                              End Sub
         tmr.Start()
         Try
-            Return ks.fnKsNetReq(True, blnReqDiv, 0, 0, lngAmount, 0, strAuthNum, strAuthDate)
+            Return fn()
         Finally
             tmr.Stop()
         End Try
@@ -158,16 +173,17 @@ Public Class KsNetPrintTests
     Public Sub CardApprovalIsFramedParsedAndPrinted()
         Using svc As New FakeDataService
             svc.Reply = REPLY
-            Dim ks As New GalnoZo.KsNetPrint(IntPtr.Zero, 0, "PT 10회", "관리자", 0, 0)
+            Dim ks As GalnoZo.KsNetPrint = fnNewKsNetPrint()
             Assert.Equal("7:KB국민", fnReq(ks, True, 11000))
             Dim line = fnLogLines().Last()
             Assert.Equal({"IC", "0200", "O0000", "11000"}, {line(1), line(2), line(3), line(5)})
             Assert.Empty(messages)
 
-            Assert.True(ks.fnKsNetPrint())
+            Assert.True(fnAnswering(Function() ks.fnKsNetPrint()))
             Dim strReceiptText As String = File.ReadAllText(strReceipt)
             Assert.Contains("신용승인", strReceiptText)
             Assert.Contains("엔트로짐", strReceiptText)
+            Assert.Contains("승인번호 : " & line(4), strReceiptText)
             Assert.Contains("-------- cut --------", strReceiptText)
         End Using
     End Sub
@@ -176,7 +192,7 @@ Public Class KsNetPrintTests
     Public Sub RefusalReturnsNothingAndShowsTheCardLimitMessage()
         Using svc As New FakeDataService
             svc.Reply = REPLY
-            Dim ks As New GalnoZo.KsNetPrint(IntPtr.Zero, 0, "PT 10회", "관리자", 0, 0)
+            Dim ks As GalnoZo.KsNetPrint = fnNewKsNetPrint()
             Assert.Equal("", fnReq(ks, True, 9000000))
             Assert.Equal("X8326", fnLogLines().Last()(3))
             Assert.Contains(messages, Function(m) m.Contains("신용카드 사용한도 초과"))
@@ -187,7 +203,7 @@ Public Class KsNetPrintTests
     Public Sub CancellationCarriesTheOriginalApprovalNumberAndDate()
         Using svc As New FakeDataService
             svc.Reply = REPLY
-            Dim ks As New GalnoZo.KsNetPrint(IntPtr.Zero, 0, "PT 10회", "관리자", 0, 0)
+            Dim ks As GalnoZo.KsNetPrint = fnNewKsNetPrint()
             fnReq(ks, True, 22000)
             Dim strAuthNum As String = fnLogLines().Last()(4)
             Assert.Equal("7:KB국민", fnReq(ks, False, 22000, strAuthNum, fnLogLines().Last()(0).Substring(0, 6)))

@@ -5,6 +5,8 @@ Imports System.Data.SqlClient
 ''' Stores exception details through a stored procedure, or shows them on screen.
 ''' </summary>
 Public Class RcReport
+    Private Shared blnReporting As Boolean = False
+
     ''' <summary>
     ''' This path never shows the detail box and sends an empty user name.
     ''' </summary>
@@ -69,8 +71,20 @@ Public Class RcReport
                         .Add("@Version", SqlDbType.VarChar).Value = strVersion
                         .Add("@Memo", SqlDbType.VarChar).Value = strMemo
                     End With
-                    connection.Open()
-                    command.ExecuteNonQuery()
+                    If RcDbConn.ConnectionStringCsid.Length = 0 Then
+                        ' Without a direct login the report goes to the data service like the other calls;
+                        ' a failure of that call is not reported again.
+                        If Not blnReporting Then
+                            blnReporting = True
+                            Dim pa(command.Parameters.Count - 1) As SqlParameter
+                            command.Parameters.CopyTo(pa, 0)
+                            RcDbReq.fnGetServerReqSelect(command.CommandText, pa)
+                            blnReporting = False
+                        End If
+                    Else
+                        connection.Open()
+                        command.ExecuteNonQuery()
+                    End If
                 Catch ex As Exception
                     MsgBox(ex.Message & vbNewLine & ex.StackTrace)
                 Finally

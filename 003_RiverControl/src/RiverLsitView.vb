@@ -29,7 +29,7 @@ Public Class RiverLsitView : Inherits System.Windows.Forms.ListView
     ''' <summary>
     ''' One XML file per assembly holds every screen's layouts, one row per form name and list name.
     ''' </summary>
-    Dim strXmlFileName As String = Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) & "\Zalsanix\" & My.Application.Info.AssemblyName & "\XML\ListSize.xml"
+    Dim strXmlFileName As String = Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) & "\Zalsanix\" & My.Application.Info.AssemblyName & "\Xml\ListSize.xml"
     Dim blnListSizeSaveTF As Boolean = True
     Dim MaxColumnWidth As Integer = 0
     Dim htColumnWidth As New Hashtable

@@ -22,6 +22,21 @@ BEGIN
   SELECT FtpDiv, FtpHost, FtpId, FtpPwd, FtpPort, FtpDirBase FROM CO_CALROFEN.ftp WHERE ProjectKey = p_ProjectKey;
 END //
 
+CREATE OR REPLACE PROCEDURE CO_CALROFEN.CS_DEF_FCM_SELECT(p_ProjectKey INT)
+BEGIN
+  SELECT FcmApiKey, FcmSenderId FROM CO_CALROFEN.fcm WHERE ProjectKey = p_ProjectKey;
+END //
+
+-- The programs' error reports (RcReport), kept for reading back.
+CREATE OR REPLACE PROCEDURE CO_CALROFEN.CS_ERRORREPORT_INSERT(p_ProgramName VARCHAR(100), p_ComputerName VARCHAR(100),
+  p_ComputerIP VARCHAR(64), p_UserName VARCHAR(100), p_Sender VARCHAR(300), p_Message TEXT, p_Trace TEXT,
+  p_Version VARCHAR(50), p_Memo TEXT)
+BEGIN
+  INSERT INTO CO_CALROFEN.errorreport (ProgramName, ComputerName, ComputerIP, UserName, Sender, Message, Trace, Version, Memo)
+  VALUES (p_ProgramName, p_ComputerName, p_ComputerIP, p_UserName, p_Sender, p_Message, p_Trace, p_Version, p_Memo);
+  SELECT LAST_INSERT_ID() AS ReportKey;
+END //
+
 -- Connectivity probe after a failed login: non-zero when the service and its database answer.
 CREATE OR REPLACE PROCEDURE CO_CALROFEN.CS_SERVER_STATUS_SELECT()
 BEGIN

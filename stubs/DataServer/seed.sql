@@ -43,5 +43,7 @@ INSERT IGNORE INTO galnozo.member_point (PointKey, UserKey, MemberKey, MemberPoi
 INSERT IGNORE INTO CO_CALROFEN.ftp (ProjectKey, FtpDiv, FtpHost, FtpId, FtpPwd, FtpPort, FtpDirBase) VALUES
   (31, 'default', '127.0.0.1', 'dsftp', 'dsftp', 2121, '/'),
   (31, 'fax', '127.0.0.1', 'dsftp', 'dsftp', 2121, '/fax/');
+-- The push stand-in takes any key: these only name this machine's account.
+INSERT IGNORE INTO CO_CALROFEN.fcm (ProjectKey, FcmApiKey, FcmSenderId) VALUES (31, 'local-fcm-key', 'local-sender');
 INSERT IGNORE INTO CO_CALROFEN.vendor_notice (NoticeKey, ProgramCode, NoticeTitle, NoticeContents) VALUES
   (1, 'GalnoZo', '로컬 시험 서버 안내', '이 서버는 로컬 시험용 데이터 서버입니다.');

@@ -75,6 +75,7 @@ if ! listening $port; then
   waitfor $port
 fi
 
+"$here/update-files.sh"   # the update lists' project XML and files, from the build
 export http_proxy=http://127.0.0.1:$port/ no_proxy=127.0.0.1,localhost
 if [ $# -gt 0 ]; then exec "$@"; fi
 echo "export http_proxy=$http_proxy no_proxy=$no_proxy"

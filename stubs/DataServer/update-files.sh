@@ -1,0 +1,27 @@
+#!/bin/bash
+# Stands in for the vendor's update server's files (gaps/ext.md §4.3-§4.4), called by start.sh: copies the
+# built GalnoZo.exe and RiverControl.dll into www/www.updates.example/Service/Update/GalnoZo/ and writes
+# the project XML www/www.updates.example/Service/UpdateList/GalnoZo.xml that RcAutoUpdate (GalnoZo's start)
+# and JaldaNor read, listing each file with the FileVersion of the build, so nothing is newer.
+# DS_UPDATE_NEWER=1 lists GalnoZo.exe one version up (the same bytes): GalnoZo's start then launches JaldaNor.
+# GALNOZO_BIN names another build folder (default 001_GalnoZo/src/bin/Debug).
+here=$(cd "$(dirname "$0")" && pwd)
+bin=${GALNOZO_BIN:-$here/../../001_GalnoZo/src/bin/Debug}
+files=$here/www/www.updates.example/Service/Update/GalnoZo
+mkdir -p "$files"
+rows=""
+for f in GalnoZo.exe RiverControl.dll; do
+  [ -f "$bin/$f" ] || continue
+  cp "$bin/$f" "$files/$f"
+  ver=$(strings -el "$bin/$f" | grep -A1 -x FileVersion | tail -1)
+  if [ "$f" = GalnoZo.exe ] && [ -n "$DS_UPDATE_NEWER" ]; then ver=${ver%.*}.$((${ver##*.} + 1)); fi
+  rows="$rows  <UpdateList><EnableTF>True</EnableTF><ObjectName>$f</ObjectName><ObjectType>${f##*.}</ObjectType><ObjectSize>$((($(stat -c %s "$bin/$f") + 1023) / 1024))</ObjectSize><Location></Location><Version>$ver</Version><MakeDate>$(date -r "$bin/$f" '+%Y-%m-%d %H:%M:%S')</MakeDate></UpdateList>
+"
+done
+cat > "$here/www/www.updates.example/Service/UpdateList/GalnoZo.xml" <<EOF
+<?xml version="1.0" encoding="utf-8"?>
+<ProjectUpdate>
+  <ServerConfig><ServerStatus>1</ServerStatus><SetIp>127.0.0.1</SetIp><SetPort></SetPort></ServerConfig>
+  <UpdateConfig><DownloadPath>http://www.updates.example/Service/Update/GalnoZo/</DownloadPath></UpdateConfig>
+$rows</ProjectUpdate>
+EOF
