@@ -57,7 +57,7 @@ Public Class AttendJobTests
     <Fact>
     Public Sub KioskCheckInByPhoneNumberRecordsAnEntry()
         Using frm As New GalnoZo.frmKiosk
-            frm.Show()
+            sbAnswering(AddressOf frm.Show)
             sbKioskCheckIn(frm, "77011301")
             Assert.Equal("김출석님께서 입장하였습니다.", frm.txtAttendMessage.Text)
             Assert.True(frm.pnlMemberInfo.Visible)
@@ -70,7 +70,7 @@ Public Class AttendJobTests
     <Fact>
     Public Sub KioskSecondCheckInTheSameDayIsRefusedAsAlreadyIn()
         Using frm As New GalnoZo.frmKiosk
-            frm.Show()
+            sbAnswering(AddressOf frm.Show)
             sbKioskCheckIn(frm, "77011302")
             Assert.Equal("이재입님께서 입장하였습니다.", frm.txtAttendMessage.Text)
             sbKioskCheckIn(frm, "77011302")
@@ -83,7 +83,7 @@ Public Class AttendJobTests
     <Fact>
     Public Sub KioskCheckInOfAnExpiredMemberIsRefused()
         Using frm As New GalnoZo.frmKiosk
-            frm.Show()
+            sbAnswering(AddressOf frm.Show)
             sbKioskCheckIn(frm, "77011303")
             Assert.Equal("박만기님은 만기회원입니다.", frm.txtAttendMessage.Text)
         End Using
@@ -94,14 +94,14 @@ Public Class AttendJobTests
     Public Sub LockerIsAssignedHeldAgainstOthersAndReleased()
         Dim intKey As Integer
         Using frm As New GalnoZo.frmMemberLockerModify(1304, 0)
-            frm.Show()
+            sbAnswering(AddressOf frm.Show)
             Assert.Equal("A", frm.cboLocker.Text)
             Assert.Equal("1", frm.cboLockerNumber.Text)
             intKey = frm.fnSave(True)
             Assert.True(intKey > 0, "CS_MEMBER_LOCKER_INSERT returned " & intKey)
         End Using
         Using frm As New GalnoZo.frmMemberLockerModify(1305, 0)
-            frm.Show()
+            sbAnswering(AddressOf frm.Show)
             Assert.Equal(-1, frm.fnSave(True))
 
             Assert.True(GalnoZo.FUNC_LOCKER.fnMemberLockerRefund(intKey))
@@ -116,7 +116,7 @@ Public Class AttendJobTests
     <Fact>
     Public Sub KioskReservationOfAFullSlotIsRefused()
         Using frm As New GalnoZo.frmKioskReserveAdd(1306)
-            frm.Show()
+            sbAnswering(AddressOf frm.Show)
             Dim item As ListViewItem = frm.lvReserveToday.Items(0)
             Assert.Equal("1명", item.SubItems(4).Text)
             Assert.Equal("마감", item.SubItems(7).Text)

@@ -8,10 +8,39 @@ Imports Xunit
 ''' </summary>
 <Collection("DataServer")>
 Public Class GalnoZoFormsTests
+    Implements IDisposable
 
+    Private ReadOnly messages As New List(Of String)
+    Private ReadOnly tmrAnswer As New Timer With {.Interval = 100}
+
+    ' Logs in as the seeded owner through frmLogin; while the test runs, every modal dialog is
+    ' answered OK and its text kept in messages.
     Public Sub New()
-        GalnoZo.VARS.VARS_LOGIN_USER_KEY = 100
+        AddHandler tmrAnswer.Tick, Sub()
+                                       For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
+                                           If f.Modal Then
+                                               messages.Add(fnTexts(f))
+                                               f.DialogResult = DialogResult.OK
+                                           End If
+                                       Next
+                                   End Sub
+        tmrAnswer.Start()
+        Using frm As New GalnoZo.frmLogin
+            frm.Show()
+            frm.txtUserId.Text = "fitowner"
+            frm.txtUserPwd.Text = "fit1234"
+            GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(frm.btnLogin, {EventArgs.Empty})
+            Assert.Equal(DialogResult.OK, frm.DialogResult)
+        End Using
     End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        tmrAnswer.Dispose()
+    End Sub
+
+    Private Shared Function fnTexts(c As Control) As String
+        Return c.Text & " " & String.Join(" ", c.Controls.Cast(Of Control).Select(Function(x) fnTexts(x)))
+    End Function
 
     Private Shared Function fnUnique(strPrefix As String) As String
         Return strPrefix & Guid.NewGuid.ToString("N").Substring(0, 6)

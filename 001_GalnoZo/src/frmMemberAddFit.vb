@@ -165,6 +165,8 @@ Public Class frmMemberAddFit
                 If Me.Modal Then Me.DialogResult = DialogResult.OK Else Me.Close()
             ElseIf intResult = -1 Then
                 FUNC_MSGBOX.ShowMsg("이미 사용중인 회원 번호입니다.", MsgBoxStyle.Exclamation)
+            ElseIf intResult = -2 Then
+                FUNC_MSGBOX.ShowMsg("등록할 수 있는 회원 수를 모두 사용하였습니다. 회원 제한 해제를 신청하여 주세요.", MsgBoxStyle.Exclamation)
             Else
                 FUNC_MSGBOX.ShowMsg("프로그램 오류가 발생하였습니다. 같은 오류가 계속되면 고객센터로 문의하여 주시기 바랍니다.", MsgBoxStyle.Exclamation)
             End If
@@ -184,7 +186,8 @@ Public Class frmMemberAddFit
     ''' <summary>
     ''' Inserts (key 0, CS_MEMBER_INSERT, returns the new key) or updates (CS_MEMBER_UPDATE) the
     ''' member, then its card and, for a new member, the chosen first program. Returns the
-    ''' procedure's result: above 0 on success, -1 for a member number already in use.
+    ''' procedure's result: above 0 on success, -1 for a member number already in use, -2 when the
+    ''' account's member limit is reached.
     ''' </summary>
     Friend Function fnSaveMember() As Integer
         Dim intResult As Integer = 0

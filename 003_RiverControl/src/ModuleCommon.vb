@@ -583,7 +583,6 @@ Public NotInheritable Class RcExcel
 
         Dim fnResult As String = ""
         Dim cnString As String = ""
-        Dim excelConnection As System.Data.OleDb.OleDbConnection
 
         DataSetOut = New DataSet
 
@@ -606,14 +605,15 @@ Public NotInheritable Class RcExcel
         Finally
         End Try
 
-        ' For -1 or -2, cnString stays empty. Open then throws, the error is reported, and an
-        ' empty DataSet is returned.
-        Select Case fnExcelFileType(strFileName)
+        ' For -2, or -1 other than a .csv, no reader is made and an empty DataSet is returned.
+        Dim intFileType As Integer = fnExcelFileType(strFileName)
+        Dim blnCsvTF As Boolean = (intFileType = -1 AndAlso IO.Path.GetExtension(strFileName).ToLower = ".csv")
+        Select Case intFileType
             Case -2
                 MsgBox(strFileName & "의 형식검사중 오류가 발생하였습니다.", MsgBoxStyle.Exclamation)
 
             Case -1
-                MsgBox(strFileName & "은 엑셀 파일형식이 아닙니다.", MsgBoxStyle.Exclamation)
+                If Not blnCsvTF Then MsgBox(strFileName & "은 엑셀 파일형식이 아닙니다.", MsgBoxStyle.Exclamation)
 
             Case 0 ' xls
                 ' IMEX=1 makes the provider read mixed-type columns as text.
@@ -624,61 +624,52 @@ Public NotInheritable Class RcExcel
 
         End Select
 
-        excelConnection = New System.Data.OleDb.OleDbConnection()
-
+        ' Mono has no Jet/ACE OLE DB provider (New OleDbConnection throws and its finalizer ends the
+        ' process), so ExcelDataReader reads the workbook instead, one DataTable per sheet named after
+        ' it, every cell as text as IMEX=1 gives, the first row naming the columns when HDR=YES (F1,
+        ' F2, ... otherwise). A .csv is read the way fnExcelOutput writes it: quoted fields, UTF-8
+        ' with its byte order mark or else code page 949.
         Try
-
-            excelConnection = New OleDb.OleDbConnection(cnString)
-
-            excelConnection.Open()
-
-            'IT WILL RETURN AN SCHEMA TABLE WHICH CONTAINS LISTS OF ALL EXCEL SHEET NAME 
-            Dim SchemaTable As DataTable
-            Dim da As System.Data.OleDb.OleDbDataAdapter
-
-            SchemaTable = excelConnection.GetOleDbSchemaTable(OleDb.OleDbSchemaGuid.Tables, New Object() {Nothing, Nothing, Nothing, "TABLE"})
-
-            DataSetOut = New DataSet()
-            If SchemaTable.Rows.Count > 0 Then
-                For Each dr As DataRow In SchemaTable.Rows
-                    'collection all sheet name into dataset by SheetName
-                    Dim strTableName As String = dr("TABLE_NAME").ToString
-                    ' Sheet tables are named like "Sheet1$" or "'My Sheet$'". The DataTable name
-                    ' drops the $ and the quotes.
-                    Dim strSheetName = strTableName.Replace("$", String.Empty).Replace("'", String.Empty)
-
-                    da = New System.Data.OleDb.OleDbDataAdapter(strTableName, excelConnection)
-                    ' With TableDirect, the table name itself serves as the select command.
-                    da.SelectCommand.CommandType = CommandType.TableDirect
-                    ' Rows stay in the Added state rather than being accepted during the fill.
-                    da.AcceptChangesDuringFill = False
-                    ' Each sheet has its own Try, so one unreadable sheet does not stop the
-                    ' others.
-                    Try
-                        ' Defined names and filter ranges are skipped. Only names containing $,
-                        ' which are sheets, are filled.
-                        If (strTableName.Contains("_xlnm#") Or
-                                strTableName.Contains("PrintArea") Or
-                                strTableName.Contains("Print_Titles") Or
-                                strTableName.Contains("FilterDatabase")) Then
-
-                        Else
-                            If strTableName.Contains("$") Then
-                                da.Fill(DataSetOut, strSheetName)
-                            End If
-                        End If
-                    Catch ex As Exception
-                    End Try
-                Next
-
-            End If
-
+            Using fsRead As New FileStream(strFileName, FileMode.Open, FileAccess.Read)
+                Dim rdrExcel As ExcelDataReader.IExcelDataReader = Nothing
+                Select Case intFileType
+                    Case 0 : rdrExcel = ExcelDataReader.ExcelReaderFactory.CreateBinaryReader(fsRead)
+                    Case 1 : rdrExcel = ExcelDataReader.ExcelReaderFactory.CreateOpenXmlReader(fsRead)
+                    Case -1
+                        If blnCsvTF Then rdrExcel = ExcelDataReader.ExcelReaderFactory.CreateCsvReader(fsRead, New ExcelDataReader.ExcelReaderConfiguration With {.FallbackEncoding = encEucKr})
+                End Select
+                If rdrExcel IsNot Nothing Then
+                    Using rdrExcel
+                        Do
+                            Dim dtSheet As New DataTable(rdrExcel.Name)
+                            Dim blnFirstRowTF As Boolean = True
+                            While rdrExcel.Read()
+                                If blnFirstRowTF Then
+                                    For i As Integer = 0 To rdrExcel.FieldCount - 1
+                                        Dim strColumn As String = If(blnUseHeaderTF, Convert.ToString(rdrExcel.GetValue(i)).Trim, "")
+                                        If strColumn.Length = 0 OrElse dtSheet.Columns.Contains(strColumn) Then strColumn = "F" & (i + 1)
+                                        dtSheet.Columns.Add(strColumn, GetType(String))
+                                    Next
+                                    blnFirstRowTF = False
+                                    If blnUseHeaderTF Then Continue While
+                                End If
+                                Dim drSheet As DataRow = dtSheet.NewRow
+                                For i As Integer = 0 To Math.Min(rdrExcel.FieldCount, dtSheet.Columns.Count) - 1
+                                    Dim strCell As String = Convert.ToString(rdrExcel.GetValue(i))
+                                    ' The export keeps a leading zero as the text formula ="007".
+                                    If blnCsvTF AndAlso strCell.StartsWith("=""") AndAlso strCell.EndsWith("""") Then strCell = strCell.Substring(2, strCell.Length - 3)
+                                    If strCell.Length > 0 Then drSheet(i) = strCell
+                                Next
+                                dtSheet.Rows.Add(drSheet)
+                            End While
+                            DataSetOut.Tables.Add(dtSheet)
+                        Loop While rdrExcel.NextResult()
+                    End Using
+                End If
+            End Using
         Catch ex As Exception
 
             RcReport.fnErrorReportMyself("RcReport:fnGetExcelDataSet", ex, "")
-        Finally
-            'CLEAR IT 
-            If excelConnection IsNot Nothing Then excelConnection.Close()
         End Try
 
         Return DataSetOut

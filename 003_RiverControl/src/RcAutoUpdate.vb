@@ -211,9 +211,9 @@ Public Class RcAutoUpdate
                     intResult = 1
 
                     If blnBetaTF Then
-                        Diagnostics.Process.Start(Application.StartupPath & "\JaldaNor.exe", strProjectCode & " " & strExecFileName & " -A -BETA")
+                        Diagnostics.Process.Start(Path.Combine(Application.StartupPath, "JaldaNor.exe"), strProjectCode & " " & strExecFileName & " -A -BETA")
                     Else
-                        Diagnostics.Process.Start(Application.StartupPath & "\JaldaNor.exe", strProjectCode & " " & strExecFileName & " -A")
+                        Diagnostics.Process.Start(Path.Combine(Application.StartupPath, "JaldaNor.exe"), strProjectCode & " " & strExecFileName & " -A")
                     End If
                 ElseIf File.Exists(Application.StartupPath & "\RiverUpdater.exe") Then
                     intResult = 1

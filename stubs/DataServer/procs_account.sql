@@ -306,13 +306,13 @@ BEGIN
   SELECT 1 AS Result;
 END //
 
--- Programs (products): @GroupKey 0 = every group; @UseOnlyTF: only those in use. LimitCount -1 = unlimited visits.
+-- Programs (products): @GroupKey -1 = every group, 0 = those without a group; @UseOnlyTF: only those in use. LimitCount -1 = unlimited visits.
 CREATE OR REPLACE PROCEDURE galnozo.CS_USER_PROGRAM_SELECT(p_UserKey INT, p_GroupKey INT, p_ProductKey INT, p_UseOnlyTF BOOLEAN)
 BEGIN
   SELECT ProductKey, ProductName, ProductPrice, LimitMonth, LimitDay, LimitCount, UseTF, GroupKey, ProductColor, ProductDesc,
          LimitCount = -1 AS UnlimitTF
     FROM galnozo.product
-   WHERE UserKey = p_UserKey AND (IFNULL(p_GroupKey, 0) = 0 OR GroupKey = p_GroupKey)
+   WHERE UserKey = p_UserKey AND (IFNULL(p_GroupKey, -1) = -1 OR GroupKey = p_GroupKey)
      AND (IFNULL(p_ProductKey, 0) = 0 OR ProductKey = p_ProductKey) AND (NOT IFNULL(p_UseOnlyTF, FALSE) OR UseTF)
    ORDER BY SortOrder, ProductKey;
 END //
@@ -894,7 +894,7 @@ END //
 CREATE OR REPLACE PROCEDURE CO_CALROFEN.CS_BOARD_ARTICLE_SELECT(p_ProgramCode VARCHAR(30), p_BoardDivKey INT, p_MyArticleTF BOOLEAN,
   p_UserKey INT, p_LoginUserKey INT, p_StartDate DATETIME, p_EndDate DATETIME, p_SearchKeyword VARCHAR(100))
 BEGIN
-  SELECT a.ArticleKey, a.RegDate, a.NoticeTF, a.ArticleStatus = '완료' AS StatusTF, a.ArticleStatus, a.LockTF, a.ArticleTitle,
+  SELECT a.ArticleKey, a.RegDate, a.NoticeTF, NOT a.NoticeTF AS StatusTF, a.ArticleStatus, a.LockTF, a.ArticleTitle,
          a.DocFileName, a.UserNickName, a.ReadCount,
          (SELECT COUNT(*) FROM CO_CALROFEN.board_comment c WHERE c.ArticleKey = a.ArticleKey) AS CommentCount,
          (SELECT COUNT(*) FROM CO_CALROFEN.board_vote v WHERE v.ArticleKey = a.ArticleKey AND v.GoodTF) AS LikeCount,
@@ -922,7 +922,7 @@ BEGIN
                                ORDER BY ArticleKey DESC LIMIT 1) l
                 WHERE l.ArticleTitle = p_ArticleTitle AND l.ArticleContents = p_ArticleContents) THEN
       SELECT -2 AS Result;
-    ELSEIF (SELECT COUNT(*) FROM CO_CALROFEN.board_article WHERE UserKey = p_UserKey AND NOT DeleteTF AND NOT NoticeTF AND ArticleStatus = '접수') >= 3 THEN
+    ELSEIF (SELECT COUNT(*) FROM CO_CALROFEN.board_article WHERE UserKey = p_UserKey AND NOT DeleteTF AND NOT NoticeTF AND ArticleStatus <> '상담완료') >= 3 THEN
       SELECT -3 AS Result;
     ELSE
       INSERT INTO CO_CALROFEN.board_article (ProjectKey, BoardDivKey, UserKey, LoginUserKey, UserNickName, UserMobile, ArticleTitle,
@@ -974,9 +974,9 @@ END //
 
 CREATE OR REPLACE PROCEDURE CO_CALROFEN.CS_BOARD_ARTICLE_UPDATE_COMPLETE(p_ArticleKey INT, p_UserKey INT, p_LoginUserKey INT)
 BEGIN
-  UPDATE CO_CALROFEN.board_article SET ArticleStatus = '완료'
+  UPDATE CO_CALROFEN.board_article SET ArticleStatus = '상담완료'
    WHERE ArticleKey = p_ArticleKey AND UserKey = p_UserKey AND LoginUserKey = IFNULL(p_LoginUserKey, 0) AND NOT DeleteTF;
-  SELECT IF(EXISTS (SELECT 1 FROM CO_CALROFEN.board_article WHERE ArticleKey = p_ArticleKey AND ArticleStatus = '완료'), 1, -1) AS Result;
+  SELECT IF(EXISTS (SELECT 1 FROM CO_CALROFEN.board_article WHERE ArticleKey = p_ArticleKey AND ArticleStatus = '상담완료'), 1, -1) AS Result;
 END //
 
 CREATE OR REPLACE PROCEDURE CO_CALROFEN.CS_BOARD_ARTICLE_VOTE_INSERT(p_ArticleKey INT, p_GoodTF BOOLEAN, p_BadTF BOOLEAN, p_UserKey INT, p_LoginUserKey INT)
@@ -1190,6 +1190,12 @@ BEGIN
   SELECT LAST_INSERT_ID() AS Result;
 END //
 
+-- The printer purchase through the vendor's shop: never paid here.
+CREATE OR REPLACE PROCEDURE CO_SOFTMIX.CS_PAY_SELECT_PAYCHECK(p_ProjectKey INT, p_PayKey INT)
+BEGIN
+  SELECT 0 AS PayCheck;
+END //
+
 CREATE OR REPLACE PROCEDURE CO_PG.CS_MERCHANT_UPDATE_PWD(p_ProjectKey INT, p_UserKey INT, p_CancelPwd VARCHAR(50))
 BEGIN
   UPDATE CO_PG.pg_merchant SET CancelPwd = IFNULL(p_CancelPwd, '') WHERE ProjectKey = p_ProjectKey AND UserKey = p_UserKey;
@@ -1330,11 +1336,6 @@ BEGIN
   SELECT LastVersion FROM CO_CALROFEN.project WHERE ProjectKey = p_ProjectKey;
 END //
 
-CREATE OR REPLACE PROCEDURE CO_CALROFEN.CS_PROJECT_SELECT_FOR_UpdateCount(p_ProjectCode VARCHAR(30))
-BEGIN
-  SELECT LimiteCount FROM CO_CALROFEN.project WHERE ProjectCode = p_ProjectCode;
-END //
-
 -- A sign-up from an address: -1 when three were made from it in the last 24 hours, else it is logged.
 CREATE OR REPLACE PROCEDURE CO_CALROFEN.CS_PROJECT_REGLOG_SELECT(p_ProjectKey INT, p_RegUserIp VARCHAR(64))
 BEGIN
@@ -1346,28 +1347,6 @@ BEGIN
     SELECT COUNT(*) AS RegCount FROM CO_CALROFEN.project_reglog WHERE ProjectKey = p_ProjectKey AND RegUserIp = p_RegUserIp
        AND RegDate >= NOW() - INTERVAL 1 DAY;
   END IF;
-END //
-
-CREATE OR REPLACE PROCEDURE CO_CALROFEN.CS_PROJECT_UPDATELOG_INSERT(p_ProjectCode VARCHAR(30), p_FileName VARCHAR(200), p_FileType VARCHAR(20),
-  p_FileSize INT, p_Version VARCHAR(30), p_DirLocation VARCHAR(300), p_ComputerMac VARCHAR(50), p_ComputerIP VARCHAR(64),
-  p_ComputerIPReal VARCHAR(64), p_ComputerDomain VARCHAR(100), p_OSVersion VARCHAR(100), p_CPUType VARCHAR(100), p_MemoryType VARCHAR(100),
-  p_BetaTF BOOLEAN)
-BEGIN
-  INSERT INTO CO_CALROFEN.update_log (ProjectCode, FileName, FileType, FileSize, Version, DirLocation, ComputerMac, ComputerIP, ComputerIPReal,
-                                      ComputerDomain, OSVersion, CPUType, MemoryType, BetaTF)
-    VALUES (IFNULL(p_ProjectCode, ''), IFNULL(p_FileName, ''), IFNULL(p_FileType, ''), IFNULL(p_FileSize, 0), IFNULL(p_Version, ''),
-            IFNULL(p_DirLocation, ''), IFNULL(p_ComputerMac, ''), IFNULL(p_ComputerIP, ''), IFNULL(p_ComputerIPReal, ''),
-            IFNULL(p_ComputerDomain, ''), IFNULL(p_OSVersion, ''), IFNULL(p_CPUType, ''), IFNULL(p_MemoryType, ''), IFNULL(p_BetaTF, FALSE));
-  SELECT LAST_INSERT_ID() AS Result;
-END //
-
-CREATE OR REPLACE PROCEDURE CO_CALROFEN.CS_ERRORREPORT_INSERT(p_ProgramName VARCHAR(100), p_ComputerName VARCHAR(100), p_ComputerIP VARCHAR(64),
-  p_UserName VARCHAR(100), p_Sender VARCHAR(200), p_Message TEXT, p_Trace TEXT, p_Version VARCHAR(30), p_Memo TEXT)
-BEGIN
-  INSERT INTO CO_CALROFEN.error_report (ProgramName, ComputerName, ComputerIP, UserName, Sender, Message, Trace, Version, Memo)
-    VALUES (IFNULL(p_ProgramName, ''), IFNULL(p_ComputerName, ''), IFNULL(p_ComputerIP, ''), IFNULL(p_UserName, ''), IFNULL(p_Sender, ''),
-            p_Message, p_Trace, IFNULL(p_Version, ''), p_Memo);
-  SELECT LAST_INSERT_ID() AS Result;
 END //
 
 -- The code already stored for the address ('' when it is new; then it is stored).

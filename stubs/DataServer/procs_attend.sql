@@ -13,6 +13,27 @@ BEGIN
                     AND galnozo.fnProgramStatus(p.ProgramKey) = '진행');
 END //
 
+-- The account's automatic entry / exit message (kinds 11 / 12) to the member, queued as the message
+-- procedures queue them (procs_sms.sql), when the account uses it.
+CREATE OR REPLACE PROCEDURE galnozo.sbAttendSms(p_UserKey INT, p_MemberKey INT, p_AttendType INT, p_AttendDate DATETIME)
+BEGIN
+  DECLARE vResult INT DEFAULT 0;
+  DECLARE vMessage VARCHAR(4000);
+  DECLARE vSender VARCHAR(20);
+  DECLARE vLms BOOLEAN;
+  DECLARE vName, vMobile VARCHAR(50);
+  DECLARE CONTINUE HANDLER FOR NOT FOUND BEGIN END;
+  SELECT SmsMessage, Sender, LmsTF INTO vMessage, vSender, vLms FROM galnozo.auto_sms
+   WHERE UserKey = p_UserKey AND SmsType = IF(p_AttendType = 1, 12, 11) AND UseTF;
+  SELECT MemberName, Mobile INTO vName, vMobile FROM galnozo.member WHERE MemberKey = p_MemberKey AND UserKey = p_UserKey AND SmsTF;
+  IF vMessage IS NOT NULL AND vMobile IS NOT NULL THEN
+    SET vMessage = REPLACE(REPLACE(REPLACE(REPLACE(vMessage, '#MemberName#', vName),
+                     '#CompanyTitle#', (SELECT CompanyTitle FROM galnozo.account WHERE UserKey = p_UserKey)),
+                     '#Date#', DATE_FORMAT(p_AttendDate, '%Y-%m-%d')), '#Time#', DATE_FORMAT(p_AttendDate, '%H:%i'));
+    CALL galnozo.sms_enqueue(p_UserKey, vMobile, vSender, vMessage, IF(vLms, 'M', 'S'), NOW(), p_MemberKey, vName, '', vResult);
+  END IF;
+END //
+
 -- ---------------------------------------------------------------- settings the kiosk forms read
 CREATE OR REPLACE PROCEDURE galnozo.CS_USER_ATTEND_SELECT(p_UserKey INT)
 BEGIN
@@ -89,7 +110,8 @@ END //
 -- today's rows and the settings: in (0), out (1) after an 'in' when the out check is used,
 -- already in (-3, MemberKey 0) when the member came today and one visit a day is the rule, and
 -- not valid (-1, nothing recorded) without a valid program unless expired members may attend.
--- An 'in' on a counted program uses one count; AttendPoint / HomePoint points are given.
+-- An 'in' on a counted program uses one count; AttendPoint / HomePoint points are given and the
+-- account's automatic entry / exit message is queued.
 CREATE OR REPLACE PROCEDURE galnozo.CS_MEMBER_ATTEND_INSERT_CARD(p_UserKey INT, p_CardNumber VARCHAR(50), p_MemberInfoKey INT,
   p_ProgramInfoKey INT, p_PhoneNumber VARCHAR(20), p_KioskPwd VARCHAR(10))
 BEGIN
@@ -128,6 +150,7 @@ BEGIN
       SET vAttendType = 1, vProgramKey = vLastProgram, vProgramCnt = LEAST(vProgramCnt, 1);
       INSERT INTO galnozo.member_attend (UserKey, MemberKey, ProgramKey, AttendType, AttendDate) VALUES (p_UserKey, vMemberKey, vProgramKey, 1, NOW());
       SET vAttendKey = LAST_INSERT_ID();
+      CALL galnozo.sbAttendSms(p_UserKey, vMemberKey, 1, NOW());
       IF vOutPoint > 0 THEN INSERT INTO galnozo.member_point (UserKey, MemberKey, MemberPoint) VALUES (p_UserKey, vMemberKey, vOutPoint); END IF;
     ELSEIF vLastKey > 0 AND vOnePerDay THEN
       SET vAttendType = -3, vMemberKey = 0, vProgramCnt = 0, vProgramKey = 0;
@@ -147,6 +170,7 @@ BEGIN
       SET vAttendKey = LAST_INSERT_ID();
       UPDATE galnozo.member_program SET RemainCount = RemainCount - 1 WHERE ProgramKey = vProgramKey AND NOT UnlimitTF AND RemainCount > 0;
       CALL galnozo.sbMemberStatusRefresh(vMemberKey);
+      CALL galnozo.sbAttendSms(p_UserKey, vMemberKey, 0, NOW());
       IF vInPoint > 0 THEN INSERT INTO galnozo.member_point (UserKey, MemberKey, MemberPoint) VALUES (p_UserKey, vMemberKey, vInPoint); END IF;
     END IF;
   ELSEIF vMemberCnt > 1 THEN
@@ -188,7 +212,8 @@ END //
 
 -- ---------------------------------------------------------------- attendance by hand
 -- New row (AttendKey 0/absent) or edit of one. An 'in' with a program and MinusCount uses that many
--- counts of the program; an edit keeps program and count. Returns the key.
+-- counts of the program; an edit keeps program and count. @SendSmsTF queues the entry/exit message.
+-- Returns the key.
 CREATE OR REPLACE PROCEDURE galnozo.CS_MEMBER_ATTEND_INSERT(p_UserKey INT, p_AttendKey INT, p_MemberKey INT, p_AttendType INT,
   p_BodyTemp DECIMAL(4,1), p_AttendResult VARCHAR(500), p_AttendDate DATETIME, p_ProgramKey INT, p_MinusCount INT,
   p_SendSmsTF BOOLEAN, p_Covid19CheckTF BOOLEAN, p_Ask1 BOOLEAN, p_Ask2 BOOLEAN, p_Ask3 BOOLEAN)
@@ -210,6 +235,7 @@ BEGIN
     UPDATE galnozo.member_program SET RemainCount = GREATEST(RemainCount - vCount, 0)
      WHERE ProgramKey = p_ProgramKey AND MemberKey = p_MemberKey AND vCount > 0 AND NOT UnlimitTF AND RemainCount > 0;
     CALL galnozo.sbMemberStatusRefresh(p_MemberKey);
+    IF IFNULL(p_SendSmsTF, FALSE) THEN CALL galnozo.sbAttendSms(p_UserKey, p_MemberKey, IFNULL(p_AttendType, 0), IFNULL(p_AttendDate, NOW())); END IF;
   ELSE
     SET vKey = -1;
   END IF;
@@ -472,13 +498,16 @@ BEGIN
    ORDER BY b.SortOrder, l.LockerNumber, l.MemberLockerKey DESC;
 END //
 
--- New assignment (MemberLockerKey 0) or edit; -1 when another member holds that number now.
+-- New assignment (MemberLockerKey 0) or edit; -1 when another member holds that number now; 0 without
+-- a locker of the account.
 CREATE OR REPLACE PROCEDURE galnozo.CS_MEMBER_LOCKER_INSERT(p_UserKey INT, p_MemberLockerKey INT, p_MemberKey INT, p_LockerKey INT,
   p_LockerNumber INT, p_StartDate DATETIME, p_EndDate DATETIME, p_LockerPrice INT, p_LockerDeposit INT, p_LockerPassword VARCHAR(20),
   p_UseTF BOOLEAN)
 BEGIN
   DECLARE vKey INT DEFAULT IFNULL(p_MemberLockerKey, 0);
-  IF IFNULL(p_UseTF, TRUE) AND EXISTS (SELECT 1 FROM galnozo.member_locker WHERE UserKey = p_UserKey AND LockerKey = p_LockerKey
+  IF NOT EXISTS (SELECT 1 FROM galnozo.locker_bank WHERE UserKey = p_UserKey AND LockerKey = p_LockerKey) THEN
+    SET vKey = 0;
+  ELSEIF IFNULL(p_UseTF, TRUE) AND EXISTS (SELECT 1 FROM galnozo.member_locker WHERE UserKey = p_UserKey AND LockerKey = p_LockerKey
                                         AND LockerNumber = p_LockerNumber AND UseTF AND MemberLockerKey <> vKey) THEN
     SET vKey = -1;
   ELSEIF vKey > 0 THEN

@@ -23,6 +23,9 @@ ALTER TABLE account
   ADD COLUMN IF NOT EXISTS LastFeed VARCHAR(2000) NOT NULL DEFAULT '',
   ADD COLUMN IF NOT EXISTS RefundReqTF BOOLEAN NOT NULL DEFAULT 0;
 
+-- Accounts made by sign-up take keys from 10000 on, clear of the fixed keys the seeds use.
+ALTER TABLE account AUTO_INCREMENT = 10000;
+
 ALTER TABLE staff_login
   ADD COLUMN IF NOT EXISTS NameModifyTF BOOLEAN NOT NULL DEFAULT 1;
 
@@ -189,13 +192,13 @@ USE CO_CALROFEN;
 CREATE TABLE IF NOT EXISTS board_div (
   BoardDivKey INT PRIMARY KEY, ProjectCode VARCHAR(30) NOT NULL, BoardDivTitle VARCHAR(100) NOT NULL, UseTF BOOLEAN NOT NULL DEFAULT 1
 );
--- ArticleStatus: 접수 (open), 완료 (closed).
+-- ArticleStatus: 상담요청 (asked), 답변대기, 답변완료 (answered), 상담완료 (closed by the asker).
 CREATE TABLE IF NOT EXISTS board_article (
   ArticleKey INT AUTO_INCREMENT PRIMARY KEY, ProjectKey INT NOT NULL DEFAULT 0, BoardDivKey INT NOT NULL,
   UserKey INT NOT NULL DEFAULT 0, LoginUserKey INT NOT NULL DEFAULT 0, UserNickName VARCHAR(50) NOT NULL DEFAULT '',
   UserMobile VARCHAR(20) NOT NULL DEFAULT '', ArticleTitle VARCHAR(200) NOT NULL, ArticleContents TEXT NOT NULL,
   DocFileName VARCHAR(300) NOT NULL DEFAULT '', DocFileSize INT NOT NULL DEFAULT 0, LockTF BOOLEAN NOT NULL DEFAULT 0,
-  NoticeTF BOOLEAN NOT NULL DEFAULT 0, ArticleStatus VARCHAR(10) NOT NULL DEFAULT '접수', AdminReplyContents TEXT NULL,
+  NoticeTF BOOLEAN NOT NULL DEFAULT 0, ArticleStatus VARCHAR(10) NOT NULL DEFAULT '상담요청', AdminReplyContents TEXT NULL,
   ReadCount INT NOT NULL DEFAULT 0, DeleteTF BOOLEAN NOT NULL DEFAULT 0, RegDate DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP
 );
 CREATE TABLE IF NOT EXISTS board_comment (
@@ -226,7 +229,7 @@ CREATE TABLE IF NOT EXISTS refund_req (
   RegDate DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP
 );
 
--- Programs the vendor ships (version, update allowance), sign-ups per address, updater and error logs.
+-- Programs the vendor ships (version, update allowance), sign-ups per address, the updater log.
 CREATE TABLE IF NOT EXISTS project (
   ProjectKey INT PRIMARY KEY, ProjectCode VARCHAR(30) NOT NULL, LastVersion VARCHAR(30) NOT NULL DEFAULT '', LimiteCount INT NOT NULL DEFAULT 0
 );
@@ -239,12 +242,6 @@ CREATE TABLE IF NOT EXISTS update_log (
   DirLocation VARCHAR(300) NOT NULL DEFAULT '', ComputerMac VARCHAR(50) NOT NULL DEFAULT '', ComputerIP VARCHAR(64) NOT NULL DEFAULT '',
   ComputerIPReal VARCHAR(64) NOT NULL DEFAULT '', ComputerDomain VARCHAR(100) NOT NULL DEFAULT '', OSVersion VARCHAR(100) NOT NULL DEFAULT '',
   CPUType VARCHAR(100) NOT NULL DEFAULT '', MemoryType VARCHAR(100) NOT NULL DEFAULT '', BetaTF BOOLEAN NOT NULL DEFAULT 0,
-  RegDate DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP
-);
-CREATE TABLE IF NOT EXISTS error_report (
-  Id INT AUTO_INCREMENT PRIMARY KEY, ProgramName VARCHAR(100) NOT NULL DEFAULT '', ComputerName VARCHAR(100) NOT NULL DEFAULT '',
-  ComputerIP VARCHAR(64) NOT NULL DEFAULT '', UserName VARCHAR(100) NOT NULL DEFAULT '', Sender VARCHAR(200) NOT NULL DEFAULT '',
-  Message TEXT NULL, Trace TEXT NULL, Version VARCHAR(30) NOT NULL DEFAULT '', Memo TEXT NULL,
   RegDate DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP
 );
 CREATE TABLE IF NOT EXISTS short_url (

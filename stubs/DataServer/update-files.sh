@@ -11,11 +11,11 @@ files=$here/www/www.updates.example/Service/Update/GalnoZo
 mkdir -p "$files"
 rows=""
 for f in GalnoZo.exe RiverControl.dll; do
-  [ -f "$bin/$f" ] || continue
-  cp "$bin/$f" "$files/$f"
-  ver=$(strings -el "$bin/$f" | grep -A1 -x FileVersion | tail -1)
+  [ -f "$bin/$f" ] && cp -p "$bin/$f" "$files/$f"   # a file gone from the build stays served (restore)
+  [ -f "$files/$f" ] || continue
+  ver=$(strings -el "$files/$f" | grep -A1 -x FileVersion | tail -1)
   if [ "$f" = GalnoZo.exe ] && [ -n "$DS_UPDATE_NEWER" ]; then ver=${ver%.*}.$((${ver##*.} + 1)); fi
-  rows="$rows  <UpdateList><EnableTF>True</EnableTF><ObjectName>$f</ObjectName><ObjectType>${f##*.}</ObjectType><ObjectSize>$((($(stat -c %s "$bin/$f") + 1023) / 1024))</ObjectSize><Location></Location><Version>$ver</Version><MakeDate>$(date -r "$bin/$f" '+%Y-%m-%d %H:%M:%S')</MakeDate></UpdateList>
+  rows="$rows  <UpdateList><EnableTF>True</EnableTF><ObjectName>$f</ObjectName><ObjectType>${f##*.}</ObjectType><ObjectSize>$((($(stat -c %s "$files/$f") + 1023) / 1024))</ObjectSize><Location></Location><Version>$ver</Version><MakeDate>$(date -r "$files/$f" '+%Y-%m-%d %H:%M:%S')</MakeDate></UpdateList>
 "
 done
 cat > "$here/www/www.updates.example/Service/UpdateList/GalnoZo.xml" <<EOF
@@ -25,3 +25,9 @@ cat > "$here/www/www.updates.example/Service/UpdateList/GalnoZo.xml" <<EOF
   <UpdateConfig><DownloadPath>http://www.updates.example/Service/Update/GalnoZo/</DownloadPath></UpdateConfig>
 $rows</ProjectUpdate>
 EOF
+
+# JaldaNor reads the CPU name from the registry key Windows keeps before it collects the PC's addresses
+# (the IP look-ups) for the update log; Mono's file-backed registry (key folders in lower case) gets it here.
+key=/etc/mono/registry/LocalMachine/hardware/description/system/centralprocessor/0
+mkdir -p "$key" && printf '<values>\n<value name="ProcessorNameString"\ntype="string">%s</value>\n</values>\n' \
+  "$(grep -m1 'model name' /proc/cpuinfo | cut -d: -f2 | sed 's/^ //')" > "$key/values.xml"

@@ -198,23 +198,31 @@ Public Class Chart
         Return dblMax
     End Function
 
-    ' A row of legend entries over the plot for the series bound to a legend; returns its height.
+    ' A row of legend entries over the plot for the series bound to a legend (a pie lists its slices); returns its height.
     Private Function sbDrawLegend(g As Graphics, rectAll As Rectangle) As Integer
         If Legends.Count = 0 Then Return 0
         Dim lstNames = Legends.Select(Function(l) l.Name).ToList()
-        Dim sngX As Single = rectAll.Left + 60
-        Dim intH As Integer = Font.Height + 6
+        Dim lstEntries As New List(Of KeyValuePair(Of String, Color))
         For i As Integer = 0 To Series.Count - 1
             Dim s As Series = Series(i)
             If Not lstNames.Contains(s.Legend) OrElse s.Points.Count = 0 Then Continue For
-            Dim strText As String = If(s.LegendText <> "", s.LegendText, s.Name)
-            Using brs As New SolidBrush(fnSeriesColor(i))
+            If s.ChartType = SeriesChartType.Pie OrElse s.ChartType = SeriesChartType.Doughnut Then
+                For j As Integer = 0 To s.Points.Count - 1
+                    lstEntries.Add(New KeyValuePair(Of String, Color)(fnCategory(s.Points(j)), fnPointColor(j)))
+                Next
+            Else
+                lstEntries.Add(New KeyValuePair(Of String, Color)(If(s.LegendText <> "", s.LegendText, s.Name), fnSeriesColor(i)))
+            End If
+        Next
+        Dim sngX As Single = rectAll.Left + 60
+        For Each kv In lstEntries
+            Using brs As New SolidBrush(kv.Value)
                 g.FillRectangle(brs, sngX, rectAll.Top + 3, 12, 12)
             End Using
-            g.DrawString(strText, Font, Brushes.Black, sngX + 16, rectAll.Top + 1)
-            sngX += 16 + g.MeasureString(strText, Font).Width + 12
+            g.DrawString(kv.Key, Font, Brushes.Black, sngX + 16, rectAll.Top + 1)
+            sngX += 16 + g.MeasureString(kv.Key, Font).Width + 12
         Next
-        Return intH
+        Return Font.Height + 6
     End Function
 
     Private Sub sbDrawPie(g As Graphics, rectAll As Rectangle, s As Series)
