@@ -59,7 +59,7 @@ Public Class AttendJobTests
         Using frm As New GalnoZo.frmKiosk
             sbAnswering(AddressOf frm.Show)
             sbKioskCheckIn(frm, "77011301")
-            Assert.Equal("김출석님께서 입장하였습니다.", frm.txtAttendMessage.Text)
+            Assert.Equal("김출석님께서 " & GalnoZo.VARS_ATTEND.VARS_ATTEND_IN_NAME & "하였습니다.", frm.txtAttendMessage.Text)
             Assert.True(frm.pnlMemberInfo.Visible)
         End Using
         Dim dt As DataTable = fnTodayRows(1301)
@@ -72,7 +72,7 @@ Public Class AttendJobTests
         Using frm As New GalnoZo.frmKiosk
             sbAnswering(AddressOf frm.Show)
             sbKioskCheckIn(frm, "77011302")
-            Assert.Equal("이재입님께서 입장하였습니다.", frm.txtAttendMessage.Text)
+            Assert.Equal("이재입님께서 " & GalnoZo.VARS_ATTEND.VARS_ATTEND_IN_NAME & "하였습니다.", frm.txtAttendMessage.Text)
             sbKioskCheckIn(frm, "77011302")
             Assert.Equal("이미 출입 등록을 하였습니다.", frm.txtMessage.Text)
             Assert.False(frm.pnlMemberInfo.Visible)

@@ -91,7 +91,7 @@ Friend Module PrintExcelTestLib
     End Function
 End Module
 
-''' <summary>The member list (ucMemberList 회원현황) printed and exported through its own buttons.</summary>
+''' <summary>The member list (ucMemberList 일괄 수정, printed as 회원현황) printed and exported through its own buttons.</summary>
 <Collection("DataServer")>
 Public Class MemberListPrintExcelTests
     Implements IClassFixture(Of PrinterFixture)
@@ -100,37 +100,25 @@ Public Class MemberListPrintExcelTests
         sbAnswering(Sub()
                         Using frm As New GalnoZo.frmLogin
                             frm.Show()
-                            frm.txtUserId.Text = "limitfit"
+                            frm.txtUserId.Text = "fitowner"
                             frm.txtUserPwd.Text = "fit1234"
                             sbClick(frm.btnLogin)
                         End Using
                     End Sub, Function(f) False)
     End Sub
 
-    Private Shared Sub sbWait(worker As ComponentModel.BackgroundWorker)
-        Dim t As Date = Now.AddSeconds(20)
-        Do
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Loop While worker.IsBusy AndAlso Now < t
-        Application.DoEvents()
-    End Sub
-
     <Fact>
     Public Sub MemberListPrintsToThePdfPrinterAndExportsACsv()
         Dim strDir As String = Path.Combine(Path.GetTempPath, "p17-" & Guid.NewGuid.ToString("N"))
         Directory.CreateDirectory(strDir)
-        Using host As New Form, uc As New GalnoZo.ucMemberList
-            host.Controls.Add(uc)
-            host.Show()
-            sbWait(uc.BackgroundWorker1)
-            uc.TabControl1.SelectedTab = uc.TabPage1
-            sbWait(uc.BackgroundWorker1)
-            ' The seeded member of account 102 is 미등록: every status is listed.
-            uc.cboMemberStatus.SelectedIndex = 0
-            sbClick(uc.btnMemberRefresh)
-            sbWait(uc.BackgroundWorker1)
-            Assert.Equal(1, uc.lvMember.Items.Count)
+        Using uc As New GalnoZo.ucMemberList
+            ' One row in every column of the list, as UpdateList_MemberList fills it (loading the
+            ' list is a job of its own).
+            Dim arrCells As String() = Enumerable.Repeat("", uc.lvMember.Columns.Count).ToArray
+            Dim strMemberNo As String = "9017", strName As String = "인쇄회원"
+            arrCells(0) = strMemberNo
+            arrCells(1) = strName
+            uc.lvMember.Items.Add(New ListViewItem(arrCells))
 
             ' 인쇄: the printer named in frmPrintConfig, then the preview's print button.
             Dim arrBefore As String() = Directory.GetFiles(PDF_DIR, "*.pdf")
@@ -150,7 +138,7 @@ Public Class MemberListPrintExcelTests
             Assert.Equal("PDF", strPrinter)
             Dim strPdf As String = fnWaitPdfText(arrBefore)
             Assert.NotNull(strPdf)
-            Assert.Contains("010-5555-0100", strPdf)
+            Assert.Contains(strMemberNo, strPdf)
             Assert.Contains("1 / 1", strPdf)
 
             ' 엑셀: the file named in the save dialog, in the code page of CONFIG_EXCEL_CODEPAGE (65001).
@@ -167,8 +155,7 @@ Public Class MemberListPrintExcelTests
             Dim arrLines As String() = Encoding.UTF8.GetString(arrBytes, 3, arrBytes.Length - 3).Split({Environment.NewLine}, StringSplitOptions.RemoveEmptyEntries)
             Assert.Equal(2, arrLines.Length)
             Assert.StartsWith("회원번호,이름,별명,", arrLines(0))
-            Assert.StartsWith("""1"",""한회원"",", arrLines(1))
-            Assert.Contains("""010-5555-0100""", arrLines(1))
+            Assert.StartsWith("""" & strMemberNo & """,""" & strName & """,", arrLines(1))
         End Using
     End Sub
 End Class

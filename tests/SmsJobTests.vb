@@ -96,6 +96,28 @@ Public Class SmsJobTests
     End Sub
 
     <Fact>
+    Public Sub ThirdPhishingMessageStopsTheAccountsSends()
+        sbLogin(142)
+        Assert.Equal("보이스피싱", GalnoZo.FUNC_SMS.fnCheckSmsSpamKeyword("검찰청입니다. 안전계좌로 옮기세요."))
+        Assert.True(GalnoZo.FUNC_SMS.fnSmsSend("01014001401", "0214200000", "안내", 0, "", Now, "") > 0)
+        For i As Integer = 1 To 3
+            GalnoZo.FUNC_SMS.fnUpdateFishingMsg("검찰청입니다. 안전계좌로 옮기세요.")
+        Next
+        Assert.Equal(-5, GalnoZo.FUNC_SMS.fnSmsSend("01014001401", "0214200000", "안내", 0, "", Now, ""))
+    End Sub
+
+    <Fact>
+    Public Sub SenderNumberAuthTextIsStoredByTheGateway()
+        ' frmConfigSenderNumAdd's code text goes out through RcSms, which has no SQL server here.
+        Dim strMessage As String = "발신번호 인증번호 " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Assert.True(RiverControl.RcSms.fnSmsSendAdmin("01014000000", SENDER, strMessage, "", "발신번호등록", "", 140, "S"))
+        Dim dt As DataTable = GalnoZo.DBCONN.fnGetExecProcSelect(2, "CO_SMS..SP_TRAN_SEL",
+                                New SqlParameter("@ProgramCode", "CISSOID"), New SqlParameter("@UserKey", 140),
+                                New SqlParameter("@SendDate", Now.ToString("yyyyMM")))
+        Assert.Single(dt.Select().Where(Function(r) r("Message").ToString() = strMessage AndAlso r("Phone").ToString() = "01014000000"))
+    End Sub
+
+    <Fact>
     Public Sub SenderNumberVoiceCallIsPlacedThroughTheArsGateway()
         Assert.True(RiverControl.RcSms.fnSmsArs("01014000000", "4821"))
         Assert.False(RiverControl.RcSms.fnSmsArs("12", "4821"))

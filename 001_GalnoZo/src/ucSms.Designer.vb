@@ -535,7 +535,7 @@ Partial Class ucSms
         '
         Me.lvSmsSmsList.AllowColumnReorder = True
         Me.lvSmsSmsList.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.lvSmsSmsList.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader9, Me.ColumnHeader10, Me.ColumnHeader11, Me.ColumnHeader12, Me.ColumnHeader13, Me.ColumnHeader14, Me.ColumnHeader2, Me.ColumnHeader17})
+        Me.lvSmsSmsList.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader9, Me.ColumnHeader10, Me.ColumnHeader11, Me.ColumnHeader12, Me.ColumnHeader13, Me.ColumnHeader2, Me.ColumnHeader17})
         Me.lvSmsSmsList.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lvSmsSmsList.FullRowSelect = True
         Me.lvSmsSmsList.GridLines = True
@@ -572,7 +572,7 @@ Partial Class ucSms
         '
         'ColumnHeader13
         '
-        Me.ColumnHeader13.Text = "예약일시"
+        Me.ColumnHeader13.Text = "전송결과"
         Me.ColumnHeader13.Width = 100
         Me.ColumnHeader13.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '

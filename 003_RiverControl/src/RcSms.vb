@@ -115,9 +115,9 @@ Public Class RcSms
         '입력오류 체크
         If (strPhoneNumber.Length < 6) Then bPhoneOk = False
 
-        ' The connection is built before the number check but is only opened on the valid path.
-        Dim dbConnect As SqlConnection = New SqlConnection(RcDbConn.ConnectionStringMsg)
-        Dim cmd = dbConnect.CreateCommand
+        ' The command only gathers the parameters; RcDbConn runs it on the SQL server or, when none is
+        ' configured, through the data service.
+        Dim cmd As New SqlCommand
 
         If bPhoneOk = True Then
             Try
@@ -144,8 +144,9 @@ Public Class RcSms
                     .Add("@MmsFile", SqlDbType.VarChar).Value = ""
                 End With
 
-                dbConnect.Open()
-                cmd.ExecuteNonQuery()
+                Dim pa As SqlParameter() = cmd.Parameters.Cast(Of SqlParameter).ToArray()
+                cmd.Parameters.Clear()
+                RcDbConn.fnGetExecProcScalarMsg(cmd.CommandText, pa)
 
                 bResult = True
 
@@ -154,9 +155,6 @@ Public Class RcSms
 
                 RcReport.fnErrorReportMyself("RcSms:fnSmsSendAdmin", ex, "")
             Finally
-                ' This runs even when Open failed. Closing a connection that never opened does
-                ' nothing.
-                dbConnect.Close()
             End Try
         Else
             bResult = False
@@ -185,8 +183,7 @@ Public Class RcSms
         '입력오류 체크
         If (strPhoneNumber.Length < 6) Then bPhoneOk = False
 
-        Dim dbConnect As SqlConnection = New SqlConnection(RcDbConn.ConnectionStringMsg)
-        Dim cmd = dbConnect.CreateCommand
+        Dim cmd As New SqlCommand
 
         If bPhoneOk = True Then
             Try
@@ -211,8 +208,9 @@ Public Class RcSms
                     End If
                 End With
 
-                dbConnect.Open()
-                cmd.ExecuteNonQuery()
+                Dim pa As SqlParameter() = cmd.Parameters.Cast(Of SqlParameter).ToArray()
+                cmd.Parameters.Clear()
+                RcDbConn.fnGetExecProcScalarMsg(cmd.CommandText, pa)
 
                 bResult = True
 
@@ -221,7 +219,6 @@ Public Class RcSms
 
                 RcReport.fnErrorReportMyself("RcSms:fnTalkSendAdmin", ex, "")
             Finally
-                dbConnect.Close()
             End Try
         Else
             bResult = False
@@ -242,8 +239,7 @@ Public Class RcSms
         '입력오류 체크
         If (strPhoneNumber.Length < 6) Then bPhoneOk = False
 
-        Dim dbConnect As SqlConnection = New SqlConnection(RcDbConn.ConnectionStringMsg)
-        Dim cmd = dbConnect.CreateCommand
+        Dim cmd As New SqlCommand
 
         If bPhoneOk = True Then
             Try
@@ -266,8 +262,9 @@ Public Class RcSms
                     .Add("@UserKey", SqlDbType.Int).Value = intUserKey
                 End With
 
-                dbConnect.Open()
-                cmd.ExecuteNonQuery()
+                Dim pa As SqlParameter() = cmd.Parameters.Cast(Of SqlParameter).ToArray()
+                cmd.Parameters.Clear()
+                RcDbConn.fnGetExecProcScalarMsg(cmd.CommandText, pa)
 
                 bResult = True
 
@@ -276,7 +273,6 @@ Public Class RcSms
 
                 RcReport.fnErrorReportMyself("RcSms:fnSmsSendAdmin", ex, "")
             Finally
-                dbConnect.Close()
             End Try
         Else
             bResult = False
@@ -344,8 +340,7 @@ Public Class RcSms
     Public Shared Function fnSmsBankingReq(intProjectKey As Integer, strProjectTitle As String, intUserKey As Integer, strUserName As String, strUserMobile As String, strBankingName As String, intBankingPrice As Integer, strBankingDate As String) As Boolean
         Dim bResult As Boolean = False
 
-        Dim dbConnect As SqlConnection = New SqlConnection(RcDbConn.ConnectionStringZensatec)
-        Dim cmd = dbConnect.CreateCommand
+        Dim cmd As New SqlCommand
 
         Try
             cmd.CommandType = CommandType.StoredProcedure
@@ -362,11 +357,12 @@ Public Class RcSms
                 .Add("@BankingDate", SqlDbType.VarChar).Value = strBankingDate
             End With
 
-            dbConnect.Open()
+            Dim pa As SqlParameter() = cmd.Parameters.Cast(Of SqlParameter).ToArray()
+            cmd.Parameters.Clear()
 
             ' CInt turns a null reference, meaning no rows, into 0, so that case returns False. A
             ' DBNull value throws and is reported.
-            Dim iResult As Integer = CInt(cmd.ExecuteScalar)
+            Dim iResult As Integer = CInt(RcDbConn.fnGetExecProcScalarZensatec(cmd.CommandText, pa))
             If iResult > 0 Then
                 bResult = True
 
@@ -393,7 +389,6 @@ Public Class RcSms
             bResult = False
             RcReport.fnErrorReportMyself("RcSms:fnSmsBankingReq", ex, "")
         Finally
-            dbConnect.Close()
         End Try
 
         Return bResult

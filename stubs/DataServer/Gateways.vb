@@ -4,9 +4,10 @@
 ' - the Kakao agency API: GET bizmsg.example/Service/BizTalk/<Page>.aspx, JSON {code, message, data};
 ' - the page relay www.webreq-relay.example/Service/WebReq/request.aspx?qry=<page>: a Kakao channel's public page
 '   answers as a business channel;
-' - FCM: POST fcm.googleapis.com/fcm/send (stored, not delivered; the code's https:// address reaches it only where
-'   the client's TLS through the proxy is accepted, which this server does not offer);
+' - FCM: POST fcm.googleapis.com/fcm/send (stored, not delivered);
 ' - the vendor's pay pages (pay.zensatec.example, pay.example): billing, they answer unpaid.
+' The code names the last three by https://, which reaches them only where the client's TLS through the proxy is
+' accepted; this server refuses CONNECT (Program.sbServe), so there they fail as an unreachable host does.
 ' Each gateway page is a procedure in CO_SMS (procs_sms.sql): GW_ARS_<page>, GW_KAKAO_<page>, GW_FCM_send; the
 ' query fields become its parameters as the data service's fields do, and its first cell is the body.
 Imports System.IO

@@ -303,13 +303,15 @@ BEGIN
    ORDER BY SenderKey;
 END //
 
--- 1 = free to register; -1 = a blocked number; -2 = used by another account.
+-- As frmConfigSenderNumAdd reads it: 0 = not registered; 1 = already this account's; -1 = a blocked number;
+-- -2 = another account's.
 CREATE OR REPLACE PROCEDURE galnozo.CS_USER_SENDERNUM_SELECT_DUPLICHECK(p_UserKey INT, p_SenderNumber VARCHAR(20))
 BEGIN
   DECLARE vNumber VARCHAR(20) DEFAULT REPLACE(p_SenderNumber, '-', '');
   SELECT CASE WHEN EXISTS (SELECT 1 FROM galnozo.sender_number WHERE SenderNumber = vNumber AND BlockTF) THEN -1
-              WHEN EXISTS (SELECT 1 FROM galnozo.sender_number WHERE SenderNumber = vNumber AND UserKey <> p_UserKey) THEN -2
-              ELSE 1 END AS Result;
+              WHEN EXISTS (SELECT 1 FROM galnozo.sender_number WHERE SenderNumber = vNumber AND UserKey = p_UserKey) THEN 1
+              WHEN EXISTS (SELECT 1 FROM galnozo.sender_number WHERE SenderNumber = vNumber) THEN -2
+              ELSE 0 END AS Result;
 END //
 
 -- Upsert. A new number is valid for a year and counts against SenderLimit (-1 when reached);
@@ -326,6 +328,8 @@ BEGIN
   ELSEIF (SELECT COUNT(*) FROM galnozo.sender_number WHERE UserKey = p_UserKey) >= (SELECT SenderLimit FROM galnozo.account WHERE UserKey = p_UserKey) THEN
     SELECT -1 AS Result;
   ELSE
+    -- A number another account held moves here (frmConfigSenderNumAdd warns of it).
+    DELETE FROM galnozo.sender_number WHERE SenderNumber = REPLACE(p_SenderNumber, '-', '') AND UserKey <> p_UserKey AND NOT BlockTF;
     INSERT INTO galnozo.sender_number (UserKey, SenderName, SenderNumber, AuthMethod, ValidCheckTF, ExpireModeTF, UseTF, LimitDate)
     VALUES (p_UserKey, IFNULL(p_SenderName, ''), REPLACE(p_SenderNumber, '-', ''), IFNULL(p_AuthMethod, ''), IFNULL(p_ValidCheckTF, 0),
             0, IFNULL(p_UseTF, 1), CURDATE() + INTERVAL 1 YEAR);
@@ -367,6 +371,13 @@ BEGIN
 END //
 
 -- ---------------------------------------------------------------- Kakao channel and templates
+-- No row while the account has no channel: frmConfigMessage.update_kakao offers registration only then.
+-- (Replaces the first version in procs.sql, which answered a row for every account.)
+CREATE OR REPLACE PROCEDURE galnozo.CS_USER_KAKAO_SELECT(p_UserKey INT)
+BEGIN
+  SELECT SenderKey, YellowID, TalkTemplateAddTF FROM galnozo.tenant_settings WHERE UserKey = p_UserKey AND SenderKey <> '';
+END //
+
 CREATE OR REPLACE PROCEDURE CO_CALROFEN.CS_KAKAOCHANNEL_SELECT(p_ChannelId VARCHAR(50))
 BEGIN
   SELECT SenderKey FROM CO_CALROFEN.kakao_channel WHERE ChannelId = p_ChannelId;

@@ -22,7 +22,7 @@ if ! listening $dbport; then
   waitfor $dbport
 fi
 sql() { mariadb --socket="$run/mysql.sock" -uroot "$@"; }
-for f in "$here"/schema*.sql "$here"/procs*.sql "$here"/seed*.sql; do sql < "$f"; done
+for f in "$here"/schema.sql "$here"/schema_*.sql "$here"/procs.sql "$here"/procs_*.sql "$here"/seed.sql "$here"/seed_*.sql; do sql < "$f"; done
 sql -e "CREATE USER IF NOT EXISTS 'ds'@'127.0.0.1' IDENTIFIED BY 'ds'; GRANT ALL ON *.* TO 'ds'@'127.0.0.1';"
 
 # vsftpd: local user dsftp (password dsftp) kept in $run/ftp; the seed's FTP row names it.
