@@ -64,12 +64,12 @@ Public Class frmMemberAlertNew
             For Each r As DataRow In dtInfo.Rows
                 If r("ProgramName").ToString.Length = 0 Then
                     strInfo &= "프로그램 없음"
-                ElseIf CBool(r("UnlimitTF")) Then
+                ElseIf CBool(r("UnlimitTF")) OrElse CInt(r("RemainCount")) < 0 Then
                     strInfo &= r("ProgramName").ToString & "  ~" & r("EndDate").ToString
                 Else
                     strInfo &= r("ProgramName").ToString & "  ~" & r("EndDate").ToString & " (" & r("RemainCount").ToString & "회 남음)"
                 End If
-                If r("Uncollect").ToString.Length > 0 AndAlso r("Uncollect").ToString <> "0" Then strInfo &= vbCrLf & "미수금 " & r("Uncollect").ToString
+                If Val(r("Uncollect").ToString.Replace(",", "")) > 0 Then strInfo &= vbCrLf & "미수금 " & r("Uncollect").ToString
             Next
         Catch ex As Exception
             FUNC_COMMON.fnErrorReport("frmMemberAlertNew", ex)

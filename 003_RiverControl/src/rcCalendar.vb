@@ -196,7 +196,7 @@ Public Class rcCalendar
                                           End Using
                                           sbDrawCalendar(e.Graphics, New Rectangle(rc.X, rc.Y + 36, rc.Width, rc.Height - 36))
                                       End Sub
-            Using dlg As New PrintPreviewDialog With {.Document = doc}
+            Using dlg As New RcPrintPreviewDialog With {.Document = doc}
                 dlg.ShowDialog(Me)
             End Using
         End Using
