@@ -10,21 +10,20 @@ Imports Xunit
 Public Class GalnoZoFormsTests
     Implements IDisposable
 
-    Private ReadOnly messages As New List(Of String)
     Private ReadOnly tmrAnswer As New Timer With {.Interval = 100}
 
-    ' Logs in as the seeded owner through frmLogin; while the test runs, every modal dialog is
-    ' answered OK and its text kept in messages.
+    ' Logs in as the seeded owner through frmLogin; while the test runs, every modal dialog (an
+    ' error report, a notice) is answered OK so nothing waits for a click.
     Public Sub New()
         AddHandler tmrAnswer.Tick, Sub()
                                        For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
-                                           If f.Modal Then
-                                               messages.Add(fnTexts(f))
-                                               f.DialogResult = DialogResult.OK
-                                           End If
+                                           If f.Modal Then f.DialogResult = DialogResult.OK
                                        Next
                                    End Sub
         tmrAnswer.Start()
+        ' Under Mono each refused proxy CONNECT (the server-status check tries https first) keeps a
+        ' connection slot, and with the default limit of 2 the next data-service call waits forever.
+        Net.ServicePointManager.DefaultConnectionLimit = 100
         Using frm As New GalnoZo.frmLogin
             frm.Show()
             frm.txtUserId.Text = "fitowner"
@@ -37,10 +36,6 @@ Public Class GalnoZoFormsTests
     Public Sub Dispose() Implements IDisposable.Dispose
         tmrAnswer.Dispose()
     End Sub
-
-    Private Shared Function fnTexts(c As Control) As String
-        Return c.Text & " " & String.Join(" ", c.Controls.Cast(Of Control).Select(Function(x) fnTexts(x)))
-    End Function
 
     Private Shared Function fnUnique(strPrefix As String) As String
         Return strPrefix & Guid.NewGuid.ToString("N").Substring(0, 6)
