@@ -13,17 +13,17 @@ Public Class AccountJobTests
     Private ReadOnly messages As New List(Of String)
 
     ' Runs act while the modal dialogs it opens are answered: fill gives the steps for a dialog it
-    ' knows (run from the message loop, once per dialog); any other dialog is answered OK, its
-    ' texts kept.
+    ' knows (run from the message loop, once per dialog); any other dialog (the message box is one
+    ' form shown again for each message) is answered OK, its texts kept.
     Private Sub sbAnswering(act As Action, Optional fill As Func(Of Form, Action) = Nothing)
         Dim done As New HashSet(Of Form)
         Dim tmr As New Timer With {.Interval = 100}
         AddHandler tmr.Tick, Sub()
                                  For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
-                                     If Not f.Modal OrElse done.Contains(f) Then Continue For
-                                     done.Add(f)
+                                     If Not f.Modal OrElse Not f.Visible OrElse done.Contains(f) Then Continue For
                                      Dim steps As Action = If(fill Is Nothing, Nothing, fill(f))
                                      If steps IsNot Nothing Then
+                                         done.Add(f)
                                          f.BeginInvoke(steps)
                                      Else
                                          messages.Add(fnTexts(f))
@@ -296,6 +296,7 @@ Public Class AccountJobTests
             host.Show()
             sbWait(uc.BackgroundWorker1)
             uc.dtpPaymentDate.fnSetStartDate = New Date(2025, 3, 1)
+            sbClick(uc.btnPaymentRefresh)
             sbWait(uc.BackgroundWorker1)
             Dim days As List(Of ListViewItem) = uc.lvStatusPayment.Items.Cast(Of ListViewItem).ToList()
             Dim day5 As ListViewItem = days.First(Function(i) CInt(i.Tag) = 5)

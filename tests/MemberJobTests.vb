@@ -43,8 +43,11 @@ Public Class MemberJobTests
     End Sub
 
     Private Sub sbLogin(strId As String)
+        ' Under Mono each refused proxy CONNECT (the server-status check tries https first) keeps a
+        ' connection slot; with the default limit of 2 the next data-service call would wait forever.
+        Net.ServicePointManager.DefaultConnectionLimit = 100
         Using frm As New GalnoZo.frmLogin
-            frm.Show()
+            sbAnswering(AddressOf frm.Show)
             frm.txtUserId.Text = strId
             frm.txtUserPwd.Text = "fit1234"
             sbAnswering(Sub() sbClick(frm.btnLogin))
@@ -61,7 +64,7 @@ Public Class MemberJobTests
     ' 회원 등록 (FUNC_MEMBER.fnMemberAdd's form): answers the new member's key, 0 when refused.
     Private Function fnMemberAdd(strName As String, Optional strMemberNo As String = "") As Integer
         Using frm As New GalnoZo.frmMemberAddFit("")
-            frm.Show()
+            sbAnswering(AddressOf frm.Show)
             frm.txtMemberName.Text = strName
             frm.txtMemberNo.Text = strMemberNo
             frm.txtMobile.Text = "010" & strName.Substring(2, 8)
@@ -81,12 +84,12 @@ Public Class MemberJobTests
         Assert.Equal("미등록", fnRow("CS_MEMBER_SELECT_DETAIL", intMemberKey)("MemberStatus"))
 
         Using frm As New GalnoZo.frmMemberProgramAdd(intMemberKey)
-            frm.Show()
+            sbAnswering(AddressOf frm.Show)
             frm.lvProduct.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "헬스 1개월").Selected = True
             sbAnswering(Sub() sbClick(frm.btnOk))
         End Using
         Using frm As New GalnoZo.frmMemberPaymentAdd(intMemberKey)
-            frm.Show()
+            sbAnswering(AddressOf frm.Show)
             frm.cboMemberProgram.SelectedIndex = 1
             frm.txtUnPayPrice.Text = intUnPay.ToString()
             sbAnswering(Sub() sbClick(frm.btnOk))
@@ -103,7 +106,7 @@ Public Class MemberJobTests
         Assert.Contains(messages, Function(m) m.Contains("회원 등록이 완료되었습니다."))
 
         Using frm As New GalnoZo.frmMemberSearch
-            frm.Show()
+            sbAnswering(AddressOf frm.Show)
             Assert.Contains(frm.lvMemberNew.Items.Cast(Of ListViewItem), Function(i) i.SubItems(1).Text = strName)
         End Using
     End Sub
@@ -125,7 +128,7 @@ Public Class MemberJobTests
         Dim intMemberKey As Integer = fnMemberWithPayment(0)
 
         Using frm As New GalnoZo.frmMemberRefund(intMemberKey)
-            frm.Show()
+            sbAnswering(AddressOf frm.Show)
             frm.lvMemberProgram.Items(0).Selected = True
             For Each item As ListViewItem In frm.lvMemberPayment.Items
                 item.Checked = True
@@ -145,7 +148,7 @@ Public Class MemberJobTests
         Dim intMemberKey As Integer = fnMemberAdd(fnNewName())
 
         Using frm As New GalnoZo.frmMemberPointAdd(intMemberKey, 0)
-            frm.Show()
+            sbAnswering(AddressOf frm.Show)
             frm.chkMobileAuthTF.Checked = False
             frm.rsPointDiv.Checked = True
             frm.txtRegPoint.SetMoneyValue = 1500

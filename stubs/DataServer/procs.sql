@@ -154,11 +154,6 @@ BEGIN
   SELECT ROW_COUNT() AS Result;
 END //
 
-CREATE OR REPLACE PROCEDURE galnozo.CS_USER_KAKAO_SELECT(p_UserKey INT)
-BEGIN
-  SELECT SenderKey, YellowID, TalkTemplateAddTF FROM galnozo.tenant_settings WHERE UserKey = p_UserKey;
-END //
-
 CREATE OR REPLACE PROCEDURE galnozo.CS_USER_KSCAT_SELECT(p_UserKey INT)
 BEGIN
   SELECT KsCatStatus, KsComTitle, KsComName, KsComNum, KsComTel, KsComAddr, KsPrintRefundMent, KsPrintReceiptMent,
@@ -212,27 +207,6 @@ END //
 CREATE OR REPLACE PROCEDURE galnozo.CS_USER_SERVERSET_SELECT(p_UserKey INT)
 BEGIN
   SELECT Ars080Number FROM galnozo.tenant_settings WHERE UserKey = p_UserKey;
-END //
-
--- Programs: 휴식 during a delay, 만기 after the end date or with no count left, else 진행.
--- Members: 미등록 without programs, 휴식/회원 by their current program (회원 is 신규 in the first
--- 30 days after registration), 만기 when every program has ended.
-CREATE OR REPLACE PROCEDURE galnozo.CS_MEMBER_UPDATE_STATUS_ALL(p_UserKey INT)
-BEGIN
-  UPDATE galnozo.member_program p SET p.ProductStatus =
-         CASE WHEN EXISTS (SELECT 1 FROM galnozo.member_delay d WHERE d.ProgramKey = p.ProgramKey
-                            AND CURDATE() BETWEEN DATE(d.DelayStartDate) AND DATE(d.DelayEndDate)) THEN '휴식'
-              WHEN DATE(p.EndDate) < CURDATE() OR (NOT p.UnlimitTF AND p.RemainCount = 0) THEN '만기'
-              ELSE '진행' END
-   WHERE p.UserKey = p_UserKey;
-  UPDATE galnozo.member m SET m.MemberStatus =
-         CASE WHEN NOT EXISTS (SELECT 1 FROM galnozo.member_program p WHERE p.MemberKey = m.MemberKey) THEN '미등록'
-              WHEN EXISTS (SELECT 1 FROM galnozo.member_program p WHERE p.MemberKey = m.MemberKey AND p.ProductStatus = '진행')
-                THEN IF(m.RegDate >= NOW() - INTERVAL 30 DAY, '신규', '회원')
-              WHEN EXISTS (SELECT 1 FROM galnozo.member_program p WHERE p.MemberKey = m.MemberKey AND p.ProductStatus = '휴식') THEN '휴식'
-              ELSE '만기' END
-   WHERE m.UserKey = p_UserKey AND NOT m.DeleteTF;
-  SELECT ROW_COUNT() AS Result;
 END //
 
 CREATE OR REPLACE PROCEDURE galnozo.CS_USER_WORKLOG_INSERT(p_UserKey INT, p_LoginKey INT, p_WorkDiv INT,

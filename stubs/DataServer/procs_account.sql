@@ -882,7 +882,7 @@ END //
 -- ================================================================ customer centre (vendor side)
 CREATE OR REPLACE PROCEDURE CO_CALROFEN.CS_BOARD_DIV_SELECT(p_ProjectCode VARCHAR(30), p_UseTF INT)
 BEGIN
-  SELECT d.BoardDivKey, d.BoardDivTitle,
+  SELECT d.BoardDivKey, d.BoardDivTitle, d.StatusTF, d.VoteTF, d.BoardNotify,
          (SELECT COUNT(*) FROM CO_CALROFEN.board_article a WHERE a.BoardDivKey = d.BoardDivKey AND NOT a.DeleteTF) AS ArticleCount,
          (SELECT IFNULL(MAX(a.RegDate), '2000-01-01') FROM CO_CALROFEN.board_article a WHERE a.BoardDivKey = d.BoardDivKey AND NOT a.DeleteTF) AS RecentRegDate
     FROM CO_CALROFEN.board_div d

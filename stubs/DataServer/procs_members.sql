@@ -57,6 +57,16 @@ BEGIN
   UPDATE galnozo.member SET MemberStatus = galnozo.fnMemberStatus(MemberKey) WHERE MemberKey = p_MemberKey;
 END //
 
+-- Login and the 06:00 timer: refreshes the stored status copies of every member of the account with
+-- the rules above (this replaces procs.sql's version, which does not know refunds, transfers and
+-- extensions).
+CREATE OR REPLACE PROCEDURE galnozo.CS_MEMBER_UPDATE_STATUS_ALL(p_UserKey INT)
+BEGIN
+  UPDATE galnozo.member_program SET ProductStatus = galnozo.fnProgramStatus(ProgramKey) WHERE UserKey = p_UserKey;
+  UPDATE galnozo.member SET MemberStatus = galnozo.fnMemberStatus(MemberKey) WHERE UserKey = p_UserKey AND NOT DeleteTF;
+  SELECT ROW_COUNT() AS Result;
+END //
+
 -- ---------------------------------------------------------------- member insert / update
 -- Upsert (p_MemberKey NULL or 0: new). Returns the member key; -1: the member number is in use;
 -- -2: the account's paid member limit (account.MemberLimit, -1 = none) is reached.
@@ -962,6 +972,26 @@ BEGIN
      AND (IFNULL(p_SearchKeyword, '') = '' OR m.MemberName LIKE CONCAT('%', p_SearchKeyword, '%')
           OR m.Mobile LIKE CONCAT('%', p_SearchKeyword, '%') OR t.PointDepositTitle LIKE CONCAT('%', p_SearchKeyword, '%'))
    ORDER BY t.RegDate DESC, t.PointKey DESC;
+END //
+
+DELIMITER ;
+
+DELIMITER //
+
+-- ucMemberList [직장 정보]: members with their job and company details.
+CREATE OR REPLACE PROCEDURE galnozo.CS_MEMBER_SELECT_LIST_COMPANY(p_UserKey INT, p_LoginUserKey INT, p_MemberListTF BOOLEAN,
+  p_MemberStatus VARCHAR(10), p_MemberGroupKey VARCHAR(10), p_SearchKeyword VARCHAR(100))
+BEGIN
+  SELECT m.MemberKey, m.MemberNo, m.MemberName, m.NickName, m.Gender, m.JobName, m.CompanyTitle, m.JobPart, m.JobPosition,
+         m.CompanyTel, m.CompanyFax, m.CompanyAddr, IFNULL(g.GroupName, '') AS GroupName, IFNULL(g.GroupBackColor, -1) AS GroupBackColor
+    FROM galnozo.member m LEFT JOIN galnozo.member_group g ON g.GroupKey = m.GroupKey
+   WHERE m.UserKey = p_UserKey AND NOT m.DeleteTF
+     AND (IFNULL(p_MemberListTF, TRUE) OR m.LoginKey = p_LoginUserKey)
+     AND (IFNULL(p_MemberStatus, '') = '' OR galnozo.fnMemberStatus(m.MemberKey) = p_MemberStatus)
+     AND (IFNULL(p_MemberGroupKey, '0') IN ('', '0') OR m.GroupKey = p_MemberGroupKey)
+     AND (IFNULL(p_SearchKeyword, '') = '' OR m.MemberName LIKE CONCAT('%', p_SearchKeyword, '%')
+          OR m.CompanyTitle LIKE CONCAT('%', p_SearchKeyword, '%') OR m.JobName LIKE CONCAT('%', p_SearchKeyword, '%'))
+   ORDER BY m.CompanyTitle = '', m.CompanyTitle, m.MemberName;
 END //
 
 DELIMITER ;

@@ -189,8 +189,11 @@ CREATE TABLE IF NOT EXISTS pg_tran (
 USE CO_CALROFEN;
 
 -- The vendor's customer centre: Q&A board, comments, votes, FAQ.
+-- StatusTF: a board of inquiries (status, may be private); VoteTF: a board voted on (always public);
+-- BoardNotify: a notice shown before one writes there.
 CREATE TABLE IF NOT EXISTS board_div (
-  BoardDivKey INT PRIMARY KEY, ProjectCode VARCHAR(30) NOT NULL, BoardDivTitle VARCHAR(100) NOT NULL, UseTF BOOLEAN NOT NULL DEFAULT 1
+  BoardDivKey INT PRIMARY KEY, ProjectCode VARCHAR(30) NOT NULL, BoardDivTitle VARCHAR(100) NOT NULL, UseTF BOOLEAN NOT NULL DEFAULT 1,
+  StatusTF BOOLEAN NOT NULL DEFAULT 1, VoteTF BOOLEAN NOT NULL DEFAULT 0, BoardNotify VARCHAR(2000) NOT NULL DEFAULT ''
 );
 -- ArticleStatus: 상담요청 (asked), 답변대기, 답변완료 (answered), 상담완료 (closed by the asker).
 CREATE TABLE IF NOT EXISTS board_article (

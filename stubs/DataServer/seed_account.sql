@@ -57,8 +57,8 @@ INSERT IGNORE INTO CO_CALROFEN.weather (RegDate, WeatherText) SELECT '2025-03-01
 UPDATE CO_CALROFEN.board_article SET ArticleStatus = '상담완료' WHERE UserKey = 150;
 
 -- The vendor's side: the customer centre's boards and FAQ, holidays, its companies.
-INSERT IGNORE INTO CO_CALROFEN.board_div (BoardDivKey, ProjectCode, BoardDivTitle) VALUES
-  (1, 'GalnoZo', '사용 문의'), (2, 'GalnoZo', '오류 신고'), (3, 'GalnoZo', '기능 제안');
+INSERT IGNORE INTO CO_CALROFEN.board_div (BoardDivKey, ProjectCode, BoardDivTitle, StatusTF, VoteTF) VALUES
+  (1, 'GalnoZo', '사용 문의', 1, 0), (2, 'GalnoZo', '오류 신고', 1, 0), (3, 'GalnoZo', '기능 제안', 0, 1);
 INSERT IGNORE INTO CO_CALROFEN.faq (FaqKey, ProjectCode, FaqCategory, FaqTitle, FaqContents, RegDate) VALUES
   (1, 'GalnoZo', '회원', '회원을 한꺼번에 등록할 수 있나요?', '엑셀 회원 등록 메뉴에서 양식을 내려받아 등록합니다.', '2025-01-02'),
   (2, 'GalnoZo', '문자', '발신번호는 어떻게 등록하나요?', '메시지 설정의 발신번호 관리에서 등록합니다.', '2025-01-02');
