@@ -3,7 +3,7 @@ Imports System.Reflection
 Imports Xunit
 
 ''' <summary>
-''' Account, lookup, customer-centre and statistics jobs (gaps/jobs.md A4, A5, P1, M, O) through the
+''' Account, lookup, work-tool, customer-centre and statistics jobs (gaps/jobs.md A4, A5, P1, L3, M, O) through the
 ''' program's own forms against the data server stand-in (stubs/DataServer/procs_account.sql) and its
 ''' seed: statfit / fit1234 (account 150: members and payments of March-April 2025), pwdfit / fit1234
 ''' (account 151, its password reset on each load).
@@ -152,6 +152,35 @@ Public Class AccountJobTests
         Assert.True(fnLogin("statfit", "fit1234"))
     End Sub
 
+    ' 기초 자료 설정 › 코치: a staff login the owner adds logs in with the permissions it was given.
+    <Fact>
+    Public Sub StaffLoginHasItsPermissions()
+        Assert.True(fnLogin("statfit", "fit1234"))
+        Dim strId As String = "coach" & fnStamp()
+        Using frm As New GalnoZo.frmConfigLoginUserAdd
+            frm.Show()
+            frm.txtLoginId.Text = strId
+            frm.txtLoginPwd.Text = "coach12"
+            frm.txtLoginPwd2.Text = "coach12"
+            frm.txtLoginName.Text = "김코치"
+            frm.chkSmsTF.Checked = False
+            frm.chkPrintTF.Checked = True
+            sbAnswering(Sub() sbClick(frm.btnOk))
+        End Using
+        Assert.Contains(messages, Function(m) m.Contains("새로운 코치가 등록되었습니다."))
+        Try
+            Assert.True(fnLogin(strId, "coach12"))
+            Assert.Equal(150, CInt(GalnoZo.VARS.VARS_LOGIN_USER_KEY))
+            Assert.True(CInt(GalnoZo.VARS.VARS_LOGIN_LOGINUSER_KEY) > 0)
+            Assert.False(GalnoZo.VARS.VARS_MEMBER_LIST_TF)
+            Assert.False(GalnoZo.VARS.VARS_SMS_TF)
+            Assert.True(GalnoZo.VARS.VARS_PRINT_TF)
+        Finally
+            GalnoZo.DBCONN.fnGetExecProcScalar(0, "CS_USER_LOGINUSER_DELETE", New SqlParameter("@UserKey", 150),
+                                               New SqlParameter("@LoginKey", GalnoZo.VARS.VARS_LOGIN_LOGINUSER_KEY))
+        End Try
+    End Sub
+
     ' 기초 자료 설정 › 그룹: add a group, move it up, remove it.
     <Fact>
     Public Sub GroupIsAddedReorderedAndRemoved()
@@ -261,6 +290,29 @@ Public Class AccountJobTests
             frm.Show()
             Assert.Equal(strTitle, frm.txtArticleTitle.Text)
             Assert.Equal("정통계", frm.txtUserNickName.Text)
+        End Using
+    End Sub
+
+    ' 업무 › 업무일지: a log written with frmBizLogAdd reads back in the same form.
+    <Fact>
+    Public Sub BusinessLogReadsBack()
+        Assert.True(fnLogin("statfit", "fit1234"))
+        Dim strDesc As String = "회원 상담 " & fnStamp()
+        Using frm As New GalnoZo.frmBizLogAdd
+            frm.Show()
+            frm.txtBizLogDesc.Text = strDesc
+            frm.txtBizLogPlan.Text = "재등록 안내"
+            sbAnswering(Sub() sbClick(frm.btnOk))
+        End Using
+        Assert.Contains(messages, Function(m) m.Contains("업무일지 등록이 완료되었습니다."))
+
+        Dim dt As DataTable = GalnoZo.DBCONN.fnGetExecProcSelect(0, "CS_BIZLOG_SELECT", New SqlParameter("@UserKey", GalnoZo.VARS.VARS_LOGIN_USER_KEY),
+                                New SqlParameter("@ReadLoginKey", 0), New SqlParameter("@Keyword", strDesc))
+        Assert.Equal(1, dt.Rows.Count)
+        Using frm As New GalnoZo.frmBizLogAdd(CInt(dt.Rows(0)("BizLogKey")))
+            frm.Show()
+            Assert.Equal(strDesc, frm.txtBizLogDesc.Text)
+            Assert.Equal("재등록 안내", frm.txtBizLogPlan.Text)
         End Using
     End Sub
 

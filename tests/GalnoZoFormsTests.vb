@@ -140,6 +140,7 @@ Public Class GalnoZoFormsTests
             sbWait(uc.BackgroundWorker1)
             uc.TabControl1.SelectedTab = uc.TabPage5
             sbWait(uc.BackgroundWorker1)
+            uc.cboMemberStatus2.SelectedIndex = 0   ' all: the tab opens on 회원, the new member is 미등록
             uc.txtSearchKeyword.Text = strName
             uc.btnKeywordSearch.PerformClick()
             sbWait(uc.BackgroundWorker1)

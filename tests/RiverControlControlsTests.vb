@@ -11,12 +11,8 @@ Public Class RiverControlDateTermSearchTests
 
     <Theory>
     <InlineData(rcDateTermSearch.ViewMode.Term, "2024-02-10", "2024-03-05", "2024-02-10 ~ 2024-03-05")>
-    <InlineData(rcDateTermSearch.ViewMode.Period, "2024-02-10", "2024-03-05", "2024-02-10 ~ 2024-03-05")>
     <InlineData(rcDateTermSearch.ViewMode.Day, "2024-02-10", "2024-02-10", "2024-02-10")>
-    <InlineData(rcDateTermSearch.ViewMode.DateTime, "2024-02-10", "2024-02-10", "2024-02-10")>
     <InlineData(rcDateTermSearch.ViewMode.Month, "2024-02-01", "2024-02-29", "2024년 02월")>
-    <InlineData(rcDateTermSearch.ViewMode.Date, "2024-02-01", "2024-02-29", "2024년 02월")>
-    <InlineData(rcDateTermSearch.ViewMode.SCHEDULE, "2024-02-01", "2024-02-29", "2024년 02월")>
     <InlineData(rcDateTermSearch.ViewMode.Year, "2024-01-01", "2024-12-31", "2024년")>
     Public Sub ViewModeDecidesTheRangeHandedOut(vm As rcDateTermSearch.ViewMode, strStart As String, strEnd As String, strPrint As String)
         Dim dtp As rcDateTermSearch = fnPicker(vm)

@@ -307,7 +307,7 @@ Public Class frmUserIdPwdFind
             '-------------------------------------------------------
             DBREQ.fnGetServerReqSelect("CS_USER_UPDATE_PWD", New SqlParameter() {
                         New SqlParameter("@UserEmailId", txtUserEmailId.Text),
-                        New SqlParameter("@UserPwd", RcUserLib.fnGetMD5("SALT_PREFIX_PLACEHOLDER" & txtUserPwd.Text & "SALT_SUFFIX_PLACEHOLDER"))
+                        New SqlParameter("@UserPwd", RcUserLib.fnGetMD5("ho" & txtUserPwd.Text & "use"))
             })
 
             ShowMsg("비밀번호가 재설정되었습니다.", MsgBoxStyle.Information)

@@ -18,7 +18,7 @@ Public Class frmUserRegisterStep3
 
     Public Function fnGetUserPwd() As String
         '2016.7.6 Md5 해쉬값 Salt 입력하여 추가 패스워드 암호화
-        Return fnGetMD5("SALT_PREFIX" & txtUserPwd.Text & "SALT_SUFFIX")
+        Return fnGetMD5("ho" & txtUserPwd.Text & "use")
     End Function
     Public Function fnGetUserPwdMask() As String
         Return txtUserPwd.Text.Substring(0, 2) & StrDup(txtUserPwd.Text.Length - 2, "●")

@@ -332,28 +332,46 @@ BEGIN
    ORDER BY p.EndDate, m.MemberName;
 END //
 
--- Members whose last program ends later in the month (from today on).
+-- Members whose last program ends later in the month (from today on): the home screen (@EndDateYear,
+-- @EndDateMonth). ucMemberList [만기 예정] sends @WillDay instead: running programs that end within
+-- @WillDay days or have fewer than @WillCount sessions left (the combo keys are count + 1), with its
+-- group/coach/age/gender/keyword filters.
 CREATE OR REPLACE PROCEDURE galnozo.CS_MEMBER_SELECT_LIST_WILLSECEDE(p_UserKey INT, p_LoginUserKey INT, p_MemberListTF BOOLEAN,
-  p_EndDateYear INT, p_EndDateMonth INT)
+  p_EndDateYear INT, p_EndDateMonth INT, p_WillDay INT, p_WillCount INT, p_MemberGroupKey VARCHAR(10),
+  p_UserName VARCHAR(50), p_AgeRange VARCHAR(10), p_Gender VARCHAR(10), p_SearchKeyword VARCHAR(100))
 BEGIN
-  SELECT m.MemberKey, m.MemberName, m.Gender, m.Mobile, d.ProductName, p.EndDate
+  SELECT m.MemberKey, m.MemberName, m.Gender, m.Mobile, d.ProductName, p.EndDate,
+         IF(p.UnlimitTF, -1, p.RemainCount) AS RemainCount,
+         IFNULL(g.GroupName, '') AS GroupName, IFNULL(g.GroupBackColor, -1) AS GroupBackColor
     FROM galnozo.member m
     JOIN galnozo.member_program p ON p.MemberKey = m.MemberKey
     JOIN galnozo.product d ON d.ProductKey = p.ProductKey
+    LEFT JOIN galnozo.member_group g ON g.GroupKey = m.GroupKey
    WHERE m.UserKey = p_UserKey AND NOT m.DeleteTF
      AND (IFNULL(p_MemberListTF, TRUE) OR m.LoginKey = p_LoginUserKey)
-     AND YEAR(p.EndDate) = p_EndDateYear AND MONTH(p.EndDate) = p_EndDateMonth AND DATE(p.EndDate) >= CURDATE()
-     AND NOT EXISTS (SELECT 1 FROM galnozo.member_program q WHERE q.MemberKey = m.MemberKey AND q.EndDate > p.EndDate)
+     AND IF(p_WillDay IS NULL,
+            YEAR(p.EndDate) = p_EndDateYear AND MONTH(p.EndDate) = p_EndDateMonth AND DATE(p.EndDate) >= CURDATE()
+            AND NOT EXISTS (SELECT 1 FROM galnozo.member_program q WHERE q.MemberKey = m.MemberKey AND q.EndDate > p.EndDate),
+            galnozo.fnProgramStatus(p.ProgramKey) = '진행'
+            AND (DATE(p.EndDate) <= CURDATE() + INTERVAL p_WillDay DAY
+                 OR (NOT p.UnlimitTF AND p.RemainCount >= 0 AND p.RemainCount < IFNULL(p_WillCount, 0))))
+     AND (IFNULL(p_MemberGroupKey, '0') IN ('', '0') OR m.GroupKey = p_MemberGroupKey)
+     AND (IFNULL(p_UserName, '') = '' OR m.UserName = p_UserName)
+     AND (IFNULL(p_AgeRange, '-1') IN ('', '-1') OR m.AgeRange = p_AgeRange)
+     AND (IFNULL(p_Gender, '-1') IN ('', '-1') OR m.Gender = p_Gender)
+     AND (IFNULL(p_SearchKeyword, '') = '' OR m.MemberName LIKE CONCAT('%', p_SearchKeyword, '%')
+          OR m.Mobile LIKE CONCAT('%', p_SearchKeyword, '%'))
    ORDER BY p.EndDate, m.MemberName;
 END //
 
 -- Member list with the code's filters: status '' = all, group/age/gender "0"/"-1"/"-1" = all,
--- age range = decade of age (50 = 50 and over), gender 1 male / 0 female.
+-- age range = the decade entered (member.AgeRange), gender 1 male / 0 female.
 CREATE OR REPLACE PROCEDURE galnozo.CS_MEMBER_SELECT_LIST_DETAIL(p_UserKey INT, p_LoginUserKey INT, p_MemberListTF BOOLEAN,
   p_RegDateYear INT, p_RegDateMonth INT, p_RegDateDay INT, p_MemberStatus VARCHAR(10), p_MemberGroupKey VARCHAR(10),
   p_UserName VARCHAR(50), p_AgeRange VARCHAR(10), p_Gender VARCHAR(10), p_SearchKeyword VARCHAR(100))
 BEGIN
-  SELECT m.MemberKey, m.MemberNo, m.MemberName, m.NickName, m.Gender, m.Mobile, m.SmsTF, m.AdverTF,
+  SELECT m.MemberKey, m.MemberNo, m.MemberName, m.NickName, m.Gender, m.AgeRange, m.Mobile, m.TelNum, m.FaxNum,
+         m.MemberAddr, m.Email, m.Homepage, IFNULL(m.EtcMemo, '') AS EtcMemo, m.SmsTF, m.AdverTF,
          IFNULL(g.GroupName, '') AS GroupName, IFNULL(g.GroupBackColor, -1) AS GroupBackColor,
          (SELECT IFNULL(SUM(t.MemberPoint), 0) FROM galnozo.member_point t WHERE t.MemberKey = m.MemberKey) AS MemberPoint,
          m.EtcInfo1, m.EtcInfo2, m.LastSmsMessage, m.BirthYear, m.BirthMonth, m.BirthDay,
@@ -370,8 +388,7 @@ BEGIN
      AND (IFNULL(p_MemberStatus, '') = '' OR m.MemberStatus = p_MemberStatus)
      AND (IFNULL(p_MemberGroupKey, '0') IN ('', '0') OR m.GroupKey = p_MemberGroupKey)
      AND (IFNULL(p_UserName, '') = '' OR m.UserName = p_UserName)
-     AND (IFNULL(p_AgeRange, '-1') IN ('', '-1') OR (m.BirthYear > 0 AND
-          IF(p_AgeRange >= 50, YEAR(CURDATE()) - m.BirthYear >= 50, FLOOR((YEAR(CURDATE()) - m.BirthYear) / 10) * 10 = p_AgeRange)))
+     AND (IFNULL(p_AgeRange, '-1') IN ('', '-1') OR m.AgeRange = p_AgeRange)
      AND (IFNULL(p_Gender, '-1') IN ('', '-1') OR m.Gender = p_Gender)
      AND (IFNULL(p_SearchKeyword, '') = '' OR m.MemberName LIKE CONCAT('%', p_SearchKeyword, '%')
           OR m.NickName LIKE CONCAT('%', p_SearchKeyword, '%') OR m.Mobile LIKE CONCAT('%', p_SearchKeyword, '%')

@@ -796,6 +796,7 @@ BEGIN
 END //
 
 -- Business log. BizLogName is the writer (the owner's or the staff login's name); '' = every writer.
+-- An edited log is unread again; an approved one is no longer edited.
 CREATE OR REPLACE PROCEDURE galnozo.CS_BIZLOG_SELECT(p_UserKey INT, p_BizLogKey INT, p_ReadLoginKey INT, p_BizLogName VARCHAR(50),
   p_StartDate DATETIME, p_EndDate DATETIME, p_Keyword VARCHAR(100))
 BEGIN
@@ -824,8 +825,8 @@ BEGIN
     SELECT LAST_INSERT_ID() AS Result;
   ELSE
     UPDATE galnozo.biz_log SET BizLogDate = IFNULL(p_BizLogDate, BizLogDate), BizLogDesc = IFNULL(p_BizLogDesc, BizLogDesc),
-           BizLogPlan = IFNULL(p_BizLogPlan, BizLogPlan), EtcMemo = IFNULL(p_EtcMemo, EtcMemo)
-     WHERE UserKey = p_UserKey AND BizLogKey = p_BizLogKey;
+           BizLogPlan = IFNULL(p_BizLogPlan, BizLogPlan), EtcMemo = IFNULL(p_EtcMemo, EtcMemo), ReadTF = 0, ReadDate = NULL
+     WHERE UserKey = p_UserKey AND BizLogKey = p_BizLogKey AND NOT ConfirmTF;
     SELECT COUNT(*) AS Result FROM galnozo.biz_log WHERE UserKey = p_UserKey AND BizLogKey = p_BizLogKey;
   END IF;
 END //

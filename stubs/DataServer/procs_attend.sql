@@ -853,6 +853,21 @@ BEGIN
   SELECT vKey AS ReserveRoomKey;
 END //
 
+-- A room still named by a slot is kept (0); else deleted (1).
+CREATE OR REPLACE PROCEDURE galnozo.CS_USER_RESERVEROOM_DELETE(p_UserKey INT, p_ReserveRoomKey INT)
+BEGIN
+  IF NOT EXISTS (SELECT 1 FROM galnozo.reserve_time WHERE UserKey = p_UserKey AND ReserveRoomKey = p_ReserveRoomKey) THEN
+    DELETE FROM galnozo.reserve_room WHERE UserKey = p_UserKey AND ReserveRoomKey = p_ReserveRoomKey;
+  END IF;
+  SELECT ROW_COUNT() AS Result;
+END //
+
+CREATE OR REPLACE PROCEDURE galnozo.CS_USER_RESERVETIME_DELETE(p_UserKey INT, p_ReserveTimeKey INT)
+BEGIN
+  DELETE FROM galnozo.reserve_time WHERE UserKey = p_UserKey AND ReserveTimeKey = p_ReserveTimeKey;
+  SELECT ROW_COUNT() AS Result;
+END //
+
 -- A slot: start day and time, last day and end time (UnlimitTF: no last day), weekdays, capacity.
 CREATE OR REPLACE PROCEDURE galnozo.CS_USER_RESERVETIME_SELECT(p_UserKey INT, p_ReserveTimeKey INT)
 BEGIN

@@ -180,18 +180,22 @@ BEGIN
    ORDER BY SendDate DESC, Idx DESC;
 END //
 
+-- @TalkIdx (frmTalkDetail): that one message alone.
 CREATE OR REPLACE PROCEDURE CO_SMS.SP_TALK_SEL(p_ProgramCode VARCHAR(30), p_UserKey INT, p_MemberKey INT, p_SendDate VARCHAR(6),
-  p_Keyword VARCHAR(100), p_SendingViewTF BOOLEAN, p_SendDay INT)
+  p_Keyword VARCHAR(100), p_SendingViewTF BOOLEAN, p_SendDay INT, p_TalkIdx INT)
 BEGIN
   SELECT Idx, MemberKey, MemberName, Phone, Sender, Message, MsgType, SendDate, Result, TalkStatus, TempCode
     FROM CO_SMS.talk_tran
-   WHERE UserKey = p_UserKey AND ProgramCode = IFNULL(p_ProgramCode, 'GalnoZo') AND NOT CancelTF
+   WHERE UserKey = p_UserKey AND ProgramCode = IFNULL(p_ProgramCode, 'GalnoZo') AND IFNULL(p_TalkIdx, 0) = 0 AND NOT CancelTF
      AND ((DATE_FORMAT(SendDate, '%Y%m') = p_SendDate AND (IFNULL(p_SendDay, 0) = 0 OR DAY(SendDate) = p_SendDay)
            AND (SendDate <= NOW() OR IFNULL(p_SendingViewTF, 1)))
           OR (IFNULL(p_SendingViewTF, 0) AND SendDate > NOW()))
      AND (IFNULL(p_MemberKey, 0) = 0 OR MemberKey = p_MemberKey)
      AND (IFNULL(p_Keyword, '') = '' OR MemberName LIKE CONCAT('%', p_Keyword, '%') OR Phone LIKE CONCAT('%', p_Keyword, '%')
           OR Message LIKE CONCAT('%', p_Keyword, '%'))
+  UNION ALL
+  SELECT Idx, MemberKey, MemberName, Phone, Sender, Message, MsgType, SendDate, Result, TalkStatus, TempCode
+    FROM CO_SMS.talk_tran WHERE UserKey = p_UserKey AND Idx = p_TalkIdx
    ORDER BY SendDate DESC, Idx DESC;
 END //
 

@@ -1,5 +1,5 @@
 -- Seed of the account, lookup, customer-centre and vendor rows (loaded by start.sh after seed.sql; fixed keys
--- with INSERT IGNORE, so a second load changes nothing).
+-- with INSERT IGNORE, so a second load adds nothing).
 -- Gym account 150 (login statfit / fit1234, tests/AccountJobTests.vb): three members and three payments in
 -- March and April 2025, the fixed month the statistics are checked on (with that month's weather, which the
 -- settlement list is laid out by); its inquiries are closed again on each load. Gym account 151 (login
@@ -22,7 +22,6 @@ INSERT IGNORE INTO galnozo.list_column (Idx, ColumnName, ColumnText, ColumnWidth
   (19, 'chAttend', '출입', 80, 0), (20, 'chPoint', '포인트', 80, 0), (21, 'chCarNumber', '차량', 100, 0), (22, 'chRegDate', '등록일자', 100, 0);
 
 INSERT IGNORE INTO galnozo.product_group (GroupKey, UserKey, GroupName, SortOrder) VALUES (1, 100, '헬스', 1), (2, 100, 'PT', 2);
-UPDATE galnozo.product SET GroupKey = 1 WHERE UserKey = 100 AND ProductKey IN (1, 2) AND GroupKey = 0;
 INSERT IGNORE INTO galnozo.bank_account (BankKey, UserKey, BankCreditTF, BankName, AccountNum, BankOwner, SortOrder) VALUES
   (1, 100, 0, '국민은행', '123-45-678901', '김대표', 1), (2, 100, 1, '신한카드', '', '', 2);
 INSERT IGNORE INTO galnozo.discount (DiscountKey, UserKey, DiscountName, DiscountType, DiscountPrice, SortOrder) VALUES
