@@ -199,6 +199,15 @@ Module FUNC_LOGIN
                     VARS.VAR_ATTEND_END_MEMBER_TF = CBool(row("AttendEndMemberTF"))
                 Next
             End If
+            '출입 명칭: the labels frmConfigAttend saves, kept as the defaults when left empty.
+            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_ATTEND_SELECT",
+                                            New SqlParameter() {
+                                            New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)}
+                                            )
+            For Each row As DataRow In dt.Rows
+                If row("AttendInName").ToString.Length > 0 Then VARS_ATTEND.VARS_ATTEND_IN_NAME = row("AttendInName").ToString
+                If row("AttendOutName").ToString.Length > 0 Then VARS_ATTEND.VARS_ATTEND_OUT_NAME = row("AttendOutName").ToString
+            Next
             '-------------------------------------------------------------------------------
             'AUTO 자동 푸쉬
             dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_AUTOPUSH_SELECT",

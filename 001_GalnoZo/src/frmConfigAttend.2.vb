@@ -387,7 +387,7 @@ Partial Public Class frmConfigAttend
                 VARS_ATTEND_IN_NAME = txtAttendInName.Text
                 VARS_ATTEND_OUT_NAME = txtAttendOutName.Text
                 If VARS_ATTEND_IN_NAME.Length = 0 Then VARS_ATTEND_IN_NAME = "입장"
-                If VARS_ATTEND_OUT_NAME.Length = 0 Then VARS_ATTEND_OUT_NAME = "입장"
+                If VARS_ATTEND_OUT_NAME.Length = 0 Then VARS_ATTEND_OUT_NAME = "퇴장"
 
                 Call fnAddWorking(WORK_RUN, "[설정] 출입 설정 변경", 0)
 
