@@ -140,6 +140,8 @@ Public Class MemberJobTests
         Assert.Contains(messages, Function(m) m.Contains("환불이 완료되었습니다."))
         Assert.Equal("만기", fnRow("CS_MEMBER_SELECT_DETAIL", intMemberKey)("MemberStatus"))
         Assert.Equal(70000 - 30000, CInt(fnRow("CS_MEMBER_PAYMENT_SELECT_SUM", intMemberKey)("PayPrice")))
+        ' 포인트 차감 (checked): the points the payment earned are taken back.
+        Assert.Equal(0, CInt(fnRow("CS_MEMBER_SELECT_DETAIL", intMemberKey)("MemberPoint")))
     End Sub
 
     <Fact>

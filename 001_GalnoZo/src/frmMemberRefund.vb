@@ -280,7 +280,7 @@ Public Class frmMemberRefund
                            New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                            New SqlClient.SqlParameter("@PointKey", 0), _
                            New SqlClient.SqlParameter("@MemberKey", intMemberKey), _
-                           New SqlClient.SqlParameter("@MemberPoint", (intPaymentSum * VARS.VAR_POINT_CASH_PER) / 100), _
+                           New SqlClient.SqlParameter("@MemberPoint", (intPaymentSum * VARS.VAR_POINT_CASH_PER) / 100 * -1), _
                            New SqlClient.SqlParameter("@PointDepositTitle", strProgramName & " 환불"), _
                            New SqlClient.SqlParameter("@SendSmsTF", False))
             End If

@@ -23,7 +23,7 @@ Public Class rcDateTermSearch
         TermDay = Term
         Daily = Term
         Appointment = Term
-        Lastmonth = Term
+        Lastmonth = 4   ' a period, from a month ago to today
         FastDate = Term
         One = Term
         MonthView = Term
@@ -90,6 +90,7 @@ Public Class rcDateTermSearch
         Set(value As ViewMode)
             Dim strOld As String = fnGetPrintDate()
             vmMode = value
+            If value = ViewMode.Lastmonth Then datStart = Today.AddMonths(-1) : datEnd = Today
             sbRefreshView()
             If IsHandleCreated And strOld <> fnGetPrintDate() Then RaiseEvent DateValueChanged(Me, EventArgs.Empty)
         End Set

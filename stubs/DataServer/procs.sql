@@ -268,10 +268,15 @@ BEGIN
    ORDER BY NoticeKey DESC;
 END //
 
+-- Every day of the month up to today, as the weather service keeps one report a day; a day with no stored
+-- report answers an empty text.
 CREATE OR REPLACE PROCEDURE CO_CALROFEN.CS_WEATHER_SELECT(p_RegYear INT, p_RegMonth INT)
 BEGIN
-  SELECT DAY(RegDate) AS RegDay, WeatherText FROM CO_CALROFEN.weather
-   WHERE YEAR(RegDate) = p_RegYear AND MONTH(RegDate) = p_RegMonth ORDER BY RegDate;
+  DECLARE vFirst DATE DEFAULT MAKEDATE(p_RegYear, 1) + INTERVAL (p_RegMonth - 1) MONTH;
+  SELECT s.seq AS RegDay, IFNULL(w.WeatherText, '') AS WeatherText
+    FROM seq_1_to_31 s LEFT JOIN CO_CALROFEN.weather w ON w.RegDate = vFirst + INTERVAL (s.seq - 1) DAY
+   WHERE s.seq <= DAY(LAST_DAY(vFirst)) AND vFirst + INTERVAL (s.seq - 1) DAY <= CURDATE()
+   ORDER BY s.seq;
 END //
 
 -- Lists of members below show a staff login without MemberListTF only its own members (member.LoginKey).

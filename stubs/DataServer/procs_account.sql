@@ -181,11 +181,11 @@ BEGIN
   ELSEIF IFNULL(p_LoginKey, 0) = 0 THEN
     INSERT INTO galnozo.staff_login (UserKey, LoginId, LoginPwd, LoginName, UseTF, MobileTF, MemberListTF, MemberProgramTF, MemberPaymentTF,
                                      MenuAttendTF, MenuPaymentTF, MenuStatusTF, PermitMemberAddTF, PermitMemberRemoveTF, SmsTF, ExcelTF,
-                                     PrintTF, NameModifyTF)
+                                     PrintTF, NameModifyTF, LastLoginDate)
       VALUES (p_UserKey, p_LoginId, p_LoginPwd, IFNULL(p_LoginName, ''), IFNULL(p_UseTF, 1), IFNULL(p_MobileTF, 0), IFNULL(p_MemberListTF, 1),
               IFNULL(p_MemberProgramTF, 1), IFNULL(p_MemberPaymentTF, 1), IFNULL(p_MenuAttendTF, 1), IFNULL(p_MenuPaymentTF, 1),
               IFNULL(p_MenuStatusTF, 1), IFNULL(p_PermitMemberAddTF, 1), IFNULL(p_PermitMemberRemoveTF, 1), IFNULL(p_SmsTF, 1),
-              IFNULL(p_ExcelTF, 1), IFNULL(p_PrintTF, 1), IFNULL(p_NameModifyTF, 1));
+              IFNULL(p_ExcelTF, 1), IFNULL(p_PrintTF, 1), IFNULL(p_NameModifyTF, 1), NOW());   -- the list's CDate reads a date
     SELECT LAST_INSERT_ID() AS Result;
   ELSE
     UPDATE galnozo.staff_login SET LoginId = IFNULL(p_LoginId, LoginId),

@@ -222,6 +222,10 @@ CREATE OR REPLACE PROCEDURE galnozo.CS_MEMBER_ATTEND_INSERT(p_UserKey INT, p_Att
 BEGIN
   DECLARE vKey INT DEFAULT IFNULL(p_AttendKey, 0);
   DECLARE vCount INT DEFAULT IF(IFNULL(p_AttendType, 0) = 0 AND IFNULL(p_ProgramKey, 0) > 0, GREATEST(IFNULL(p_MinusCount, 0), 0), 0);
+  -- A program without a count (UnlimitTF / RemainCount -1) deducts nothing.
+  IF NOT EXISTS (SELECT 1 FROM galnozo.member_program WHERE ProgramKey = p_ProgramKey AND NOT UnlimitTF AND RemainCount >= 0) THEN
+    SET vCount = 0;
+  END IF;
   IF vKey > 0 THEN
     UPDATE galnozo.member_attend SET AttendType = IFNULL(p_AttendType, AttendType), BodyTemp = IFNULL(p_BodyTemp, 0),
            AttendResult = IFNULL(p_AttendResult, ''), AttendDate = IFNULL(p_AttendDate, AttendDate),

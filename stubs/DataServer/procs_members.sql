@@ -716,7 +716,7 @@ CREATE OR REPLACE VIEW galnozo.vwMemberPayment AS
          m.MemberNo, m.MemberName, m.NickName, m.Mobile, m.GroupKey AS MemberGroupKey, m.LoginKey,
          IFNULL(p.StartDate, y.PayDate) AS StartDate, IFNULL(p.EndDate, y.PayDate) AS EndDate,
          IFNULL(d.ProductKey, 0) AS ProductKey, IFNULL(d.GroupKey, 0) AS ProductGroupKey,
-         IFNULL(d.ProductName, '') AS ProductName,
+         IFNULL(d.ProductName, y.PaymentName) AS ProductName,
          IFNULL(CONCAT(lb.LockerName, ' ', ml.LockerNumber), '') AS LockerName, IFNULL(w.WearName, '') AS WearName,
          '' AS DiscountName
     FROM galnozo.member_payment y

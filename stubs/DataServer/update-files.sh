@@ -18,6 +18,10 @@ for f in GalnoZo.exe RiverControl.dll; do
   rows="$rows  <UpdateList><EnableTF>True</EnableTF><ObjectName>$f</ObjectName><ObjectType>${f##*.}</ObjectType><ObjectSize>$((($(stat -c %s "$files/$f") + 1023) / 1024))</ObjectSize><Location></Location><Version>$ver</Version><MakeDate>$(date -r "$files/$f" '+%Y-%m-%d %H:%M:%S')</MakeDate></UpdateList>
 "
 done
+# The GALNOZO project row's LastVersion (CS_PROJECT_SELECT, the program-info screen) is the served build's ProductVersion.
+pver=$(strings -el "$files/GalnoZo.exe" 2>/dev/null | grep -A1 -x ProductVersion | tail -1)
+[[ $pver =~ ^[0-9.]+$ ]] && mariadb --socket="${DS_RUN:-/tmp/dataserver}/mysql.sock" -uroot \
+  -e "UPDATE CO_CALROFEN.project SET LastVersion = '$pver' WHERE ProjectCode = 'GALNOZO'"
 cat > "$here/www/www.updates.example/Service/UpdateList/GalnoZo.xml" <<EOF
 <?xml version="1.0" encoding="utf-8"?>
 <ProjectUpdate>
