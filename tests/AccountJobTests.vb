@@ -122,6 +122,29 @@ Public Class AccountJobTests
         Assert.Equal("새 피트니스", GalnoZo.VARS.VARS_LOGIN_COMPANY_TITLE)
     End Sub
 
+    ' 아이디·비밀번호 찾기 (frmUserIdPwdFind): name and mobile find the masked id; the texted number opens the
+    ' password reset (to the seeded password again, so the other pwdfit job is not disturbed).
+    <Fact>
+    Public Sub FoundIdResetsThePassword()
+        Using frm As New GalnoZo.frmUserIdPwdFind
+            frm.Show()
+            frm.txtUserName.Text = "변비번"
+            frm.txtUserMobile.Text = "01015100000"
+            sbAnswering(Sub() sbClick(frm.btnFindId))
+            Assert.Equal({"p●●fit"}, fnNames(frm.lvUserEmailId))
+            frm.txtUserEmailId.Text = "pwdfit"
+            sbAnswering(Sub() sbClick(frm.btnSendAuthNum))
+            frm.txtMobileAuthNum.Text = CStr(GetType(GalnoZo.frmUserIdPwdFind).GetField("strAuthNum", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(frm))
+            sbAnswering(Sub() sbClick(frm.btnAuthentication))
+            frm.txtUserPwd.Text = "fit1234"
+            frm.txtUserPwd2.Text = "fit1234"
+            sbAnswering(Sub() sbClick(frm.btnPwdModify))
+        End Using
+        Assert.Contains(messages, Function(m) m.Contains("인증번호가 확인되었습니다."))
+        Assert.Contains(messages, Function(m) m.Contains("비밀번호가 재설정되었습니다."))
+        Assert.True(fnLogin("pwdfit", "fit1234"))
+    End Sub
+
     ' 비밀번호 변경 (frmUserPwdModify): the new password opens the account, the old one no more.
     <Fact>
     Public Sub ChangedPasswordLogsIn()

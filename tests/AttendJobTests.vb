@@ -21,14 +21,14 @@ Public Class AttendJobTests
         GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
     End Sub
 
-    ' Runs the action while every dialog it opens is answered OK, keeping their texts.
-    Private Sub sbAnswering(action As Action)
+    ' Runs the action while every dialog it opens is answered OK (or Yes), keeping their texts.
+    Private Sub sbAnswering(action As Action, Optional answer As DialogResult = DialogResult.OK)
         Dim tmr As New Timer With {.Interval = 100}
         AddHandler tmr.Tick, Sub()
                                  For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
                                      If f.Modal Then
                                          messages.Add(f.Text & " " & String.Join(" ", f.Controls.Cast(Of Control).Select(Function(x) x.Text)))
-                                         f.DialogResult = DialogResult.OK
+                                         f.DialogResult = answer
                                      End If
                                  Next
                              End Sub
@@ -128,5 +128,42 @@ Public Class AttendJobTests
         Dim dt As DataTable = GalnoZo.DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_RESERVE_SELECT",
                                                                  New SqlParameter("@UserKey", 130), New SqlParameter("@MemberKey", 1306))
         Assert.Equal(0, dt.Rows.Count)
+    End Sub
+
+    ' 예약 설정: a room named by a time slot is kept; once the slot is deleted, the room goes too.
+    <Fact>
+    Public Sub ReserveRoomInUseIsKeptUntilItsTimeSlotIsDeleted()
+        Dim intRoomKey As Integer = CInt(GalnoZo.DBCONN.fnGetExecProcScalar(0, "CS_USER_RESERVEROOM_INSERT",
+                                             New SqlParameter("@UserKey", 130), New SqlParameter("@ReserveRoomKey", 0),
+                                             New SqlParameter("@ReserveRoomName", "삭제룸" & Now.Ticks)))
+        Dim intTimeKey As Integer = CInt(GalnoZo.DBCONN.fnGetExecProcScalar(0, "CS_USER_RESERVETIME_INSERT",
+                                             New SqlParameter("@UserKey", 130), New SqlParameter("@ReserveTimeKey", 0),
+                                             New SqlParameter("@StartDate", Now.Date.AddHours(6)), New SqlParameter("@EndDate", Now.Date.AddHours(7)),
+                                             New SqlParameter("@ReserveRoomKey", intRoomKey), New SqlParameter("@MemberLimit", 1)))
+        Dim fnSelect = Function(lv As ListView, strColumn As String, intKey As Integer) As Boolean
+                           For Each item As ListViewItem In lv.Items
+                               item.Selected = CInt(RiverControl.RcCode.fnCtype(item.Tag).fnCodeRow(strColumn)) = intKey
+                               If item.Selected Then Return True
+                           Next
+                           Return False
+                       End Function
+        Using frm As New GalnoZo.frmConfigReserve
+            sbAnswering(AddressOf frm.Show)
+            Assert.True(fnSelect(frm.lvRoom, "ReserveRoomKey", intRoomKey))
+            sbAnswering(Sub() sbClick(frm.btnRoomRemove), DialogResult.Yes)
+            Assert.True(fnSelect(frm.lvRoom, "ReserveRoomKey", intRoomKey))
+
+            frm.lvConfig.Items(0).Selected = False
+            frm.lvConfig.Items(1).Selected = True
+            Assert.True(fnSelect(frm.lvTime, "ReserveTimeKey", intTimeKey))
+            sbAnswering(Sub() sbClick(frm.btnTimeRemove), DialogResult.Yes)
+            Assert.False(fnSelect(frm.lvTime, "ReserveTimeKey", intTimeKey))
+
+            frm.lvConfig.Items(1).Selected = False
+            frm.lvConfig.Items(0).Selected = True
+            Assert.True(fnSelect(frm.lvRoom, "ReserveRoomKey", intRoomKey))
+            sbAnswering(Sub() sbClick(frm.btnRoomRemove), DialogResult.Yes)
+            Assert.False(fnSelect(frm.lvRoom, "ReserveRoomKey", intRoomKey))
+        End Using
     End Sub
 End Class

@@ -424,7 +424,7 @@ END //
 -- Today's attendance: members whose last check today was in (inside now) or out (gone home).
 CREATE OR REPLACE PROCEDURE galnozo.CS_MEMBER_ATTEND_SELECT_NOWING(p_UserKey INT)
 BEGIN
-  SELECT m.MemberKey, m.MemberName, m.PhotoTF, a.AttendDate
+  SELECT m.MemberKey, m.MemberName, m.PhotoTF, m.MemberNo, m.NickName, m.Mobile, a.AttendDate
     FROM galnozo.member_attend a JOIN galnozo.member m ON m.MemberKey = a.MemberKey
    WHERE a.UserKey = p_UserKey AND DATE(a.AttendDate) = CURDATE() AND a.AttendType = 0
      AND a.AttendKey = (SELECT MAX(b.AttendKey) FROM galnozo.member_attend b WHERE b.MemberKey = a.MemberKey AND DATE(b.AttendDate) = CURDATE())
@@ -433,7 +433,7 @@ END //
 
 CREATE OR REPLACE PROCEDURE galnozo.CS_MEMBER_ATTEND_SELECT_HOMEGO(p_UserKey INT)
 BEGIN
-  SELECT m.MemberKey, m.MemberName, m.PhotoTF, a.AttendDate
+  SELECT m.MemberKey, m.MemberName, m.PhotoTF, m.MemberNo, m.NickName, m.Mobile, a.AttendDate
     FROM galnozo.member_attend a JOIN galnozo.member m ON m.MemberKey = a.MemberKey
    WHERE a.UserKey = p_UserKey AND DATE(a.AttendDate) = CURDATE() AND a.AttendType = 1
      AND a.AttendKey = (SELECT MAX(b.AttendKey) FROM galnozo.member_attend b WHERE b.MemberKey = a.MemberKey AND DATE(b.AttendDate) = CURDATE())

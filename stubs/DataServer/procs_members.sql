@@ -458,7 +458,7 @@ CREATE OR REPLACE PROCEDURE galnozo.CS_MEMBER_CALL_SELECT(p_UserKey INT, p_Login
   p_PhoneNumber VARCHAR(20), p_StartDate DATETIME, p_EndDate DATETIME, p_MemberKey INT, p_RcvUserName VARCHAR(50),
   p_Keyword VARCHAR(100))
 BEGIN
-  SELECT c.CallKey, c.MemberKey, c.PhoneNumber, c.RcvTelNumber, c.RcvUserName, c.ReceiveTF, c.SmsTF, c.SmsRcvTF,
+  SELECT c.CallKey, c.MemberKey, c.PhoneNumber, c.RcvTelNumber, c.RcvUserName, c.ReceiveTF, c.SmsTF,
          c.MissTF, c.CallTimeMinute, c.CallReqTF, c.CallSpamTF, c.CallEtcMemo, c.MobileTF, c.RegDate,
          IFNULL(m.MemberName, '') AS MemberName, IFNULL(m.NickName, '') AS NickName,
          IFNULL(g.GroupName, '') AS GroupName, IFNULL(g.GroupBackColor, -1) AS GroupBackColor
@@ -575,8 +575,9 @@ END //
 CREATE OR REPLACE PROCEDURE galnozo.CS_MEMBER_PROGRAM_SELECT_FOR_PAYMENT(p_UserKey INT, p_MemberKey INT)
 BEGIN
   SELECT * FROM (
-    SELECT p.ProgramKey, d.ProductName, galnozo.fnProgramStatus(p.ProgramKey) AS ProductStatus, p.StartDate, p.EndDate,
-           p.UnlimitTF, p.RemainCount, d.ProductPrice, d.LimitMonth, d.LimitDay, d.LimitCount
+    SELECT p.ProgramKey, IF(p.UnlimitTF OR p.RemainCount < 0, 9999, p.RemainCount) AS RemainCount, d.ProductName,
+           galnozo.fnProgramStatus(p.ProgramKey) AS ProductStatus, p.StartDate, p.EndDate,
+           (p.UnlimitTF OR p.RemainCount < 0) AS UnlimitTF, d.ProductPrice, d.LimitMonth, d.LimitDay, d.LimitCount
       FROM galnozo.member_program p JOIN galnozo.product d ON d.ProductKey = p.ProductKey
      WHERE p.UserKey = p_UserKey AND p.MemberKey = p_MemberKey
   ) s

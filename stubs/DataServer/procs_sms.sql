@@ -596,6 +596,12 @@ BEGIN
 END //
 
 -- Vendor spam check: how many phishing words, combination words and stock-tip words the text holds.
+-- A sender number listed as a reported spam sender: -1, else 0 (frmConfigSenderNumAdd).
+CREATE OR REPLACE PROCEDURE CO_SMS.CS_SPAM_NUMBER_CHECK(p_PhoneNumber VARCHAR(20))
+BEGIN
+  SELECT IF(EXISTS (SELECT 1 FROM CO_SMS.spam_number WHERE PhoneNumber = REPLACE(IFNULL(p_PhoneNumber, ''), '-', '')), -1, 0) AS Result;
+END //
+
 CREATE OR REPLACE PROCEDURE CO_CALROFEN.CS_SPAM_KEYWORD_CHECK(p_Message VARCHAR(4000))
 BEGIN
   SELECT IFNULL(SUM(Kind = 'SPAM'), 0) AS SpamCnt, IFNULL(SUM(Kind = 'COMBI'), 0) AS SpamCombiCnt, IFNULL(SUM(Kind = 'STOCK'), 0) AS StockCnt

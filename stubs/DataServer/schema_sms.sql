@@ -8,6 +8,11 @@ CREATE DATABASE IF NOT EXISTS CO_SMS_FAX CHARACTER SET utf8mb4 COLLATE utf8mb4_g
 CREATE DATABASE IF NOT EXISTS CO_NOTIFY CHARACTER SET utf8mb4 COLLATE utf8mb4_general_ci;
 CREATE DATABASE IF NOT EXISTS PJ_Tinkle CHARACTER SET utf8mb4 COLLATE utf8mb4_general_ci;
 
+-- Numbers the message service lists as reported spam senders (CS_SPAM_NUMBER_CHECK).
+CREATE TABLE IF NOT EXISTS CO_SMS.spam_number (
+  PhoneNumber VARCHAR(20) PRIMARY KEY, RegDate DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP
+);
+
 USE galnozo;
 
 -- Sender numbers: how each was verified, whether its documents were checked, validity (LimitDate).

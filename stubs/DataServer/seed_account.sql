@@ -38,6 +38,8 @@ UPDATE galnozo.account SET UserPwd = '8cbc330a6058c05244e282d035b0a4ea' WHERE Us
 INSERT IGNORE INTO galnozo.tenant_settings (UserKey, Etc1Name, Etc2Name) VALUES (150, '기타1', '기타2'), (151, '기타1', '기타2');
 -- A seeded account marked name-verified carries its verified name (CS_USER_NAMEAUTH_SELECT, the my-page name).
 UPDATE galnozo.account SET RealName = UserName WHERE NameAuthTF AND RealName = '';
+-- The owner account's business kind and region, as its sign-up (step 2) would have set them; my page requires them.
+UPDATE galnozo.account SET UserDivKey = 1, UserAddrIdx = 1 WHERE UserKey = 100 AND UserAddrIdx = 0;
 INSERT IGNORE INTO galnozo.product (ProductKey, UserKey, ProductName, ProductPrice, LimitMonth, SortOrder) VALUES
   (1501, 150, '헬스 1개월', 70000, 1, 1);
 INSERT IGNORE INTO galnozo.reg_reason (RegReasonKey, UserKey, RegReason, SortOrder) VALUES (1501, 150, '다이어트', 1);
