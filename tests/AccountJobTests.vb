@@ -122,6 +122,31 @@ Public Class AccountJobTests
         Assert.Equal("새 피트니스", GalnoZo.VARS.VARS_LOGIN_COMPANY_TITLE)
     End Sub
 
+    ' 공지사항 수정 on the work screen (ucCommunityList → frmNoticeModify): the saved notice shows at once.
+    <Fact>
+    Public Sub CompanyNoticeShowsOnTheWorkScreen()
+        Assert.True(fnLogin("statfit", "fit1234"))
+        Dim strText As String = "정기 점검 " & fnStamp()
+        Using host As New Form With {.Size = New Size(1200, 800)}
+            Dim uc As New GalnoZo.ucCommunityList
+            host.Controls.Add(uc)
+            host.Show()
+            sbWait(uc.BackgroundWorker1)
+            sbAnswering(Sub() sbClick(uc.btnNoticeModify),
+                        Function(f)
+                            If TypeOf f Is GalnoZo.frmNoticeModify Then
+                                Dim nm = CType(f, GalnoZo.frmNoticeModify)
+                                Return Sub()
+                                           nm.txtNoticeText.Text = strText
+                                           sbClick(nm.btnOk)
+                                       End Sub
+                            End If
+                            Return Nothing
+                        End Function)
+            Assert.Equal(strText, uc.txtNoticeText.Text)
+        End Using
+    End Sub
+
     ' 아이디·비밀번호 찾기 (frmUserIdPwdFind): name and mobile find the masked id; the texted number opens the
     ' password reset (to the seeded password again, so the other pwdfit job is not disturbed).
     <Fact>

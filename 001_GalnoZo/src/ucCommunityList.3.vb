@@ -171,8 +171,7 @@ Partial Public Class ucCommunityList
             If dt.Rows.Count > 0 Then
                 For Each row As DataRow In dt.Rows
                     intCnt += 1
-                    ' Called on the UI thread too (Load, after frmNoticeModify): only a running worker reports.
-                    If BackgroundWorker1.IsBusy Then BackgroundWorker1.ReportProgress(Int((intCnt / dt.Rows.Count) * 100))
+                    ' Runs on the UI thread (Load, after frmNoticeModify), not in the worker, so it reports no progress.
 
                     ' Every row overwrites the label, so the last row returned wins. Its text
                     ' shows only while LimitDate is still ahead of now, and an expired notice
