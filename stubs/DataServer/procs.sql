@@ -260,7 +260,7 @@ BEGIN
   END IF;
   SELECT NoticeKey, RegDate, NoticeTitle, ReadCount, NoticeContents, LinkTitle, LinkUrl
     FROM CO_CALROFEN.vendor_notice
-   WHERE ProgramCode = p_ProgramCode
+   WHERE (p_ProgramCode IS NULL OR ProgramCode = p_ProgramCode)   -- frmNotice asks by key alone
      AND (IFNULL(p_NoticeKey, 0) = 0 OR NoticeKey = p_NoticeKey)
      AND (p_StartDate IS NULL OR RegDate >= DATE(p_StartDate))
      AND (p_EndDate IS NULL OR RegDate < DATE(p_EndDate) + INTERVAL 1 DAY)
