@@ -11,10 +11,9 @@ Public Class RcDbConn
     ''''''''''''''''''''''''''''''''''''''''''''''''''
     Public Shared Property ConnectionStringCsid As String = ""
     Public Shared Property ConnectionStringMsg As String = ""
-    Public Shared Property ConnectionStringZensatec As String = ""
 
     ''' <summary>
-    ''' Rows with ServerKey 1 fill the Csid and Zensatec strings and rows with 2 the Msg string; other keys
+    ''' Rows with ServerKey 1 fill the Csid string and rows with 2 fill the Msg string; other keys
     ''' are ignored, and a later row with the same key overwrites an earlier one. Any failure is
     ''' swallowed and leaves the strings as they were, so callers that test for an empty string will
     ''' call this again.
@@ -37,9 +36,7 @@ Public Class RcDbConn
                     strServer = RcUserLib.fnGetDecryptAES(dr("ServerAddr"), strCk)
                     Select Case CInt(dr("ServerKey"))
                         Case 1
-                            ' Key 1 is the CO_CALROFEN server, which also runs the Zensatec procedures.
                             ConnectionStringCsid = String.Format("User ID={0}; Password={1}; Initial Catalog={2}; Data Source={3}", strId, strPwd, dr("ConnDb"), strServer)
-                            ConnectionStringZensatec = ConnectionStringCsid
                         Case 2
                             ConnectionStringMsg = String.Format("User ID={0}; Password={1}; Initial Catalog={2}; Data Source={3}", strId, strPwd, dr("ConnDb"), strServer)
                     End Select
@@ -230,55 +227,15 @@ Public Class RcDbConn
         End If
     End Function
 
+    ' The Zensatec procedures run on the CO_CALROFEN server (ServerKey 1), the Csid one.
     Public Shared Function fnGetExecProcSelectZensatec(ByVal strProc As String,
                                                        ByVal ParamArray pa() As SqlParameter) As DataTable
-        If ConnectionStringZensatec.Length = 0 Then
-            Call initServerInfo()
-            Return RcDbReq.fnGetServerReqSelect(strProc, pa)
-        Else
-            Dim dt As New DataTable
-            Dim cn As New SqlConnection(ConnectionStringZensatec)
-            Try
-                cn.Open()
-                Dim cmOption As New SqlCommand("SET ARITHABORT ON", cn)
-                cmOption.ExecuteNonQuery()
-                Dim da As New SqlDataAdapter(strProc, cn)
-                da.SelectCommand.CommandTimeout = 300 '5분
-                da.SelectCommand.CommandType = CommandType.StoredProcedure
-                da.SelectCommand.Parameters.AddRange(pa)
-                dt.Clear()
-                da.Fill(dt)
-            Catch exSql As Exception
-                Call RcReport.fnErrorReportMyself("DbConn:fnGetExecProcSelectZensatec", exSql, strProc & " " & fnGetParamText(pa))
-            Finally
-                cn.Close()
-            End Try
-            Return dt
-        End If
+        Return fnGetExecProcSelectCsid(strProc, pa)
     End Function
 
     Public Shared Function fnGetExecProcScalarZensatec(ByVal strProc As String,
                                                        ByVal ParamArray pa() As SqlParameter) As Object
-        If ConnectionStringZensatec.Length = 0 Then
-            Call initServerInfo()
-            Return RcDbReq.fnGetServerReqScalar(strProc, pa)
-        Else
-            Dim value As Object = Nothing
-            Dim cn As New SqlConnection(ConnectionStringZensatec)
-            Dim cm As SqlCommand = cn.CreateCommand()
-            Try
-                cm.CommandType = CommandType.StoredProcedure
-                cm.CommandText = strProc
-                cm.Parameters.AddRange(pa)
-                cn.Open()
-                value = cm.ExecuteScalar()
-            Catch exSql As Exception
-                RcReport.fnErrorReportMyself("DbConn:fnGetExecProcScalarZensatec", exSql, strProc & " " & fnGetParamText(pa))
-            Finally
-                cn.Close()
-            End Try
-            Return value
-        End If
+        Return fnGetExecProcScalarCsid(strProc, pa)
     End Function
 
     Private Shared Function fnGetParamText(ByVal ParamArray pa() As SqlParameter) As String
