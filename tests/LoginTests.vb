@@ -75,4 +75,34 @@ Public Class LoginTests
             Assert.Equal(intCalls, fnLoginCalls())
         End Using
     End Sub
+
+    ' GalnoZo's Main reads and saves its settings at every start (CONFIG_DUMMY_CHECK). Run as a user runs it (its
+    ' user.config kept in a folder of this test's), the file that the next start loads over GalnoZo.exe.config must
+    ' hold what it saved, and the defaults it never read (CONFIG_CID_USEDIV "Z": no caller-ID device).
+    <Fact>
+    Public Sub SettingsSavedAtOneStartAreThereForTheNext()
+        Dim strHome As String = Path.Combine(Path.GetTempPath(), "galnozo-settings-" & Guid.NewGuid().ToString("N"))
+        Dim psi As New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "GalnoZo.exe") & """") With {.UseShellExecute = False}
+        psi.EnvironmentVariables("MONO_IOMAP") = "all"
+        psi.EnvironmentVariables("XDG_DATA_HOME") = strHome
+        psi.EnvironmentVariables("XDG_CONFIG_HOME") = strHome
+        psi.EnvironmentVariables("http_proxy") = "http://127.0.0.1:" & If(Environment.GetEnvironmentVariable("DS_PORT"), "8089") & "/"
+        psi.EnvironmentVariables("no_proxy") = "127.0.0.1,localhost"
+        Dim fnSaved = Function(strName As String) As String
+                          Dim f As String = If(Directory.Exists(strHome), Directory.GetFiles(strHome, "user.config", SearchOption.AllDirectories).FirstOrDefault(), Nothing)
+                          If f Is Nothing Then Return Nothing
+                          Return XDocument.Parse(File.ReadAllText(f)).Descendants("setting").Where(Function(x) x.@name = strName).Select(Function(x) x.Value.Trim()).FirstOrDefault()
+                      End Function
+        Dim strStamp As String = Now.ToString("yyyyMMddHHmmss")
+        Using p As Process = Process.Start(psi)
+            Dim dtUntil As Date = Now.AddSeconds(60)
+            While String.IsNullOrEmpty(fnSaved("CONFIG_DUMMY_CHECK")) AndAlso Now < dtUntil AndAlso Not p.HasExited
+                Threading.Thread.Sleep(200)
+            End While
+            If Not p.HasExited Then p.Kill()
+        End Using
+        Assert.True(fnSaved("CONFIG_DUMMY_CHECK") >= strStamp)
+        Assert.Equal("Z", fnSaved("CONFIG_CID_USEDIV"))
+        Directory.Delete(strHome, True)
+    End Sub
 End Class
