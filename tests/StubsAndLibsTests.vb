@@ -260,3 +260,42 @@ Public Class CallerIdTests
     End Sub
 
 End Class
+
+' A call on the line while the program runs (stubs/CallerId: a file put in CID_LINE, read while the KT control is
+' logged in), handled as frmMainMdi's EventCID handler starts, is stored for the member whose number called.
+<Collection("DataServer")>
+Public Class CallerIdLineTests
+
+    <Fact>
+    Public Sub CallOnTheLineIsStoredForTheCallersMember()
+        Dim strDir As String = Path.Combine(Path.GetTempPath(), "cidline-" & Guid.NewGuid.ToString("N"))
+        Directory.CreateDirectory(strDir)
+        Environment.SetEnvironmentVariable("CID_LINE", strDir)
+        GalnoZo.VARS.VARS_LOGIN_USER_KEY = 100
+        CallerId.CidAccounts.Add("cidline", "pw", "0212345678")
+        Dim intMemberKey As Integer = -1
+        Try
+            Using axKt As New AxKTPCBizLib.AxKTPCBizX
+                AddHandler axKt.EventCID, Sub(s, e)
+                                              If e.sResult = "201" Then intMemberKey = GalnoZo.FUNC_CID.fnPhoneInsert(e.sCaller, e.sCallee, True, 0)
+                                          End Sub
+                Assert.Equal(200, axKt.Login(1, "", "cidline", "pw"))
+                File.WriteAllText(Path.Combine(strDir, "1"), "CID 201 01055550002 0212345678" & vbLf)
+                Dim dtEnd As Date = Now.AddSeconds(10)
+                While intMemberKey = -1 AndAlso Now < dtEnd
+                    Application.DoEvents()
+                    Threading.Thread.Sleep(50)
+                End While
+            End Using
+        Finally
+            Environment.SetEnvironmentVariable("CID_LINE", Nothing)
+            Directory.Delete(strDir, True)
+        End Try
+        Assert.Equal(2, intMemberKey)
+        Dim dt As DataTable = GalnoZo.DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_CALL_SELECT", New SqlClient.SqlParameter("@UserKey", 100),
+                                                                 New SqlClient.SqlParameter("@CallKey", GalnoZo.VARS_CID.VAR_CID_CALL_KEY))
+        Assert.Equal({"2", "01055550002", "0212345678", "True"}, {dt.Rows(0)("MemberKey").ToString, dt.Rows(0)("PhoneNumber").ToString,
+                                                                  dt.Rows(0)("RcvTelNumber").ToString, dt.Rows(0)("ReceiveTF").ToString})
+    End Sub
+
+End Class

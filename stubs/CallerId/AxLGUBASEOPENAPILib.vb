@@ -1,7 +1,10 @@
 ' Stands in for the LG U+ caller-ID ActiveX control (LGUBaseOpenApi.ocx, AxLGUBASEOPENAPILib).
 ' LoginServer answers per the ID and password given (CidAccounts) and reports the line's own number
 ' ("CALLERID:...") by SendLoginResultEvent; Click2Call records the number; ring, channel and SMS events
-' are raised only by the Raise... methods (a test's calls). Payloads are "NAME:VALUE|NAME:VALUE".
+' are raised by the Raise... methods (a test's calls) and, while logged in, by the lines of files put in the
+' folder CID_LINE names (CallerId.CidLine): "RING payload", "CHANNELLIST payload", "CHANNELOUT payload",
+' "SMS payload". Payloads are "NAME:VALUE|NAME:VALUE", e.g. RING CALLERID:01055550001|ISDIAL:0|INEXTEN:0212345678
+' and SMS FROM:01055550001|SMSTO:0212345678|MSG:hello.
 Namespace Global.AxLGUBASEOPENAPILib
 
     Public Class _DLGUBaseOpenApiEvents_SendLoginResultEventEvent
@@ -67,6 +70,19 @@ Namespace Global.AxLGUBASEOPENAPILib
         Public Event SendSMSEvent(sender As Object, e As _DLGUBaseOpenApiEvents_SendSMSEventEvent)
         Public Event SendCmdErrorEvent(sender As Object, e As _DLGUBaseOpenApiEvents_SendCmdErrorEventEvent)
         Public Event SendCommandResultEvent(sender As Object, e As _DLGUBaseOpenApiEvents_SendCommandResultEventEvent)
+
+        Public Sub New()
+            CallerId.CidLine.Watch(Me, Function() _LoginId.Length > 0, AddressOf sbRaiseLine)
+        End Sub
+
+        Private Sub sbRaiseLine(strName As String, strArgs As String)
+            Select Case strName
+                Case "RING" : RaiseRing(strArgs)
+                Case "CHANNELLIST" : RaiseChannelList(strArgs)
+                Case "CHANNELOUT" : RaiseChannelOut(strArgs)
+                Case "SMS" : RaiseSMS(strArgs)
+            End Select
+        End Sub
 
         Public Function LoginServer(strId As String, strPwd As String, strOption As String) As Boolean
             If CallerId.CidAccounts.fnCheck(strId, strPwd) <> 200 Then Return False

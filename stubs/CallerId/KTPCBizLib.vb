@@ -1,6 +1,9 @@
 ' Stands in for the KT caller-ID COM library (KTPCBizLib: KTOpenAPI.dll) and its ActiveX wrapper (AxKTPCBizLib).
 ' Login answers per the ID and password given (CidAccounts); SendCTC records the number it is asked to call;
-' incoming-call, CTC, SMS, login and connect events are raised only by the Raise... methods (a test's calls).
+' incoming-call, CTC, SMS, login and connect events are raised by the Raise... methods (a test's calls) and,
+' while logged in, by the lines of files put in the folder CID_LINE names (CidLine): "CID result caller callee"
+' (the program reads 201 ringing, 200 answered, 407/408 ended, 202-204 ended unanswered), "CTC result caller callee"
+' (000 connected), "SMS caller callee message".
 Namespace Global.KTPCBizLib
 
     Public Class KTDPhone
@@ -118,6 +121,19 @@ Namespace Global.AxKTPCBizLib
         Public Event EventCID(sender As Object, e As _IKTPCBizXEvents_EventCIDEvent)
         Public Event EventCTC(sender As Object, e As _IKTPCBizXEvents_EventCTCEvent)
         Public Event EventSMS(sender As Object, e As _IKTPCBizXEvents_EventSMSEvent)
+
+        Public Sub New()
+            CallerId.CidLine.Watch(Me, Function() _Ocx.LoginId.Length > 0, AddressOf sbRaiseLine)
+        End Sub
+
+        Private Sub sbRaiseLine(strName As String, strArgs As String)
+            Dim a() As String = strArgs.Split(New Char() {" "c}, 3).Concat({"", ""}).ToArray()
+            Select Case strName
+                Case "CID" : RaiseCID(a(0), a(1), a(2))
+                Case "CTC" : RaiseCTC(a(0), a(1), a(2))
+                Case "SMS" : RaiseSMS(a(0), a(1), a(2))
+            End Select
+        End Sub
 
         Public Function Login(nServerType As Integer, sApiKey As String, sId As String, sPwd As String) As Integer
             Return _Ocx.Login(nServerType, sApiKey, sId, sPwd)
