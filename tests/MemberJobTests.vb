@@ -14,12 +14,19 @@ Public Class MemberJobTests
     Private ReadOnly messages As New List(Of String)
     Private Shared intSeq As Integer = 0
 
-    ' Runs act while every modal dialog it opens is answered OK, keeping the texts they showed.
-    Private Sub sbAnswering(act As Action)
+    ' Runs act while every modal dialog it opens is answered OK, keeping the texts they showed; a
+    ' dialog fill gives steps for runs them instead (once, from the message loop).
+    Private Sub sbAnswering(act As Action, Optional fill As Func(Of Form, Action) = Nothing)
+        Dim done As New HashSet(Of Form)
         Dim tmr As New Timer With {.Interval = 100}
         AddHandler tmr.Tick, Sub()
                                  For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
-                                     If f.Modal Then
+                                     If Not f.Modal OrElse done.Contains(f) Then Continue For
+                                     Dim steps As Action = If(fill Is Nothing, Nothing, fill(f))
+                                     If steps IsNot Nothing Then
+                                         done.Add(f)
+                                         f.BeginInvoke(steps)
+                                     Else
                                          messages.Add(fnTexts(f))
                                          f.DialogResult = DialogResult.OK
                                      End If
@@ -178,5 +185,48 @@ Public Class MemberJobTests
 
         Assert.Equal(0, fnMemberAdd(fnNewName()))
         Assert.Equal(intCount, GalnoZo.FUNC_MEMBER.fnGetMemberCount())
+    End Sub
+
+    ' 인바디 → 회원별 측정 (gym 130, attendtest): two measurements entered by 측정 등록 for the member
+    ' found by 1305 show at once in that member's list, what was typed beside 체지방률 under 체지방률,
+    ' and the chart has a point for each row.
+    <Fact>
+    Public Sub BodyMeasurementsShowInTheMembersListAndChart()
+        sbLogin("attendtest")
+        Using host As New Form With {.Size = New Size(1400, 900)}, uc As New GalnoZo.ucBodyList With {.Dock = DockStyle.Fill}
+            Dim sbWait As Action = Sub()
+                                       Do While uc.BackgroundWorker1.IsBusy : Application.DoEvents() : Loop
+                                   End Sub
+            host.Controls.Add(uc)
+            host.Show()
+            sbWait()
+            uc.cboMemberStatus.SelectedIndex = 0
+            uc.txtSearchKeyword.Text = "1305"
+            sbClick(uc.btnSearchKeyword)
+            sbWait()
+            uc.lvMember.Items(0).Selected = True
+            Dim lv As ListView = uc.lvMemberBody
+            Dim intCount As Integer = lv.Items.Count
+            Dim strCoaching As String = "인바디 " & Now.Ticks
+            For Each strFat As String In {"21.3", "19.6"}
+                sbAnswering(Sub() sbClick(uc.btnMemberBodyAdd),
+                            Function(f As Form) As Action
+                                Dim frm = TryCast(f, GalnoZo.frmMemberBodyAdd)
+                                If frm Is Nothing Then Return Nothing
+                                Return Sub()
+                                           frm.txtBodyCoaching.Text = strCoaching
+                                           Dim lbl As Control = frm.pnlMain.Controls.Cast(Of Control).First(Function(c) c.Text = "체지방률")
+                                           frm.pnlMain.Controls.OfType(Of RiverControl.RiverTextBox).First(Function(c) Math.Abs(c.Top - lbl.Top) < 4 AndAlso c.Left > lbl.Left AndAlso c.Left < lbl.Right + 16).Text = strFat
+                                           sbClick(frm.btnOk)
+                                       End Sub
+                            End Function)
+                sbWait()
+            Next
+            Assert.Equal(intCount + 2, lv.Items.Count)
+            Dim item As ListViewItem = lv.Items(lv.Items.Count - 1)
+            Assert.Equal(strCoaching, item.SubItems(1).Text)
+            Assert.Equal("19.6", item.SubItems(lv.Columns.Cast(Of ColumnHeader).First(Function(c) c.Text = "체지방률").Index).Text)
+            Assert.Equal(lv.Items.Count, uc.chartBody.Series("Series1").Points.Count)
+        End Using
     End Sub
 End Class

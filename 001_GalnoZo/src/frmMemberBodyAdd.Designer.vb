@@ -656,7 +656,7 @@ Partial Class frmMemberBodyAdd
         Me.txtWaistHipRatio.Font = New System.Drawing.Font("맑은 고딕", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(129, Byte))
         Me.txtWaistHipRatio.ForeColor = System.Drawing.Color.Black
         Me.txtWaistHipRatio.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.txtWaistHipRatio.Location = New System.Drawing.Point(120, 505)
+        Me.txtWaistHipRatio.Location = New System.Drawing.Point(424, 473)
         Me.txtWaistHipRatio.MaxLength = 10
         Me.txtWaistHipRatio.Name = "txtWaistHipRatio"
         Me.txtWaistHipRatio.SetBackColor = System.Drawing.Color.White
@@ -691,7 +691,7 @@ Partial Class frmMemberBodyAdd
         Me.txtPercentBodyFat.Font = New System.Drawing.Font("맑은 고딕", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(129, Byte))
         Me.txtPercentBodyFat.ForeColor = System.Drawing.Color.Black
         Me.txtPercentBodyFat.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.txtPercentBodyFat.Location = New System.Drawing.Point(424, 473)
+        Me.txtPercentBodyFat.Location = New System.Drawing.Point(120, 505)
         Me.txtPercentBodyFat.MaxLength = 10
         Me.txtPercentBodyFat.Name = "txtPercentBodyFat"
         Me.txtPercentBodyFat.SetBackColor = System.Drawing.Color.White
