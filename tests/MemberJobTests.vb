@@ -179,4 +179,78 @@ Public Class MemberJobTests
         Assert.Equal(0, fnMemberAdd(fnNewName()))
         Assert.Equal(intCount, GalnoZo.FUNC_MEMBER.fnGetMemberCount())
     End Sub
+
+    ' 납부 등록 by card through the KSNET terminal (stubs/ksnetcomm) from behind the merchant gate: the
+    ' gym's KsCatStatus 'K' and terminal id set by this test's own SQL, undone afterwards. Answers the
+    ' terminal's last log line (stamp, IC/HK, kind, result, approval number, amount); the receipt in strReceipt.
+    Private strReceipt As String = ""
+    Private Function fnCardPayment(intMemberKey As Integer, strProduct As String) As String()
+        Dim strLog As String = IO.Path.GetTempFileName()
+        Environment.SetEnvironmentVariable("KSNET_LOG", strLog)
+        Environment.SetEnvironmentVariable("KSNET_RECEIPT", strLog & ".receipt")
+        Dim sbSql = Sub(strSql As String)
+                        Dim strSock As String = IO.Path.Combine(If(Environment.GetEnvironmentVariable("DS_RUN"), "/tmp/dataserver"), "mysql.sock")
+                        Process.Start(New ProcessStartInfo("mariadb", "--socket=" & strSock & " -uroot galnozo -e """ & strSql & """") With {.UseShellExecute = False}).WaitForExit()
+                    End Sub
+        sbSql("UPDATE tenant_settings SET KsCatStatus = 'K', KsCatId = 'T000000100' WHERE UserKey = 100")
+        GalnoZo.My.MySettings.Default.CONFIG_KSCAT_USE_TF = True
+        GalnoZo.My.MySettings.Default.CONFIG_KSCAT_ID = "T000000100"
+        Try
+            sbLogin("fitowner")
+            Using frm As New GalnoZo.frmMemberProgramAdd(intMemberKey)
+                sbAnswering(AddressOf frm.Show)
+                frm.lvProduct.Items.Cast(Of ListViewItem).First(Function(i) i.Text = strProduct).Selected = True
+                sbAnswering(Sub() sbClick(frm.btnOk))
+            End Using
+            Using frm As New GalnoZo.frmMemberPaymentAdd(intMemberKey)
+                sbAnswering(AddressOf frm.Show)
+                frm.cboMemberProgram.SelectedIndex = 1
+                sbClick(frm.btnPayMethod2)
+                sbAnswering(Sub() sbClick(frm.btnOk))
+            End Using
+            strReceipt = If(IO.File.Exists(strLog & ".receipt"), IO.File.ReadAllText(strLog & ".receipt"), "")
+            Return IO.File.ReadAllLines(strLog).Last().Split(ControlChars.Tab)
+        Finally
+            IO.File.Delete(strLog) : IO.File.Delete(strLog & ".receipt")
+            sbSql("UPDATE tenant_settings SET KsCatStatus = '', KsCatId = '' WHERE UserKey = 100")
+            GalnoZo.My.MySettings.Default.CONFIG_KSCAT_USE_TF = False
+            GalnoZo.My.MySettings.Default.CONFIG_KSCAT_ID = ""
+            GalnoZo.My.MySettings.Default.Save()  ' the login saved the settings
+            GalnoZo.VARS_KSNET.VAR_KSNET_VALID_TF = False
+        End Try
+    End Function
+
+    <Fact>
+    Public Sub CardPaymentIsApprovedStoredAndItsReceiptPrinted()
+        sbLogin("fitowner")
+        Dim intMemberKey As Integer = fnMemberAdd(fnNewName())
+        Dim line As String() = fnCardPayment(intMemberKey, "헬스 1개월")
+
+        Assert.Equal({"IC", "0200", "O0000", "70000"}, {line(1), line(2), line(3), line(5)})
+        Assert.Contains(messages, Function(m) m.Contains("납부가 완료되었습니다."))
+        Dim payment As DataRow = fnRow("CS_MEMBER_PAYMENT_SELECT", intMemberKey)
+        Dim tran As DataRow = GalnoZo.DBCONN.fnGetExecProcSelect(0, "CS_KSCAT_SELECT", New SqlParameter("@UserKey", GalnoZo.VARS.VARS_LOGIN_USER_KEY),
+                                                                  New SqlParameter("@KsCatKey", payment("KsCatKey"))).Rows(0)
+        Assert.Equal({"카드", "70000", line(4)}, {payment("PayMethod").ToString(), tran("KsAmount").ToString(), tran("ResultAuthNum").ToString()})
+        Assert.Contains("승인번호 : " & line(4), strReceipt)
+    End Sub
+
+    <Fact>
+    Public Sub CardPaymentAboveTheLimitIsRefusedAndNotStored()
+        sbLogin("fitowner")
+        Dim intMemberKey As Integer = fnMemberAdd(fnNewName())
+        Dim strProduct As String = "PT 1년 " & intMemberKey
+        Dim intProductKey As Integer = CInt(GalnoZo.DBCONN.fnGetExecProcScalar(0, "CS_USER_PROGRAM_INSERT", New SqlParameter("@UserKey", GalnoZo.VARS.VARS_LOGIN_USER_KEY),
+            New SqlParameter("@ProductKey", 0), New SqlParameter("@ProductName", strProduct), New SqlParameter("@ProductPrice", 6000000), New SqlParameter("@LimitMonth", 12)))
+        Try
+            Dim line As String() = fnCardPayment(intMemberKey, strProduct)
+            Assert.Equal({"IC", "X8326", "6000000"}, {line(1), line(3), line(5)})
+        Finally
+            GalnoZo.DBCONN.fnGetExecProcScalar(0, "CS_USER_PROGRAM_DELETE", New SqlParameter("@UserKey", GalnoZo.VARS.VARS_LOGIN_USER_KEY),
+                                               New SqlParameter("@ProductKey", intProductKey))
+        End Try
+        Assert.Contains(messages, Function(m) m.Contains("신용카드 사용한도 초과"))
+        Assert.Equal(0, GalnoZo.DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT", New SqlParameter("@UserKey", GalnoZo.VARS.VARS_LOGIN_USER_KEY),
+                                                           New SqlParameter("@MemberKey", intMemberKey)).Rows.Count)
+    End Sub
 End Class

@@ -297,9 +297,9 @@ Public Class frmMemberPaymentAdd
                         intKsCatKey = strResultCardCom.Split(":")(0)
                         Dim strCreditCom As String = strResultCardCom.Split(":")(1)
 
-                        ' With an empty company name, nothing is saved here and the processing
-                        ' panel covers the form instead.
-                        If strCreditCom.Length > 0 Then
+                        ' A card approval with an empty company name is not saved here and the
+                        ' processing panel covers the form instead; a cash receipt has no card company.
+                        If strCreditCom.Length > 0 Or Not bCreditPay Then
                             sbPayment(intKsCatKey, strCreditCom)
 
                             ' The receipt is printed only after the payment row has been stored.

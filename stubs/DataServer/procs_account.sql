@@ -1063,7 +1063,7 @@ END //
 CREATE OR REPLACE PROCEDURE galnozo.CS_KSCAT_INSERT(p_UserKey INT, p_MemberKey INT, p_KsCode VARCHAR(10), p_KsAmount VARCHAR(20),
   p_KsAmountTaxFree VARCHAR(20), p_KsVat VARCHAR(20), p_KsCatReq TEXT, p_KsCatRes TEXT, p_ResultAuthDateFull VARCHAR(30),
   p_ResultAuthDate VARCHAR(30), p_ResultAuthNum VARCHAR(30), p_ResultVanTR VARCHAR(30), p_ResultError VARCHAR(10),
-  p_ResultErrorMsg VARCHAR(200), p_Installment VARCHAR(10), p_Consumer VARCHAR(50), p_Count VARCHAR(10),
+  p_ResultErrorMsg VARCHAR(200), p_Installment VARCHAR(10), p_Consumer VARCHAR(50), p_Count VARCHAR(12),
   p_ResultCreditComFull VARCHAR(100), p_ResultCreditCom VARCHAR(50), p_ResultCreditNum VARCHAR(50), p_CancelKsCatKey INT, p_PayRemoveTF BOOLEAN)
 BEGIN
   INSERT INTO galnozo.kscat_tran (UserKey, MemberKey, KsCode, KsAmount, KsAmountTaxFree, KsVat, KsCatReq, KsCatRes, ResultAuthDateFull,
@@ -1123,10 +1123,12 @@ BEGIN
     FROM galnozo.member_payment WHERE UserKey = p_UserKey AND KsCatKey = p_KsCatKey AND KsCatKey > 0;
 END //
 
--- The terminals of the account (one when the merchant registration is complete).
+-- The terminals of the account (one when the merchant registration is complete), with the model and
+-- whether it prints receipts, as 시스템 설정 shows them: the stand-in terminal (stubs/ksnetcomm) prints.
 CREATE OR REPLACE PROCEDURE galnozo.CS_USER_KSCAT_ID_SELECT_COMBO(p_UserKey INT)
 BEGIN
-  SELECT KsCatId, KsCatId AS KsCatText FROM galnozo.tenant_settings WHERE UserKey = p_UserKey AND KsCatId <> '';
+  SELECT KsCatId, KsCatId AS KsCatText, 'KSCAT' AS KsCatModel, TRUE AS PrintTF
+    FROM galnozo.tenant_settings WHERE UserKey = p_UserKey AND KsCatId <> '';
 END //
 
 -- A merchant application: kept as requested (신청); approval is the VAN's and never comes here.
