@@ -49,6 +49,15 @@ Public Class AttendJobTests
         sbAnswering(Sub() sbClick(frm.btnConfirm))
     End Sub
 
+    Private Shared Sub sbWait(bw As ComponentModel.BackgroundWorker)
+        Application.DoEvents()
+        Do While bw.IsBusy
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+        Application.DoEvents()
+    End Sub
+
     Private Shared Function fnTodayRows(intMemberKey As Integer) As DataTable
         Return GalnoZo.DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_ATTEND_SELECT_TODAY",
                                                   New SqlParameter("@UserKey", 130), New SqlParameter("@MemberKey", intMemberKey))
@@ -88,6 +97,39 @@ Public Class AttendJobTests
             Assert.Equal("박만기님은 만기회원입니다.", frm.txtAttendMessage.Text)
         End Using
         Assert.Equal(0, fnTodayRows(1303).Rows.Count)
+    End Sub
+
+    ' 도구 → 카드 출석 with a card nobody holds (the reader's handler; the form is not shown: its Load
+    ' recreates the window under Mono, and the old one's paints outlive the disposed form).
+    <Fact>
+    Public Sub UnknownCardIsAnsweredAsNoMember()
+        Using frm As New GalnoZo.frmAutoAttendCheck
+            sbAnswering(Sub() frm.fnReceiveSerialDataReal("NO-SUCH-CARD"))
+            Assert.Equal("등록된 회원이 없습니다.", frm.txtCardNumber.Text)
+        End Using
+    End Sub
+
+    ' 출입 → 일별 출석: a member who has not come is listed without a time, ticked and checked in.
+    <Fact>
+    Public Sub DailyListChecksInAnAbsentMember()
+        Using host As New Form With {.Size = New Size(1300, 800)}
+            Dim uc As New GalnoZo.ucAttendList With {.Dock = DockStyle.Fill}
+            host.Controls.Add(uc)
+            sbAnswering(AddressOf host.Show)
+            sbWait(uc.BackgroundWorker1)
+            uc.TabControl1.SelectedTab = uc.tabDailyAttend
+            sbWait(uc.BackgroundWorker1)
+            uc.cboMemberStatusDay.SelectedIndex = 0
+            sbClick(uc.btnAttendDayRefresh)
+            sbWait(uc.BackgroundWorker1)
+            Dim item As ListViewItem = uc.lvAttendDay.Items.Cast(Of ListViewItem).Single(Function(i) i.SubItems(1).Text = "윤대기")
+            Assert.Equal("", item.SubItems(5).Text)
+            item.Checked = True
+            sbAnswering(Sub() sbClick(uc.btnAttendCheck))
+            sbWait(uc.BackgroundWorker1)
+        End Using
+        Assert.Contains(messages, Function(m) m.Contains("일괄 출입 체크가 완료되었습니다."))
+        Assert.Equal(1, fnTodayRows(1306).Rows.Count)
     End Sub
 
     <Fact>

@@ -79,7 +79,7 @@ Public Class MemberJobTests
     End Function
 
     ' A new member with the seeded program 헬스 1개월 (D1) paid with an unpaid part (E1).
-    Private Function fnMemberWithPayment(intUnPay As Integer) As Integer
+    Private Function fnMemberWithPayment(intUnPay As Integer, Optional blnSms As Boolean = False) As Integer
         Dim intMemberKey As Integer = fnMemberAdd(fnNewName())
         Assert.Equal("미등록", fnRow("CS_MEMBER_SELECT_DETAIL", intMemberKey)("MemberStatus"))
 
@@ -92,6 +92,7 @@ Public Class MemberJobTests
             sbAnswering(AddressOf frm.Show)
             frm.cboMemberProgram.SelectedIndex = 1
             frm.txtUnPayPrice.Text = intUnPay.ToString()
+            If blnSms Then frm.chkSmsTF.Checked = True
             sbAnswering(Sub() sbClick(frm.btnOk))
         End Using
         Assert.Contains(messages, Function(m) m.Contains("납부가 완료되었습니다."))
@@ -120,6 +121,55 @@ Public Class MemberJobTests
         Dim summary As DataRow = fnRow("CS_MEMBER_SELECT_SUMMARY", intMemberKey)
         Assert.Equal("헬스 1개월", summary("ProgramName"))
         Assert.Equal("20,000원", summary("Uncollect"))
+    End Sub
+
+    ' 수납자 left at the owner (the login's own name): the payment keeps it.
+    <Fact>
+    Public Sub PaymentKeepsTheOwnerAsReceiver()
+        sbLogin("fitowner")
+        Dim intMemberKey As Integer = fnMemberWithPayment(0)
+        Assert.Equal(GalnoZo.VARS.VARS_LOGIN_USER_NAME, fnRow("CS_MEMBER_PAYMENT_SELECT", intMemberKey)("PaymentUserName"))
+    End Sub
+
+    ' 납부 알림 메시지 전송 ticked: the account's payment notice is queued to the member and charged.
+    <Fact>
+    Public Sub PaymentNoticeIsQueuedWhenTicked()
+        sbLogin("fitowner")
+        Dim strStamp As String = Guid.NewGuid().ToString("N").Substring(0, 6)
+        GalnoZo.DBCONN.fnGetExecProcScalar(0, "CS_USER_AUTOSMS_INSERT", New SqlParameter("@UserKey", 100), New SqlParameter("@SmsType", 4),
+                                           New SqlParameter("@UseTF", False), New SqlParameter("@SmsMessage", "#MemberName#님 결제 " & strStamp),
+                                           New SqlParameter("@Sender", "0212340000"))
+        Dim intBefore As Integer = GalnoZo.FUNC_SMS.fnGetSmsMoney()
+        Dim intMemberKey As Integer = fnMemberWithPayment(0, True)
+
+        Dim dt As DataTable = GalnoZo.DBCONN.fnGetExecProcSelect(2, "CO_SMS..SP_TRAN_SEL", New SqlParameter("@ProgramCode", "GalnoZo"),
+                                New SqlParameter("@UserKey", 100), New SqlParameter("@MemberKey", intMemberKey), New SqlParameter("@SendDate", Now.ToString("yyyyMM")))
+        Dim row As DataRow = dt.Select().Single()
+        Assert.Equal(row("MemberName").ToString() & "님 결제 " & strStamp, row("Message").ToString())
+        Assert.Equal(intBefore - 20, GalnoZo.FUNC_SMS.fnGetSmsMoney())
+    End Sub
+
+    ' 회원 정보 → 연기 → 수정 of the pause running today: its program is offered and the edit saved.
+    <Fact>
+    Public Sub RunningPauseCanBeEdited()
+        sbLogin("fitowner")
+        Dim intMemberKey As Integer = fnMemberWithPayment(0)
+        Using frm As New GalnoZo.frmMemberProgramDelayAdd(intMemberKey)
+            sbAnswering(AddressOf frm.Show)
+            frm.cboMemberProgram.SelectedIndex = 1
+            frm.txtDelayName.Text = "부상"
+            sbAnswering(Sub() sbClick(frm.btnOk))
+        End Using
+        Dim intDelayKey As Integer = CInt(fnRow("CS_MEMBER_PROGRAM_DELAY_SELECT", intMemberKey)("DelayKey"))
+        Assert.Equal("휴식", fnRow("CS_MEMBER_SELECT_DETAIL", intMemberKey)("MemberStatus"))
+
+        Using frm As New GalnoZo.frmMemberProgramDelayAdd(intMemberKey, intDelayKey)
+            sbAnswering(AddressOf frm.Show)
+            frm.txtDelayName.Text = "부상 치료"
+            sbAnswering(Sub() sbClick(frm.btnOk))
+        End Using
+        Assert.Contains(messages, Function(m) m.Contains("휴식 수정이 완료되었습니다."))
+        Assert.Equal("부상 치료", fnRow("CS_MEMBER_PROGRAM_DELAY_SELECT", intMemberKey)("DelayName"))
     End Sub
 
     <Fact>

@@ -12,8 +12,44 @@ Imports Xunit
 Public Class SmsJobTests
     Private Const SENDER As String = "0214000000"
 
+    Private ReadOnly messages As New List(Of String)
+
+    ' The account's key and the combo lists its login loads (sender numbers, staff).
     Private Shared Sub sbLogin(intUserKey As Integer)
         GalnoZo.VARS.VARS_LOGIN_USER_KEY = intUserKey
+        GalnoZo.VARS_COMBO.fnInitDataSet()
+    End Sub
+
+    Private Shared Sub sbClick(c As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    ' Runs act while every modal dialog it opens is answered (OK unless told), keeping its title and texts.
+    Private Sub sbAnswering(act As Action, Optional answer As DialogResult = DialogResult.OK)
+        Dim tmr As New Timer With {.Interval = 100}
+        AddHandler tmr.Tick, Sub()
+                                 For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
+                                     If f.Modal Then
+                                         messages.Add(f.Text & " " & String.Join(" ", f.Controls.Cast(Of Control).Select(Function(x) x.Text)))
+                                         f.DialogResult = answer
+                                     End If
+                                 Next
+                             End Sub
+        tmr.Start()
+        Try
+            act()
+        Finally
+            tmr.Stop()
+        End Try
+    End Sub
+
+    Private Shared Sub sbWait(bw As ComponentModel.BackgroundWorker)
+        Application.DoEvents()
+        Do While bw.IsBusy
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+        Application.DoEvents()
     End Sub
 
     ' This month's text history of the account, as the SMS screen asks for it (ucSms.update_list).
@@ -38,6 +74,66 @@ Public Class SmsJobTests
         Assert.Equal({"김문자", "이문자"}, rows.Select(Function(r) r("MemberName").ToString()).OrderBy(Function(s) s).ToArray())
         Assert.All(rows, Sub(r) Assert.Equal("-1", r("Result").ToString()))
         Assert.Equal(intBefore - 2 * 20, GalnoZo.FUNC_SMS.fnGetSmsMoney())
+    End Sub
+
+    ' 메시지 → 문자 내역 → 문자 전송 with a row selected: the send dialog opens for that member.
+    <Fact>
+    Public Sub SmsHistoryRowOpensTheSendDialog()
+        sbLogin(140)
+        Dim strMessage As String = "내역 " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Assert.True(GalnoZo.FUNC_SMS.fnSmsSend("01014001401", SENDER, strMessage, 1401, "김문자", Now, "") > 0)
+        Using host As New Form With {.Size = New Size(1450, 750)}
+            Dim uc As New GalnoZo.ucSms With {.Dock = DockStyle.Fill}
+            host.Controls.Add(uc)
+            sbAnswering(AddressOf host.Show)
+            sbWait(uc.BackgroundWorker1)
+            uc.TabControl1.SelectedTab = uc.tabSmsList
+            sbWait(uc.BackgroundWorker1)
+            uc.lvSmsSmsList.Items.Cast(Of ListViewItem).First(Function(i) i.SubItems(5).Text = strMessage).Selected = True
+            messages.Clear()
+            sbAnswering(Sub() sbClick(uc.btnSmsSms))
+        End Using
+        Assert.Single(messages, Function(m) m.StartsWith("문자 메시지 전송"))
+    End Sub
+
+    ' 메시지 설정 → 카카오톡 템플릿 → 등록 신청: stored and sent to the agency for review.
+    <Fact>
+    Public Sub TalkTemplateRequestIsRegistered()
+        sbLogin(140)
+        Using frm As New GalnoZo.frmConfigTalkTemplateAdd("a1b2c3d4e5f60718293a4b5c6d7e8f90")
+            sbAnswering(AddressOf frm.Show)
+            frm.txtTempName.Text = "휴관 안내 " & Guid.NewGuid().ToString("N").Substring(0, 6)
+            frm.txtTempMessage.Text = "#{이름}님 이번 주 휴관입니다."
+            sbAnswering(Sub() sbClick(frm.btnOk), DialogResult.Yes)
+        End Using
+        Assert.Contains(messages, Function(m) m.Contains("템플릿 등록 신청이 완료되었습니다."))
+    End Sub
+
+    ' 회원 정보 → 팩스 전송: the queued fax names the file that was uploaded.
+    <Fact>
+    Public Sub QueuedFaxNamesTheUploadedFile()
+        sbLogin(140)
+        GalnoZo.VARS.VARS_LOGIN_NAME_AUTH_TF = True
+        GalnoZo.VARS_FTP.initFtpInfo()
+        Dim strFile As String = IO.Path.Combine(IO.Path.GetTempPath(), "fax" & Guid.NewGuid().ToString("N") & ".png")
+        Using bmp As New Bitmap(20, 20)
+            bmp.SetPixel(1, 1, Color.FromArgb(Environment.TickCount Or &HFF000000))
+            bmp.Save(strFile, Imaging.ImageFormat.Png)
+        End Using
+        Dim strTitle As String = "팩스 " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Using frm As New GalnoZo.frmFaxSend(1401, "김문자", "0214001401", strTitle, strFile)
+            sbAnswering(AddressOf frm.Show)
+            sbAnswering(Sub() sbClick(frm.btnOk))
+        End Using
+        Dim dt As DataTable = GalnoZo.DBCONN.fnGetExecProcSelect(2, "CO_SMS_FAX..USP_Fax_SELECT_FOR_List",
+                                New SqlParameter("@ProgramCode", "GalnoZo"), New SqlParameter("@CompanyKey", 140), New SqlParameter("@UserIdx", 140))
+        Dim strDoc As String = dt.Select().Single(Function(r) r("FaxTitle").ToString() = strTitle)("TR_DOCNAME").ToString()
+        Using client As New FluentFTP.FtpClient(GalnoZo.VARS_FTP.FtpHostnameFax, GalnoZo.VARS_FTP.FtpPortFax,
+                                                GalnoZo.VARS_FTP.FtpUsernameFax, GalnoZo.VARS_FTP.FtpPasswordFax)
+            Dim bytes As Byte() = Nothing
+            Assert.True(client.FileExists(GalnoZo.VARS_FTP.FtpWorkDirFax & strDoc) AndAlso client.Download(bytes, GalnoZo.VARS_FTP.FtpWorkDirFax & strDoc))
+            Assert.Equal(IO.File.ReadAllBytes(strFile), bytes)
+        End Using
     End Sub
 
     <Fact>

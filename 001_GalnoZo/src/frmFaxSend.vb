@@ -285,7 +285,7 @@ Public Class frmFaxSend
                 ' Only the last decimal digit of the fax index goes into the remote name. For
                 ' example, index 1234 gives suffix 4 in the folder for the current yyyyMM, and
                 ' Overwrite replaces any file already there.
-                Dim actStatus = client.UploadFile(strFileName, $"{VARS_FTP.FtpWorkDirFax}/{Now.ToString("yyyyMM")}/vcrm_{VARS_LOGIN_USER_KEY}_{intFaxIdx Mod 10}{strExt}", FtpRemoteExists.Overwrite, True, FtpVerify.None, uploadProgress)
+                Dim actStatus = client.UploadFile(strFileName, $"{VARS_FTP.FtpWorkDirFax}/{Now.ToString("yyyyMM")}/efit_{VARS_LOGIN_USER_KEY}_{intFaxIdx Mod 10}{strExt}", FtpRemoteExists.Overwrite, True, FtpVerify.None, uploadProgress)
 
                 ' The send is queued only after a successful upload; a failure shows a message and
                 ' leaves the record created above.

@@ -123,10 +123,10 @@ BEGIN
    ORDER BY SortOrder, GroupKey;
 END //
 
--- The owner (key 0) and the staff logins in use.
+-- The owner (key -1: the combos' header row holds 0, RcCode.fnGetComboTextValue) and the staff logins in use.
 CREATE OR REPLACE PROCEDURE galnozo.CS_USER_LOGINUSER_SELECT_COMBO(p_UserKey INT)
 BEGIN
-  SELECT 0 AS LoginKey, UserName AS LoginName, UserGcmRegId AS GcmRegId FROM galnozo.account WHERE UserKey = p_UserKey
+  SELECT -1 AS LoginKey, UserName AS LoginName, UserGcmRegId AS GcmRegId FROM galnozo.account WHERE UserKey = p_UserKey
   UNION ALL
   SELECT LoginKey, LoginName, GcmRegId FROM galnozo.staff_login WHERE UserKey = p_UserKey AND UseTF;
 END //

@@ -106,8 +106,8 @@ END //
 
 -- ---------------------------------------------------------------- check-in (kiosk and card reader)
 -- Finds the member by key, card/member number or phone digits (the end of the mobile number, plus
--- the kiosk password when one is typed). Answers no row when nobody matches; MemberKey 0 with
--- MemberCnt > 1 when several match (the kiosk asks which); ProgramCnt > 1 when the member holds
+-- the kiosk password when one is typed). Answers MemberKey 0 with MemberCnt 0 when nobody matches,
+-- with MemberCnt > 1 when several match (the kiosk asks which); ProgramCnt > 1 when the member holds
 -- several valid programs and none was chosen (the kiosk asks which). Otherwise it decides from
 -- today's rows and the settings: in (0), out (1) after an 'in' when the out check is used,
 -- already in (-3, MemberKey 0) when the member came today and one visit a day is the rule, and
@@ -195,8 +195,7 @@ BEGIN
     LEFT JOIN galnozo.member m ON m.MemberKey = vMemberKey
     LEFT JOIN galnozo.member_program p ON p.ProgramKey = IF(vProgramKey > 0, vProgramKey,
               (SELECT q.ProgramKey FROM galnozo.member_program q WHERE q.MemberKey = vMemberKey ORDER BY q.EndDate DESC LIMIT 1))
-    LEFT JOIN galnozo.product d ON d.ProductKey = p.ProductKey
-   WHERE vMemberCnt > 0;
+    LEFT JOIN galnozo.product d ON d.ProductKey = p.ProductKey;
 END //
 
 CREATE OR REPLACE PROCEDURE galnozo.CS_MEMBER_ATTEND_UPDATE_BODYTEMP(p_UserKey INT, p_AttendKey INT, p_BodyTemp DECIMAL(4,1))
@@ -311,7 +310,7 @@ BEGIN
    WHERE UserKey = p_UserKey AND MemberKey = p_MemberKey AND AttendType = 0 AND AttendDate >= CURDATE() - INTERVAL 6 DAY;
 END //
 
--- One row per member who came that day: first entry and last exit.
+-- One row per member: first entry and last exit that day (empty for a member who did not come).
 CREATE OR REPLACE PROCEDURE galnozo.CS_MEMBER_ATTEND_SELECT_DAY(p_UserKey INT, p_LoginUserKey INT, p_MemberListTF BOOLEAN,
   p_MemberStatus VARCHAR(10), p_MemberGroupKey VARCHAR(10), p_UserName VARCHAR(50), p_AttendYear INT, p_AttendMonth INT,
   p_AttendDay INT, p_SearchKeyword VARCHAR(100))
@@ -321,10 +320,11 @@ BEGIN
          IFNULL(DATE_FORMAT(MIN(IF(a.AttendType = 0, a.AttendDate, NULL)), '%H:%i'), '') AS InTime,
          IFNULL(DATE_FORMAT(MAX(IF(a.AttendType = 1, a.AttendDate, NULL)), '%H:%i'), '') AS OutTime,
          IFNULL((SELECT DATE_FORMAT(MAX(p.EndDate), '%Y-%m-%d') FROM galnozo.member_program p WHERE p.MemberKey = m.MemberKey), '') AS EndDate
-    FROM galnozo.member_attend a
-    JOIN galnozo.member m ON m.MemberKey = a.MemberKey
+    FROM galnozo.member m
     LEFT JOIN galnozo.member_group g ON g.GroupKey = m.GroupKey
-   WHERE a.UserKey = p_UserKey AND DATE(a.AttendDate) = MAKEDATE(p_AttendYear, 1) + INTERVAL (p_AttendMonth - 1) MONTH + INTERVAL (p_AttendDay - 1) DAY
+    LEFT JOIN galnozo.member_attend a ON a.MemberKey = m.MemberKey
+          AND DATE(a.AttendDate) = MAKEDATE(p_AttendYear, 1) + INTERVAL (p_AttendMonth - 1) MONTH + INTERVAL (p_AttendDay - 1) DAY
+   WHERE m.UserKey = p_UserKey AND NOT m.DeleteTF
      AND (IFNULL(p_MemberListTF, TRUE) OR m.LoginKey = p_LoginUserKey)
      AND (IFNULL(p_MemberStatus, '') = '' OR m.MemberStatus = p_MemberStatus)
      AND (IFNULL(p_MemberGroupKey, '0') IN ('', '0') OR m.GroupKey = p_MemberGroupKey)

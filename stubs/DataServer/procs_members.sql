@@ -7,7 +7,8 @@
 -- member status. member.MemberStatus and member_program.ProductStatus are only copies, refreshed by
 -- every write here (and by CS_MEMBER_UPDATE_STATUS_ALL) for the procedures that read them.
 -- Staff visibility: a staff login without MemberListTF sees only its own members (member.LoginKey).
--- The optional SMS of some inserts (@SmsSendTF / @SendSmsTF) is not sent from here.
+-- The optional SMS of some inserts (@SmsSendTF / @SendSmsTF) is not sent from here, except the
+-- payment notice of CS_MEMBER_PAYMENT_INSERT.
 
 DELIMITER //
 
@@ -552,7 +553,8 @@ BEGIN
 END //
 
 -- A member's programs, or one program, with the product's price and limits; @ProductStatus filters
--- by the worked-out status; the dates keep programs whose period meets the range.
+-- by the worked-out status, 진행 with the paused (휴식) ones (the callers know only 진행 and 종료);
+-- the dates keep programs whose period meets the range.
 CREATE OR REPLACE PROCEDURE galnozo.CS_MEMBER_PROGRAM_SELECT(p_UserKey INT, p_MemberKey INT, p_ProductStatus VARCHAR(10),
   p_ProgramKey INT, p_StartDate DATETIME, p_EndDate DATETIME)
 BEGIN
@@ -567,7 +569,7 @@ BEGIN
        AND (p_StartDate IS NULL OR DATE(p.EndDate) >= DATE(p_StartDate))
        AND (p_EndDate IS NULL OR DATE(p.StartDate) <= DATE(p_EndDate))
   ) s
-   WHERE IFNULL(p_ProductStatus, '') = '' OR s.ProductStatus = p_ProductStatus
+   WHERE IFNULL(p_ProductStatus, '') = '' OR REPLACE(s.ProductStatus, '휴식', '진행') = p_ProductStatus
    ORDER BY s.StartDate DESC, s.ProgramKey DESC;
 END //
 
@@ -733,7 +735,9 @@ DELIMITER //
 
 -- Upsert by @PaymentKey (0: new). A new payment for a program gives the program the period and
 -- count the form worked out (@ProductEndDate, @LimitCount, @UnlimitTF). An edit
--- (frmMemberPaymentModify) changes the amounts, method and date only. Returns the payment key.
+-- (frmMemberPaymentModify) changes the amounts, method and date only. @SendSmsTF (the form's tick)
+-- queues the account's payment notice (automatic message kind 4: its text and sender) to the member,
+-- as CS_SMS_SEND_AUTO queues and charges it. Returns the payment key.
 CREATE OR REPLACE PROCEDURE galnozo.CS_MEMBER_PAYMENT_INSERT(p_UserKey INT, p_PaymentKey INT, p_MemberKey INT,
   p_SalePrice INT, p_PayPrice INT, p_UnPayPrice INT, p_PayMethod VARCHAR(20), p_PayBank VARCHAR(50), p_CreditInstall INT,
   p_EtcMemo VARCHAR(2000), p_PayDate DATETIME, p_CashReceiptTF BOOLEAN, p_SmsProductName VARCHAR(100), p_SendSmsTF BOOLEAN,
@@ -742,6 +746,11 @@ CREATE OR REPLACE PROCEDURE galnozo.CS_MEMBER_PAYMENT_INSERT(p_UserKey INT, p_Pa
 main: BEGIN
   DECLARE vKey INT DEFAULT IFNULL(p_PaymentKey, 0);
   DECLARE vProgram INT DEFAULT IFNULL(p_MemberProgramKey, 0);
+  DECLARE vResult INT;
+  DECLARE vMessage VARCHAR(4000);
+  DECLARE vSender VARCHAR(20);
+  DECLARE vLms BOOLEAN;
+  DECLARE vName, vMobile VARCHAR(50);
   IF NOT EXISTS (SELECT 1 FROM galnozo.member WHERE UserKey = p_UserKey AND MemberKey = p_MemberKey)
      OR (vKey > 0 AND NOT EXISTS (SELECT 1 FROM galnozo.member_payment WHERE UserKey = p_UserKey AND PaymentKey = vKey))
      OR (vProgram > 0 AND NOT EXISTS (SELECT 1 FROM galnozo.member_program WHERE UserKey = p_UserKey AND ProgramKey = vProgram AND MemberKey = p_MemberKey)) THEN
@@ -768,6 +777,17 @@ main: BEGIN
          KsCatKey = IFNULL(p_KsCatKey, KsCatKey)
    WHERE PaymentKey = vKey;
   CALL galnozo.sbMemberStatusRefresh(p_MemberKey);
+  IF IFNULL(p_SendSmsTF, FALSE) THEN
+    SELECT SmsMessage, Sender, LmsTF INTO vMessage, vSender, vLms FROM galnozo.auto_sms WHERE UserKey = p_UserKey AND SmsType = 4;
+    SELECT MemberName, Mobile INTO vName, vMobile FROM galnozo.member WHERE MemberKey = p_MemberKey AND UserKey = p_UserKey AND SmsTF;
+    IF vMessage IS NOT NULL AND vMobile IS NOT NULL THEN
+      SET vMessage = REPLACE(REPLACE(REPLACE(REPLACE(REPLACE(REPLACE(vMessage,
+                       '#MemberName#', vName), '#CompanyTitle#', (SELECT CompanyTitle FROM galnozo.account WHERE UserKey = p_UserKey)),
+                       '#Date#', DATE_FORMAT(IFNULL(p_PayDate, NOW()), '%Y-%m-%d')), '#Time#', DATE_FORMAT(IFNULL(p_PayDate, NOW()), '%H:%i')),
+                       '#Price#', FORMAT(IFNULL(p_PayPrice, 0), 0)), '#Product#', IFNULL(p_SmsProductName, ''));
+      CALL galnozo.sms_enqueue(p_UserKey, vMobile, vSender, vMessage, IF(vLms, 'M', 'S'), NOW(), p_MemberKey, vName, '', vResult);
+    END IF;
+  END IF;
   SELECT vKey AS Result;
 END //
 

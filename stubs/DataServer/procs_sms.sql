@@ -164,7 +164,7 @@ END //
 CREATE OR REPLACE PROCEDURE CO_SMS.SP_TRAN_SEL(p_ProgramCode VARCHAR(30), p_UserKey INT, p_SmsIdx INT, p_SendDate VARCHAR(6),
   p_MemberKey INT, p_Keyword VARCHAR(100), p_SendDay INT, p_Sender VARCHAR(20), p_SendingViewTF BOOLEAN)
 BEGIN
-  SELECT Idx, MemberKey, MemberName, Phone, Sender, Message, SendDiv, file1, SendDate, IFNULL(ResDate, '') AS ResDate,
+  SELECT Idx, MemberKey, MemberName, Phone, Phone AS Mobile, Sender, Message, SendDiv, file1, SendDate, IFNULL(ResDate, '') AS ResDate,
          Result, ResultText
     FROM CO_SMS.sms_tran
    WHERE UserKey = p_UserKey AND ProgramCode = IFNULL(p_ProgramCode, 'GalnoZo') AND NOT CancelTF
@@ -427,7 +427,7 @@ BEGIN
     SELECT -1 AS TempKey, '' AS TempCode;
   ELSE
     INSERT INTO galnozo.talk_template (UserKey, TempCode, TempName, TempMessage, ButtonName, ButtonLink, SortOrder)
-    VALUES (p_UserKey, UUID(), p_TempName, p_TempMessage, IFNULL(p_ButtonName, ''), IFNULL(p_ButtonLink, ''),
+    VALUES (p_UserKey, UUID_SHORT(), p_TempName, p_TempMessage, IFNULL(p_ButtonName, ''), IFNULL(p_ButtonLink, ''),
             (SELECT IFNULL(MAX(t.SortOrder), 0) + 1 FROM galnozo.talk_template t WHERE t.UserKey = p_UserKey));
     SET vKey = LAST_INSERT_ID();
     UPDATE galnozo.talk_template SET TempCode = CONCAT('U', p_UserKey, 'T', vKey) WHERE TempKey = vKey;
