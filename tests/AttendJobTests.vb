@@ -130,6 +130,30 @@ Public Class AttendJobTests
         Assert.Equal(0, dt.Rows.Count)
     End Sub
 
+    ' 출입 설정: a changed 입장 name and a voice file are saved and shown again; the kiosk settings load.
+    <Fact>
+    Public Sub AttendSettingsAreSavedAndShownOnReopening()
+        Using frm As New GalnoZo.frmConfigAttend
+            sbAnswering(AddressOf frm.Show)
+            frm.txtAttendInName.Text = "들어옴"
+            frm.cboVoiceIn.fnSetKey("") = -1
+            frm.txtVoiceIn.Text = "/tmp/in.mp3"
+            sbAnswering(Sub() sbClick(frm.btnOk))
+            Assert.Equal(DialogResult.OK, frm.DialogResult)
+        End Using
+        Using frm As New GalnoZo.frmConfigAttend
+            sbAnswering(AddressOf frm.Show)
+            Assert.Equal("들어옴", frm.txtAttendInName.Text)
+            Assert.Equal(-1, frm.cboVoiceIn.fnGetSelectedKey)
+            Assert.Equal("/tmp/in.mp3", frm.txtVoiceIn.Text)
+            Assert.Equal(2, frm.cboKeypadAlign.fnGetSelectedKey)
+            frm.txtAttendInName.Text = "입장"
+            frm.cboVoiceIn.fnSetKey("") = 1
+            sbAnswering(Sub() sbClick(frm.btnOk))
+            Assert.Equal(DialogResult.OK, frm.DialogResult)
+        End Using
+    End Sub
+
     ' 예약 설정: a room named by a time slot is kept; once the slot is deleted, the room goes too.
     <Fact>
     Public Sub ReserveRoomInUseIsKeptUntilItsTimeSlotIsDeleted()

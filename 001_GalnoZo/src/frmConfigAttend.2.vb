@@ -20,6 +20,7 @@ Partial Public Class frmConfigAttend
         lvConfig.Items.Add("음성출력 설정", 0).Tag = "V"
         lvConfig.Items.Add("어텐드앱 설정", 0).Tag = "P"
 
+        Call update_combo()
         Call update_info()
 
         lvConfig.Items(intDisplayIndex).Selected = True
@@ -46,6 +47,42 @@ Partial Public Class frmConfigAttend
         Next
     End Sub
 
+    ''' <summary>
+    ''' The keys are the values the kiosk reads (frmKiosk.3.vb update_config). Voice: 0 plays nothing
+    ''' (saved as ""), 1 the bundled mp3\in01.mp3 (out01, over01, noinput01, noresult01), -1 the
+    ''' gym's own file. Background: 1-5 the bundled images, 8 and 9 plain colours, 0 the gym's image.
+    ''' </summary>
+    Private Sub update_combo()
+        For Each cbo As RiverCombo In {cboVoiceIn, cboVoiceOut, cboVoiceOver, cboVoiceReIn, cboVoiceNoInput, cboVoiceNoResult}
+            cbo.Items.Add(New RcCode("사용 안 함", 0))
+            cbo.Items.Add(New RcCode("기본 음성", 1))
+            cbo.Items.Add(New RcCode("음성 파일 선택", -1))
+            cbo.SelectedIndex = 0
+        Next
+
+        cboKeypadAuthType.Items.Add(New RcCode("휴대폰번호", 1))
+        cboKeypadAuthType.Items.Add(New RcCode("휴대폰 뒷 4자리", 2))
+        cboKeypadAuthType.Items.Add(New RcCode("인증번호 8자리", 3))
+        cboKeypadAuthType.Items.Add(New RcCode("인증번호 4자리", 4))
+        cboKeypadAuthType.SelectedIndex = 0
+
+        cboKeypadAlign.Items.Add(New RcCode("왼쪽", 1))
+        cboKeypadAlign.Items.Add(New RcCode("가운데", 2))
+        cboKeypadAlign.Items.Add(New RcCode("오른쪽", 3))
+        cboKeypadAlign.SelectedIndex = 1
+
+        cboKeypadColor.Items.Add(New RcCode("어두운 색", 1))
+        cboKeypadColor.Items.Add(New RcCode("밝은 색", 2))
+        cboKeypadColor.SelectedIndex = 0
+
+        For AA = 1 To 5
+            cboKioskBackType.Items.Add(New RcCode("배경 " & AA, AA))
+        Next
+        cboKioskBackType.Items.Add(New RcCode("어두운 단색", 8))
+        cboKioskBackType.Items.Add(New RcCode("밝은 단색", 9))
+        cboKioskBackType.Items.Add(New RcCode("배경 이미지 선택", 0))
+        cboKioskBackType.SelectedIndex = 0
+    End Sub
 
     Private Sub update_info()
 
@@ -98,37 +135,43 @@ Partial Public Class frmConfigAttend
                     voiceNoInput = dr("VoiceNoInput").ToString
                     voiceNoResult = dr("VoiceNoResult").ToString
 
-                    ' A non-numeric stored value is a custom file, so the list is set to -1. An
-                    ' empty value leaves the list unchanged.
+                    ' A non-numeric stored value is a custom file, so the list is set to -1 and
+                    ' the path shown again. An empty value leaves the list unchanged.
                     If voiceIn.Length > 0 And IsNumeric(voiceIn) Then
                         cboVoiceIn.fnSetKey("") = voiceIn
                     ElseIf voiceIn.Length > 0 Then
                         cboVoiceIn.fnSetKey("") = -1
+                        txtVoiceIn.Text = voiceIn
                     End If
                     If voiceOut.Length > 0 And IsNumeric(voiceOut) Then
                         cboVoiceOut.fnSetKey("") = voiceOut
                     ElseIf voiceOut.Length > 0 Then
                         cboVoiceOut.fnSetKey("") = -1
+                        txtVoiceOut.Text = voiceOut
                     End If
                     If voiceOver.Length > 0 And IsNumeric(voiceOver) Then
                         cboVoiceOver.fnSetKey("") = voiceOver
                     ElseIf voiceOver.Length > 0 Then
                         cboVoiceOver.fnSetKey("") = -1
+                        txtVoiceOver.Text = voiceOver
                     End If
                     If voiceReIn.Length > 0 And IsNumeric(voiceReIn) Then
                         cboVoiceReIn.fnSetKey("") = voiceReIn
                     ElseIf voiceReIn.Length > 0 Then
                         cboVoiceReIn.fnSetKey("") = -1
+                        txtVoiceReIn.Text = voiceReIn
                     End If
                     If voiceNoInput.Length > 0 And IsNumeric(voiceNoInput) Then
                         cboVoiceNoInput.fnSetKey("") = voiceNoInput
                     ElseIf voiceNoInput.Length > 0 Then
                         cboVoiceNoInput.fnSetKey("") = -1
+                        txtVoiceNoInput.Text = voiceNoInput
                     End If
                     If voiceNoResult.Length > 0 And IsNumeric(voiceNoResult) Then
                         cboVoiceNoResult.fnSetKey("") = voiceNoResult
                     ElseIf voiceNoResult.Length > 0 Then
                         cboVoiceNoResult.fnSetKey("") = -1
+                        txtVoiceNoResult.Text = voiceNoResult
                     End If
 
                     chkVoiceSelectMemberTF.Checked = dr("VoiceSelectMemberTF")
