@@ -108,6 +108,40 @@ Public Class RiverScheduleTests
 
 End Class
 
+' 통계 › 회원 통계 › 월별 현황 over the chart stand-in (stubs/DataVisualization): BackgroundWorker1 refills
+' Chart3 (ucStatusMember.UpdateList_MemberMonthly) while the window keeps painting it.
+<Collection("DataServer")>
+Public Class StatusChartTests
+    <Fact>
+    Public Sub MonthlyChartPaintsWhileTheWorkerFillsIt()
+        GalnoZo.VARS.VARS_LOGIN_USER_KEY = 150   ' statfit
+        ' A paint that throws reaches Application.ThreadException (a dialog in the program).
+        Dim errors As New List(Of Exception)
+        Dim onError As Threading.ThreadExceptionEventHandler = Sub(s, e) errors.Add(e.Exception)
+        AddHandler Application.ThreadException, onError
+        Using host As New Form With {.Width = 1300, .Height = 800}
+            Dim uc As New GalnoZo.ucStatusMember With {.Dock = DockStyle.Fill}
+            host.Controls.Add(uc)
+            host.Show()
+            uc.dtpMonthlyDate.fnSetStartDate = New Date(2025, 3, 1)
+            uc.TabControl1.SelectedTab = uc.TabPage4
+            For i As Integer = 1 To 60
+                Do
+                    uc.Chart3.Refresh()
+                    Application.DoEvents()
+                Loop While uc.BackgroundWorker1.IsBusy
+                GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(uc.btnMonthlyRefresh, {EventArgs.Empty})
+            Next
+            Do While uc.BackgroundWorker1.IsBusy
+                Application.DoEvents()
+            Loop
+            Assert.Equal(12, uc.Chart3.Series("Series1").Points.Count)
+        End Using
+        RemoveHandler Application.ThreadException, onError
+        Assert.Empty(errors)
+    End Sub
+End Class
+
 <Collection("DataService")>
 Public Class KsNetPrintTests
     Implements IDisposable

@@ -37,7 +37,9 @@ Public Class Chart
         Invalidate()
     End Sub
 
-    ' Points may be added from a BackgroundWorker's thread.
+    ' Points may be added from a BackgroundWorker's thread while the chart paints: both hold this lock.
+    Friend ReadOnly objPaintLock As New Object
+
     Friend Sub sbInvalidateSafe()
         If blnInitTF OrElse Not IsHandleCreated Then Return
         If InvokeRequired Then
@@ -85,6 +87,12 @@ Public Class Chart
 
     Protected Overrides Sub OnPaint(e As PaintEventArgs)
         MyBase.OnPaint(e)
+        SyncLock objPaintLock
+            sbPaint(e)
+        End SyncLock
+    End Sub
+
+    Private Sub sbPaint(e As PaintEventArgs)
         Dim g As Graphics = e.Graphics
         g.SmoothingMode = SmoothingMode.AntiAlias
         g.Clear(BackColor)

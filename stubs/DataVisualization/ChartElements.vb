@@ -145,19 +145,31 @@ Public Class DataPointCollection
 
     Protected Overrides Sub InsertItem(index As Integer, item As DataPoint)
         item.objOwner = Me
-        MyBase.InsertItem(index, item)
+        SyncLock fnLock()
+            MyBase.InsertItem(index, item)
+        End SyncLock
         sbChanged()
     End Sub
 
     Protected Overrides Sub ClearItems()
-        MyBase.ClearItems()
+        SyncLock fnLock()
+            MyBase.ClearItems()
+        End SyncLock
         sbChanged()
     End Sub
 
     Protected Overrides Sub RemoveItem(index As Integer)
-        MyBase.RemoveItem(index)
+        SyncLock fnLock()
+            MyBase.RemoveItem(index)
+        End SyncLock
         sbChanged()
     End Sub
+
+    ' The chart's paint lock: the program fills points from a BackgroundWorker while the chart paints.
+    Private Function fnLock() As Object
+        If objSeries IsNot Nothing AndAlso objSeries.objChart IsNot Nothing Then Return objSeries.objChart.objPaintLock
+        Return Me
+    End Function
 
     Friend Sub sbChanged()
         If objSeries IsNot Nothing AndAlso objSeries.objChart IsNot Nothing Then objSeries.objChart.sbInvalidateSafe()
