@@ -378,7 +378,8 @@ Public Class MonthScheduleControl
                 pd.DocumentName = dtpDate.ToString("yyyy-MM")
                 pd.DefaultPageSettings.Landscape = True
                 AddHandler pd.PrintPage, AddressOf sbPrintPage
-                Using pdf As New PrintPreviewDialog
+                ' RiverControl's preview: Mono's own prints nothing from its printer button.
+                Using pdf As New RiverControl.RcPrintPreviewDialog
                     pdf.Document = pd
                     pdf.WindowState = FormWindowState.Maximized
                     pdf.ShowDialog(Me.FindForm())

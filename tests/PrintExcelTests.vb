@@ -91,7 +91,7 @@ Friend Module PrintExcelTestLib
     End Function
 End Module
 
-''' <summary>The member list (ucMemberList 일괄 수정, printed as 회원현황) printed and exported through its own buttons.</summary>
+''' <summary>The member list (ucMemberList 일괄 수정, printed as 회원현황) printed and exported, and the plan month printed, through their own buttons.</summary>
 <Collection("DataServer")>
 Public Class MemberListPrintExcelTests
     Implements IClassFixture(Of PrinterFixture)
@@ -156,6 +156,35 @@ Public Class MemberListPrintExcelTests
             Assert.Equal(2, arrLines.Length)
             Assert.StartsWith("회원번호,이름,별명,", arrLines(0))
             Assert.StartsWith("""" & strMemberNo & """,""" & strName & """,", arrLines(1))
+        End Using
+    End Sub
+
+    ' 업무 › 회사일정 › 출력: the month with a plan of today, printed through the preview's print button.
+    <Fact>
+    Public Sub PlanMonthPrintsToThePdfPrinter()
+        Dim strTitle As String = "P" & Guid.NewGuid.ToString("N").Substring(0, 6)
+        GalnoZo.DBCONN.fnGetExecProcScalar(0, "CS_USER_PLAN_INSERT", New SqlClient.SqlParameter("@UserKey", GalnoZo.VARS.VARS_LOGIN_USER_KEY),
+            New SqlClient.SqlParameter("@PlanKey", 0), New SqlClient.SqlParameter("@LoginKey", GalnoZo.VARS.VARS_LOGIN_LOGINUSER_KEY),
+            New SqlClient.SqlParameter("@PlanDate", Today.AddHours(9)), New SqlClient.SqlParameter("@DayAllTF", False), New SqlClient.SqlParameter("@PlanTitle", strTitle),
+            New SqlClient.SqlParameter("@PlanMemo", ""), New SqlClient.SqlParameter("@ImportantTF", False), New SqlClient.SqlParameter("@CompleteTF", False), New SqlClient.SqlParameter("@ShareTF", True))
+        Using host As New Form With {.Width = 1300, .Height = 800}
+            Dim uc As New GalnoZo.ucCommunityList With {.Dock = DockStyle.Fill}
+            host.Controls.Add(uc)
+            host.Show()
+            Do
+                Application.DoEvents()
+            Loop While uc.BackgroundWorker1.IsBusy
+            Dim arrBefore As String() = Directory.GetFiles(PDF_DIR, "*.pdf")
+            sbAnswering(Sub() sbClick(uc.btnPlanPrint),
+                        Function(f)
+                            If Not TypeOf f Is PrintPreviewDialog Then Return False
+                            sbPressPreviewPrint(CType(f, PrintPreviewDialog))
+                            f.Close()
+                            Return True
+                        End Function)
+            Dim strPdf As String = fnWaitPdfText(arrBefore)
+            Assert.NotNull(strPdf)
+            Assert.Contains(strTitle, strPdf)
         End Using
     End Sub
 End Class
