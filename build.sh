@@ -11,7 +11,8 @@ done
 export MONO_IOMAP=all
 runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe)
 set +e
-timeout 2400 xvfb-run -a mono "$runner" tests/bin/Debug/Tests.dll -noshadow -xml tests/bin/results.xml | tee tests/bin/results.txt
+# Through start.sh, as the program starts: its environment (code page 949 among it) is the tests' too.
+stubs/DataServer/start.sh timeout 2400 xvfb-run -a mono "$runner" tests/bin/Debug/Tests.dll -noshadow -xml tests/bin/results.xml | tee tests/bin/results.txt
 rc=${PIPESTATUS[0]}
 set -e
 python3 - <<'PY'

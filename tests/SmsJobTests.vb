@@ -40,6 +40,16 @@ Public Class SmsJobTests
         Assert.Equal(intBefore - 2 * 20, GalnoZo.FUNC_SMS.fnGetSmsMoney())
     End Sub
 
+    ' FUNC_SMS counts bytes in Encoding.Default, Korean Windows' code page 949 (start.sh runs mono with it):
+    ' this identity-check text is 64 bytes there (SMS, 20원) and 87 in UTF-8 (LMS, 50원).
+    <Fact>
+    Public Sub ShortKoreanTextIsChargedAsSms()
+        sbLogin(140)
+        Dim intBefore As Integer = GalnoZo.FUNC_SMS.fnGetSmsMoney()
+        Assert.True(GalnoZo.FUNC_SMS.fnSmsSend("01014001401", SENDER, "[문자 시험 피트니스] 본인확인 인증번호 [482913]를 입력해 주세요.", 1401, "김문자", Now, "") > 0)
+        Assert.Equal(intBefore - 20, GalnoZo.FUNC_SMS.fnGetSmsMoney())
+    End Sub
+
     <Fact>
     Public Sub SendWithAnEmptyMessageOrNoSenderNumberIsCaught()
         sbLogin(140)
@@ -54,7 +64,7 @@ Public Class SmsJobTests
     Public Sub SendOverTheBalanceIsRefused()
         sbLogin(141)
         ' 30원 left: an LMS (over 80 bytes, 50원) is refused as 잔액부족 (-1) and charges nothing.
-        Dim strLong As String = New String("가"c, 30)
+        Dim strLong As String = New String("가"c, 45)
         Assert.Equal(-1, GalnoZo.FUNC_SMS.fnSmsSend("01014001401", "0214100000", strLong, 0, "", Now, ""))
         Assert.Equal(30, GalnoZo.FUNC_SMS.fnGetSmsMoney())
         Assert.True(GalnoZo.FUNC_SMS.fnSmsSend("01014001401", "0214100000", "short", 0, "", Now, "") > 0)

@@ -21,7 +21,7 @@ if ! listening $dbport; then
     --user=root --lower-case-table-names=1 --pid-file="$run/mariadb.pid" --log-error="$run/log/mariadb.log" >/dev/null 2>&1 &
   waitfor $dbport
 fi
-sql() { mariadb --socket="$run/mysql.sock" -uroot "$@"; }
+sql() { mariadb --socket="$run/mysql.sock" -uroot --default-character-set=utf8mb4 "$@"; }   # UTF-8 files, whatever LC_CTYPE is
 for f in "$here"/schema.sql "$here"/schema_*.sql "$here"/procs.sql "$here"/procs_*.sql "$here"/seed.sql "$here"/seed_*.sql; do sql < "$f"; done
 sql -e "CREATE USER IF NOT EXISTS 'ds'@'127.0.0.1' IDENTIFIED BY 'ds'; GRANT ALL ON *.* TO 'ds'@'127.0.0.1';"
 
@@ -76,6 +76,17 @@ if ! listening $port; then
 fi
 
 "$here/update-files.sh"   # the update lists' project XML and files, from the build
-export http_proxy=http://127.0.0.1:$port/ no_proxy=127.0.0.1,localhost
-if [ $# -gt 0 ]; then exec "$@"; fi
-echo "export http_proxy=$http_proxy no_proxy=$no_proxy"
+
+# Encoding.Default as on Korean Windows, code page 949 (the code counts and writes bytes in it). Mono takes
+# it from the codeset of LC_CTYPE and knows 949 by its Windows name only (glibc's "CP949" gives UTF-8), so
+# the locale is glibc's CP949 charmap under that name (Debian's locales), built once under $run. Its name
+# "ko" names no codeset (glibc would check it) and is Korean to Xlib (input methods need that).
+loc=$run/locale lc=ko
+if [ ! -d "$loc/$lc" ]; then
+  mkdir -p "$loc"
+  zcat /usr/share/i18n/charmaps/CP949.gz | sed 's/^<code_set_name> CP949$/<code_set_name> KS_C_5601-1987/' >"$loc/KS_C_5601-1987"
+  localedef -i ko_KR -f "$loc/KS_C_5601-1987" "$loc/$lc"
+fi
+export http_proxy=http://127.0.0.1:$port/ no_proxy=127.0.0.1,localhost LOCPATH=$loc
+if [ $# -gt 0 ]; then exec env LC_CTYPE=$lc "$@"; fi
+echo "export http_proxy=$http_proxy no_proxy=$no_proxy LOCPATH=$LOCPATH LC_CTYPE=$lc"
