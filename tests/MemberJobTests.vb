@@ -14,14 +14,14 @@ Public Class MemberJobTests
     Private ReadOnly messages As New List(Of String)
     Private Shared intSeq As Integer = 0
 
-    ' Runs act while every modal dialog it opens is answered OK, keeping the texts they showed.
-    Private Sub sbAnswering(act As Action)
+    ' Runs act while every modal dialog it opens is answered OK (or answer), keeping the texts they showed.
+    Private Sub sbAnswering(act As Action, Optional answer As DialogResult = DialogResult.OK)
         Dim tmr As New Timer With {.Interval = 100}
         AddHandler tmr.Tick, Sub()
                                  For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
                                      If f.Modal Then
                                          messages.Add(fnTexts(f))
-                                         f.DialogResult = DialogResult.OK
+                                         f.DialogResult = answer
                                      End If
                                  Next
                              End Sub
@@ -178,5 +178,36 @@ Public Class MemberJobTests
 
         Assert.Equal(0, fnMemberAdd(fnNewName()))
         Assert.Equal(intCount, GalnoZo.FUNC_MEMBER.fnGetMemberCount())
+    End Sub
+
+    ' 회원 메모 (ucMemberInfoDetail): the memo box opens the modify panel, whose 저장 lies in front of
+    ' the detail fields within the base panel's default height; left changed, it asks and 예 saves.
+    <Fact>
+    Public Sub MemoIsSavedByItsButtonAndOnLeaving()
+        sbLogin("fitowner")
+        Dim intMemberKey As Integer = fnMemberAdd(fnNewName())
+        Using host As New Form With {.Size = New Size(1100, 700)}, uc As New GalnoZo.ucMemberInfoDetail With {.Dock = DockStyle.Fill}
+            host.Controls.Add(uc)
+            host.Show()
+            uc.fnSetMemberKey(intMemberKey)
+            uc.txtMemberMemo.Focus()
+            uc.txtMemberMemo.Text = "첫 메모"
+            Dim fnAt = Function(c As Control, x As Integer) uc.pnlBase.PointToClient(c.PointToScreen(New Point(x, 12)))
+            Assert.Same(uc.pnlMemberMemo, uc.pnlBase.GetChildAtPoint(fnAt(uc.txtMemberMemo, 300)))
+            Assert.Same(uc.pnlMemberMemoModify, uc.pnlBase.GetChildAtPoint(fnAt(uc.btnMemoSave, 32)))
+            Assert.True(uc.pnlBase.ClientRectangle.Contains(fnAt(uc.btnMemoSave, 32)))
+            uc.btnMemoSave.Focus()
+            sbClick(uc.btnMemoSave)
+            Assert.Equal("첫 메모", fnRow("CS_MEMBER_SELECT_DETAIL", intMemberKey)("EtcMemo"))
+
+            uc.txtMemberMemo.Focus()
+            uc.txtMemberMemo.Text = "둘째 메모"
+            sbAnswering(Sub() uc.txtNickName.Focus(), DialogResult.Yes)
+            Assert.Contains(messages, Function(m) m.Contains("회원 메모가 변경되었습니다."))
+            Assert.False(uc.pnlMemberMemoModify.Visible)
+            uc.fnSetMemberKey(0)
+            uc.fnSetMemberKey(intMemberKey)
+            Assert.Equal("둘째 메모", uc.txtMemberMemo.Text)
+        End Using
     End Sub
 End Class

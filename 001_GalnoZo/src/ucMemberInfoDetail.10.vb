@@ -323,8 +323,13 @@ Partial Public Class ucMemberInfoDetail
 
             ' Leaving the memo for the save button, or focus coming straight back to the memo,
             ' must not collapse the panel. Otherwise the save button would be hidden before its
-            ' click could run.
-            If Not (btnMemoSave.Focused Or txtMemberMemo.Focused) Then
+            ' click could run. Where focus goes is the form's innermost active control: under Mono
+            ' the control being left still reports Focused while Leave runs.
+            Dim ctlNext As Control = Me.ParentForm.ActiveControl
+            Do While TypeOf ctlNext Is ContainerControl AndAlso CType(ctlNext, ContainerControl).ActiveControl IsNot Nothing
+                ctlNext = CType(ctlNext, ContainerControl).ActiveControl
+            Loop
+            If Not (ctlNext Is btnMemoSave Or ctlNext Is txtMemberMemo) Then
 
                 '수정한 내용을 저장하고, 포커스가 소실 한것이라면, 초기화 후 숨기고
                 If blnMemberMemoModifyTF = True Then

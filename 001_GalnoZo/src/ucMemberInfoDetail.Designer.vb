@@ -451,6 +451,8 @@ Partial Class ucMemberInfoDetail
         'pnlBase
         '
         Me.pnlBase.BackColor = System.Drawing.Color.White
+        Me.pnlBase.Controls.Add(Me.pnlMemberMemo)
+        Me.pnlBase.Controls.Add(Me.pnlMemberMemoModify)
         Me.pnlBase.Controls.Add(Me.pnlCompanyInfo)
         Me.pnlBase.Controls.Add(Me.btnCallTel)
         Me.pnlBase.Controls.Add(Me.btnCallMobile1)
@@ -521,10 +523,8 @@ Partial Class ucMemberInfoDetail
         Me.pnlBase.Controls.Add(Me.txtMemberPaySum)
         Me.pnlBase.Controls.Add(Me.Label19)
         Me.pnlBase.Controls.Add(Me.btnFaxSend)
-        Me.pnlBase.Controls.Add(Me.pnlMemberMemo)
         Me.pnlBase.Controls.Add(Me.UcMemberPhoto1)
         Me.pnlBase.Controls.Add(Me.ProgressBar1)
-        Me.pnlBase.Controls.Add(Me.pnlMemberMemoModify)
         Me.pnlBase.Dock = System.Windows.Forms.DockStyle.Top
         Me.pnlBase.Location = New System.Drawing.Point(0, 0)
         Me.pnlBase.Name = "pnlBase"
@@ -770,7 +770,7 @@ Partial Class ucMemberInfoDetail
         Me.pnlMemberMemo.Location = New System.Drawing.Point(8, 184)
         Me.pnlMemberMemo.Name = "pnlMemberMemo"
         Me.pnlMemberMemo.Padding = New System.Windows.Forms.Padding(4)
-        Me.pnlMemberMemo.Size = New System.Drawing.Size(192, 248)
+        Me.pnlMemberMemo.Size = New System.Drawing.Size(192, 112)
         Me.pnlMemberMemo.TabIndex = 20
         '
         'txtMemberMemo
@@ -783,7 +783,7 @@ Partial Class ucMemberInfoDetail
         Me.txtMemberMemo.Multiline = True
         Me.txtMemberMemo.Name = "txtMemberMemo"
         Me.txtMemberMemo.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
-        Me.txtMemberMemo.Size = New System.Drawing.Size(184, 240)
+        Me.txtMemberMemo.Size = New System.Drawing.Size(184, 104)
         Me.txtMemberMemo.TabIndex = 0
         Me.txtMemberMemo.TextDefault = "메모"
         '
@@ -793,13 +793,13 @@ Partial Class ucMemberInfoDetail
         Me.pnlMemberMemoModify.Controls.Add(Me.btnMemoSave)
         Me.pnlMemberMemoModify.Location = New System.Drawing.Point(8, 184)
         Me.pnlMemberMemoModify.Name = "pnlMemberMemoModify"
-        Me.pnlMemberMemoModify.Size = New System.Drawing.Size(456, 248)
+        Me.pnlMemberMemoModify.Size = New System.Drawing.Size(456, 112)
         Me.pnlMemberMemoModify.TabIndex = 21
         Me.pnlMemberMemoModify.Visible = False
         '
         'txtMemoStatus
         '
-        Me.txtMemoStatus.Location = New System.Drawing.Point(8, 216)
+        Me.txtMemoStatus.Location = New System.Drawing.Point(8, 80)
         Me.txtMemoStatus.Name = "txtMemoStatus"
         Me.txtMemoStatus.Size = New System.Drawing.Size(200, 24)
         Me.txtMemoStatus.TabIndex = 0
@@ -810,7 +810,7 @@ Partial Class ucMemberInfoDetail
         '
         Me.btnMemoSave.BackColor = System.Drawing.Color.White
         Me.btnMemoSave.ForeColor = System.Drawing.Color.Black
-        Me.btnMemoSave.Location = New System.Drawing.Point(384, 216)
+        Me.btnMemoSave.Location = New System.Drawing.Point(384, 80)
         Me.btnMemoSave.Name = "btnMemoSave"
         Me.btnMemoSave.SetButtonStyle = RiverControl.RiverButton.ButtonColorStyle.Single
         Me.btnMemoSave.SetFlatColorClick = System.Drawing.Color.FromArgb(CType(CType(29, Byte), Integer), CType(CType(99, Byte), Integer), CType(CType(164, Byte), Integer))
