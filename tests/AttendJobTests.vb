@@ -67,6 +67,23 @@ Public Class AttendJobTests
         Assert.Equal(0, CInt(dt.Rows(0)("AttendType")))
     End Sub
 
+    ' 도구 → 카드 출석: a keyboard-wedge card reader types the card (here the member number) and Enter
+    ' into the open window, each key coming to its focused control as WM_CHAR.
+    <Fact>
+    Public Sub TypedCardNumberChecksTheMemberIn()
+        Using frm As New GalnoZo.frmAutoAttendCheck
+            frm.Show()
+            Application.DoEvents()
+            Dim target As Control = If(frm.ActiveControl, frm)
+            For Each ch As Char In "4" & vbCr
+                GetType(Control).GetMethod("WndProc", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target,
+                    {Message.Create(target.Handle, &H102, New IntPtr(AscW(ch)), IntPtr.Zero)})
+            Next
+            Assert.Equal("최사물님께서 입장하였습니다.", frm.txtCardNumber.Text)
+        End Using
+        Assert.Equal(1, fnTodayRows(1304).Rows.Count)
+    End Sub
+
     <Fact>
     Public Sub KioskSecondCheckInTheSameDayIsRefusedAsAlreadyIn()
         Using frm As New GalnoZo.frmKiosk

@@ -21,7 +21,13 @@ Public Class MemberJobTests
                                  For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
                                      If f.Modal Then
                                          messages.Add(fnTexts(f))
-                                         f.DialogResult = DialogResult.OK
+                                         If f.GetType().Name <> "DialogForm" Then
+                                             f.DialogResult = DialogResult.OK
+                                         ElseIf CInt(f.Tag) < 10 Then
+                                             f.Tag = CInt(f.Tag) + 1   ' a file dialog opens its FileName once its list is filled
+                                         Else
+                                             f.AcceptButton.PerformClick()
+                                         End If
                                      End If
                                  Next
                              End Sub
@@ -160,6 +166,36 @@ Public Class MemberJobTests
 
         Assert.Contains(messages, Function(m) m.Contains("포인트가 적립되었습니다."))
         Assert.Equal(1500, CInt(fnRow("CS_MEMBER_SELECT_DETAIL", intMemberKey)("MemberPoint")))
+    End Sub
+
+    ' 회원 정보 → 사진 → 파일 선택 (ucMemberInfoDetail): the picture goes through the data folder's Temp
+    ' file to the FTP host; the photo host then serves it and the Photo folder keeps it.
+    <Fact>
+    Public Sub PickedPhotoIsUploadedAndShown()
+        sbLogin("fitowner")
+        Dim intMemberKey As Integer = fnMemberAdd(fnNewName())
+        ' The data folder and the FTP account as Main sets them up.
+        GalnoZo.VARS.VARS_PATH = Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) & "\Zalsanix\GalnoZo"
+        IO.Directory.CreateDirectory(GalnoZo.VARS.VARS_PATH & "\Temp")
+        IO.File.Delete(GalnoZo.VARS.VARS_PATH & "\Temp\MemberTemp.jpg")   ' no earlier upload to send again
+        IO.Directory.CreateDirectory(GalnoZo.VARS.VARS_PATH & "\Photo")
+        GalnoZo.VARS_FTP.initFtpInfo()
+        Dim strPicture As String = IO.Path.Combine(IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "galnozo-photo")).FullName, "photo.jpg")
+        Using bmp As New Bitmap(1200, 900)
+            bmp.Save(strPicture, Imaging.ImageFormat.Jpeg)
+        End Using
+
+        Using host As New Form, uc As New GalnoZo.ucMemberInfoDetail
+            host.Controls.Add(uc)
+            host.Show()
+            uc.fnSetMemberKey(intMemberKey)
+            uc.OpenFileDialog1.FileName = strPicture
+            sbAnswering(Sub() sbClick(uc.btnMemberPhotoModify))
+        End Using
+        Assert.Contains(messages, Function(m) m.Contains("이미지 업로드가 완료되었습니다."))
+        Assert.NotNull(GalnoZo.FUNC_MEMBER.fnGetMemberPhoto(intMemberKey, True, Now.AddMinutes(-1)))
+        Assert.True(IO.File.Exists(GalnoZo.VARS.VARS_PATH & "\Photo\m_" & intMemberKey & ".jpg"))
+        Assert.NotNull(GalnoZo.FUNC_MEMBER.fnGetMemberPhoto(intMemberKey, True, Now.AddMinutes(-1)))
     End Sub
 
     <Fact>

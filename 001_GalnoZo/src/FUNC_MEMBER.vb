@@ -165,7 +165,8 @@ Module FUNC_MEMBER
         Try
             Dim strMemberPhoto As String = Trim("http://photo.example/Service/Gym/member/" & VARS_LOGIN_USER_KEY & "/m_" & MemberKey & ".jpg")
             Dim bDownload As Boolean = False
-            Dim strPhoto As String = VARS_PATH & "\Photo\m_" & MemberKey & ".jpg"
+            ' GetFullPath gives native GDI+ (Image.Save, Image.FromFile) the path without backslashes.
+            Dim strPhoto As String = Path.GetFullPath(VARS_PATH & "\Photo\m_" & MemberKey & ".jpg")
             ' bPhotoTF is the stored "has photo" flag. When it is False, no download is attempted
             ' and any cached file is removed.
             If bPhotoTF = True Then '사진이 있는 경우

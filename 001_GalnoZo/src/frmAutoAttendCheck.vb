@@ -16,11 +16,15 @@ Public Class frmAutoAttendCheck
     Private strVoiceOver As String = ""
     Private strKeyInput As String = ""
 
-    Private Sub frmAutoAttendCheck_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' Both window options come from user settings, overriding the designer's TopMost.
+    Public Sub New()
+        InitializeComponent()
+        ' Both window options come from user settings, overriding the designer's TopMost. They are
+        ' set before the window exists, since changing ShowInTaskbar afterwards recreates it.
         Me.TopMost = My.Settings.CONFIG_ATTEND_TOPMOST
         Me.ShowInTaskbar = My.Settings.CONFIG_ATTEND_TASKBAR_VIEW
+    End Sub
 
+    Private Sub frmAutoAttendCheck_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         sbInitSerialPort()
         update_config()
         update_attend()

@@ -236,7 +236,8 @@ Public Class frmConfigCompanyInfo
                 ' treats a non-empty value as an attached certificate.
                 txtCompanyImage.Text = OpenFileDialog1.FileName
 
-                Dim uploadfile As String = VARS.VARS_PATH + "\Temp\CompanyTemp.jpg"
+                ' GetFullPath gives native GDI+ (Image.Save) the path without backslashes.
+                Dim uploadfile As String = Path.GetFullPath(VARS.VARS_PATH + "\Temp\CompanyTemp.jpg")
 
                 Dim tmpimg As Image = Nothing
 

@@ -273,7 +273,8 @@ Partial Public Class ucMemberInfoDetail
                 Dim img As Image
                 ' A fixed temp file name is overwritten on every upload. The upload reads from
                 ' this file path, so it must be saved before connecting.
-                Dim TempPhotoName As String = VARS.VARS_PATH & "\Temp\MemberTemp.jpg"
+                ' GetFullPath gives native GDI+ (Image.Save) the path without backslashes.
+                Dim TempPhotoName As String = Path.GetFullPath(VARS.VARS_PATH & "\Temp\MemberTemp.jpg")
                 Dim tw As Integer = 900
                 Dim th As Integer = 600
 

@@ -342,13 +342,15 @@ Partial Public Class ucSms
                 If img.Width > 800 And img.Height > 800 Then
                     If FUNC_MSGBOX.ShowMsg("이미지 파일은 256KB 보다 작아야 합니다. 리사이징을 통하여 크기를 줄이시겠습니까?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question) = DialogResult.Yes Then
                         img = RcUserLib.fnResizeImage(img, 800)
-                        strFileName = VARS.VARS_PATH & "\temp\temp_mms.jpg"
+                        ' GetFullPath gives native GDI+ (Image.Save) the path without backslashes, in
+                        ' the Temp folder that Main creates.
+                        strFileName = Path.GetFullPath(VARS.VARS_PATH & "\Temp\temp_mms.jpg")
                         img.Save(strFileName, System.Drawing.Imaging.ImageFormat.Jpeg)
                     End If
                 Else
                     If FUNC_MSGBOX.ShowMsg("이미지 파일은 256KB 보다 작아야 합니다. 자동으로 사이즈를 줄이시겠습니까? (화질이 저하될 수 있습니다.)", MsgBoxStyle.YesNo Or MsgBoxStyle.Question) = DialogResult.Yes Then
                         img = RcUserLib.fnResizeImage(img, 400)
-                        strFileName = VARS.VARS_PATH & "\temp\temp_mms.jpg"
+                        strFileName = Path.GetFullPath(VARS.VARS_PATH & "\Temp\temp_mms.jpg")
                         img.Save(strFileName, System.Drawing.Imaging.ImageFormat.Jpeg)
                     Else
                         Exit Sub
@@ -369,7 +371,7 @@ Partial Public Class ucSms
             If img.Width > 1500 Or img.Height > 1500 Then
                 If FUNC_MSGBOX.ShowMsg("이미지 파일은 1500px × 1500px 이하로만 등록이 가능합니다. 리사이징을 통하여 크기를 줄이시겠습니까?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question) = DialogResult.Yes Then
                     img = RcUserLib.fnResizeImage(img, 1500)
-                    strFileName = VARS.VARS_PATH & "\temp_mms.jpg"
+                    strFileName = Path.GetFullPath(VARS.VARS_PATH & "\temp_mms.jpg")
                     img.Save(strFileName, System.Drawing.Imaging.ImageFormat.Jpeg)
                 Else
                     Exit Sub
