@@ -62,15 +62,6 @@ Public Class AccountJobTests
         Return (DateTime.Now.Ticks \ 10000000 Mod 100000000).ToString("00000000")
     End Function
 
-    Private Shared Sub sbWait(bw As ComponentModel.BackgroundWorker)
-        Application.DoEvents()
-        Do While bw.IsBusy
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Loop
-        Application.DoEvents()
-    End Sub
-
     Private Shared Function fnNames(lv As ListView) As List(Of String)
         Return lv.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToList()
     End Function

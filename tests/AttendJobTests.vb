@@ -49,15 +49,6 @@ Public Class AttendJobTests
         sbAnswering(Sub() sbClick(frm.btnConfirm))
     End Sub
 
-    Private Shared Sub sbWait(bw As ComponentModel.BackgroundWorker)
-        Application.DoEvents()
-        Do While bw.IsBusy
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Loop
-        Application.DoEvents()
-    End Sub
-
     Private Shared Function fnTodayRows(intMemberKey As Integer) As DataTable
         Return GalnoZo.DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_ATTEND_SELECT_TODAY",
                                                   New SqlParameter("@UserKey", 130), New SqlParameter("@MemberKey", intMemberKey))

@@ -53,6 +53,16 @@ Friend Module PrintExcelTestLib
         GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
     End Sub
 
+    ''' <summary>Lets a screen's BackgroundWorker finish, its completion handler included.</summary>
+    Public Sub sbWait(bw As ComponentModel.BackgroundWorker)
+        Application.DoEvents()
+        Do While bw.IsBusy
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+        Application.DoEvents()
+    End Sub
+
     ''' <summary>Presses the print button of the preview's tool bar, as the user does.</summary>
     Public Sub sbPressPreviewPrint(frm As PrintPreviewDialog)
         Dim tbr As ToolBar = fnFind(Of ToolBar)(frm).First

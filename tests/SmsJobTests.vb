@@ -20,10 +20,6 @@ Public Class SmsJobTests
         GalnoZo.VARS_COMBO.fnInitDataSet()
     End Sub
 
-    Private Shared Sub sbClick(c As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
-    End Sub
-
     ' Runs act while every modal dialog it opens is answered (OK unless told), keeping its title and texts.
     Private Sub sbAnswering(act As Action, Optional answer As DialogResult = DialogResult.OK)
         Dim tmr As New Timer With {.Interval = 100}
@@ -41,15 +37,6 @@ Public Class SmsJobTests
         Finally
             tmr.Stop()
         End Try
-    End Sub
-
-    Private Shared Sub sbWait(bw As ComponentModel.BackgroundWorker)
-        Application.DoEvents()
-        Do While bw.IsBusy
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Loop
-        Application.DoEvents()
     End Sub
 
     ' This month's text history of the account, as the SMS screen asks for it (ucSms.update_list).
