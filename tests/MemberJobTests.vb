@@ -317,10 +317,12 @@ Public Class MemberJobTests
     End Sub
 
     ' 납부 등록 by card through the KSNET terminal (stubs/ksnetcomm) from behind the merchant gate: the
-    ' gym's KsCatStatus 'K' and terminal id set by this test's own SQL, undone afterwards. Answers the
-    ' terminal's last log line (stamp, IC/HK, kind, result, approval number, amount); the receipt in strReceipt.
+    ' gym's KsCatStatus 'K' and terminal id set by this test's own SQL, undone afterwards; after (given the
+    ' payment's log line) runs while still behind the gate. Answers the terminal's last log line (stamp, IC/HK,
+    ' kind, result, approval number, amount, original number); the receipts in strReceipt.
     Private strReceipt As String = ""
-    Private Function fnCardPayment(intMemberKey As Integer, strProduct As String) As String()
+    Private Function fnCardPayment(intMemberKey As Integer, strProduct As String, Optional intUnPay As Integer = 0,
+                                   Optional after As Action(Of String()) = Nothing) As String()
         Dim strLog As String = IO.Path.GetTempFileName()
         Environment.SetEnvironmentVariable("KSNET_LOG", strLog)
         Environment.SetEnvironmentVariable("KSNET_RECEIPT", strLog & ".receipt")
@@ -341,9 +343,11 @@ Public Class MemberJobTests
             Using frm As New GalnoZo.frmMemberPaymentAdd(intMemberKey)
                 sbAnswering(AddressOf frm.Show)
                 frm.cboMemberProgram.SelectedIndex = 1
+                frm.txtUnPayPrice.Text = intUnPay.ToString()
                 sbClick(frm.btnPayMethod2)
                 sbAnswering(Sub() sbClick(frm.btnOk))
             End Using
+            If after IsNot Nothing Then after(IO.File.ReadAllLines(strLog).Last().Split(ControlChars.Tab))
             strReceipt = If(IO.File.Exists(strLog & ".receipt"), IO.File.ReadAllText(strLog & ".receipt"), "")
             Return IO.File.ReadAllLines(strLog).Last().Split(ControlChars.Tab)
         Finally
@@ -388,6 +392,52 @@ Public Class MemberJobTests
         Assert.Contains(messages, Function(m) m.Contains("신용카드 사용한도 초과"))
         Assert.Equal(0, GalnoZo.DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT", New SqlParameter("@UserKey", GalnoZo.VARS.VARS_LOGIN_USER_KEY),
                                                            New SqlParameter("@MemberKey", intMemberKey)).Rows.Count)
+    End Sub
+
+    ' 회계 › 단말기 거래 (ucPaymentList) with the row of approval strAuthNum selected for each press of btn;
+    ' answers the rows the list shows afterwards.
+    Private Function fnKsCatPress(strAuthNum As String, fnButton As Func(Of GalnoZo.ucPaymentList, Control), intTimes As Integer) As ListViewItem()
+        Using host As New Form With {.Size = New Size(1300, 800)}, uc As New GalnoZo.ucPaymentList With {.Dock = DockStyle.Fill}
+            host.Controls.Add(uc)
+            host.Show()
+            sbWait(uc.BackgroundWorker1)
+            uc.TabControl1.SelectedTab = uc.tabKsNet
+            For i As Integer = 1 To intTimes
+                sbWait(uc.BackgroundWorker1)
+                uc.lvKsCat.Items.Cast(Of ListViewItem).First(Function(r) fnKsCat(r, "ResultAuthNum") = strAuthNum).Selected = True
+                sbAnswering(Sub() sbClick(fnButton(uc)))
+            Next
+            sbClick(uc.btnKsCatRefresh)
+            sbWait(uc.BackgroundWorker1)
+            Return uc.lvKsCat.Items.Cast(Of ListViewItem).ToArray()
+        End Using
+    End Function
+
+    Private Shared Function fnKsCat(row As ListViewItem, strColumn As String) As String
+        Return RiverControl.RcCode.fnCtype(row.Tag).fnCodeRow(strColumn).ToString()
+    End Function
+
+    ' 거래 취소 of a card approval strikes the approval through in 단말기 거래; a second 거래 취소 of it is refused
+    ' by the terminal and stores no second cancel.
+    <Fact>
+    Public Sub CancelledApprovalIsStruckThroughAndNotCancelledAgain()
+        sbLogin("fitowner")
+        Dim rows As ListViewItem() = Nothing
+        Dim line As String() = fnCardPayment(fnMemberAdd(fnNewName()), "헬스 1개월", 0,
+                                             Sub(paid) rows = fnKsCatPress(paid(4), Function(uc) uc.btnKsCatCancel, 2))
+        Dim approval As ListViewItem = rows.First(Function(r) fnKsCat(r, "ResultAuthNum") = line(6))
+        Assert.Equal({"0420", "X7002", "1"}, {line(2), line(3), rows.Count(Function(r) fnKsCat(r, "CancelKsCatKey") = fnKsCat(approval, "KsCatKey")).ToString()})
+        Assert.Contains(messages, Function(m) m.Contains("결제실패: 기취소거래"))
+        Assert.True(approval.Font.Strikeout)
+    End Sub
+
+    ' 영수증 재출력 in 단말기 거래 of a sale with 미납 prints the item at the amount the slip at payment time printed.
+    <Fact>
+    Public Sub ReprintedReceiptShowsTheItemAsPrintedAtPayment()
+        sbLogin("fitowner")
+        fnCardPayment(fnMemberAdd(fnNewName()), "헬스 1개월", 20000, Sub(paid) fnKsCatPress(paid(4), Function(uc) uc.btnKsCatPrintReceipt, 1))
+        Dim items As String() = strReceipt.Split(ControlChars.Lf).Where(Function(l) l.StartsWith("헬스 1개월")).ToArray()
+        Assert.Equal(Enumerable.Repeat("50,000", 4), items.Select(Function(l) l.Split(" "c).Last()))   ' two slips, two copies each
     End Sub
 
     ' 회원 메모 (ucMemberInfoDetail): the memo box opens the modify panel, whose 저장 lies in front of

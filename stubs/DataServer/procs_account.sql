@@ -1060,6 +1060,7 @@ END //
 
 -- ================================================================ card terminal (KSNET)
 -- KsCode A1 card approval, B1 card cancel, C1 cash-receipt approval, D1 cash cancel; ResultError '' = approved.
+-- An approved cancel also marks the transaction it cancels (@CancelKsCatKey) with its own key.
 CREATE OR REPLACE PROCEDURE galnozo.CS_KSCAT_INSERT(p_UserKey INT, p_MemberKey INT, p_KsCode VARCHAR(10), p_KsAmount VARCHAR(20),
   p_KsAmountTaxFree VARCHAR(20), p_KsVat VARCHAR(20), p_KsCatReq TEXT, p_KsCatRes TEXT, p_ResultAuthDateFull VARCHAR(30),
   p_ResultAuthDate VARCHAR(30), p_ResultAuthNum VARCHAR(30), p_ResultVanTR VARCHAR(30), p_ResultError VARCHAR(10),
@@ -1074,6 +1075,8 @@ BEGIN
             IFNULL(p_ResultVanTR, ''), IFNULL(p_ResultError, ''), IFNULL(p_ResultErrorMsg, ''), IFNULL(p_Installment, ''), IFNULL(p_Consumer, ''),
             IFNULL(p_Count, ''), IFNULL(p_ResultCreditComFull, ''), IFNULL(p_ResultCreditCom, ''), IFNULL(p_ResultCreditNum, ''),
             IFNULL(p_CancelKsCatKey, 0), IFNULL(p_PayRemoveTF, FALSE));
+  UPDATE galnozo.kscat_tran SET CancelKsCatKey = LAST_INSERT_ID()
+   WHERE UserKey = p_UserKey AND KsCatKey = p_CancelKsCatKey AND IFNULL(p_ResultError, '') = '';
   SELECT LAST_INSERT_ID() AS KsCatKey;
 END //
 
@@ -1117,9 +1120,10 @@ BEGIN
    ORDER BY k.KsCatKey DESC;
 END //
 
+-- PayPrice answers the list price (paid, sale and unpaid), from which the reprint takes sale and unpaid off.
 CREATE OR REPLACE PROCEDURE galnozo.CS_MEMBER_PAYMENT_KSCAT_SELECT(p_UserKey INT, p_KsCatKey INT)
 BEGIN
-  SELECT PaymentKey, PaymentName, PayPrice, SalePrice, UnPayPrice, PaymentUserName
+  SELECT PaymentKey, PaymentName, PayPrice + SalePrice + UnPayPrice AS PayPrice, SalePrice, UnPayPrice, PaymentUserName
     FROM galnozo.member_payment WHERE UserKey = p_UserKey AND KsCatKey = p_KsCatKey AND KsCatKey > 0;
 END //
 

@@ -2,8 +2,9 @@
  * Mapped by <dllmap dll="ksnetcomm.dll" target="libksnetcomm.so"/> in GalnoZo.exe.config.
  * KSCATApproval answers a card (IC) or cash (HK) approval/cancellation in the byte layout KsNetPrint.vb
  * parses, approving with an approval number it makes, and the port query (S2R) with port 03 at 115200.
- * It refuses: a card approval above KSNET_LIMIT won (default 5,000,000) with 8326, and a cancellation
- * whose original approval number it never issued with 7001. Every answer is appended to KSNET_LOG
+ * It refuses: a card approval above KSNET_LIMIT won (default 5,000,000) with 8326, a cancellation
+ * whose original approval number it never issued with 7001, and one of a number it already cancelled
+ * with 7002. Every answer is appended to KSNET_LOG
  * (default ksnet_approval.log); receipt printing writes the lines, as UTF-8, to KSNET_RECEIPT
  * (default ksnet_receipt.txt). */
 #include <stdio.h>
@@ -16,6 +17,7 @@
 #define MSG_OK      "\xc1\xa4\xbb\xf3\xbd\xc2\xc0\xce"              /* 정상승인 */
 #define MSG_LIMIT   "\xc7\xd1\xb5\xb5\xc3\xca\xb0\xfa"              /* 한도초과 */
 #define MSG_NOORG   "\xbf\xf8\xb0\xc5\xb7\xa1\xbe\xf8\xc0\xbd"      /* 원거래없음 */
+#define MSG_DONE    "\xb1\xe2\xc3\xeb\xbc\xd2\xb0\xc5\xb7\xa1"      /* 기취소거래 */
 #define CARD_FULL   "KB" "\xb1\xb9\xb9\xce\xc4\xab\xb5\xe5"         /* KB국민카드 */
 #define CARD_SHORT  "KB" "\xb1\xb9\xb9\xce"                         /* KB국민 */
 
@@ -42,6 +44,18 @@ static int issued(const char *authno) {
     if (!f) return 0;
     snprintf(key, sizeof key, "\t0200\tO0000\t%s\t", authno);
     while (!found && fgets(line, sizeof line, f)) found = strstr(line, key) != NULL;
+    fclose(f);
+    return found;
+}
+
+/* Was a cancellation of this approval number approved (an approved 0420 with it as the original) according to the log? */
+static int cancelled(const char *authno) {
+    char line[512], tail[32];
+    FILE *f = fopen(env_or("KSNET_LOG", "ksnet_approval.log"), "r");
+    int found = 0, n = snprintf(tail, sizeof tail, "\t%s\n", authno), len;
+    if (!f) return 0;
+    while (!found && fgets(line, sizeof line, f))
+        found = strstr(line, "\t0420\tO0000\t") && (len = (int)strlen(line)) >= n && strcmp(line + len - n, tail) == 0;
     fclose(f);
     return found;
 }
@@ -89,6 +103,8 @@ int KSCATApproval(unsigned char *resp, char *ip, int port, char *req, int reqlen
 
     if (cancel && (orig[0] == 0 || !issued(orig))) {
         approved = 0; code = "7001"; msg = MSG_NOORG;
+    } else if (cancel && cancelled(orig)) {
+        approved = 0; code = "7002"; msg = MSG_DONE;
     } else if (!cancel && strcmp(type, "IC") == 0 && amount > atoll(env_or("KSNET_LIMIT", "5000000"))) {
         approved = 0; code = "8326"; msg = MSG_LIMIT;
     } else {
