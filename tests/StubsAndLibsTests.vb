@@ -293,6 +293,27 @@ Public Class CallerIdTests
         End Try
     End Sub
 
+    ' frmMainMdi's EventCID handler opens the call alert, which closes itself after CONFIG_CID_ALERT_TIME seconds.
+    <Fact>
+    Public Sub CallAlertClosesItselfAfterTheAlertTime()
+        GalnoZo.My.MySettings.Default.CONFIG_CID_ALERT_TIME = 1
+        Try
+            Using svc As New FakeDataService, mdi As New GalnoZo.frmMainMdi
+                svc.Reply = "<NewDataSet><item><CallKey>5</CallKey><MemberKey>0</MemberKey><FirstCall>1</FirstCall></item></NewDataSet>"
+                GetType(GalnoZo.frmMainMdi).GetMethod("AxKTPCBizX_EventCID", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(mdi, {Nothing, New AxKTPCBizLib._IKTPCBizXEvents_EventCIDEvent("201", "010-1234-5678", "02-123-4567")})
+                Dim alert As Form = mdi.OwnedForms.Single
+                Dim dtEnd As Date = Now.AddSeconds(3)
+                While Not alert.IsDisposed AndAlso Now < dtEnd
+                    Application.DoEvents()
+                    Threading.Thread.Sleep(50)
+                End While
+                Assert.True(alert.IsDisposed)
+            End Using
+        Finally
+            GalnoZo.My.MySettings.Default.CONFIG_CID_ALERT_TIME = 30
+        End Try
+    End Sub
+
 End Class
 
 ' A call on the line while the program runs (stubs/CallerId: a file put in CID_LINE, read while the KT control is

@@ -11,6 +11,7 @@ Public Class frmMemberAlertNew
     Private strPhoneNumber As String = ""
     Private blnReceiveTF, blnBirthTF, blnNewTF, blnEndTF As Boolean
     Private strLimitDate As String = ""
+    Private WithEvents tmrClose As New Timer
 
     Public Sub New(MemberKey As Integer, CallKey As Integer, PhoneNumber As String, ReceiveTF As Boolean, BirthTF As Boolean, NewTF As Boolean, EndTF As Boolean, LimitDate As String)
         InitializeComponent()
@@ -41,6 +42,8 @@ Public Class frmMemberAlertNew
             btnMemberInfo.Text = "회원 등록"
         End If
         btnCallModify.Visible = intCallKey > 0
+        If My.Settings.CONFIG_CID_ALERT_TIME > 0 Then tmrClose.Interval = My.Settings.CONFIG_CID_ALERT_TIME * 1000 : tmrClose.Start()
+        AddHandler FormClosed, Sub() tmrClose.Dispose()
     End Sub
 
     ''' <summary>
@@ -89,7 +92,7 @@ Public Class frmMemberAlertNew
         Call New frmMemberCallModify(intMemberKey, intCallKey).ShowDialog()
     End Sub
 
-    Private Sub btnCancel_Click(sender As Object, e As EventArgs) Handles btnCancel.Click
+    Private Sub btnCancel_Click(sender As Object, e As EventArgs) Handles btnCancel.Click, tmrClose.Tick
         Me.Close()
     End Sub
 End Class

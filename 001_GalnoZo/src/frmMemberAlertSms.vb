@@ -9,6 +9,7 @@ Public Class frmMemberAlertSms
     Private intCallKey As Integer = 0
     Private intMemberKey As Integer = 0
     Private strPhoneNumber As String = ""
+    Private WithEvents tmrClose As New Timer
 
     Public Sub New(CallKey As Integer, PhoneNumber As String)
         InitializeComponent()
@@ -32,6 +33,8 @@ Public Class frmMemberAlertSms
             FUNC_COMMON.fnErrorReport(Me.Text, ex)
         End Try
         If intMemberKey = 0 Then btnMemberInfo.Text = "회원 등록"
+        If My.Settings.CONFIG_CID_ALERT_TIME > 0 Then tmrClose.Interval = My.Settings.CONFIG_CID_ALERT_TIME * 1000 : tmrClose.Start()
+        AddHandler FormClosed, Sub() tmrClose.Dispose()
     End Sub
 
     Private Sub btnMemberInfo_Click(sender As Object, e As EventArgs) Handles btnMemberInfo.Click
@@ -46,7 +49,7 @@ Public Class frmMemberAlertSms
         Call New frmMemberCallModify(intMemberKey, intCallKey).ShowDialog()
     End Sub
 
-    Private Sub btnCancel_Click(sender As Object, e As EventArgs) Handles btnCancel.Click
+    Private Sub btnCancel_Click(sender As Object, e As EventArgs) Handles btnCancel.Click, tmrClose.Tick
         Me.Close()
     End Sub
 End Class

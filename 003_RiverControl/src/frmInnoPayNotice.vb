@@ -9,7 +9,7 @@ Public Class frmInnoPayNotice
 
     Public Sub New(banner As Image, strUrl As String, iconProgram As Icon)
         imgBanner = banner
-        Dim w As Integer = If(banner Is Nothing, 400, banner.Width)
+        Dim w As Integer = If(banner Is Nothing, 400, Math.Max(400, banner.Width))
         Dim h As Integer = If(banner Is Nothing, 200, banner.Height)
         sbSetForm("카드 결제 서비스 안내", iconProgram, w, h + 44)
         Dim picBanner As New PictureBox With {.Image = banner, .Location = New Point(0, 0), .Size = New Size(w, h), .Cursor = Cursors.Hand, .SizeMode = PictureBoxSizeMode.Zoom}
