@@ -15,6 +15,7 @@ Public Class AttendJobTests
 
     Public Sub New()
         GalnoZo.VARS.VARS_LOGIN_USER_KEY = 130
+        GalnoZo.VARS_COMBO.fnInitDataSetSender()  ' the sender list its login loads
     End Sub
 
     Private Shared Sub sbClick(c As Control)
@@ -202,6 +203,27 @@ Public Class AttendJobTests
             sbAnswering(Sub() sbClick(frm.btnOk))
             Assert.Equal(DialogResult.OK, frm.DialogResult)
         End Using
+    End Sub
+
+    ' 출입 설정 → 카드출석 설정: a chosen port and a ticked box are kept on this PC and shown again.
+    <Fact>
+    Public Sub AttendSettingsOfThisPcAreSavedAndShownOnReopening()
+        Using frm As New GalnoZo.frmConfigAttend
+            sbAnswering(AddressOf frm.Show)
+            frm.cboSerialPort1.SelectedIndex = 3
+            frm.chkAttendTopMost.Checked = True
+            sbAnswering(Sub() sbClick(frm.btnOk))
+        End Using
+        Assert.Equal("COM3", GalnoZo.My.MySettings.Default.CONFIG_ATTEND_SERIALPORT_1)
+        Using frm As New GalnoZo.frmConfigAttend
+            sbAnswering(AddressOf frm.Show)
+            Assert.Equal("COM 3", frm.cboSerialPort1.Text)
+            Assert.True(frm.chkAttendTopMost.Checked)
+            frm.cboSerialPort1.SelectedIndex = 0
+            frm.chkAttendTopMost.Checked = False
+            sbAnswering(Sub() sbClick(frm.btnOk))
+        End Using
+        Assert.Equal("", GalnoZo.My.MySettings.Default.CONFIG_ATTEND_SERIALPORT_1)
     End Sub
 
     ' 예약 설정: a room named by a time slot is kept; once the slot is deleted, the room goes too.

@@ -82,6 +82,19 @@ Partial Public Class frmConfigAttend
         cboKioskBackType.Items.Add(New RcCode("밝은 단색", 9))
         cboKioskBackType.Items.Add(New RcCode("배경 이미지 선택", 0))
         cboKioskBackType.SelectedIndex = 0
+
+        ' Ports: the value is the port name frmAutoAttendCheck opens; index 0 ("") is no port.
+        For Each cbo As RiverCombo In {cboSerialPort1, cboSerialPort2}
+            cbo.Items.Clear()
+            cbo.Items.Add(New RcCode("사용 안 함", ""))
+            For AA = 1 To 15
+                cbo.Items.Add(New RcCode("COM " & AA, "COM" & AA))
+            Next
+            cbo.SelectedIndex = 0
+        Next
+
+        ' Today's-workout sender: keyed by SenderKey, as CS_USER_KIOSK_SELECT/UPDATE take it.
+        Call fnSetAutoComboSmsSender(cboTodaySmsSender, "")
     End Sub
 
     Private Sub update_info()

@@ -12,7 +12,6 @@ Partial Public Class frmKiosk
         pnlInputMember.BringToFront()
 
 
-        update_init()
         update_config()
 
         ' Started only after init and config have run; stopped again on Closing so ticks never run
@@ -110,7 +109,8 @@ Partial Public Class frmKiosk
 #Region "변경관련"
     Private Sub update_init()
         ' Window behaviour comes from saved user settings, so each kiosk can differ without code
-        ' changes.
+        ' changes. Called from New, before the window exists: changing ShowInTaskbar afterwards
+        ' recreates it.
         Me.TopMost = My.Settings.CONFIG_KIOSK_TOPMOST
         Me.ShowInTaskbar = My.Settings.CONFIG_KIOSK_TASKBAR_VIEW
 

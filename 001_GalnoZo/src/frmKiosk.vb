@@ -82,6 +82,7 @@ Partial Public Class frmKiosk
     ''' </summary>
     Public Sub New()
         InitializeComponent()
+        update_init()
     End Sub
 
     'Form은 Dispose를 재정의하여 구성 요소 목록을 정리합니다.

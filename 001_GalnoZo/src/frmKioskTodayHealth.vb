@@ -13,12 +13,13 @@ Public Class frmKioskTodayHealth
         ' InitializeComponent() 호출 뒤에 초기화 코드를 추가하십시오.
         intMemberKey = MemberKey
         strTodaySmsSender = TodaySmsSender
+        ' Set before the window exists: changing ShowInTaskbar afterwards recreates it.
+        TopMost = My.Settings.CONFIG_KIOSK_TOPMOST
+        ShowInTaskbar = My.Settings.CONFIG_KIOSK_TASKBAR_VIEW
 
     End Sub
 
     Private Sub frmKioskTodayHealth_Load(sender As Object, e As EventArgs) Handles Me.Load
-        TopMost = My.Settings.CONFIG_KIOSK_TOPMOST
-        ShowInTaskbar = My.Settings.CONFIG_KIOSK_TASKBAR_VIEW
         ' Or evaluates both sides, so fnGetSmsMoney runs even when no sender is set. The text
         ' button stays hidden if there is no sender or the value is under 100.
         If strTodaySmsSender.Length = 0 Or fnGetSmsMoney() < 100 Then

@@ -37,7 +37,8 @@ Public Class ucMemberItem
 
             strPhotoSource = Trim(strPhotoSource)
             Try '회원사진 다운로드
-                Dim strFile As String = VARS.VARS_PATH & "\Photo\m_" & intMemberKey & ".jpg"
+                ' GetFullPath gives native GDI+ (Image.FromFile) the path without backslashes.
+                Dim strFile As String = Path.GetFullPath(VARS.VARS_PATH & "\Photo\m_" & intMemberKey & ".jpg")
                 ' The local file is read only when the member is flagged as having a photo.
                 If blnPhotoTF AndAlso IO.File.Exists(strFile) Then
                     ' Image.FromFile keeps the file locked while this image is in use.
