@@ -105,4 +105,20 @@ Public Class LoginTests
         Assert.Equal("Z", fnSaved("CONFIG_CID_USEDIV"))
         Directory.Delete(strHome, True)
     End Sub
+
+    ' 어텐드앱 출입 팝업 알림 kept on (출입 설정): the next login still opens the main window. The notify server is
+    ' reached by SqlClient alone, and the data service's HTTP path gives no connection string for it.
+    <Fact>
+    Public Sub MainWindowOpensWithAttendNotifyOn()
+        fnLogin("fitowner", "fit1234").Dispose()
+        GalnoZo.My.MySettings.Default.CONFIG_ATTEND_NOTIFY_TF = True
+        Try
+            Using mdi As New GalnoZo.frmMainMdi
+                sbAnswering(AddressOf mdi.Show, Function(f) False)
+                Assert.True(mdi.Visible)
+            End Using
+        Finally
+            GalnoZo.My.MySettings.Default.CONFIG_ATTEND_NOTIFY_TF = False
+        End Try
+    End Sub
 End Class

@@ -84,7 +84,9 @@ Public Class frmMainMdi
         sbCallHome()
 
         If My.Settings.CONFIG_ATTEND_NOTIFY_TF Or My.Settings.CONFIG_MEMREG_NOTIFY_TF Then
-            If CanRequestNotifications() Then
+            ' The notify server is reached by SqlClient alone: without its connection string (the
+            ' data service's HTTP path) there is nothing to start.
+            If CanRequestNotifications() AndAlso DBCONN.ConnectionStringNotify.Length > 0 Then
                 fnUpdateLog("실시간 노티 알림 시작")
                 ' SqlDependency.Start must run for this connection string before any dependency is
                 ' created. sbSqlGetNotifyData then registers the first one, and the dummy insert
