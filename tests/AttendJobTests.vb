@@ -57,11 +57,19 @@ Public Class AttendJobTests
 
     <Fact>
     Public Sub KioskCheckInByPhoneNumberRecordsAnEntry()
+        ' The member's cached photo, where Main.vb's data folder keeps it.
+        GalnoZo.VARS.VARS_PATH = Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) & "\Zalsanix\GalnoZo"
+        IO.Directory.CreateDirectory(GalnoZo.VARS.VARS_PATH & "\Photo")
+        Using bmp As New Bitmap(40, 40), ms As New IO.MemoryStream
+            bmp.Save(ms, Imaging.ImageFormat.Jpeg)
+            IO.File.WriteAllBytes(GalnoZo.VARS.VARS_PATH & "\Photo\m_1301.jpg", ms.ToArray())
+        End Using
         Using frm As New GalnoZo.frmKiosk
             sbAnswering(AddressOf frm.Show)
             sbKioskCheckIn(frm, "77011301")
             Assert.Equal("김출석님께서 " & GalnoZo.VARS_ATTEND.VARS_ATTEND_IN_NAME & "하였습니다.", frm.txtAttendMessage.Text)
             Assert.True(frm.pnlMemberInfo.Visible)
+            Assert.NotNull(frm.picMemberPhoto.Image)
         End Using
         Dim dt As DataTable = fnTodayRows(1301)
         Assert.Equal(1, dt.Rows.Count)

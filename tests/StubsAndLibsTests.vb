@@ -293,24 +293,44 @@ Public Class CallerIdTests
         End Try
     End Sub
 
+    Private Declare Function XOpenDisplay Lib "libX11.so.6" (name As IntPtr) As IntPtr
+    Private Declare Function XSetInputFocus Lib "libX11.so.6" (display As IntPtr, window As IntPtr, revertTo As Integer, time As IntPtr) As Integer
+    Private Declare Function XCloseDisplay Lib "libX11.so.6" (display As IntPtr) As Integer
+
     ' frmMainMdi's EventCID handler opens the call alert, which closes itself after CONFIG_CID_ALERT_TIME seconds.
     <Fact>
     Public Sub CallAlertClosesItselfAfterTheAlertTime()
         GalnoZo.My.MySettings.Default.CONFIG_CID_ALERT_TIME = 1
+        ' Test mode keeps the first-login greeting and notices out of the main window's start.
+        GalnoZo.VARS.VARS_LOGIN_TEST_MODE_TF = True
         Try
             Using svc As New FakeDataService, mdi As New GalnoZo.frmMainMdi
-                svc.Reply = "<NewDataSet><item><CallKey>5</CallKey><MemberKey>0</MemberKey><FirstCall>1</FirstCall></item></NewDataSet>"
-                GetType(GalnoZo.frmMainMdi).GetMethod("AxKTPCBizX_EventCID", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(mdi, {Nothing, New AxKTPCBizLib._IKTPCBizXEvents_EventCIDEvent("201", "010-1234-5678", "02-123-4567")})
-                Dim alert As Form = mdi.OwnedForms.Single
-                Dim dtEnd As Date = Now.AddSeconds(3)
-                While Not alert.IsDisposed AndAlso Now < dtEnd
-                    Application.DoEvents()
-                    Threading.Thread.Sleep(50)
-                End While
-                Assert.True(alert.IsDisposed)
+                Dim blnClosed As Boolean = False
+                ' Main.vb shows the main window with ShowDialog: the call comes while it is the active modal form.
+                AddHandler mdi.Shown, Sub()
+                                          ' The user clicks into the main window: X's input focus moves to it, as a window manager moves it.
+                                          Dim display As IntPtr = XOpenDisplay(IntPtr.Zero)
+                                          XSetInputFocus(display, mdi.Handle, 2, IntPtr.Zero)
+                                          XCloseDisplay(display)
+                                          For i = 1 To 10 : Application.DoEvents() : Threading.Thread.Sleep(20) : Next
+                                          svc.Reply = "<NewDataSet><item><CallKey>5</CallKey><MemberKey>0</MemberKey><FirstCall>1</FirstCall></item></NewDataSet>"
+                                          GetType(GalnoZo.frmMainMdi).GetMethod("AxKTPCBizX_EventCID", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(mdi, {Nothing, New AxKTPCBizLib._IKTPCBizXEvents_EventCIDEvent("201", "010-1234-5678", "02-123-4567")})
+                                          Dim alert As Form = mdi.OwnedForms.Single
+                                          Dim dtEnd As Date = Now.AddSeconds(3)
+                                          While Not alert.IsDisposed AndAlso Now < dtEnd
+                                              Application.DoEvents()
+                                              Threading.Thread.Sleep(50)
+                                          End While
+                                          blnClosed = alert.IsDisposed
+                                          mdi.Hide()
+                                          mdi.Close()
+                                      End Sub
+                sbAnswering(AddressOf mdi.ShowDialog, Function(f) f Is mdi)
+                Assert.True(blnClosed)
             End Using
         Finally
             GalnoZo.My.MySettings.Default.CONFIG_CID_ALERT_TIME = 30
+            GalnoZo.VARS.VARS_LOGIN_TEST_MODE_TF = False
         End Try
     End Sub
 

@@ -112,7 +112,7 @@ Partial Public Class frmKiosk
     Private Sub update_info_photo()
         Try
             Try
-                Dim sPath As String = VARS.VARS_PATH & "\Photo\m_" & intMemberKey & ".jpg"
+                Dim sPath As String = Path.GetFullPath(VARS.VARS_PATH & "\Photo\m_" & intMemberKey & ".jpg")
 
                 ' A missing photo clears the picture, so the previous member's face is not left
                 ' showing.

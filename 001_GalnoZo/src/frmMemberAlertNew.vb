@@ -43,7 +43,7 @@ Public Class frmMemberAlertNew
         End If
         btnCallModify.Visible = intCallKey > 0
         If My.Settings.CONFIG_CID_ALERT_TIME > 0 Then tmrClose.Interval = My.Settings.CONFIG_CID_ALERT_TIME * 1000 : tmrClose.Start()
-        AddHandler FormClosed, Sub() tmrClose.Dispose()
+        AddHandler Disposed, Sub() tmrClose.Dispose()
     End Sub
 
     ''' <summary>
@@ -94,5 +94,8 @@ Public Class frmMemberAlertNew
 
     Private Sub btnCancel_Click(sender As Object, e As EventArgs) Handles btnCancel.Click, tmrClose.Tick
         Me.Close()
+        ' Mono drops Close while another modal form is active, as the main window is (Main.vb shows it
+        ' with ShowDialog). The alert's own window then ends here.
+        If Not IsDisposed AndAlso ActiveForm Is Owner Then Dispose()
     End Sub
 End Class

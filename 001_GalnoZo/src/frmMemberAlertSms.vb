@@ -34,7 +34,7 @@ Public Class frmMemberAlertSms
         End Try
         If intMemberKey = 0 Then btnMemberInfo.Text = "회원 등록"
         If My.Settings.CONFIG_CID_ALERT_TIME > 0 Then tmrClose.Interval = My.Settings.CONFIG_CID_ALERT_TIME * 1000 : tmrClose.Start()
-        AddHandler FormClosed, Sub() tmrClose.Dispose()
+        AddHandler Disposed, Sub() tmrClose.Dispose()
     End Sub
 
     Private Sub btnMemberInfo_Click(sender As Object, e As EventArgs) Handles btnMemberInfo.Click
@@ -51,5 +51,8 @@ Public Class frmMemberAlertSms
 
     Private Sub btnCancel_Click(sender As Object, e As EventArgs) Handles btnCancel.Click, tmrClose.Tick
         Me.Close()
+        ' Mono drops Close while another modal form is active, as the main window is (Main.vb shows it
+        ' with ShowDialog). The alert's own window then ends here.
+        If Not IsDisposed AndAlso ActiveForm Is Owner Then Dispose()
     End Sub
 End Class
