@@ -44,10 +44,6 @@ Public Class AccountJobTests
         Return c.Text & " " & String.Join(" ", c.Controls.Cast(Of Control).Select(Function(x) fnTexts(x)))
     End Function
 
-    Private Shared Sub sbClick(c As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
-    End Sub
-
     Private Function fnLogin(strId As String, strPwd As String) As Boolean
         Using frm As New GalnoZo.frmLogin
             frm.Show()

@@ -18,10 +18,6 @@ Public Class AttendJobTests
         GalnoZo.VARS_COMBO.fnInitDataSetSender()  ' the sender list its login loads
     End Sub
 
-    Private Shared Sub sbClick(c As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
-    End Sub
-
     ' Runs the action while every dialog it opens is answered OK (or Yes), keeping their texts.
     Private Sub sbAnswering(action As Action, Optional answer As DialogResult = DialogResult.OK)
         Dim tmr As New Timer With {.Interval = 100}

@@ -51,10 +51,6 @@ Public Class MemberJobTests
         Return c.Text & " " & String.Join(" ", c.Controls.Cast(Of Control).Select(Function(x) fnTexts(x)))
     End Function
 
-    Private Shared Sub sbClick(c As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
-    End Sub
-
     Private Sub sbLogin(strId As String)
         ' Under Mono each refused proxy CONNECT (the server-status check tries https first) keeps a
         ' connection slot; with the default limit of 2 the next data-service call would wait forever.

@@ -34,10 +34,6 @@ Public Class MemberWalkTests
         tmrAnswer.Dispose()
     End Sub
 
-    Private Shared Sub sbClick(c As Control)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
-    End Sub
-
     Private Shared Sub sbWait(worker As ComponentModel.BackgroundWorker)
         Dim t As Date = Now.AddSeconds(20)
         Do
