@@ -49,6 +49,17 @@ Public Class SmsJobTests
         Return dt.Select().Where(Function(r) r("Message").ToString() = strMessage).ToArray()
     End Function
 
+    ' The messaging screen in a window as the main window holds it, on the named tab with its list loaded.
+    Private Function fnShowSms(host As Form, strTab As String) As GalnoZo.ucSms
+        Dim uc As New GalnoZo.ucSms With {.Dock = DockStyle.Fill}
+        host.Controls.Add(uc)
+        sbAnswering(AddressOf host.Show)
+        sbWait(uc.BackgroundWorker1)
+        uc.TabControl1.SelectedTab = uc.TabControl1.TabPages(strTab)
+        sbWait(uc.BackgroundWorker1)
+        Return uc
+    End Function
+
     <Fact>
     Public Sub SmsToTwoMembersShowsInTheHistoryAndChargesTheBalance()
         sbLogin(140)
@@ -70,15 +81,34 @@ Public Class SmsJobTests
         Dim strMessage As String = "내역 " & Guid.NewGuid().ToString("N").Substring(0, 6)
         Assert.True(GalnoZo.FUNC_SMS.fnSmsSend("01014001401", SENDER, strMessage, 1401, "김문자", Now, "") > 0)
         Using host As New Form With {.Size = New Size(1450, 750)}
-            Dim uc As New GalnoZo.ucSms With {.Dock = DockStyle.Fill}
-            host.Controls.Add(uc)
-            sbAnswering(AddressOf host.Show)
-            sbWait(uc.BackgroundWorker1)
-            uc.TabControl1.SelectedTab = uc.tabSmsList
-            sbWait(uc.BackgroundWorker1)
+            Dim uc As GalnoZo.ucSms = fnShowSms(host, "tabSmsList")
             uc.lvSmsSmsList.Items.Cast(Of ListViewItem).First(Function(i) i.SubItems(5).Text = strMessage).Selected = True
             messages.Clear()
             sbAnswering(Sub() sbClick(uc.btnSmsSms))
+        End Using
+        Assert.Single(messages, Function(m) m.StartsWith("문자 메시지 전송"))
+    End Sub
+
+    ' 메시지 → 녹취 현황, 회원 정보 매칭 (예) → 찾기: a member's recording shows the member and an unknown number
+    ' none; 메시지 on the member's recording opens the send dialog.
+    <Fact>
+    Public Sub RecordingsListMatchesMembersByNumber()
+        sbLogin(140)
+        Dim strDir As String = IO.Path.Combine(IO.Path.GetTempPath(), "rec" & Guid.NewGuid().ToString("N"))
+        Dim strDay As String = Today.ToString("yyyyMMdd")
+        IO.Directory.CreateDirectory(IO.Path.Combine(strDir, strDay))
+        IO.File.WriteAllBytes(IO.Path.Combine(strDir, strDay, "0214000000-I-01014001401_" & strDay & "000100.wav"), {0})
+        IO.File.WriteAllBytes(IO.Path.Combine(strDir, strDay, "0214000000-O-01055550999_" & strDay & "000200.wav"), {0})
+        GalnoZo.VARS_CID.VAR_RECORD_PATH = strDir
+        Using host As New Form With {.Size = New Size(1450, 750)}
+            Dim uc As GalnoZo.ucSms = fnShowSms(host, "tabRecordList")
+            sbAnswering(Sub() uc.chkMemberMatchTF.Checked = True, DialogResult.Yes)
+            sbClick(uc.RiverButton1)
+            sbWait(uc.BackgroundWorker1)
+            Assert.Equal({"1 김문자", " "}, uc.lvRecordOn.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(5).Text & " " & i.SubItems(6).Text))
+            uc.lvRecordOn.Items(0).Selected = True
+            messages.Clear()
+            sbAnswering(Sub() sbClick(uc.btnRecordSms))
         End Using
         Assert.Single(messages, Function(m) m.StartsWith("문자 메시지 전송"))
     End Sub

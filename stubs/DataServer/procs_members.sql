@@ -326,7 +326,7 @@ END //
 -- Every member's number, for matching phone numbers to members in the message screen.
 CREATE OR REPLACE PROCEDURE galnozo.CS_MEMBER_SELECT_LIST_FAST(p_UserKey INT)
 BEGIN
-  SELECT MemberKey, MemberNo, MemberName, NickName, Mobile FROM galnozo.member
+  SELECT MemberKey, MemberNo, MemberName, NickName, Mobile, TelNum FROM galnozo.member
    WHERE UserKey = p_UserKey AND NOT DeleteTF ORDER BY MemberKey;
 END //
 
