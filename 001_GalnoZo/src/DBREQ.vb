@@ -55,6 +55,7 @@ Module DBREQ
             Next
         Catch ex As Exception
             fnErrorReport("DBREQ:fnGetServerReqSelect - 1", ex, strQryString)
+            Return dt
         End Try
 
         Try
@@ -76,7 +77,7 @@ Module DBREQ
             nsParam.Write(sendData, 0, sendData.Length)
             nsParam.Close()
 
-            Dim res As System.Net.HttpWebResponse = req.GetResponse
+            Using res As System.Net.HttpWebResponse = req.GetResponse
             If (res.StatusCode = System.Net.HttpStatusCode.OK) Then
                 Dim resStream As IO.Stream = res.GetResponseStream
                 Dim dsRes As New DataSet
@@ -101,6 +102,7 @@ Module DBREQ
                     Return fnGetServerReqSelect(strProc, pa)
                 End If
             End If
+            End Using
         Catch ex As Exception
             If URL_TYPE < 2 Then
                 URL_TYPE += 1
@@ -109,6 +111,7 @@ Module DBREQ
             fnErrorReport("DBREQ:fnGetServerReqSelect - 2", ex, strQryString)
         End Try
 
+        URL_TYPE = 0
         Return dt
     End Function
 
