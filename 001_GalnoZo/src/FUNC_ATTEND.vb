@@ -51,11 +51,11 @@ Module FUNC_ATTEND
         Dim IsDeleted As Boolean = False
 
         Try
-            fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_ATTEND_DELETE",
+            Dim objResult As Object = fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_ATTEND_DELETE",
                                 New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                 New SqlParameter("@AttendKey", intMemberAttendKey))
 
-            IsDeleted = True
+            IsDeleted = (objResult IsNot Nothing)
         Catch ex As Exception
             fnErrorReport("FUNC_ATTEND:fnMemberAttendRemove", ex)
         End Try
