@@ -26,8 +26,8 @@ Module FUNC_BODY
 
 
     ''' <summary>
-    ''' True means the procedure ran without an exception. The scalar result is ignored, so it does
-    ''' not confirm that a row was deleted.
+    ''' True means the procedure ran without an exception. A scalar result of Nothing counts as failure;
+    ''' its value is otherwise ignored, so it does not confirm that a row was deleted.
     ''' </summary>
     Public Function fnMemberBodyRemove(intMemberBodyKey As Integer) As Boolean
         Dim rtnVal As Boolean = False
@@ -40,9 +40,9 @@ Module FUNC_BODY
             params(1) = New SqlParameter("@BodyKey", intMemberBodyKey)
 
             'CS_MEMBER_BODY_DELETE stored procedure Execute
-            fnGetExecProcScalar(0, "CS_MEMBER_BODY_DELETE", params)
+            Dim objResult As Object = fnGetExecProcScalar(0, "CS_MEMBER_BODY_DELETE", params)
 
-            rtnVal = True
+            rtnVal = (objResult IsNot Nothing)
         Catch ex As Exception
             fnErrorReport("FUNC_BODY:fnMemberBodyRemove", ex)
         End Try
