@@ -21,6 +21,7 @@ Module FUNC_LOGIN
         '신용카드
 
         VARS_KSNET.VAR_KSNET_VALID_TF = False
+        VARS_KSNET.VAR_INNOPAY_MID = ""
         '-------------------------------------------------------------------------------
         '녹취
 
@@ -46,6 +47,13 @@ Module FUNC_LOGIN
         VARS_AUTOSMS.PUSH_NEWMEM_TF = -1
         VARS_AUTOSMS.PUSH_PAYMENT_TF = -1
         VARS_AUTOSMS.PUSH_DELAY_TF = -1
+        VARS_AUTOSMS.PUSH_NEWATTEND_TF = -1
+        For idx As Integer = 0 To UBound(VARS_AUTOSMS.SMS)
+            VARS_AUTOSMS.SMS(idx).Sender = ""
+            VARS_AUTOSMS.SMS(idx).SmsMessage = ""
+            VARS_AUTOSMS.SMS(idx).UseTF = False
+            VARS_AUTOSMS.SMS(idx).LmsTF = False
+        Next
         '-------------------------------------------------------------------------------
 
     End Sub
