@@ -9,10 +9,11 @@ Module FUNC_POINT
             Return False
         End If
         Try
-            Dim dlgMemberTicketAdd As New frmMemberPointAdd(intMemberKey, intMemberPointKey)
-            If dlgMemberTicketAdd.ShowDialog = DialogResult.OK Then
-                rReloadTF = True
-            End If
+            Using dlgMemberTicketAdd As New frmMemberPointAdd(intMemberKey, intMemberPointKey)
+                If dlgMemberTicketAdd.ShowDialog = DialogResult.OK Then
+                    rReloadTF = True
+                End If
+            End Using
         Catch ex As Exception
             Call fnErrorReport("FUNC_RESERVE:fnMemberPointAdd", ex)
         End Try
