@@ -402,7 +402,7 @@ Module FUNC_SMS
                     Next
                 End If
             Catch ex As Exception
-
+                Call fnErrorReport("FUNC_SMS:sbAuthRealName", ex)
             End Try
 
         Catch ex As Exception
