@@ -28,7 +28,7 @@ Module Main
             ' rebuilt on every start from the startup folder and the current process name, so a
             ' moved or renamed exe registers itself again. Any registry failure is ignored and
             ' startup goes on.
-            subKey.SetValue("", Application.StartupPath + String.Format("\{0}.exe", System.Diagnostics.Process.GetCurrentProcess.ProcessName))
+            subKey.SetValue("", String.Format("""{0}\{1}.exe"" ""%1""", Application.StartupPath, System.Diagnostics.Process.GetCurrentProcess.ProcessName))
         Catch ex As Exception
 
         End Try
