@@ -86,7 +86,7 @@ Module VARS_FTP
 
 
     Public Sub initFtpInfo()
-        ' Any error, such as a null column, stops the loop and is not reported, so fields already
+        ' Any error, such as a null column, stops the loop and is reported, but fields already
         ' assigned stay set.
         Try
             ' Loads only while FtpHostname is still empty, so later calls skip the query; if the
@@ -116,7 +116,7 @@ Module VARS_FTP
             End If
 
         Catch ex As Exception
-
+            fnErrorReport("VARS_FTP:initFtpInfo", ex)
         End Try
     End Sub
 
