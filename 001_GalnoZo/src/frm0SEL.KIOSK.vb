@@ -146,18 +146,19 @@ Partial Public Class frmKiosk
             ' On return, the member gets 5 ticks before the screen reverts.
             intMessage = 5
 
-            Dim frmReservation = New frmKioskReserveAdd(intMemberKey)
-            ' The dialog copies TopMost so it does not open behind a topmost kiosk window.
-            If Me.TopMost Then
-                frmReservation.TopMost = True
-            End If
+            Using frmReservation = New frmKioskReserveAdd(intMemberKey)
+                ' The dialog copies TopMost so it does not open behind a topmost kiosk window.
+                If Me.TopMost Then
+                    frmReservation.TopMost = True
+                End If
 
-            If frmReservation.ShowDialog = Windows.Forms.DialogResult.OK Then
-                ' The button stays disabled after a booking. Nothing in this method enables it
-                ' again.
-                btnReserveAdd.Enabled = False
-                sbShowMessage("예약이 등록되었습니다.")
-            End If
+                If frmReservation.ShowDialog = Windows.Forms.DialogResult.OK Then
+                    ' The button stays disabled after a booking. Nothing in this method enables it
+                    ' again.
+                    btnReserveAdd.Enabled = False
+                    sbShowMessage("예약이 등록되었습니다.")
+                End If
+            End Using
 
             Timer1.Start()
 
