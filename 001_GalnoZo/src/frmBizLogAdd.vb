@@ -159,7 +159,7 @@ Public Class frmBizLogAdd
             ParamList(2) = New SqlClient.SqlParameter("@ReadTF", 1)
 
             If CInt(DBREQ.fnGetServerReqScalar("CS_BIZLOG_UPDATE_STATUS", ParamList)) > 0 Then
-                fnAddWorking(WORK_INSERT, "업무일지 상태 변경", 0)
+                fnAddWorking(WORK_UPDATE, "업무일지 상태 변경", 0)
                 FUNC_MSGBOX.ShowMsg("업무일지 상태가 변경되었습니다.", MsgBoxStyle.Information)
 
                 Me.DialogResult = Windows.Forms.DialogResult.OK
