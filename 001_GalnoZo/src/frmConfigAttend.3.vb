@@ -5,6 +5,19 @@ Imports WMPLib
 Partial Public Class frmConfigAttend
     Inherits frm00ShowDialog
 
+    Private mobjPlayer As WindowsMediaPlayer
+
+    Private Sub sbReleasePlayer()
+        If mobjPlayer IsNot Nothing Then
+            mobjPlayer.controls.stop()
+            mobjPlayer = Nothing
+        End If
+    End Sub
+
+    Private Sub sbReleasePlayerOnClose(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        sbReleasePlayer()
+    End Sub
+
     ''' <summary>
     ''' Cancelling the dialog leaves the current path unchanged.
     ''' </summary>
@@ -163,7 +176,9 @@ Partial Public Class frmConfigAttend
             Else
                 If IO.File.Exists(strFile) Then
                     ' A new player is created for each preview.
+                    sbReleasePlayer()
                     objPlayer = New WindowsMediaPlayer()
+                    mobjPlayer = objPlayer
                     If Not objPlayer Is Nothing Then
                         objPlayer.URL = strFile
                         objPlayer.settings.volume = 100
