@@ -133,15 +133,9 @@ Public Class frmConfigAutoTalkEdit : Inherits frm00ShowDialog
     ' 알림톡 설정 정보 업데이트
     '-----------------------------------------------------------------------------
     Private Sub btnOk_Click(sender As Object, e As EventArgs) Handles btnOk.Click
-        ' This blocks saving whenever no sender number is registered, even when the notification
-        ' is switched off.
-        If cboSender.Items.Count = 0 Then
-            Call FUNC_MSGBOX.ShowMsg("발신번호 등록 후 설정하여 주세요.", MsgBoxStyle.Exclamation)
-            cboSender.Focus()
-            Exit Sub
-        End If
-
+        ' The check runs inside Try so that Finally re-enables the controls it disables.
         Try
+            If Not fnFormValidCheck() Then Exit Sub
             Me.Cursor = Cursors.WaitCursor
             '[SP_호출]
             Call DBCONN.fnGetExecProcScalar(
@@ -183,7 +177,7 @@ Public Class frmConfigAutoTalkEdit : Inherits frm00ShowDialog
     '-----------------------------------------------------------------------------
     Private Sub btnTemplateApply_Click(sender As Object, e As EventArgs) Handles btnTemplateApply.Click
         Try
-            Dim objSubForm As New frmKakaoTemplateSelect()
+            Using objSubForm As New frmKakaoTemplateSelect()
 
             '템플릿 선택 팝업 화면 호출
             If objSubForm.ShowDialog() = Windows.Forms.DialogResult.OK Then
@@ -193,6 +187,7 @@ Public Class frmConfigAutoTalkEdit : Inherits frm00ShowDialog
                 txtSmsMessage.Text = objSubForm.fnGetTempMessage()
                 Call FUNC_MSGBOX.ShowMsg("개별로 등록한 템플릿 선택시 메시지 내용만 변경되며, 발송 조건은 그대로 적용됩니다.", MsgBoxStyle.Information)
             End If
+            End Using
 
         Catch ex As Exception
             Call FUNC_COMMON.fnErrorReport(Me.Text, ex)    '디버깅 로그
