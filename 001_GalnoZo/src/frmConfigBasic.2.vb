@@ -43,7 +43,7 @@ Partial Public Class frmConfigBasic
         ' Selecting an item raises SelectedIndexChanged, which shows and fills that category's
         ' panel. intDisplayIndex is a position in the list, not a tag letter, and must point at an
         ' item added above.
-        lvConfig.Items(intDisplayIndex).Selected = True
+        If lvConfig.Items.Count > 0 Then lvConfig.Items(intDisplayIndex).Selected = True
 
     End Sub
 
