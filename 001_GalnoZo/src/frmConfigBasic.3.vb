@@ -41,10 +41,13 @@ Partial Public Class frmConfigBasic
                         Else
                             .SubItems.Add("×").ForeColor = Color.OrangeRed
                         End If
-                        ' CDate throws on a null LastLoginDate. The Catch then reports it, and the
-                        ' list keeps the rows added so far, including this row with only some of
-                        ' its columns.
-                        .SubItems.Add(fnFormatDate(CDate(dr("LastLoginDate"))))
+                        ' A null LastLoginDate, for a user who has never logged in, leaves the
+                        ' cell blank.
+                        If IsDBNull(dr("LastLoginDate")) Then
+                            .SubItems.Add("")
+                        Else
+                            .SubItems.Add(fnFormatDate(CDate(dr("LastLoginDate"))))
+                        End If
                         .SubItems.Add(dr("LoginCount"))
 
                     End With
