@@ -101,7 +101,7 @@ Partial Public Class frmConfigBasic
     End Sub
 
     Private Sub btnLoginUserRemove_Click(sender As Object, e As EventArgs) Handles btnLoginUserRemove.Click
-        If intKey = 0 Then
+        If intKey = 0 Or lvLoginUser.SelectedItems.Count = 0 Then
             FUNC_MSGBOX.ShowMsg("삭제할 로그인 사용자를 먼저 선택하여 주세요.", MsgBoxStyle.Exclamation)
             Exit Sub
         End If
@@ -181,7 +181,7 @@ Partial Public Class frmConfigBasic
     End Sub
 
     Private Sub btnLevelRemove_Click(sender As Object, e As EventArgs) Handles btnLevelRemove.Click
-        If intKey = 0 Then
+        If intKey = 0 Or lvGroup.SelectedItems.Count = 0 Then
             FUNC_MSGBOX.ShowMsg("삭제할 그룹을 먼저 선택하여 주세요.", MsgBoxStyle.Exclamation)
             Exit Sub
         End If
