@@ -412,6 +412,7 @@ Public Class frmConfigCatalog
     Private Sub lvMember_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles lvMember.SelectedIndexChanged
         If lvMember.SelectedItems.Count = 0 Then
             intKey = 0
+            pnlSignImage.BackgroundImage = Nothing
 
             Exit Sub
         End If
@@ -425,6 +426,8 @@ Public Class frmConfigCatalog
                 Dim strUrl As String = "http://www.signimages.example/Service/VitaminFIT/sign/" & (VARS_LOGIN_USER_KEY Mod 10) & "/" & VARS_LOGIN_USER_KEY & "/" & "sign_" & intKey & ".jpg"
 
                 pnlSignImage.BackgroundImage = RcUserLib.fnGetUrlImage(strUrl)
+            Else
+                pnlSignImage.BackgroundImage = Nothing
             End If
         Catch ex As System.Exception
             Call fnErrorReport(Text, ex)
