@@ -107,10 +107,11 @@ Public Class frmConfigCatalogAppBackImgAdd
 
                 If intRowAffected > 0 Then
                     ' When a file was picked or cleared, the upload step writes the log, shows the
-                    ' message and closes the form. Control then reaches the final Return True
-                    ' below.
+                    ' message and closes the form. The save succeeds only if that step set the
+                    ' dialog result to OK.
                     If blnNewAttachTF Then
                         sbDocUpdate(intRowAffected)
+                        Return DialogResult = Windows.Forms.DialogResult.OK
                     Else
                         ' A key of 0 is also sent to the insert procedure and marks the save as a
                         ' new registration.
