@@ -101,7 +101,9 @@ Public Class frmConfigCoachTempAdd
                                              New SqlClient.SqlParameter("@CoachDivKey", intCoachDivKey),
                                              New SqlClient.SqlParameter("@CoachDay", cboCoachDay.SelectedIndex + 1)})
 
-            ' With no rows, intCoachStep and txtCoachStep keep their current values.
+            ' With no rows, the chosen day starts at step 1.
+            intCoachStep = 1
+            txtCoachStep.Text = "1단계"
             If dt.Rows.Count > 0 Then
                 For Each row As DataRow In dt.Rows
                     ' The next free step for the chosen day. A stored step of 2 gives 3 and "3단계".
