@@ -243,10 +243,12 @@ Public Class frmConfigCompanyInfo
 
                 Dim w As Integer = 800
                 Dim h As Integer = 80
-                Dim canvas As Bitmap
-                Dim g As Graphics
+                Dim canvas As Bitmap = Nothing
+                Dim g As Graphics = Nothing
+                Dim img As Bitmap = Nothing
                 Dim fs As Stream = OpenFileDialog1.OpenFile()
 
+                Try
                 tmpimg = Image.FromStream(fs)
 
                 ' The 800 and 80 set above are always overwritten here. Wide images are scaled to
@@ -260,7 +262,7 @@ Public Class frmConfigCompanyInfo
                     h = tmpimg.Height
                 End If
 
-                Dim img As New Bitmap(tmpimg)
+                img = New Bitmap(tmpimg)
 
                 canvas = New Bitmap(w, h)
                 g = Graphics.FromImage(canvas)
@@ -276,10 +278,18 @@ Public Class frmConfigCompanyInfo
                 ' Image.FromStream needs its stream open while the image is in use, so the stream
                 ' is closed only after drawing.
                 fs.Close()
+                Finally
+                    If g IsNot Nothing Then g.Dispose()
+                    If img IsNot Nothing Then img.Dispose()
+                    If canvas IsNot Nothing Then canvas.Dispose()
+                    If tmpimg IsNot Nothing Then tmpimg.Dispose()
+                    fs.Close()
+                End Try
 
             End If
 
         Catch ex As Exception
+            txtCompanyImage.Text = ""
             fnErrorReport(Me.Text, ex)
         End Try
 
