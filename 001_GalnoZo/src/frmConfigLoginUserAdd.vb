@@ -46,6 +46,7 @@ Public Class frmConfigLoginUserAdd
                     txtLoginId.Text = row.Item("LoginId")
                     txtLoginId.Enabled = False
                     txtLoginName.Text = row.Item("LoginName")
+                    rcNameModifyTF.Enabled = False
                     chkUseTF.Checked = row.Item("UseTF")
                     chkMobileTF.Checked = row.Item("MobileTF")
                     chkMemberListTF.Checked = row.Item("MemberListTF")
