@@ -1267,8 +1267,8 @@ Public Class frmConfigMessage
     End Sub
 
     Private Sub sbAutoSmsModify()
-        ' Only the key is checked; it is 0 whenever neither notification list has a selection.
-        If intKey = 0 Then
+        ' Both the key and a selection in this list are required, since the key is shared with the talk list.
+        If intKey = 0 Or lvAutoSms.SelectedItems.Count = 0 Then
             ShowMsg("수정할 문자 항목을 먼저 선택하여 주세요.", MsgBoxStyle.Exclamation)
             Exit Sub
         End If
