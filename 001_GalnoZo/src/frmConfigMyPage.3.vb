@@ -434,7 +434,7 @@ Partial Public Class frmConfigMyPage
     ''' </summary>
     Private Sub btnSmsEventModify_Click(sender As Object, e As EventArgs) Handles btnSmsEventAgree.Click
         sbSetEventSmsUpdate(True)
-        ShowMsg("고객님께서 " + DateAndTime.Now.ToString("yyyy년 MM dd일") + "에 마케팅 정보 수신을 동의하셨습니다. 감사합니다.", MsgBoxStyle.Information)
+        ShowMsg("고객님께서 " + DateAndTime.Now.ToString("yyyy년 MM월 dd일") + "에 마케팅 정보 수신을 동의하셨습니다. 감사합니다.", MsgBoxStyle.Information)
         ' Reloading refreshes the consent text and swaps which button is visible. It also reloads
         ' every other section, replacing unsaved edits on this page.
         Call update_info()
@@ -443,7 +443,7 @@ Partial Public Class frmConfigMyPage
     Private Sub btnSmsEventDeny_Click(sender As Object, e As EventArgs) Handles btnSmsEventDeny.Click
         If ShowMsg("다양한 혜택, 이벤트 알림 수신을 거부하시겠습니까?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question) = DialogResult.Yes Then
             sbSetEventSmsUpdate(False)
-            ShowMsg("고객님께서 " + DateAndTime.Now.ToString("yyyy년 MM dd일") + "에 마케팅 정보 수신을 거부하셨습니다. 감사합니다.", MsgBoxStyle.Information)
+            ShowMsg("고객님께서 " + DateAndTime.Now.ToString("yyyy년 MM월 dd일") + "에 마케팅 정보 수신을 거부하셨습니다. 감사합니다.", MsgBoxStyle.Information)
             Call update_info()
         End If
     End Sub
