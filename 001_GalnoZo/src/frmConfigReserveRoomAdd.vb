@@ -60,7 +60,7 @@ Public Class frmConfigReserveRoomAdd
         ' Only empty text is refused; spaces alone pass. The designer caps input at 10 characters.
         If txtReserveRoomName.Text.Length = 0 Then
             ShowMsg("호실명을 입력하여 주세요.", MsgBoxStyle.Exclamation)
-            txtReserveRoomName.Focus()
+            pnlMain.Enabled = True : txtReserveRoomName.Focus()
             fnFormValidCheck = False
         Else
             fnFormValidCheck = True
@@ -103,7 +103,7 @@ Public Class frmConfigReserveRoomAdd
                 ShowMsg("이미 등록된 호실명입니다.", MsgBoxStyle.Exclamation)
                 ' Cleared so the user types a different name.
                 txtReserveRoomName.Text = ""
-                txtReserveRoomName.Focus
+                pnlMain.Enabled = True : txtReserveRoomName.Focus()
             Else
                 ShowMsg("프로그램 오류가 발생하였습니다. 같은 오류가 계속되면 고객센터로 문의하여 주시기 바랍니다.", MsgBoxStyle.Exclamation)
             End If
