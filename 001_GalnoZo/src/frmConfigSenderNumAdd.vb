@@ -246,8 +246,8 @@ Public Class frmConfigSenderNumAdd
             ShowMsg("발신번호를 정확히 입력하여 주세요.", vbExclamation)
             Return False
         Else
-            '기존에 없는 번호인 경우
-            If intSenderKey = 0 Then
+            '기존에 없는 번호이거나 유효기간 연장인 경우
+            If intSenderKey = 0 Or blnExpireModeTF Then
                 If strAuthNum.Length = 0 Then
                     ShowMsg("인증번호를 확인하여 주세요.", vbExclamation)
                     Return False
