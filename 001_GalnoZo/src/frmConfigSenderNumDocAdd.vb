@@ -66,7 +66,8 @@ Public Class frmConfigSenderNumDocAdd
                             btnImageCert.Enabled = False
                             blnImageCertTF = False
                         End If
-                    ElseIf (strSenderNum.Length = 10 Or strSenderNum.Length = 11 Or strSenderNum.Length = 12) And
+                    ElseIf (strSenderNum.Length = 10 Or strSenderNum.Length = 11 Or strSenderNum.Length = 12 Or
+                            (strSenderNum.Length = 9 And strSenderNum.StartsWith("02"))) And
                            (strSenderNum.StartsWith("02") Or strSenderNum.StartsWith("031") Or strSenderNum.StartsWith("032") Or
                             strSenderNum.StartsWith("033") Or strSenderNum.StartsWith("041") Or strSenderNum.StartsWith("042") Or
                             strSenderNum.StartsWith("043") Or strSenderNum.StartsWith("044") Or strSenderNum.StartsWith("051") Or
@@ -76,7 +77,7 @@ Public Class frmConfigSenderNumDocAdd
                             strSenderNum.StartsWith("0503") Or strSenderNum.StartsWith("0504") Or strSenderNum.StartsWith("0505") Or
                             strSenderNum.StartsWith("0506") Or strSenderNum.StartsWith("0507") Or
                             strSenderNum.StartsWith("070") Or strSenderNum.StartsWith("080")) Then
-                        ' Landline, 050x, 070 and 080 numbers of 10 to 12 digits, e.g.
+                        ' Landline, 050x, 070 and 080 numbers of 10 to 12 digits, or nine-digit 02 numbers, e.g.
                         ' "0212345678".
                         strSenderDiv = "일반번호"
                     ElseIf strSenderNum.Length = 8 And
@@ -199,7 +200,7 @@ Public Class frmConfigSenderNumDocAdd
                     FUNC_MSGBOX.ShowMsg("첨부파일은 최대 8MB까지 등록할 수 있습니다.", MsgBoxStyle.Exclamation)
                     Exit Sub
                 End If
-                ' Filled before the upload. sbDocUpdate clears it again only on a Failed status.
+                ' Filled before the upload. sbDocUpdate clears it again on a Failed status or an error.
                 rtn.Text = OpenFileDialog1.SafeFileName
                 ProgressBar.Visible = True
                 ProgressBar.Value = 0
@@ -259,10 +260,10 @@ Public Class frmConfigSenderNumDocAdd
                 ftp.Connect()
                 ' Remote folders are bucketed by the last digit of the user key, e.g. user 1234
                 ' gives "sender/4/1234/57_1사업자등록증.jpg" under FtpWorkDir. True creates missing
-                ' folders. With FtpRemoteExists.Skip an existing file is left as is, and the
-                ' status is then neither Success nor Failed, so neither branch below runs.
+                ' folders. With FtpRemoteExists.Overwrite an existing file is replaced by the
+                ' newly picked one.
                 Dim istatus As FtpStatus = ftp.UploadFile(strFileName, VARS_FTP.FtpWorkDir & "sender/" & (VARS.VARS_LOGIN_USER_KEY Mod 10) & "/" & VARS.VARS_LOGIN_USER_KEY & "/" & strTargetFile,
-                                                          FtpRemoteExists.Skip, True, FtpVerify.None, funcProgress)
+                                                          FtpRemoteExists.Overwrite, True, FtpVerify.None, funcProgress)
 
                 If (istatus = FtpStatus.Success) Then
                     Select Case intFileCount
@@ -290,6 +291,14 @@ Public Class frmConfigSenderNumDocAdd
                 End If
             End Using
         Catch ex As Exception
+            Select Case intFileCount
+                Case 1
+                    txtImageCompany.Text = ""
+                Case 2
+                    txtImageCert.Text = ""
+                Case 3
+                    txtImageWork.Text = ""
+            End Select
             FUNC_COMMON.fnErrorReport(Text, ex)
         Finally
             ' Hidden on every outcome, including exceptions.
