@@ -55,7 +55,7 @@ Public Class frmConfigShopInfo
                     If txtShopImage.Text.Length > 0 Then
                         btnShopImage.Text = "이미지삭제"
                     End If
-                    cboBankName.Text = row("BankName")
+                    cboBankName.Text = row("BankName").ToString()
                     txtBankAccount.Text = row("BankAccount").ToString()
                     txtBankOwner.Text = row("BankOwner").ToString()
                 Next
