@@ -331,22 +331,22 @@ Partial Public Class frmConfigSystem
         End Try
 
         Try
-            Dim rk As RegistryKey
             ' This is the machine-wide Run key, and CreateSubKey opens each level if it already
-            ' exists. Writing under LocalMachine can be refused without elevated rights. Any
-            ' failure is swallowed, so the autostart setting can be saved while the registry stays
-            ' unchanged.
-            rk = Registry.LocalMachine.CreateSubKey("SOFTWARE").CreateSubKey("Microsoft").CreateSubKey("Windows").CreateSubKey("CurrentVersion").CreateSubKey("run")
-            If chkAutoStartTF.Checked Then
-                rk.SetValue("GalnoZo", Application.StartupPath & "\GalnoZo.exe")
-            Else
-                ' DeleteValue throws when the value is absent, so writing an empty value first
-                ' guarantees it exists and the delete never fails on a machine where autostart was
-                ' never set.
-                rk.SetValue("GalnoZo", "")
-                rk.DeleteValue("GalnoZo")
-            End If
+            ' exists. Writing under LocalMachine can be refused without elevated rights. A
+            ' failure is reported, but the autostart setting has already been saved by then.
+            Using rk As RegistryKey = Registry.LocalMachine.CreateSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\run")
+                If chkAutoStartTF.Checked Then
+                    rk.SetValue("GalnoZo", Application.StartupPath & "\GalnoZo.exe")
+                Else
+                    ' DeleteValue throws when the value is absent, so writing an empty value first
+                    ' guarantees it exists and the delete never fails on a machine where autostart was
+                    ' never set.
+                    rk.SetValue("GalnoZo", "")
+                    rk.DeleteValue("GalnoZo")
+                End If
+            End Using
         Catch ex As Exception
+            FUNC_COMMON.fnErrorReport(Me.Text, ex)
         End Try
 
         Try
