@@ -237,7 +237,7 @@ Public Class frmConfigTalkTemplateModify
         End If
 
         If chkButtonTF.Checked = True Then
-            If txtButtonName.Text.Length < 4 Then
+            If txtButtonName.Text.Length < 2 Then
                 ShowMsg("버튼 이름을 2자 이상으로 입력하여 주세요.", MsgBoxStyle.Exclamation)
                 txtButtonName.Focus()
                 Return False
