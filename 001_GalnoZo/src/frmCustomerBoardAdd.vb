@@ -104,7 +104,7 @@ Public Class frmCustomerBoardAdd
                 Dim strChk As String = ""
 
                 strChk = txtUserNickName.Text.ToUpper
-                If InStr(strChk, "beltarix") > 0 Or
+                If InStr(strChk, "BELTARIX") > 0 Or
                         InStr(strChk, "ZALSANIX") > 0 Or
                         InStr(strChk, "ZENSATEC") > 0 Or
                         InStr(strChk, "공지") > 0 Or
