@@ -145,7 +145,7 @@ Public Class frmInnoPayCancelReq
             End If
 
             Dim strMD As String = RcUserLib.fnGetMD5("YOUR_HASH_KEY" & strBankCode & txtAccountNumber.Text)
-            Dim strCsidRet As String = RcUserLib.fnHttpWebReq("http://bankname.example/kb/getBankingName.aspx?mnrcvBnkCd=" & strBankCode & "&mnrcvAcno=" & txtAccountNumber.Text & "&hash=" & strMD, "", "POST", "UTF-8", "")
+            Dim strCsidRet As String = RcUserLib.fnHttpWebReq("http://bankname.example/kb/getBankingName.aspx?mnrcvBnkCd=" & Uri.EscapeDataString(strBankCode) & "&mnrcvAcno=" & Uri.EscapeDataString(txtAccountNumber.Text) & "&hash=" & strMD, "", "POST", "UTF-8", "")
 
             strResult = strCsidRet.Substring(0, 2)
             strName = strCsidRet.Substring(2)
