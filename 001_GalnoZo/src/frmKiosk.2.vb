@@ -68,7 +68,7 @@ Partial Public Class frmKiosk
             Case Keys.Enter
                 ' Enter submits only while the number panel is visible; otherwise it stays
                 ' unhandled.
-                If pnlInputMember.Visible Then
+                If pnlInputMember.Visible AndAlso Not e.Alt Then
                     sbOk()
                     e.Handled = True
                 End If
