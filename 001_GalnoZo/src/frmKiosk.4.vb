@@ -155,12 +155,14 @@ Partial Public Class frmKiosk
                                 ' nested call does the insert and may set blnAttendInfoTF and the
                                 ' panels itself. This outer call's own blnAttendInfoTF stays
                                 ' False.
+                                If Param_strCardNumber.Length > 0 Then strMemberInputMobile = Param_strCardNumber
                                 sbConfirm(intMemberKey, frmSelect.fnGetProgramKey)
                             Else
                                 initMemberInput()
                                 sbShowMessage("회원권을 선택하여 주세요.")
                                 sbPlayMessage(strVoiceNoResult)
                             End If
+                            frmSelect.Dispose()
                             Timer1.Start()
                         Else
                             blnAttendInfoTF = True
@@ -183,12 +185,14 @@ Partial Public Class frmKiosk
                                 frmSelect.TopMost = True
                             End If
                             If frmSelect.ShowDialog = DialogResult.OK Then
+                                If Param_strCardNumber.Length > 0 Then strMemberInputMobile = Param_strCardNumber
                                 sbConfirm(frmSelect.fnGetMemberKey, 0)
                             Else
                                 initMemberInput()
                                 sbShowMessage("일치하는 정보가 없습니다.")
                                 sbPlayMessage(strVoiceNoResult)
                             End If
+                            frmSelect.Dispose()
                             Timer1.Start()
                         Else
                             ' An AttendType of -3 on a row with no member key is reported as an
