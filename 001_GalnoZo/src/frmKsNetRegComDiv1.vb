@@ -359,6 +359,8 @@ Public Class frmKsNetRegComDiv1
             End Using
 
         Catch ex As Exception
+            Dim boxes = {txtImageCompany, txtImageId, txtImageBank, txtImageSign, txtImageInterior, txtImageEtc, txtImageSign2, txtImageInterior2}
+            boxes(intFileCount - 1).Text = ""
             Call FUNC_COMMON.fnErrorReport(Me.Text, ex)
         Finally
             ProgressBar.Visible = False
