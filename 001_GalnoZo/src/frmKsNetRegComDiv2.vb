@@ -183,6 +183,11 @@ Public Class frmKsNetRegComDiv2
 
         Catch ex As Exception
             FUNC_COMMON.fnErrorReport(Me.Text, ex)
+        Finally
+            pnlMain.Enabled = True
+            btnOk.Enabled = True
+            btnCancel.Enabled = True
+            Cursor = Cursors.Default
         End Try
     End Sub
 
@@ -392,6 +397,8 @@ Public Class frmKsNetRegComDiv2
             End Using
 
         Catch ex As Exception
+            Dim txtFiles() As RiverControl.RiverTextBox = {txtImageCompany, txtImageId, txtImageBank, txtImageDojang, txtImageDojang2, txtImageCopy1, txtImageCopy2, txtImageSign, txtImageInterior, txtImageEtc, txtImageSign2, txtImageInterior2}
+            txtFiles(intFileCount - 1).Text = ""
             FUNC_COMMON.fnErrorReport(Me.Text, ex)
         Finally
             ProgressBar.Visible = False
