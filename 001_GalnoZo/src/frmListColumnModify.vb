@@ -14,7 +14,9 @@ Public Class frmListColumnModify
             dt = DBCONN.fnGetExecProcSelect(0, "CS_VITAMIN_LISTCOLUMN_USERSET_SELECT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
 
             lvListColumn.BeginUpdate()
+            Dim intKeepIdx As Integer = intIdx
             lvListColumn.Items.Clear()
+            intIdx = intKeepIdx
             Dim strColumnText As String = ""
             ' With no rows the list is left empty.
             If dt.Rows.Count > 0 Then
