@@ -322,7 +322,8 @@ Public Class frmLogin
                     End If
                 End If
             Catch ex As Exception
-
+                FUNC_MSGBOX.ShowMsg("로그인 오류가 발생하였습니다. 오류가 지속되면 고객센터로 문의하여 주시기 바랍니다.", MsgBoxStyle.Exclamation)
+                FUNC_COMMON.fnErrorReport(Me.Text, ex)
             End Try
 
             If userInvalidIp = 0 Then
@@ -435,7 +436,7 @@ Public Class frmLogin
                     Dim wp = New WindowsPrincipal(wi)
 
                     Dim runAsAdmin = wp.IsInRole(WindowsBuiltInRole.Administrator)
-                    If Not (Not runAsAdmin And System.Environment.OSVersion.Version.Major >= 6) Then
+                    If runAsAdmin Then
                         Call FUNC_WORKLOG.fnAddWorking(FUNC_WORKLOG.WORK_RUN, "관리자 권한으로 실행(" & My.Computer.Name & "/" & System.Windows.Forms.Application.ProductVersion.ToString & ")", 0)
                     End If
 
