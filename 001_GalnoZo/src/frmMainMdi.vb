@@ -130,6 +130,9 @@ Public Class frmMainMdi
         ' sequence, so the CID login happens after startup instead of during it.
         BackgroundWorker1.RunWorkerAsync()
 
+        RemoveHandler frmAutoAttendCheck.MemberAttend, AddressOf frmMemberAttend
+        RemoveHandler frmAutoAttendCheck.RfCardRead, AddressOf frmCardRead
+        RemoveHandler frmKiosk.MemberAttend, AddressOf frmMemberAttend
         AddHandler frmAutoAttendCheck.MemberAttend, AddressOf frmMemberAttend
         AddHandler frmAutoAttendCheck.RfCardRead, AddressOf frmCardRead
         AddHandler frmKiosk.MemberAttend, AddressOf frmMemberAttend
@@ -315,7 +318,7 @@ Public Class frmMainMdi
         ' Test-mode logins cannot recharge, import from Excel, request payment confirmation or
         ' release the member limit.
         btnSmsRecharge.Enabled = Not VARS.VARS_LOGIN_TEST_MODE_TF
-        mnuMemberExcelAdd.Enabled = Not VARS.VARS_LOGIN_TEST_MODE_TF
+        mnuMemberExcelAdd.Enabled = VARS.VARS_PERMIT_MEMBER_ADD_TF And Not VARS.VARS_LOGIN_TEST_MODE_TF
         mnuPaySmsConfirmReq.Enabled = Not VARS.VARS_LOGIN_TEST_MODE_TF
         mnuMemberLimitAdd.Enabled = Not VARS.VARS_LOGIN_TEST_MODE_TF
     End Sub
@@ -550,6 +553,7 @@ Public Class frmMainMdi
         If FUNC_SMS.fnGetServiceBlock Then
             FUNC_MSGBOX.ShowMsg("시스템 접속 문제가 발생하였습니다. 자동 로그아웃됩니다.", MsgBoxStyle.Critical)
             sbCallLogout()
+            Exit Sub
         End If
         ' The phone-call handler is attached only when the screen is created here.
         If sms Is Nothing Then
@@ -670,6 +674,7 @@ Public Class frmMainMdi
         If FUNC_SMS.fnGetServiceBlock Then
             FUNC_MSGBOX.ShowMsg("시스템 접속 문제가 발생하였습니다. 자동 로그아웃됩니다.", MsgBoxStyle.Critical)
             sbCallLogout()
+            Exit Sub
         End If
         Try
             sbInitMenuActive()
@@ -900,7 +905,12 @@ Public Class frmMainMdi
             If frmAutoAttendCheck.Visible Then frmAutoAttendCheck.Close()
             If frmKiosk.Visible Then frmKiosk.Close()
 
+            Dim arrScreens(pnlMainContainer.Controls.Count - 1) As Control
+            pnlMainContainer.Controls.CopyTo(arrScreens, 0)
             pnlMainContainer.Controls.Clear()
+            For Each ctlScreen As Control In arrScreens
+                ctlScreen.Dispose()
+            Next
             CurrentForm = Nothing
             home = Nothing
             community = Nothing
@@ -908,10 +918,13 @@ Public Class frmMainMdi
             memberList = Nothing
             sms = Nothing
             inbody = Nothing
+            locker = Nothing
+            reserve = Nothing
             attend = Nothing
             payment = Nothing
             statusMember = Nothing
             statusPayment = Nothing
+            runtimeStatus = Nothing
             customerCenter = Nothing
 
             VARS.VARS_LOGIN_USER_KEY = 0
@@ -1120,6 +1133,7 @@ Public Class frmMainMdi
                                         attend = New ucAttendList
                                         attend.SendToBack()
                                         attend.Dock = DockStyle.Fill
+                                        AddHandler attend.MemberPhoneCall, New ucAttendList.MemberPhoneCallEventHandler(AddressOf MemberPhoneCallKt)
                                         pnlMainContainer.Controls.Add(attend)
                                     End If
                                 End If
@@ -1129,6 +1143,7 @@ Public Class frmMainMdi
                                         payment = New ucPaymentList
                                         payment.SendToBack()
                                         payment.Dock = DockStyle.Fill
+                                        AddHandler payment.MemberPhoneCall, New ucPaymentList.MemberPhoneCallEventHandler(AddressOf MemberPhoneCallKt)
                                         pnlMainContainer.Controls.Add(payment)
                                     End If
                                 End If
@@ -1138,6 +1153,7 @@ Public Class frmMainMdi
                                         sms = New ucSms
                                         sms.SendToBack()
                                         sms.Dock = DockStyle.Fill
+                                        AddHandler sms.MemberPhoneCall, New ucSms.MemberPhoneCallEventHandler(AddressOf MemberPhoneCallKt)
                                         pnlMainContainer.Controls.Add(sms)
                                     End If
                                 End If
@@ -2013,7 +2029,7 @@ Public Class frmMainMdi
                     Case "SMSTO"
                         strSMSTo = resValue.Split(":")(1)
                     Case "MSG", "MESSAGE"
-                        strMessage = resValue.Split(":")(1)
+                        strMessage = resValue.Substring(resValue.IndexOf(":") + 1)
                 End Select
             Next
 
