@@ -85,6 +85,7 @@ Public Class frmMemberAttendAdd
                         foreColor = System.Drawing.Color.DarkGray
                         strItemName &= " (만기됨)"
                     Else
+                        foreColor = Color.Black
                         strItemName &= String.Format(" (~{0})", CDate(dw.Item("EndDate")).ToString("yyyy-MM-dd"))
                     End If
 
@@ -109,7 +110,7 @@ Public Class frmMemberAttendAdd
             If Me.intSeedProgramKey > 0 Then
                 cboMemberProgram.fnSetKey("") = intSeedProgramKey
                 cboMemberProgram.Enabled = False
-            Else
+            ElseIf cboMemberProgram.Items.Count > 0 Then
                 cboMemberProgram.SelectedIndex = 0
             End If
 
@@ -325,8 +326,8 @@ Public Class frmMemberAttendAdd
     End Sub
 
     Private Sub rdoAttendTypeIn_CheckedChanged() Handles rdoAttendType.CheckedChanged
-        If rdoAttendType.Checked Then
-            cboMemberProgram.Enabled = True
+        If rdoAttendType.Checked AndAlso intMemberAttendKey = 0 Then
+            cboMemberProgram.Enabled = (Me.intSeedProgramKey <= 0)
             nudMinusCount.Enabled = True
 
             ' Re-evaluates the deduction count, since entry mode may have just enabled it for an
