@@ -95,7 +95,7 @@ Public Class frmMemberBodyAdd
                     ' This replaces the logged-in user name set in Load.
                     cboCoachUserName.Text = dr("CoachUserName")
                     txtBodyCoaching.Text = dr("BodyCoaching")
-                    txtBodyMemo.SetMoneyValue = dr("BodyMemo")
+                    txtBodyMemo.Text = dr("BodyMemo")
 
                     txtWidth.Text = dr("Width")                 '키
                     txtAge.Text = dr("Age")                     '나이
