@@ -67,6 +67,12 @@ Public Class frmMemberCoachingAddAll
     End Sub
     Private Sub btnOk_Click(sender As Object, e As EventArgs) Handles btnOk.Click
 
+        Dim strCoachDiv As String = Convert.ToString(RiverControl.RcCode.fnGetComboValue(Me.cboCoachDiv))
+        If String.IsNullOrEmpty(strCoachDiv) OrElse strCoachDiv = "0" Then
+            Call ShowMsg("코칭을 선택하세요.", MsgBoxStyle.Exclamation)
+            Exit Sub
+        End If
+
         Dim msgRlt As DialogResult = Nothing
         msgRlt = ShowMsg("일괄 등록시 기존 코칭은 모두 삭제됩니다. 그래도, 코칭 정보를 모두 등록하시겠습니까?", MsgBoxStyle.YesNo + MsgBoxStyle.Question)
         ' Only an explicit No cancels. Any other result goes on to the insert.
