@@ -71,17 +71,16 @@ Public Class frmMemberInfo
                     Dim iScreenHeight As Integer = 0
 
                     ' Screen bounds start from 0,0 and take the smallest working-area X and Y,
-                    ' while widths and heights are summed. For example, two 1920x1040 screens, the
+                    ' while widths are summed and the height is the lowest working-area bottom. For example, two 1920x1040 screens, the
                     ' left one at X=-1920, give iMostLeft=-1920 and iScreenWidth=3840+1920=5760.
                     For Each objScreen As Screen In Screen.AllScreens
                         iMostLeft = Math.Min(iMostLeft, objScreen.WorkingArea.X)
                         iMostTop = Math.Min(iMostTop, objScreen.WorkingArea.Y)
                         iScreenWidth += objScreen.WorkingArea.Width
-                        iScreenHeight += objScreen.WorkingArea.Height
+                        iScreenHeight = Math.Max(iScreenHeight, objScreen.WorkingArea.Bottom)
                     Next
 
                     iScreenWidth = iScreenWidth - iMostLeft
-                    iScreenHeight = iScreenHeight - iMostTop
 
                     ' Only the row whose FormName equals this form's Name is applied, so other
                     ' forms' rows in the shared file are left alone. If several rows match, the
@@ -220,6 +219,7 @@ Public Class frmMemberInfo
     ''' </summary>
     Private Sub sbNewListViewColumnSize()
         Try
+            dsFormSize.Tables.Clear()
             Dim dtMaxForm As New DataTable("MaxForm", "MaxForm")
             Dim drMaxForm As DataRow
             dtMaxForm.Columns.Add("Value")
