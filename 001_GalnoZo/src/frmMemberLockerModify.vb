@@ -19,6 +19,11 @@ Public Class frmMemberLockerModify
     ''' own locker.
     ''' </summary>
     Private intMemberLockerNumber As Integer = 0
+    ''' <summary>
+    ''' Type key loaded from the edited record; the number counts as the member's own only within
+    ''' this type.
+    ''' </summary>
+    Private intMemberLockerTypeKey As Integer = 0
 
     ''' <summary>
     ''' Lockers of the selected type that are in use; rebuilt on every type change and read by
@@ -119,6 +124,7 @@ Public Class frmMemberLockerModify
                     RiverControl.RcCode.fnSetComboValue(Me.cboLocker, CInt(drRow("LockerKey")), "")
                     ' Set before selecting the number, because that selection runs the status
                     ' check, which compares against this value.
+                    Me.intMemberLockerTypeKey = CInt(drRow("LockerKey"))
                     Me.intMemberLockerNumber = drRow("LockerNumber")
                     RiverControl.RcCode.fnSetComboValue(Me.cboLockerNumber, Me.intMemberLockerNumber, "")
                     Me.dtpStartDate.Value = drRow("StartDate")
@@ -265,7 +271,7 @@ Public Class frmMemberLockerModify
                     Me.cboLockerNumber.EndUpdate()
                     Me.Cursor = Cursors.Default
                 End Try
-                Me.cboLockerNumber.Enabled = True
+                Me.cboLockerNumber.Enabled = (Me.cboLockerNumber.Items.Count > 0)
                 Me.dtpStartDate.Enabled = True
                 Me.dtpEndDate.Enabled = True
                 Me.txtLockerPrice.Enabled = True
@@ -298,7 +304,7 @@ Public Class frmMemberLockerModify
             Dim blnDetectTF As Boolean = False
             ' The member's current locker is always valid, even though dtLocker lists it as in
             ' use.
-            If Me.intMemberLockerNumber = intLockerNumber Then
+            If Me.intMemberLockerNumber = intLockerNumber AndAlso Me.intMemberLockerTypeKey = RiverControl.RcCode.fnGetComboValue(Me.cboLocker) Then
                 Me.blnLockerValidTF = True
                 Me.lblLockerStatus.Text = "(내 사물함)"
                 Me.lblLockerStatus.ForeColor = Color.MediumSeaGreen
