@@ -151,12 +151,12 @@ Public Class frmMemberModifyAll
         End If
 
         If Me.chkEtcInfo1TF.Checked = True Then
-            sText += VARS.VAR_ETC1_NAME + ", "
+            sText += Me.chkEtcInfo1TF.Text + ", "
             nCount += 1
         End If
 
         If Me.chkEtcInfo2TF.Checked = True Then
-            sText += VARS.VAR_ETC2_NAME + ", "
+            sText += Me.chkEtcInfo2TF.Text + ", "
             nCount += 1
         End If
 
