@@ -221,7 +221,7 @@ Public Class frmMemberPaymentAdd
             End If
         End If
 
-        If lngPriceSum < 0 Then
+        If lngPriceSum - lngPriceDiscount - lngPriceUnPay - lngPayPoint < 0 Then
             ShowMsg("결제 금액이 마이너스입니다. 할인과 미납 금액을 확인하여 주세요.", MsgBoxStyle.Exclamation)
             fnFormValidCheck = False
             Exit Function
@@ -677,7 +677,7 @@ Public Class frmMemberPaymentAdd
                 txtProductPrice.Text = dr("ProductPrice")
                 dtemp = dr("EndDate")
 
-                limitMonth = Math.Min(1, CInt(dr("LimitMonth")))
+                limitMonth = Math.Max(1, CInt(dr("LimitMonth")))
 
                 ' Month-end rule: when the current end date is the last day of its month and
                 ' LimitDay is 0, the new end date snaps to the last day of the target month. For
