@@ -353,7 +353,7 @@ Public Class frmMemberProgramAdd
             Return
         End If
         If lvProduct.Items.Count = 0 Then
-            Return
+            intProductKey = 0
         End If
 
         Try
