@@ -242,11 +242,10 @@ Public Class frmMemberProgramModify
             dtpStartDate.Value = dtpEndDate.Value
         End If
 
-        ' Ended when the end value is earlier than Now, time of day included: an end date loaded
-        ' at midnight today is already past, so a programme shows ended on its last day. Only a
-        ' count of exactly zero ends it by count. The unlimited marker -1, or any other negative
-        ' value, leaves it running.
-        If dtpEndDate.Value < Now Or nudRemainCount.Value = 0 Then
+        ' Ended when the end date is earlier than today, so a programme still runs on its last
+        ' day. Only a count of exactly zero ends it by count, and only when unlimited is not
+        ' checked. The unlimited marker -1, or any other negative value, leaves it running.
+        If dtpEndDate.Value.Date < Today Or (nudRemainCount.Value = 0 And Not chkLimitCount.Checked) Then
             txtProductStatus.Text = "종료"
             txtProductStatus.ForeColor = Color.OrangeRed
         Else
