@@ -234,6 +234,8 @@ Public Class frmMemberRefund
         If FUNC_MSGBOX.ShowMsg("회원 환불을 실행하시겠습니까?" & vbCrLf &
                                "만약 적립된 포인트가 있다면 동시에 환불이 되지 않으니 별도로 확인하여 주시기 바랍니다.", MsgBoxStyle.YesNo Or MsgBoxStyle.Question) = System.Windows.Forms.DialogResult.No Then Return
 
+        Dim blnRefunded As Boolean = False
+
         Try
             Me.Cursor = Cursors.WaitCursor
 
@@ -255,7 +257,9 @@ Public Class frmMemberRefund
             End If
 
             ' Empty boxes become "0" before fnFormatInteger parses them.
+            Dim strRefundText As String = txtRefundPrice.Text
             If txtSalePrice.Text.Length = 0 Then txtSalePrice.Text = "0"
+            txtRefundPrice.Text = strRefundText
             If txtRefundPrice.Text.Length = 0 Then txtRefundPrice.Text = "0"
 
             ' The refund is stored as a negative payment: @PayPrice is the refund amount times -1.
@@ -271,6 +275,7 @@ Public Class frmMemberRefund
                                        New SqlClient.SqlParameter("@MemberProgramKey", intMemberProgramKey), _
                                        New SqlClient.SqlParameter("@LockerTF", chkLockerTF.Checked), _
                                        New SqlClient.SqlParameter("@WearTF", chkWearTF.Checked))
+            blnRefunded = True
 
             '--> 포인트 차감이 되어 있다면...
             If chkPointDepositTF.Checked AndAlso ((intPaymentSum * VARS.VAR_POINT_CASH_PER) / 100) > 0 Then
@@ -286,7 +291,7 @@ Public Class frmMemberRefund
             End If
 
             ' Points, the log and notifications all run after the refund call. An exception in any
-            ' of them is reported, and DialogResult stays unset.
+            ' of them is reported, and the dialog still closes with OK.
             FUNC_WORKLOG.fnAddWorking(FUNC_WORKLOG.WORK_INSERT, "환불 등록(" & strProgramName & ")", intMemberKey)
 
             FUNC_MSGBOX.ShowMsg("환불이 완료되었습니다.", MsgBoxStyle.Information)
@@ -310,6 +315,7 @@ Public Class frmMemberRefund
 
         Catch ex As Exception
             FUNC_COMMON.fnErrorReport(Text, ex)
+            If blnRefunded Then Me.DialogResult = Windows.Forms.DialogResult.OK
         Finally
             '---> 커서 변경
             Me.Cursor = Cursors.Default
