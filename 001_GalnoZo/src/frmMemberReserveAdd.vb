@@ -56,12 +56,12 @@ Public Class frmMemberReserveAdd
 
                     End Select
 
+                    intReserveTimeKey = row("ReserveTimeKey")
+
                     ' This raises ValueChanged, which reloads the slot list and replaces dt. The
                     ' loop keeps going over the rows it started with, because For Each reads
                     ' dt.Rows once.
                     dtpReserveDate.Value = row("ReserveDate")
-
-                    intReserveTimeKey = row("ReserveTimeKey")
 
                     txtEtcMemo.Text = row("EtcMemo")
                 Next
