@@ -243,7 +243,7 @@ Public Class frmMemberReserveAddAll : Inherits frm00ShowDialog
                     New SqlClient.SqlParameter("@MemberKey", intMemberKey),
                     New SqlClient.SqlParameter("@ReserveTimeKey", intReserveTimeKey),
                     New SqlClient.SqlParameter("@ReserveDate", dtpReserveDate))
-                fnAddWorking(WORK_INSERT, "회원 예약 삭제", intMemberKey)
+                fnAddWorking(WORK_DELETE, "회원 예약 삭제", intMemberKey)
             Next
             update_member()
             update_member_join()
