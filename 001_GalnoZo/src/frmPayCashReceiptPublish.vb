@@ -100,6 +100,7 @@ Public Class frmPayCashReceiptPublish
             strKsNetMessage = objKsNetPrint.fnKsNetReq(False, True, 0, cboCashReceiptConsumer.fnGetSelectedKey(), txtKsNetPrice.GetMoneyValueInt, 0L, "", "", 0, False)
 
             If strKsNetMessage.Length > 0 Then
+                btnOk.Enabled = False
                 ' The terminal reply is read as "approval:date". A reply without a colon, or with
                 ' a non-numeric first field, throws here and is reported by the outer handler.
                 Dim strApprovalNumber As Int32 = CInt(strKsNetMessage.Split(":"c)(0))
