@@ -307,10 +307,14 @@ Public Class frmPaySmsRefundReq
                 End If
 
                 Dim strHash = RiverControl.RcUserLib.fnGetMD5("YOUR_HASH_SALT" & strCode & txtAccountNumber.Text)
-                Dim strTemp = RiverControl.RcUserLib.fnHttpWebReq("http://service.example/kb/getBankingName.aspx?mnrcvBnkCd=" & strCode & "&mnrcvAcno=" & txtAccountNumber.Text & "&hash=" & strHash, "", "POST", "UTF-8", "")
+                Dim strTemp = RiverControl.RcUserLib.fnHttpWebReq("http://service.example/kb/getBankingName.aspx?mnrcvBnkCd=" & Uri.EscapeDataString(strCode) & "&mnrcvAcno=" & Uri.EscapeDataString(txtAccountNumber.Text) & "&hash=" & strHash, "", "POST", "UTF-8", "")
 
-                strBankName = strTemp.Substring(0, 2)
-                strOwnerName = strTemp.Substring(2)
+                If strTemp IsNot Nothing AndAlso strTemp.Length >= 2 Then
+                    strBankName = strTemp.Substring(0, 2)
+                    strOwnerName = strTemp.Substring(2)
+                Else
+                    strOwnerName = "예금주를 조회할 수 없습니다. 잠시 후 다시 시도하여 주세요."
+                End If
 
             Catch ex As Exception
                 Call fnErrorReport(Me.Text, ex)
