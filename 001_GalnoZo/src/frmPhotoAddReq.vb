@@ -107,9 +107,9 @@ Public Class frmPhotoAddReq
             Return False
         End If
 
-        ' Today's date is rebuilt from a date-only string, so its time is midnight, while the
-        ' picker value keeps the time of day it was set with.
-        If DateTime.Compare(dtpLimitDate.Value, CDate(Now.ToString("yyyy-MM-dd"))) <= 0 Then
+        ' Today's date is rebuilt from a date-only string, so its time is midnight, and only
+        ' the date part of the picker value is compared with it.
+        If DateTime.Compare(dtpLimitDate.Value.Date, CDate(Now.ToString("yyyy-MM-dd"))) <= 0 Then
             FUNC_MSGBOX.ShowMsg("등록 기간은 오늘 이후로 설정하여 주세요.", MsgBoxStyle.Exclamation)
 
             Return False
