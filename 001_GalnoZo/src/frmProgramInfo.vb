@@ -56,7 +56,7 @@ Public Class frmProgramInfo
             End If
 
         Catch ex As Exception
-
+            fnErrorReport(Me.Text, ex)
         End Try
 
     End Sub
