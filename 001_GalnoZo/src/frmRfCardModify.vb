@@ -34,7 +34,7 @@ Public Class frmRfCardModify
 
         txtNewCard.Text = ""
         ' Focus goes to the new-card box so the reader's input lands there.
-        txtNewCard.Focus()
+        Me.ActiveControl = txtNewCard
         UpdateInfo_MemberCard()
 
 
@@ -48,6 +48,8 @@ Public Class frmRfCardModify
                                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@MemberKey", intMemberKey))
 
+            strOldCardRF = ""
+            txtOldCard.Text = ""
             If dt.Rows.Count > 0 Then
                 For Each dr As DataRow In dt.Rows
                     ' Every row overwrites this value, so the last row wins. btnOK_Click uses it
