@@ -55,7 +55,7 @@ Public Class frmSmsPayStep4
                     txtCompanyTitle.Text = item("CompanyTitle").ToString
                     txtOwnerName.Text = item("OwnerName").ToString
                     ' Needs two dashes, e.g. "123-45-67890" fills the 3, 2 and 5 digit boxes.
-                    If item("BusinessNum").ToString.Length > 0 Then
+                    If item("BusinessNum").ToString.Split("-"c).Length >= 3 Then
                         txtBusinessNum1.Text = item("BusinessNum").ToString.Split("-"c)(0)
                         txtBusinessNum2.Text = item("BusinessNum").ToString.Split("-"c)(1)
                         txtBusinessNum3.Text = item("BusinessNum").ToString.Split("-"c)(2)
@@ -106,8 +106,10 @@ Public Class frmSmsPayStep4
 
     Private Sub btnCompanyInfoModify_Click(sender As Object, e As EventArgs) Handles btnCompanyInfoModify.Click
         Try
-            Dim sForm As New frmConfigCompanyInfo(0)
-            sForm.ShowDialog()
+            Using sForm As New frmConfigCompanyInfo(0)
+                sForm.ShowDialog()
+            End Using
+            update_info()
         Catch ex As Exception
             FUNC_COMMON.fnErrorReport(Me.Text, ex)
         End Try
