@@ -52,6 +52,7 @@ Public Class frmSmsSendResult
         ' Each entry is written only for a nonzero count, so an all-success send logs a single
         ' line. Only the success line carries its count.
         If intSuccess > 0 Then FUNC_WORKLOG.fnAddWorking(FUNC_WORKLOG.WORK_RUN, strMsgType + " 메시지 전송(" + CStr(intSuccess) + "건)", 0)
+        If intErrorNumber > 0 Then FUNC_WORKLOG.fnAddWorking(FUNC_WORKLOG.WORK_RUN, "메시지 전송 실패(잘못된번호)", 0)
         If intErrorMoney > 0 Then FUNC_WORKLOG.fnAddWorking(FUNC_WORKLOG.WORK_RUN, "메시지 전송 실패(잔액부족)", 0)
         If intErrorLimit > 0 Then FUNC_WORKLOG.fnAddWorking(FUNC_WORKLOG.WORK_RUN, "메시지 전송 실패(발송한도초과)", 0)
         If intErrorSender > 0 Then FUNC_WORKLOG.fnAddWorking(FUNC_WORKLOG.WORK_RUN, "메시지 전송 실패(미등록발신번호)", 0)
