@@ -156,10 +156,11 @@ Public Class frmUnMemberCallList
         End If
 
         ' The list is reloaded only when the edit dialog returns OK.
-        Dim frm As New frmMemberCallModify(0, intCallKey)
-        If frm.ShowDialog = DialogResult.OK Then
-            Call UpdateList_Member_Call()
-        End If
+        Using frm As New frmMemberCallModify(0, intCallKey)
+            If frm.ShowDialog = DialogResult.OK Then
+                Call UpdateList_Member_Call()
+            End If
+        End Using
     End Sub
 
     Private Sub btnMemberCallExcel_Click(sender As Object, e As EventArgs) Handles btnMemberCallExcel.Click
