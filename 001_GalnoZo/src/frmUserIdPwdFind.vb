@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Imports RiverControl
 
 Public Class frmUserIdPwdFind
-    Dim strAuthNum As String = "abcdef"
+    Dim strAuthNum As String = ""
 
     Private Sub frmUserIdPwdFind_Load(sender As Object, e As EventArgs) Handles Me.Load
 
@@ -181,7 +181,7 @@ Public Class frmUserIdPwdFind
                 btnFindId.Enabled = False
 
                 Try
-                    Dim fsvEoRcv As New frmSmsNoRcvErrorView("엔트로FIT", Me.Icon, txtUserMobile.Text)
+                    Dim fsvEoRcv As New frmSmsNoRcvErrorView("엔트로FIT", Me.Icon, txtUserMobileAuth.Text)
                     fsvEoRcv.ShowDialog()
                 Catch ex As Exception
                 End Try
