@@ -127,7 +127,7 @@ Public Class frmUserRegister
                                              New SqlClient.SqlParameter("@UserName", txtUserName.Text),
                                              New SqlClient.SqlParameter("@UserEmailId", txtUserId.Text.ToLower),
                                              New SqlClient.SqlParameter("@UserPwd", RiverControl.RcUserLib.fnGetMD5("ho" & txtUserPwd.Text & "use")),
-                                             New SqlClient.SqlParameter("@UserPwdMask", txtUserPwd.Text.Substring(0, 2) & StrDup(txtUserPwd.Text.Length - 2, "●")),
+                                             New SqlClient.SqlParameter("@UserPwdMask", StrDup(6, "●")),
                                              New SqlClient.SqlParameter("@UserMobile", txtUserMobile.Text.Replace("-", "")),
                                              New SqlClient.SqlParameter("@UserEmail", txtUserEmail.Text.ToLower),
                                              New SqlClient.SqlParameter("@SmsEventTF", chkSmsEventTF.Checked),
