@@ -35,6 +35,8 @@ Public Class frmUserRegisterFinish
                 chkHappyCallDenyTF.Checked = Not chkHappyCallDenyTF.Checked
             End If
         Catch ex As Exception
+            chkHappyCallDenyTF.Checked = Not chkHappyCallDenyTF.Checked
+            ShowMsg("설정을 저장하지 못하였습니다. 잠시 후 다시 시도해 보시기 바랍니다.", MsgBoxStyle.Exclamation)
         Finally
             ' Cleared in Finally so a failed call cannot leave later changes ignored.
             blnCheckChange = False
