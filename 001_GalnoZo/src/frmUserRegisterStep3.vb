@@ -63,6 +63,7 @@ Public Class frmUserRegisterStep3
                 btnDupliCheck.Enabled = False
 
                 blnUserIdAuthTF = True
+                sbInputValidate()
             End If
 
         Catch ex As Exception
