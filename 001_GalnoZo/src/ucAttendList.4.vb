@@ -154,7 +154,7 @@ Partial Public Class ucAttendList
         End If
 
         Try
-            Dim frm As New frmMemberAttendAddAll
+            Using frm As New frmMemberAttendAddAll
             Dim dtmAttend As Date
 
             If frm.ShowDialog = DialogResult.OK Then
@@ -191,6 +191,7 @@ Partial Public Class ucAttendList
                 FUNC_MSGBOX.ShowMsg("일괄 출입 체크가 완료되었습니다.", MsgBoxStyle.Information)
                 Call update_list()
             End If
+            End Using
 
         Catch ex As Exception
             FUNC_COMMON.fnErrorReport(Me.Text, ex)
