@@ -16,6 +16,7 @@ Partial Public Class ucCommunityList
     Public WithEvents Label5 As System.Windows.Forms.Label
     Public WithEvents Label8 As System.Windows.Forms.Label
     Public WithEvents Label9 As System.Windows.Forms.Label
+    Private blnReloadAfterCancel As Boolean
 
     Private Sub ucCommunityList_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         FUNC_COMBO.fnSetAutoComboLoginUserName(cboUserName, "담당자 선택")
@@ -39,8 +40,8 @@ Partial Public Class ucCommunityList
 
     Private Sub update_list()
         If FORM_LOAD_COMPLETE_TF = True Then
-            ' A refresh asked for while a run is in progress only requests cancellation. No new
-            ' run is started or queued, so the caller must ask again.
+            ' A refresh asked for while a run is in progress requests cancellation, and a new
+            ' run is started once the current run completes.
             If BackgroundWorker1.IsBusy <> True Then
                 ' The bar is reset before each run so the previous run's final percentage is not
                 ' shown.
@@ -51,6 +52,7 @@ Partial Public Class ucCommunityList
                 'start the asynchronous operation
                 BackgroundWorker1.RunWorkerAsync()
             Else
+                blnReloadAfterCancel = True
                 Me.BackgroundWorker1.CancelAsync()
             End If
         End If
@@ -87,6 +89,10 @@ Partial Public Class ucCommunityList
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         ' The panel is hidden after every run, whether it finished, failed or was cancelled.
         Me.pnlProgress.Visible = False
+        If blnReloadAfterCancel Then
+            blnReloadAfterCancel = False
+            update_list()
+        End If
     End Sub
 
     Private Sub TabControl1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TabControl1.SelectedIndexChanged
