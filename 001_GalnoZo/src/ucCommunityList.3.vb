@@ -562,6 +562,11 @@ Partial Public Class ucCommunityList
     Private Sub btnBizLogConfirm_Click(sender As Object, e As EventArgs) Handles btnBizLogConfirm.Click
         ' Approval requires the log to be read first and refuses one already approved. Both checks
         ' use the first selected row of lvBizLog.
+        If lvBizLog.SelectedItems.Count = 0 Then
+            ShowMsg("승인할 업무일지를 먼저 선택하여 주세요.", MsgBoxStyle.Exclamation)
+            Exit Sub
+        End If
+
         If Not CBool(RcCode.fnCtype(lvBizLog.SelectedItems(0).Tag).fnCodeRow.Item("ReadTF")) Then
             ShowMsg("아직 읽지 않은 업무일지입니다. 먼저 읽음으로 변경해주세요.", MsgBoxStyle.Exclamation)
             Exit Sub
