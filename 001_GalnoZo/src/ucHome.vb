@@ -24,8 +24,8 @@ Public Class ucHome
         Me.UpdateStyles()
 
         ' This is midnight at the start of yesterday. If the control loads at 14:30 on the 10th,
-        ' this gives the 9th at 00:00. It is set only at load, so a later refresh still uses the
-        ' same day.
+        ' this gives the 9th at 00:00. It is set again on each refresh, so a refresh after
+        ' midnight uses the new day.
         dtpYes = New DateTime(Now.Year, Now.Month, Now.Day, 0, 0, 0)
         dtpYes = dtpYes.AddDays(-1)
 
@@ -76,6 +76,7 @@ Public Class ucHome
     ''' This runs the same sequence as the refresh button, so the two must be kept in step.
     ''' </summary>
     Public Sub fnCallRefresh()
+        dtpYes = Today.AddDays(-1)
         UpdateList_Sms()
         UpdateList_MonthPay()
         UpdateList_NewMember()
@@ -305,13 +306,14 @@ Public Class ucHome
                             strContent &= "나이: " & strAge & vbCrLf
                         End If
 
+                        If CInt(dr("EventMonth")) < 1 Or CInt(dr("EventDay")) < 1 Then Continue For
+                        Dim intEventDay As Integer = Math.Min(CInt(dr("EventDay")), Date.DaysInMonth(dtpCalendar.Year, CInt(dr("EventMonth"))))
                         appt = New RiverSchedule.Data.Appointment()
                         appt.Tag = dr
                         ' Birthdays are fetched by month only and placed in the shown year. A 29
-                        ' February birthday in a non-leap year throws here, and the catch then
-                        ' drops the remaining birthdays.
-                        appt.DateStart = New Date(dtpCalendar.Year, dr("EventMonth"), dr("EventDay"))
-                        appt.DateEnd = New Date(dtpCalendar.Year, dr("EventMonth"), dr("EventDay"))
+                        ' February birthday in a non-leap year is shown on 28 February.
+                        appt.DateStart = New Date(dtpCalendar.Year, CInt(dr("EventMonth")), intEventDay)
+                        appt.DateEnd = New Date(dtpCalendar.Year, CInt(dr("EventMonth")), intEventDay)
                         appt.Subject = strSubject & " 생일"
                         appt.Contents = strContent
                         appt.ColorTextBrush = New SolidBrush(Color.Black)
@@ -337,6 +339,7 @@ Public Class ucHome
                                      New SqlClient.SqlParameter("@RegMonth", dtpCalendar.Month)
                                      )
 
+            Dim intCnt As Long = 0
             If dt.Rows.Count > 0 Then
                 Dim dr As DataRow
                 Dim appt As RiverSchedule.Data.Appointment
@@ -362,11 +365,11 @@ Public Class ucHome
                     appt.ColorBlockBrush = New SolidBrush(Color.DodgerBlue)
                     appt.ColorBlockBrushLight = New SolidBrush(Color.White)
                     appts.Add(appt)
+                    intCnt += CLng(dr("AttendInCount"))
                 Next dr
             End If
-            ' This counts returned rows, which is the number of days with data, not the sum of the
-            ' check-in and check-out counts.
-            txtCalendarStatus.Text = "출입 " & fnFormatComma(dt.Rows.Count) & "건"
+            ' This shows the sum of the check-in counts for the shown month.
+            txtCalendarStatus.Text = "출입 " & fnFormatComma(intCnt) & "건"
         Catch ex As Exception
             fnErrorReport(Text, ex)
         Finally
@@ -555,6 +558,7 @@ Public Class ucHome
     End Sub
 
     Private Sub btnRefresh_Click(sender As Object, e As EventArgs) Handles btnRefresh.Click
+        dtpYes = Today.AddDays(-1)
         UpdateList_Sms()
         UpdateList_MonthPay()
         UpdateList_NewMember()
