@@ -6,6 +6,7 @@ Public Class ucLockerList
     Dim strSelectedLocker As String = ""
 
     Dim FORM_LOAD_COMPLETE_TF As Boolean = False
+    Dim RELOAD_PENDING_TF As Boolean = False
 
     Public Sub New()
         InitializeComponent()
@@ -44,9 +45,10 @@ Public Class ucLockerList
         ' Nothing loads until Load has filled the combos, because the queries read their selected
         ' values.
         If FORM_LOAD_COMPLETE_TF = True Then
-            ' While a load is running, a new request only asks the worker to cancel and returns;
-            ' this call starts no new load.
+            ' While a load is running, a new request asks the worker to cancel and marks a reload,
+            ' which starts when the running load completes.
             If BackgroundWorker1.IsBusy = True Then
+                RELOAD_PENDING_TF = True
                 BackgroundWorker1.CancelAsync()
             Else
                 ' The tile tab is rebuilt right here on the calling thread because it creates
@@ -86,6 +88,10 @@ Public Class ucLockerList
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         pnlProgress.Visible = False
+        If RELOAD_PENDING_TF = True Then
+            RELOAD_PENDING_TF = False
+            update_list()
+        End If
     End Sub
     '#### Background 작업
 
@@ -93,6 +99,7 @@ Public Class ucLockerList
         ' Clears the member picked on the other tab so the member popup does not open a stale
         ' record.
         intMemberKey = 0
+        intMemberDataKey = 0
         update_list()
     End Sub
 
@@ -116,11 +123,23 @@ Public Class ucLockerList
             ' The panel stays hidden while hundreds of tiles may be added; Finally shows it again
             ' even after an error.
             pnlLocker.Visible = False
+            For intOld As Integer = pnlLocker.Controls.Count - 1 To 0 Step -1
+                Dim ctlOld As Control = pnlLocker.Controls(intOld)
+                If TypeOf ctlOld Is ucLockerItem Then
+                    Dim itmOld As ucLockerItem = CType(ctlOld, ucLockerItem)
+                    RemoveHandler itmOld.LockerSelected, AddressOf LockerSelected
+                End If
+                ctlOld.Dispose()
+            Next
             pnlLocker.Controls.Clear()
 
             ' The old tiles were just cleared, so a kept name would make the later Find calls
             ' fail.
             strSelectedLocker = ""
+            intMemberKey = 0
+            intMemberDataKey = 0
+            btnLockerModifyIcon.Enabled = False
+            btnLockerRefundIcon.Enabled = False
 
             Dim intLockerNumber = 0
             intTabIndex1 = 0
