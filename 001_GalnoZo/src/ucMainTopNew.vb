@@ -154,6 +154,7 @@ Public Class ucMainTopNew
         If FUNC_SMS.fnGetServiceBlock() Then
             ShowMsg("시스템 접속 문제가 발생하였습니다. 자동 로그아웃됩니다.", MsgBoxStyle.Critical)
             RaiseEvent Logout()
+            Exit Sub
         End If
 
         ' 폼 열기
@@ -218,6 +219,7 @@ Public Class ucMainTopNew
         If FUNC_SMS.fnGetServiceBlock() Then
             ShowMsg("시스템 접속 문제가 발생하였습니다. 자동 로그아웃됩니다.", MsgBoxStyle.Critical)
             RaiseEvent Logout()
+            Exit Sub
         End If
 
         ' 폼 열기
@@ -239,6 +241,7 @@ Public Class ucMainTopNew
             ShowMsg("시스템 접속 문제가 발생하였습니다. 자동 로그아웃됩니다.", MsgBoxStyle.Critical)
 
             RaiseEvent Logout()
+            Exit Sub
         End If
         ' 폼 열기
         Try
