@@ -164,6 +164,7 @@ Public Class ucMemberInfo
             ' The tutorial ends by opening the add-member flow itself.
             btnMemberAdd.PerformClick()
         End If
+        frmHelp.Dispose()
 
     End Sub
 
@@ -182,53 +183,65 @@ Public Class ucMemberInfo
                 FUNC_COMMON.fnErrorReport(Me.Text, ex)
             End Try
 
-            BackgroundWorkerList.RunWorkerAsync()
+            Try
+                Me.Cursor = Cursors.WaitCursor
+                ' A seeded keyword is used instead of the text box for one query only. It is cleared
+                ' after the query is built.
+                If strSeedKeyword.Length = 0 Then strSeedKeyword = txtSearchKeyword.Text
+                '상품 정보 선택 및 코드 정의 추가
+                Dim intProductGroupKey As Integer = 0   '상품그룹
+                Dim intProductKey As Integer = 0        '상품
+                ' "P" means a single product was chosen and "G" means a product group. Any other
+                ' selection sends 0 for both keys.
+                If cboProduct.fnGetSelectedRcCode.fnCode("PType") = "P" Then           '상품으로 선택됨.
+                    intProductGroupKey = 0
+                    intProductKey = cboProduct.fnGetSelectedKey
+                ElseIf cboProduct.fnGetSelectedRcCode.fnCode("PType") = "G" Then    '상품그룹으로 선택됨.
+                    intProductGroupKey = cboProduct.fnGetSelectedKey
+                    intProductKey = 0
+                End If
+
+                BackgroundWorkerList.RunWorkerAsync(New Object() {
+                    RcCode.fnGetComboTextValue(cboUserName),
+                    RcCode.fnGetComboValue(cboMemberGroup),
+                    RcCode.fnGetComboTextValue(cboMemberStatus),
+                    intProductGroupKey,
+                    intProductKey,
+                    strSeedKeyword.Replace("%", "")})
+                strSeedKeyword = ""
+            Catch ex As Exception
+                FUNC_COMMON.fnErrorReport(Me.Text, ex)
+                Me.Cursor = Cursors.Default
+            End Try
         End If
     End Sub
 
     Private Sub BackgroundWorker2_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorkerList.DoWork
-        Try
-            Me.Cursor = Cursors.WaitCursor
-            ' A seeded keyword is used instead of the text box for one query only. It is cleared
-            ' after the query is built.
-            If strSeedKeyword.Length = 0 Then strSeedKeyword = txtSearchKeyword.Text
-            '상품 정보 선택 및 코드 정의 추가
-            Dim intProductGroupKey As Integer = 0   '상품그룹
-            Dim intProductKey As Integer = 0        '상품
-            ' "P" means a single product was chosen and "G" means a product group. Any other
-            ' selection sends 0 for both keys.
-            If cboProduct.fnGetSelectedRcCode.fnCode("PType") = "P" Then           '상품으로 선택됨.
-                intProductGroupKey = 0
-                intProductKey = cboProduct.fnGetSelectedKey
-            ElseIf cboProduct.fnGetSelectedRcCode.fnCode("PType") = "G" Then    '상품그룹으로 선택됨.
-                intProductGroupKey = cboProduct.fnGetSelectedKey
-                intProductKey = 0
-            End If
-
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_SELECT_LIST", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
-                New SqlParameter("@LoginUserKey", VARS.VARS_LOGIN_LOGINUSER_KEY),
-                New SqlParameter("@MemberListTF", VARS.VARS_MEMBER_LIST_TF),
-                New SqlParameter("@UserName", RcCode.fnGetComboTextValue(cboUserName)),
-                New SqlParameter("@MemberGroupKey", RcCode.fnGetComboValue(cboMemberGroup)),
-                New SqlParameter("@MemberStatus", RcCode.fnGetComboTextValue(cboMemberStatus)),
-                New SqlParameter("@ProductGroupKey", intProductGroupKey),
-                New SqlParameter("@ProductKey", intProductKey),
-                New SqlParameter("@SearchKeyword", strSeedKeyword.Replace("%", ""))
-            )
-            strSeedKeyword = ""
-            ' A new result set restarts paging at its first row.
-            intCurIndex = 0
-            lvMember.Items.Clear()
-        Catch ex As Exception
-            FUNC_COMMON.fnErrorReport(Me.Text, ex)
-        Finally
-            Me.lvMember.EndUpdate()
-            Me.Cursor = Cursors.Default
-        End Try
+        ' Runs off the UI thread, so it uses only the values passed in from update_list.
+        Dim args As Object() = CType(e.Argument, Object())
+        e.Result = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_SELECT_LIST", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+            New SqlParameter("@LoginUserKey", VARS.VARS_LOGIN_LOGINUSER_KEY),
+            New SqlParameter("@MemberListTF", VARS.VARS_MEMBER_LIST_TF),
+            New SqlParameter("@UserName", args(0)),
+            New SqlParameter("@MemberGroupKey", args(1)),
+            New SqlParameter("@MemberStatus", args(2)),
+            New SqlParameter("@ProductGroupKey", args(3)),
+            New SqlParameter("@ProductKey", args(4)),
+            New SqlParameter("@SearchKeyword", args(5))
+        )
     End Sub
 
     Private Sub BackgroundWorkerList_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorkerList.RunWorkerCompleted
-        ' The list is rebuilt after the worker finishes, from the dt it stored.
+        If e.Error IsNot Nothing Then
+            FUNC_COMMON.fnErrorReport(Me.Text, e.Error)
+            Me.Cursor = Cursors.Default
+            Exit Sub
+        End If
+        ' The list is rebuilt after the worker finishes, from the dt it returned.
+        dt = CType(e.Result, DataTable)
+        ' A new result set restarts paging at its first row.
+        intCurIndex = 0
+        lvMember.Items.Clear()
         update_listview()
     End Sub
 
@@ -603,10 +616,11 @@ Public Class ucMemberInfo
 
     Private Sub sbMemberExcelAdd()
         Try
-            Dim frmAddByExcel As New frmMemberAddByExcel("")
-            If frmAddByExcel.ShowDialog = DialogResult.OK Then
-                update_list()
-            End If
+            Using frmAddByExcel As New frmMemberAddByExcel("")
+                If frmAddByExcel.ShowDialog = DialogResult.OK Then
+                    update_list()
+                End If
+            End Using
         Catch ex As Exception
             FUNC_COMMON.fnErrorReport(Me.Text, ex)
         End Try
@@ -622,10 +636,11 @@ Public Class ucMemberInfo
 
     Private Sub sbListColumnModify()
         Try
-            Dim frmColumnModify As New frmListColumnModify
-            If frmColumnModify.ShowDialog = DialogResult.OK Then
-                fnSetListViewColumnItem()
-            End If
+            Using frmColumnModify As New frmListColumnModify
+                If frmColumnModify.ShowDialog = DialogResult.OK Then
+                    fnSetListViewColumnItem()
+                End If
+            End Using
         Catch ex As Exception
             FUNC_COMMON.fnErrorReport(Me.Text, ex)
         End Try
