@@ -181,6 +181,7 @@ Partial Public Class ucMemberInfoDetail
             ' Call buttons are only disabled here; whether they are visible is decided once at
             ' load.
             btnCallMobile1.Enabled = False
+            btnCallTel.Enabled = False
             btnCallCompanyTel.Enabled = False
 
             UcMemberPhoto1.fnInitMemberPhoto()
