@@ -278,15 +278,16 @@ Partial Public Class ucMemberInfoDetail
                 Dim tw As Integer = 900
                 Dim th As Integer = 600
 
-                Dim fs As Stream = OpenFileDialog1.OpenFile()
+                Using fs As Stream = OpenFileDialog1.OpenFile()
                 img = Image.FromStream(fs)
+                Using img
 
                 ' Only images larger than 900x600 are scaled, keeping the aspect ratio and
                 ' flooring the short side. 1800x1200 becomes 900x600, and 1200x1600 becomes
                 ' 450x600. Square images take the else branch, so 1000x1000 becomes 600x600.
                 If img.Width > 900 Or img.Height > 600 Then
 
-                    If img.Width > img.Height Then
+                    If img.Width / img.Height > 900 / 600 Then
                         tw = 900
                         th = CInt(Math.Floor(900 * img.Height / img.Width))
                     Else
@@ -328,6 +329,8 @@ Partial Public Class ucMemberInfoDetail
                 ' The stream stays open until after drawing, because Image.FromStream needs its
                 ' source stream for as long as the image is used.
                 fs.Close()
+                End Using
+                End Using
 
                 Me.ProgressBar1.Visible = True
                 Me.ProgressBar1.Invalidate()
@@ -505,8 +508,8 @@ Partial Public Class ucMemberInfoDetail
     Private Sub lvMemberProgram_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lvMemberInfoProgram.SelectedIndexChanged
 
         ' intMemberDataKey is shared by the program, payment and reservation lists, so it holds
-        ' the key from whichever list last changed its selection. The modify and remove routines
-        ' only check it against 0.
+        ' the key from whichever list last changed its selection. Program modify only checks it
+        ' against 0; program remove and the payment routines reload it from their own list first.
         If lvMemberInfoProgram.SelectedItems.Count = 0 Then
             Me.intMemberDataKey = 0
 
@@ -591,6 +594,8 @@ Partial Public Class ucMemberInfoDetail
     End Sub
 
     Private Sub btnMemberPaymentRemove_Click(sender As Object, e As EventArgs) Handles btnMemberProgramRemove.Click
+
+        Call lvMemberProgram_SelectedIndexChanged(Me, EventArgs.Empty)
 
         If intMemberDataKey = 0 Then
             FUNC_MSGBOX.ShowMsg("삭제할 프로그램을 먼저 선택하여 주세요.", MsgBoxStyle.Exclamation)
@@ -681,6 +686,8 @@ Partial Public Class ucMemberInfoDetail
 
     Private Sub sbMemberPaymentModify()
 
+        Call lvMemberPayment_SelectedIndexChanged(Me, EventArgs.Empty)
+
         If intMemberDataKey = 0 Then
             FUNC_MSGBOX.ShowMsg("수정할 납부 내역을 먼저 선택하여 주세요.", MsgBoxStyle.Exclamation)
             Exit Sub
@@ -693,6 +700,8 @@ Partial Public Class ucMemberInfoDetail
     End Sub
 
     Private Sub btnMemberPaymentRemove_Click_1(sender As Object, e As EventArgs) Handles btnMemberPaymentRemove.Click
+
+        Call lvMemberPayment_SelectedIndexChanged(Me, EventArgs.Empty)
 
         If intMemberDataKey = 0 Then
             FUNC_MSGBOX.ShowMsg("삭제할 납부 내역을 먼저 선택하여 주세요.", MsgBoxStyle.Exclamation)
