@@ -330,13 +330,14 @@ Partial Public Class ucMemberInfoDetail
         End If
 
         Try
-            Dim Popup As New frmMemberCoachingAddAll(intMemberKey)
+            Using Popup As New frmMemberCoachingAddAll(intMemberKey)
             ' The lists are refreshed only on OK. Any exception from building or showing the
             ' dialog is reported and nothing is reloaded.
             If Popup.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 update_info()
                 update_info_detail()
             End If
+            End Using
         Catch ex As Exception
             FUNC_COMMON.fnErrorReport(Me.Text, ex)
         End Try
@@ -628,11 +629,12 @@ Partial Public Class ucMemberInfoDetail
                 blnPointEdit = False
             End If
 
-            ' Only the detail lists are refreshed after a point deletion, while a point edit also
-            ' calls update_info.
+            ' A point deletion refreshes the member summary and the detail lists, the same as a
+            ' point edit.
             If FUNC_POINT.fnMemberPointRemove(intMemberDataKey, blnPointEdit) Then
                 intMemberDataKey = 0
                 FUNC_WORKLOG.fnAddWorking(FUNC_WORKLOG.WORK_DELETE, "회원 포인트 내역 삭제", intMemberKey)
+                update_info()
                 update_info_detail()
             End If
         End If
