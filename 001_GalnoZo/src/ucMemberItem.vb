@@ -41,8 +41,10 @@ Public Class ucMemberItem
                 Dim strFile As String = Path.GetFullPath(VARS.VARS_PATH & "\Photo\m_" & intMemberKey & ".jpg")
                 ' The local file is read only when the member is flagged as having a photo.
                 If blnPhotoTF AndAlso IO.File.Exists(strFile) Then
-                    ' Image.FromFile keeps the file locked while this image is in use.
-                    picMemberPhoto.Image = System.Drawing.Image.FromFile(strFile)
+                    ' A copy of the image is shown so the file is not kept locked.
+                    Using imgFile As System.Drawing.Image = System.Drawing.Image.FromFile(strFile)
+                        picMemberPhoto.Image = New System.Drawing.Bitmap(imgFile)
+                    End Using
                 End If
             Catch ex As Exception
                 ' Any load failure leaves no image, so the name label is shown instead.
@@ -61,6 +63,12 @@ Public Class ucMemberItem
             lblMemberName.Text = ""
             lblMemberName.Visible = False
             picMemberPhoto.Visible = True
+        End If
+    End Sub
+
+    Private Sub ucMemberItem_Disposed(sender As Object, e As EventArgs) Handles MyBase.Disposed
+        If picMemberPhoto.Image IsNot Nothing Then
+            picMemberPhoto.Image.Dispose()
         End If
     End Sub
 
