@@ -73,11 +73,12 @@ Partial Public Class ucMemberList
 
                 Catch ex As Exception
                     Call FUNC_COMMON.fnErrorReport(Me.Text, ex)
+                    Exit Sub
 
                 End Try
 
-                ' This runs whether or not the inner loop reached every row, because its errors
-                ' are caught above.
+                ' This runs only when the inner loop reached every row, because its errors
+                ' end the handler above.
                 FUNC_WORKLOG.fnAddWorking(FUNC_WORKLOG.WORK_RUN, "회원 일괄 연장", 0)
                 FUNC_MSGBOX.ShowMsg("회원 일괄 연장이 완료되었습니다.", vbInformation)
                 update_list()
