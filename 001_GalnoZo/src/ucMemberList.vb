@@ -38,6 +38,7 @@ Partial Public Class ucMemberList
     ''' does nothing, so tab or filter events raised during setup start no background load.
     ''' </summary>
     Private FORM_LOAD_COMPLETE_TF As Boolean = False
+    Private blnReloadPending As Boolean = False
 
     Public Sub New()
         '  화면 디자인 전 필요한 초기화를 여기에 추가합니다.
@@ -191,9 +192,10 @@ Partial Public Class ucMemberList
 
     Private Sub update_list()
         If FORM_LOAD_COMPLETE_TF Then
-            ' While a load is running, this only requests cancellation. It starts no new load, so
-            ' the newly selected tab is not loaded by this call.
+            ' While a load is running, this requests cancellation and marks a reload, so the newly
+            ' selected tab is loaded once the running load ends.
             If BackgroundWorker1.IsBusy Then
+                blnReloadPending = True
                 BackgroundWorker1.CancelAsync()
             Else
                 ' The bar and text are reset before the panel is shown, so a new run never shows
@@ -244,6 +246,10 @@ Partial Public Class ucMemberList
         ' This runs after success, cancellation or a swallowed error alike, so the panel never
         ' stays open once a run ends.
         pnlProgress.Visible = False
+        If blnReloadPending Then
+            blnReloadPending = False
+            update_list()
+        End If
     End Sub
     Private Sub TabControl1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TabControl1.SelectedIndexChanged
         ' Clears the selected member so actions on the new tab cannot act on a row chosen on the
