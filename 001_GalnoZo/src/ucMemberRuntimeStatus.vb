@@ -178,6 +178,9 @@ Public Class ucMemberRuntimeStatus
             ' The panel stays hidden while tiles are added and is shown again in Finally, even
             ' after an error.
             pnlMembers.Visible = False
+            Do While pnlMembers.Controls.Count > 0
+                pnlMembers.Controls(0).Dispose()
+            Loop
             pnlMembers.Controls.Clear()
 
             count = 0
