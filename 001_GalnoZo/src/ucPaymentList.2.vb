@@ -13,6 +13,7 @@ Partial Public Class ucPaymentList
     Public WithEvents btnInnoPayExcel As RiverControl.RiverButtonTop
     Public WithEvents Label35 As Label
     Public WithEvents btnInnoPayRefresh As RiverControl.RiverButtonTop
+    Private blnReloadPending As Boolean = False
 
     Private Sub ucPaymentList_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         '그룹 리스트
@@ -101,8 +102,9 @@ Partial Public Class ucPaymentList
 
         '이미 백그라운드 프로그램이 돌아간다면 중지
         If BackgroundWorker1.IsBusy Then
-            ' This only asks the running load to stop and returns. No new load starts from this
-            ' call, so a tab switched to mid-load is not filled until update_list runs again.
+            ' This asks the running load to stop and returns. The new load starts from
+            ' RunWorkerCompleted once the running one has finished.
+            blnReloadPending = True
             BackgroundWorker1.CancelAsync()
             Exit Sub
         Else
@@ -155,6 +157,10 @@ Partial Public Class ucPaymentList
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         pnlProgress.Visible = False
+        If blnReloadPending Then
+            blnReloadPending = False
+            Call update_list()
+        End If
     End Sub
 
     Private Sub TabControl1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TabControl1.SelectedIndexChanged
