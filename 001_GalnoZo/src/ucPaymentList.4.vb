@@ -109,6 +109,8 @@ Partial Public Class ucPaymentList
                             Case Else
                                 lvi.SubItems.Add(drRow("status"))
                         End Select
+                    Else
+                        lvi.SubItems.Add("")
                     End If
 
                     ' Both branches add exactly six cells, so the registration date and payment
