@@ -224,6 +224,7 @@ Partial Public Class ucPaymentList
         Catch ex As Exception
 
             FUNC_COMMON.fnErrorReport(MyBase.Text, ex)
+            Exit Sub
         Finally
             lvBuyList.EndUpdate()
             Cursor = Cursors.Default
