@@ -15,6 +15,7 @@ Public Class ucReserveList
     Dim intReserveKey As Integer = 0
 
     Dim FORM_LOAD_COMPLETE_TF As Boolean = False
+    Dim RELOAD_PENDING_TF As Boolean = False
 
 
     Private Sub ucReserveList_Load(sender As Object, e As EventArgs) Handles Me.Load
@@ -54,10 +55,11 @@ Public Class ucReserveList
             Exit Sub
         End If
 
-        ' When a load is already running, this only asks it to cancel and starts nothing, so the
-        ' call that brought us here does not reload. DoWork never reads CancellationPending, so
+        ' When a load is already running, this asks it to cancel and marks a reload, which
+        ' RunWorkerCompleted starts once that load ends. DoWork never reads CancellationPending, so
         ' the running load still completes.
         If BackgroundWorker1.IsBusy Then
+            RELOAD_PENDING_TF = True
             BackgroundWorker1.CancelAsync()
         Else
             ProgressBar1.Value = 0
@@ -96,6 +98,11 @@ Public Class ucReserveList
         ' Runs after a finished, cancelled or failed load alike. DoWork reports its own
         ' exceptions, so e.Error is not checked.
         pnlProgress.Visible = False
+
+        If RELOAD_PENDING_TF Then
+            RELOAD_PENDING_TF = False
+            update_list()
+        End If
     End Sub
 
     Private Sub TabControl1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TabControl1.SelectedIndexChanged
@@ -422,12 +429,12 @@ Public Class ucReserveList
     End Sub
 
     Private Sub btnTodayCall_Click(sender As Object, e As EventArgs) Handles btnListCall.Click
-        If lvReserveToday.SelectedItems.Count = 0 Then
+        If lvReserveList.SelectedItems.Count = 0 Then
             FUNC_MSGBOX.ShowMsg("예약 내역을 먼저 선택하여주세요.", MsgBoxStyle.Exclamation)
             Exit Sub
         End If
 
-        sbKtCall(RcCode.fnCtype(lvReserveToday.SelectedItems(0).Tag).fnCode("Mobile"))
+        sbKtCall(RcCode.fnCtype(lvReserveList.SelectedItems(0).Tag).fnCode("Mobile"))
     End Sub
 
 
