@@ -8,6 +8,8 @@ Imports RiverControl
 Partial Public Class ucSms
     Inherits uc00UserControl
 
+    Private bReloadPending As Boolean = False
+
     Private Sub ucSms_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.dtpTalkDate.fnSetStartDate() = Now()
         Me.dtpSendDate.fnSetStartDate() = Now()
@@ -186,9 +188,10 @@ Partial Public Class ucSms
         ' after Load sets the flag.
         If FORM_LOAD_COMPLETE_TF = False Then Exit Sub
 
-        ' A request made while a load is running only asks for cancellation. No new load is
-        ' started for that request.
+        ' A request made while a load is running asks for cancellation, and the list is loaded
+        ' again once the running load finishes.
         If BackgroundWorker1.IsBusy Then
+            bReloadPending = True
             BackgroundWorker1.CancelAsync()
         Else
             Me.ProgressBar1.Value = 0
@@ -229,6 +232,11 @@ Partial Public Class ucSms
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         ' Hidden on every finish, including errors.
         Me.pnlProgress.Visible = False
+
+        If bReloadPending Then
+            bReloadPending = False
+            update_list()
+        End If
     End Sub
 
 
@@ -418,9 +426,9 @@ Partial Public Class ucSms
 
             statusSms.fnSetText1("검색 " & RcUserLib.fnFormatComma(dt.Rows.Count) & "건")
             statusSms.fnSetText2("예약 " & RcUserLib.fnFormatComma(intReserveCount) & "건")
-            statusSms.fnSetText2("전송 " & RcUserLib.fnFormatComma(intSendingCount) & "건")
-            statusSms.fnSetText3("성공 " & RcUserLib.fnFormatComma(intSuccessCount) & "건")
-            statusSms.fnSetText4("실패 " & RcUserLib.fnFormatComma(intFailCount) & "건")
+            statusSms.fnSetText3("전송 " & RcUserLib.fnFormatComma(intSendingCount) & "건")
+            statusSms.fnSetText4("성공 " & RcUserLib.fnFormatComma(intSuccessCount) & "건")
+            statusSms.fnSetText5("실패 " & RcUserLib.fnFormatComma(intFailCount) & "건")
         Catch ex As Exception
             Call fnErrorReport(Me.Text, ex)
         Finally
