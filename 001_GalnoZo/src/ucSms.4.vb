@@ -150,9 +150,9 @@ Partial Public Class ucSms
 
             statusTalk.fnSetText1("검색 " & RcUserLib.fnFormatComma(dt.Rows.Count) & "건")
             statusTalk.fnSetText2("예약 " & RcUserLib.fnFormatComma(intReserve) & "건")
-            statusTalk.fnSetText2("전송 " & RcUserLib.fnFormatComma(intSending) & "건")
-            statusTalk.fnSetText3("성공 " & RcUserLib.fnFormatComma(intSuccess) & "건")
-            statusTalk.fnSetText4("실패 " & RcUserLib.fnFormatComma(intFail) & "건")
+            statusTalk.fnSetText3("전송 " & RcUserLib.fnFormatComma(intSending) & "건")
+            statusTalk.fnSetText4("성공 " & RcUserLib.fnFormatComma(intSuccess) & "건")
+            statusTalk.fnSetText5("실패 " & RcUserLib.fnFormatComma(intFail) & "건")
 
         Catch ex As Exception
             Call FUNC_COMMON.fnErrorReport(Text, ex)
@@ -377,7 +377,7 @@ Partial Public Class ucSms
             Dim dtList As New DataTable
             dtList.Columns.Add("RcvDiv")
             dtList.Columns.Add("PhoneNumber")
-            dtList.Columns.Add("StartDate")
+            dtList.Columns.Add("StartDate", GetType(DateTime))
             dtList.Columns.Add("EndDate")
             dtList.Columns.Add("RcvNumber")
             dtList.Columns.Add("MemberKey")
