@@ -243,9 +243,8 @@ Partial Public Class ucSms
         Try
             lvSmsMember.BeginUpdate()
             For Each item As ListViewItem In lvSmsMember.Items
-                ' CBool on a null SmsTF throws. The empty Catch then ends the loop silently, and
-                ' items already unchecked stay unchecked.
-                If item.Checked AndAlso Not CBool(RcCode.fnCtype(item.Tag).fnCodeRow("SmsTF")) Then
+                ' A null SmsTF counts as not opted in, so the item is unchecked as well.
+                If item.Checked AndAlso (IsDBNull(RcCode.fnCtype(item.Tag).fnCodeRow("SmsTF")) OrElse Not CBool(RcCode.fnCtype(item.Tag).fnCodeRow("SmsTF"))) Then
                     item.Checked = False
                 End If
             Next
@@ -259,9 +258,9 @@ Partial Public Class ucSms
         Try
             lvSmsMember.BeginUpdate()
             For Each item As ListViewItem In lvSmsMember.Items
-                ' Same as the SMS opt-out release, but keyed on AdverTF. A null value stops the
-                ' loop silently.
-                If item.Checked AndAlso Not CBool(RcCode.fnCtype(item.Tag).fnCodeRow("AdverTF")) Then
+                ' Same as the SMS opt-out release, but keyed on AdverTF. A null value is
+                ' unchecked too.
+                If item.Checked AndAlso (IsDBNull(RcCode.fnCtype(item.Tag).fnCodeRow("AdverTF")) OrElse Not CBool(RcCode.fnCtype(item.Tag).fnCodeRow("AdverTF"))) Then
                     item.Checked = False
                 End If
             Next
@@ -331,7 +330,7 @@ Partial Public Class ucSms
         Dim strFileName As String = ""
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
             strFileName = OpenFileDialog1.FileName
-            Dim fs As Stream = OpenFileDialog1.OpenFile()
+            Using fs As Stream = OpenFileDialog1.OpenFile()
             Dim img As Image = Image.FromStream(fs)
 
             ' The limit is 256,000 bytes, which is a little under 256 KB (262,144 bytes). Files
@@ -379,8 +378,9 @@ Partial Public Class ucSms
             End If
 
             pnlMmsImage.Visible = True
-            picMmsImage.Image = img
+            picMmsImage.Image = New Bitmap(img)
             fs.Close()
+            End Using
             ' The label shows the name of the picked file, even when strMmsFileName points at a
             ' resized copy.
             txtMmsFileName.Text = OpenFileDialog1.SafeFileName
