@@ -202,6 +202,8 @@ Partial Public Class ucSms
                 End If
             End If
         Catch ex As Exception
+            FUNC_COMMON.fnErrorReport(Me.Text, ex)
+            Return
         End Try
 
         '메시지 유형/발송건수 계산
@@ -298,7 +300,7 @@ Partial Public Class ucSms
             End If
 
             '휴대폰 인증 확인
-            If lvSmsMember.Items.Count >= 300 Then
+            If lvSmsMember.CheckedItems.Count >= 300 Then
                 Dim f As New RiverControl.frmMobileAuth("엔트로FIT", VARS_LOGIN_USER_MOBILE, My.Resources.galnozo_icon)
                 If f.ShowDialog = DialogResult.OK Then
                     ' Passing mobile authentication sets blnSpamDelayTF and reports the send as
