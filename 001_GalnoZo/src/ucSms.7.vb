@@ -161,7 +161,7 @@ Partial Public Class ucSms
                                 ' later and after the 200th go 20 minutes later. intDelayCount
                                 ' must be above zero, because Mod by zero throws and the Catch
                                 ' ends the rest of the loop.
-                                If intSuccess > 0 And (intSuccess Mod intDelayCount) = 0 Then
+                                If intResult > 0 And intSuccess > 0 And (intSuccess Mod intDelayCount) = 0 Then
                                     dteSend = dteSend.AddMinutes(intDelayMinute)
                                 End If
                             End If
