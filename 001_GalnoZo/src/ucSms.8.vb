@@ -56,10 +56,11 @@ Partial Public Class ucSms
             Exit Sub
         End If
 
-        Dim frmCallModify As frmMemberCallModify = New frmMemberCallModify(intMemberKey, intCallKey)
-        If frmCallModify.ShowDialog = Windows.Forms.DialogResult.OK Then
-            update_list()
-        End If
+        Using frmCallModify As frmMemberCallModify = New frmMemberCallModify(intMemberKey, intCallKey)
+            If frmCallModify.ShowDialog = Windows.Forms.DialogResult.OK Then
+                update_list()
+            End If
+        End Using
     End Sub
 
     Private Sub btnUsMemberCallList_Click(sender As Object, e As EventArgs) Handles btnUsMemberCallList.Click
@@ -225,9 +226,9 @@ Partial Public Class ucSms
             Exit Sub
         End If
 
-        ' File.Copy without the overwrite flag throws IOException if the chosen file already
-        ' exists.
-        File.Copy(CStr(lvRecordOn.fnSelectKey("FileName")), saveDlg.FileName)
+        ' File.Copy with the overwrite flag replaces a chosen file that already exists, as
+        ' confirmed in the save dialog.
+        File.Copy(CStr(lvRecordOn.fnSelectKey("FileName")), saveDlg.FileName, True)
         FUNC_MSGBOX.ShowMsg("파일 저장이 완료되었습니다.", MsgBoxStyle.Information)
     End Sub
 
@@ -344,7 +345,7 @@ Partial Public Class ucSms
 
                         ' A file already present in the Print folder is not downloaded again, so a
                         ' second look at the same fax works offline. In that case the first
-                        ' document is opened again on each pass through the loop.
+                        ' document is opened only on its own pass through the loop.
                         If File.Exists(strFilePathAndName) = False Then
                             If cl.FileExists(FtpWorkDirFax + strUrlFileName) Then
                                 ' Append is only reached when no local file exists, so the
@@ -365,7 +366,9 @@ Partial Public Class ucSms
                                 FUNC_MSGBOX.ShowMsg("유효기간이 만료되어 서버에 파일이 존재하지 않습니다.", MsgBoxStyle.Exclamation)
                             End If
                         Else
-                            Process.Start(strTargetFileNameStart)
+                            If strTargetFileNameStart.Equals(strFilePathAndName) Then
+                                Process.Start(strTargetFileNameStart)
+                            End If
                         End If
                     Next strUrlFileName
 
@@ -543,6 +546,7 @@ Partial Public Class ucSms
             ' offered and the rest of the Kakao setup is skipped.
             If VARS.VARS_KAKAO_SENDER_KEY.Length = 0 Then
                 If FUNC_MSGBOX.ShowMsg("카카오톡 메시지을 위해서 플러스친구 아이디를 먼저 등록하여야 합니다. 지금 등록하시겠습니까?", MsgBoxStyle.Question + MsgBoxStyle.YesNo) <> DialogResult.Yes Then
+                    rsMessageDiv.Checked = True
                     Exit Sub
                 End If
                 Try
@@ -551,6 +555,7 @@ Partial Public Class ucSms
                 Catch ex As Exception
 
                 End Try
+                rsMessageDiv.Checked = True
                 Exit Sub
             Else
                 If pnlMmsImage.Visible Then
@@ -634,9 +639,9 @@ Partial Public Class ucSms
                 If strMmsFileName.Length > 0 Then
                     txtSmsDiv.Text = "멀티 (" + RcUserLib.fnFormatComma(CStr(intSmsByteCount)) + "/2,000)"
                 Else
-                    ' 79 bytes or fewer stays short with an 80 limit. From 80 bytes on it is long
+                    ' 80 bytes or fewer stays short with an 80 limit. From 81 bytes on it is long
                     ' with a 2,000 limit. An attached image makes it multi regardless of size.
-                    If intSmsByteCount >= 80 Then
+                    If intSmsByteCount > 80 Then
                         txtSmsDiv.Text = "장문 (" + RcUserLib.fnFormatComma(CStr(intSmsByteCount)) + "/2,000)"
                     Else
                         txtSmsDiv.Text = "단문 (" + CStr(intSmsByteCount) + "/80)"
