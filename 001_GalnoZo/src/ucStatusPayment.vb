@@ -10,6 +10,7 @@ Public Class ucStatusPayment
     Private intLogisKey As Integer = 0
 
     Dim FORM_LOAD_COMPLETE_TF As Boolean = False
+    Private blnReloadPending As Boolean = False
 
     Private Sub ucPaymentList_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         calPayment.fnSetDate = Now()
@@ -33,9 +34,10 @@ Public Class ucStatusPayment
         ' Load sets this flag before its first call, so calls made during setup do nothing.
         If FORM_LOAD_COMPLETE_TF = True Then
             Dim strTabSelectName As String = TabControl1.SelectedTab.Name
-            ' While a load is running, a new request only calls CancelAsync and does not start
-            ' another load.
+            ' While a load is running, a new request calls CancelAsync and marks a reload, which
+            ' starts when the current load completes.
             If BackgroundWorker1.IsBusy = True Then
+                blnReloadPending = True
                 BackgroundWorker1.CancelAsync()
             Else
                 ProgressBar1.Value = 0
@@ -64,6 +66,10 @@ Public Class ucStatusPayment
     End Sub
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         pnlProgress.Visible = False
+        If blnReloadPending Then
+            blnReloadPending = False
+            Call update_list()
+        End If
     End Sub
     ''' <summary>
     ''' Keys are cleared on tab change so the member popup cannot open a member from the previous
