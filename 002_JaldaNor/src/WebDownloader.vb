@@ -10,11 +10,11 @@ Public Class WebDownloader
     Public Event DataReceived(ByVal ByteLen As Integer)
 
     Public Function fnDownLoad(DownFilePath As String, DownFileName As String) As Integer
-        Dim fs As IO.FileStream
+        Dim fs As IO.FileStream = Nothing
         Dim Buffer() As Byte = New Byte(BUFFERSIZE) {}
 
-        Dim wReq As Net.WebResponse
-        Dim wStream As IO.Stream
+        Dim wReq As Net.WebResponse = Nothing
+        Dim wStream As IO.Stream = Nothing
         Dim iReadByte As Integer = 0
 
         Try
@@ -31,15 +31,18 @@ Public Class WebDownloader
             fs = New IO.FileStream(strSavePath, IO.FileMode.Create)      '저장 위치 , 옵션
 
             intFileSize = 0
+            intReadByte = 0
 
             Do
                 iReadByte = wStream.Read(Buffer, 0, BUFFERSIZE)
 
                 fs.Write(Buffer, 0, iReadByte)
-                intFileSize += Math.Ceiling(iReadByte / BUFFERSIZE)
-                intAllFileSize += Math.Ceiling(iReadByte / BUFFERSIZE)
+                Dim intPrevSize As Integer = intFileSize
+                intReadByte += iReadByte
+                intFileSize = CInt(Math.Ceiling(intReadByte / BUFFERSIZE))
+                intAllFileSize += intFileSize - intPrevSize
 
-                RaiseEvent DataReceived(Math.Ceiling(iReadByte / BUFFERSIZE))
+                RaiseEvent DataReceived(intFileSize - intPrevSize)
                 Application.DoEvents()
             Loop While iReadByte <> 0
 
@@ -50,6 +53,10 @@ Public Class WebDownloader
 
         Catch ex As Exception
             fnErrorReport("WebDownloader::fnDownLoad", ex)
+        Finally
+            If fs IsNot Nothing Then fs.Close()
+            If wStream IsNot Nothing Then wStream.Close()
+            If wReq IsNot Nothing Then wReq.Close()
         End Try
     End Function
 
