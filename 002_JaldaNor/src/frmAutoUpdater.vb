@@ -80,7 +80,7 @@ Public Class frmAutoUpdater
                     If blnTargetFile AndAlso File.Exists(strTargetFile) Then
                         Try
                             Dim s As FileAttributes = File.GetAttributes(strTargetFile)
-                            If s = FileAttributes.ReadOnly Then
+                            If (s And FileAttributes.ReadOnly) = FileAttributes.ReadOnly Then
                                 File.SetAttributes(strTargetFile, FileAttributes.Normal)
                             End If
                             File.Delete(strTargetFile)
@@ -234,7 +234,7 @@ Public Class frmAutoUpdater
                 WriteList(strPath, strVersion, strName, strSize, blnBetaTF)
                 '-------------------------------------------------
             Else
-                If fInfo.Attributes = IO.FileAttributes.ReadOnly Then
+                If (fInfo.Attributes And IO.FileAttributes.ReadOnly) = IO.FileAttributes.ReadOnly Then
                     fInfo.Attributes = IO.FileAttributes.Normal
                 End If
 
@@ -243,7 +243,7 @@ Public Class frmAutoUpdater
                     Version = "1.0"
                 End If
 
-                strFileDate = fInfo.LastWriteTime.ToString.Replace("오전", "").Replace("오후", "")
+                strFileDate = fInfo.LastWriteTime.ToString("yyyy-MM-dd HH:mm:ss").Replace("오전", "").Replace("오후", "")
                 strFileDate = strFileDate.Replace("  ", " ").Trim
 
                 If IsDate(strFileDate) Then
@@ -252,7 +252,7 @@ Public Class frmAutoUpdater
                     FileDate = Now
                 End If
 
-                If (strType = "exe" Or strType = "dll") AndAlso strVersion > Version Then
+                If (strType = "exe" Or strType = "dll") AndAlso fnIsNewerVersion(strVersion, Version) Then
                     '버전 체크----------------------------------------
                     WriteList(strPath, strVersion, strName, strSize, blnBetaTF)
                     '-------------------------------------------------
@@ -269,6 +269,15 @@ Public Class frmAutoUpdater
             fnErrorReport(Me.Text, ex)
         End Try
     End Sub
+
+    Private Function fnIsNewerVersion(strServer As String, strLocal As String) As Boolean
+        Dim vServer As System.Version = Nothing
+        Dim vLocal As System.Version = Nothing
+        If System.Version.TryParse(strServer, vServer) AndAlso System.Version.TryParse(strLocal, vLocal) Then
+            Return vServer > vLocal
+        End If
+        Return strServer > strLocal
+    End Function
 #End Region
 
 #Region "리스트 작성"
@@ -457,7 +466,7 @@ Private Sub sbFileMove(strPath As String, strName As String)
                         For Each pf In proc
                             pf.Kill()
                             pf.WaitForExit(5000)
-                            Do While Not pf.HasExited OrElse chkCount < 5
+                            Do While Not pf.HasExited AndAlso chkCount < 5
                                 System.Threading.Thread.Sleep(500)
                                 chkCount += 1
                             Loop
@@ -533,12 +542,13 @@ Public Function fnGetServerReqSelect(SHOW_MSG As Boolean, BASE_URL As String, st
         reqStream.Write(data, 0, data.Length)
         reqStream.Close()
 
-        Dim res As HttpWebResponse = req.GetResponse()
-        reqSt = res.GetResponseStream()
+        Using res As HttpWebResponse = req.GetResponse()
+            reqSt = res.GetResponseStream()
 
-        Dim dsWebReqRes As New DataSet()
+            Dim dsWebReqRes As New DataSet()
 
-        dsWebReqRes.ReadXml(System.Xml.XmlReader.Create(reqSt, fnGetSafeXmlSettings()))
+            dsWebReqRes.ReadXml(System.Xml.XmlReader.Create(reqSt, fnGetSafeXmlSettings()))
+        End Using
     Catch ex As Exception
         Throw New Exception("fnGetServerReqSelect Error2:" & ex.Message & vbCrLf & strProc, ex)
     End Try
