@@ -309,7 +309,7 @@ Public Class BaroErp
                 strw.Close()
             End Using
 
-            Dim Process As System.Diagnostics.Process = New System.Diagnostics.Process()
+            Using Process As System.Diagnostics.Process = New System.Diagnostics.Process()
             Process.StartInfo.FileName = strPath & "\BaroERP.exe"
 
             Process.StartInfo.Arguments = "-tran_cd:" & strTranCd & " -input:" & strFileNameIn & " -output:" & strFileNameOut
@@ -318,6 +318,7 @@ Public Class BaroErp
             Process.StartInfo.CreateNoWindow = True
             ' Not waited on; completion is detected only by the watcher.
             Process.Start()
+            End Using
 
         Catch ex As Exception
             fnErrorReportMyself("BaroErp:sbSetReqMessage", ex, "")
@@ -513,7 +514,9 @@ Public Class BaroErp
 
                     ' A partly written file fails to parse here. The exception is only logged and
                     ' no event is raised for that change.
-                    Dim jObject As Newtonsoft.Json.Linq.JObject = Newtonsoft.Json.Linq.JObject.Parse(strRsltJson)
+                    Dim strRaw As String = strRsltJson
+                    strRsltJson = ""
+                    Dim jObject As Newtonsoft.Json.Linq.JObject = Newtonsoft.Json.Linq.JObject.Parse(strRaw)
 
                     ' A missing rtn_code or rtn_msg makes SelectToken return Nothing, so ToString
                     ' throws and no event is raised.
