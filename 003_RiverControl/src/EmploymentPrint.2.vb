@@ -81,6 +81,7 @@ Partial Public Class EmploymentPrint
         ' reads, so it has to run before any drawing.
         Try
             '폰트 선언
+            Dim oldFonts() As Font = {fnt_Title, fnt_Header, fnt_Contents}
             Try
                 fnt_Title = New Font("맑은 고딕", 18, FontStyle.Bold, GraphicsUnit.Point)
                 fnt_Header = New Font("맑은 고딕", sngFontSize + 1, FontStyle.Bold, GraphicsUnit.Point)
@@ -97,12 +98,18 @@ Partial Public Class EmploymentPrint
                     fnErrorReportMyself("InintPrint0", ex, "")
                 End Try
             End Try
+            For Each f As Font In oldFonts
+                If f IsNot Nothing AndAlso f IsNot fnt_Title AndAlso f IsNot fnt_Header AndAlso f IsNot fnt_Contents Then f.Dispose()
+            Next
 
             '펜 선언
+            If pen_Header IsNot Nothing Then pen_Header.Dispose()
             pen_Header = New Pen(col_OutLine, 0.3)
             pen_Header.DashStyle = Drawing2D.DashStyle.Solid
+            If pen_Line IsNot Nothing Then pen_Line.Dispose()
             pen_Line = New Pen(col_InLine, 0.1)
             pen_Line.DashStyle = Drawing2D.DashStyle.Solid
+            If pen_Dot IsNot Nothing Then pen_Dot.Dispose()
             pen_Dot = New Pen(col_DotLine, 0.1)
             pen_Dot.DashStyle = Drawing2D.DashStyle.Dot
 
@@ -153,13 +160,14 @@ Partial Public Class EmploymentPrint
         AddHandler pds.PrintPage, AddressOf pd_PrintPage
 
         Try
-            Dim tmpDlg = New frmTranReceiptConfig
-            ' Cancelling the printer choice leaves before any preview is built.
-            If tmpDlg.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                strPrinter = tmpDlg.fnGetPrinter
-            Else
-                Exit Sub
-            End If
+            Using tmpDlg As New frmTranReceiptConfig
+                ' Cancelling the printer choice leaves before any preview is built.
+                If tmpDlg.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                    strPrinter = tmpDlg.fnGetPrinter
+                Else
+                    Exit Sub
+                End If
+            End Using
 
             Dim pdc As New RcPrintPreviewDialog()
             pds.DocumentName = strPrintTitle
@@ -186,6 +194,7 @@ Partial Public Class EmploymentPrint
             result = pdc.ShowDialog
             If result = DialogResult.OK Then
             End If
+            pdc.Dispose()
         Catch ex As Exception
             fnErrorReportMyself("PrintList:sbPrintDocument()", ex, "2")
         End Try
@@ -204,6 +213,7 @@ Partial Public Class EmploymentPrint
         Dim pd As New PrintDocument()
         pd.DocumentName = strPrintTitle.Trim()
         pd.DefaultPageSettings.Landscape = blnWayWidthTF
+        Call initPrint()             '출력 전역 변수 초기화
 
         Dim pdl As New PrintDialog()
         Dim ps As New PrinterSettings()
@@ -239,12 +249,14 @@ Partial Public Class EmploymentPrint
         ' 210 mm / 25.4 × 150 dpi ≈ 1240 px and 297 mm / 25.4 × 150 dpi ≈ 1754 px. Setting 150
         ' dpi makes one millimetre about 5.9 px, so the millimetre layout in PrintPage fills
         ' the bitmap the way it fills the paper.
-        Dim bmp As New Bitmap(1240, 1754)          'A4: 210.0mm x 297.0mm (8.3inch x 11.7inch) * 150'
-        bmp.SetResolution(150, 150)
-        Dim g = Graphics.FromImage(bmp)
-        PrintPage(g)
+        Using bmp As New Bitmap(1240, 1754)          'A4: 210.0mm x 297.0mm (8.3inch x 11.7inch) * 150'
+            bmp.SetResolution(150, 150)
+            Using g = Graphics.FromImage(bmp)
+                PrintPage(g)
+            End Using
 
-        bmp.Save(strFileName, System.Drawing.Imaging.ImageFormat.Jpeg)
+            bmp.Save(strFileName, System.Drawing.Imaging.ImageFormat.Jpeg)
+        End Using
     End Sub
     ''' <summary>
     ''' Draws the whole certificate in millimetres from XYPOS_X/XYPOS_Y. Errors are reported
