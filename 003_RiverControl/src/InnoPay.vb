@@ -71,7 +71,7 @@ Public Class InnoPay
     ''' <summary>
     ''' Sends a payment link by text message and saves the returned order URL against the new
     ''' transaction row. It throws when no merchant is loaded, and any other exception is reported
-    ''' and returns the result built so far.
+    ''' and returns the result built so far, with result False.
     ''' </summary>
     Function fnSmsPayReq() As InnoResult
         If mid.Length = 0 Then
@@ -119,7 +119,7 @@ Public Class InnoPay
             ' If the insert returns no positive key, nothing is sent and ret keeps its default
             ' values.
             If tranKey > 0 Then
-                Dim client As HttpClient = New HttpClient()
+                Using client As HttpClient = New HttpClient()
                 client.DefaultRequestHeaders.Authorization = New AuthenticationHeaderValue("Basic")
                 requestData("mid") = mid
                 requestData("moid") = moid
@@ -139,7 +139,7 @@ Public Class InnoPay
 
                 ' .Result blocks the calling thread until the service answers or the request
                 ' fails. A network failure ends up in the catch below.
-                Dim response As HttpResponseMessage = client.PostAsync(smsPayApi, postData).Result
+                Using response As HttpResponseMessage = client.PostAsync(smsPayApi, postData).Result
                 If response.StatusCode = System.Net.HttpStatusCode.OK Then
                     Dim responseBody As JObject = JObject.Parse(response.Content.ReadAsStringAsync.Result)
                     ret.result = True
@@ -169,8 +169,11 @@ Public Class InnoPay
                     ' fields of ret stay unset.
                     ret.result = False
                 End If
+                End Using
+                End Using
             End If
         Catch ex As Exception
+            ret.result = False
             RcReport.fnErrorReportMyself("fnSmsPayReq", ex, "")
         End Try
         Return ret
@@ -214,7 +217,7 @@ Public Class InnoPay
                                         New SqlClient.SqlParameter("@svcPrdtCd", svcPrdtCd),
                                         New SqlClient.SqlParameter("@payExpDate", Now())))
             If tranKey > 0 Then
-                Dim client As HttpClient = New HttpClient()
+                Using client As HttpClient = New HttpClient()
                 client.DefaultRequestHeaders.Authorization = New AuthenticationHeaderValue("Basic")
 
                 requestData("mid") = mid
@@ -234,7 +237,7 @@ Public Class InnoPay
                 Dim data As String = requestData.ToString()
                 Dim postData As StringContent = New StringContent(data, Encoding.UTF8, "application/json")
 
-                Dim response As HttpResponseMessage = client.PostAsync(smsPayApi, postData).Result
+                Using response As HttpResponseMessage = client.PostAsync(smsPayApi, postData).Result
                 If response.StatusCode = System.Net.HttpStatusCode.OK Then
                     Dim responseBody As JObject = JObject.Parse(response.Content.ReadAsStringAsync.Result)
                     ret.result = True
@@ -266,6 +269,8 @@ Public Class InnoPay
                 Else
                     ret.result = False
                 End If
+                End Using
+                End Using
             End If
         Catch ex As Exception
             RcReport.fnErrorReportMyself("fnCashReceiptReq", ex, "")
@@ -285,7 +290,7 @@ Public Class InnoPay
         Dim requestData As New JObject() 'json 객체생성
         Dim ret As New InnoResult
         Try
-            Dim client As HttpClient = New HttpClient()
+            Using client As HttpClient = New HttpClient()
             client.DefaultRequestHeaders.Authorization = New AuthenticationHeaderValue("Basic")
 
             requestData("mid") = mid
@@ -307,7 +312,7 @@ Public Class InnoPay
             Dim data As String = requestData.ToString()
             Dim postData As StringContent = New StringContent(data, Encoding.UTF8, "application/json")
 
-            Dim response As HttpResponseMessage = client.PostAsync(cancelApi, postData).Result
+            Using response As HttpResponseMessage = client.PostAsync(cancelApi, postData).Result
             If response.StatusCode = System.Net.HttpStatusCode.OK Then
                 Dim responseBody As JObject = JObject.Parse(response.Content.ReadAsStringAsync.Result)
                 ret.result = True
@@ -324,6 +329,8 @@ Public Class InnoPay
             Else
                 ret.result = False
             End If
+            End Using
+            End Using
 
         Catch ex As Exception
             RcReport.fnErrorReportMyself("InnoPayfnSmsPayReqNew", ex, "")
@@ -346,7 +353,7 @@ Public Class InnoPay
         Dim requestData As New JObject() 'json 객체생성
         Dim ret As New InnoResult
         Try
-            Dim client As HttpClient = New HttpClient()
+            Using client As HttpClient = New HttpClient()
             client.DefaultRequestHeaders.Authorization = New AuthenticationHeaderValue("Basic")
 
             requestData("serviceMethod") = "01"
@@ -359,12 +366,12 @@ Public Class InnoPay
             Dim data As String = requestData.ToString()
             Dim postData As StringContent = New StringContent(data, Encoding.UTF8, "application/json")
 
-            Dim response As HttpResponseMessage = client.PostAsync(ownerChkaPI, postData).Result
+            Using response As HttpResponseMessage = client.PostAsync(ownerChkaPI, postData).Result
             ' サーバーからの応答を表示
             If response.StatusCode = System.Net.HttpStatusCode.OK Then
                 Dim responseBody As JObject = JObject.Parse(response.Content.ReadAsStringAsync.Result)
-                ' MsgBox shows the whole response and blocks this call until the user closes it.
-                MsgBox(responseBody.ToString)
+                ' The whole response is written to the debug output.
+                Debug.WriteLine(responseBody.ToString)
                 ret.result = True
                 ret.resultCode = responseBody("resultCode").ToString
                 ret.resultMsg = responseBody("resultMsg").ToString
@@ -373,6 +380,8 @@ Public Class InnoPay
             Else
                 ret.result = False
             End If
+            End Using
+            End Using
 
         Catch ex As Exception
             RcReport.fnErrorReportMyself("fnBankOwnerReq", ex, "")
