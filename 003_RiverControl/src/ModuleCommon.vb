@@ -112,6 +112,9 @@ Public NotInheritable Class RcExcel
             Exit Sub
         End If
 
+        Dim fsWrFile As FileStream = Nothing
+        Dim stWrWriter As StreamWriter = Nothing
+
         Try
             Dim SaveFileDialog1 As New SaveFileDialog
             Dim drResult As System.Windows.Forms.DialogResult =
@@ -140,8 +143,6 @@ Public NotInheritable Class RcExcel
             End If
 
             If strDir.Length > 0 Or drResult = System.Windows.Forms.DialogResult.OK Then
-                Dim fsWrFile As FileStream
-                Dim stWrWriter As StreamWriter
                 Dim strRecord As String
 
                 If strDir.Length = 0 Then
@@ -226,6 +227,12 @@ Public NotInheritable Class RcExcel
 
         Catch ex As Exception
             RcReport.fnErrorReportMyself("RcReport:fnExcelOutput", ex, "")
+        Finally
+            Try
+                If stWrWriter IsNot Nothing Then stWrWriter.Close()
+                If fsWrFile IsNot Nothing Then fsWrFile.Close()
+            Catch
+            End Try
         End Try
 
         ' The file is opened only after a complete write, and only in dialog mode.
@@ -305,7 +312,7 @@ Public NotInheritable Class RcExcel
                                                Optional ByRef blnOldVerExcelTF As Boolean = True, Optional blnRunExcelTF As Boolean = True) As Boolean
 
         ' This stays True unless the dialog is cancelled or an existing file may not be deleted.
-        ' Errors while creating or inserting are swallowed below.
+        ' A CREATE error is ignored below; other errors while writing make it False.
         Dim blnResult As Boolean = True
 
         Dim strFileNameOrgin As String = strFileName
@@ -333,15 +340,6 @@ Public NotInheritable Class RcExcel
 
         SaveFileDialog1.Filter = "Excel file (*.xls,*.xlsx)|*.xls;*.xlsx|All files (*.*)|*.*"
 
-        ' This checks the sanitized name before the dialog runs. A relative name resolves against
-        ' the current directory, not the path chosen below.
-        If IO.File.Exists(strFileName) Then
-            If blnExitsDelTF Then
-                IO.File.Delete(strFileName)
-            Else
-                Return False
-            End If
-        End If
 
         ' {0} is the file path, {1} is HDR and {2} is IMEX. The Jet string is used for .xls and
         ' the ACE string for .xlsx, chosen by blnOldVerExcelTF.
@@ -359,6 +357,15 @@ Public NotInheritable Class RcExcel
             strFileName = SaveFileDialog1.FileName
         Else
             Return False
+        End If
+
+        ' This checks the path chosen in the dialog.
+        If IO.File.Exists(strFileName) Then
+            If blnExitsDelTF Then
+                IO.File.Delete(strFileName)
+            Else
+                Return False
+            End If
         End If
 
         Try
@@ -441,7 +448,7 @@ Public NotInheritable Class RcExcel
                 objCmd.ExecuteNonQuery()
             Next
         Catch ex As Exception
-
+            blnResult = False
         Finally
             If objCn IsNot Nothing Then
                 objCn.Close()
@@ -691,11 +698,11 @@ Public NotInheritable Class RcExcel
         Dim enReturn As Integer = -1
         Dim ffMyFile As New IO.FileInfo(XlsFile)
 
-        ' The file is opened before the Try, so an open failure goes to the caller rather than
-        ' returning -2.
-        Dim stMyRead As IO.FileStream = ffMyFile.Open(IO.FileMode.Open)
+        ' The file is opened read-only inside the Try, so an open failure returns -2.
+        Dim stMyRead As IO.FileStream = Nothing
 
         Try
+            stMyRead = ffMyFile.Open(IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.ReadWrite)
             Dim arrFileTop(5) As Byte
             Dim intOuter As Integer = 0
             Dim intInner As Integer = 0
@@ -729,7 +736,7 @@ Public NotInheritable Class RcExcel
 
             enReturn = -2
         Finally
-            stMyRead.Close()
+            If stMyRead IsNot Nothing Then stMyRead.Close()
         End Try
 
         Return enReturn
