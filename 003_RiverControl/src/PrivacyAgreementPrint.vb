@@ -111,6 +111,12 @@ Public Class PrivacyAgreementPrint
     ''' </summary>
     Private Sub initPrint()
         Try
+            If fnt_Title IsNot Nothing Then fnt_Title.Dispose()
+            If fnt_Header IsNot Nothing Then fnt_Header.Dispose()
+            If fnt_Contents IsNot Nothing Then fnt_Contents.Dispose()
+            If pen_Header IsNot Nothing Then pen_Header.Dispose()
+            If pen_Line IsNot Nothing Then pen_Line.Dispose()
+            If pen_Dot IsNot Nothing Then pen_Dot.Dispose()
             Try
                 fnt_Title = New Font("맑은 고딕", 18, FontStyle.Bold, GraphicsUnit.Point) ' 타이틀폰트
                 fnt_Header = New Font("맑은 고딕", sngFontSize + 1, FontStyle.Bold, GraphicsUnit.Point) ' 머리말폰트
@@ -184,7 +190,7 @@ Public Class PrivacyAgreementPrint
 
 
         Try
-            Dim StaffBoheomMgrEditFm As New frmTranReceiptConfig
+            Using StaffBoheomMgrEditFm As New frmTranReceiptConfig
 
             ' Cancelling the printer choice returns before any preview is built.
             If StaffBoheomMgrEditFm.ShowDialog() = DialogResult.OK Then
@@ -192,6 +198,7 @@ Public Class PrivacyAgreementPrint
             Else
                 Exit Sub
             End If
+            End Using
             ' 인쇄미리보기를 수행하는 객체(PrintPreviewDialog)를 선언
             Dim pdf As New RcPrintPreviewDialog
 
@@ -226,11 +233,14 @@ Public Class PrivacyAgreementPrint
 
             ' 인쇄미리보기대화상자를 보여줌
             dlt = pdf.ShowDialog()
+            pdf.Dispose()
 
             If dlt = DialogResult.OK Then
             End If
         Catch ex As Exception
             RcReport.fnErrorReportMyself("PrintList:sbPrintDocument()", ex, "2")
+        Finally
+            pd.Dispose()
         End Try
 
     End Sub
@@ -295,10 +305,12 @@ Public Class PrivacyAgreementPrint
 
         ' 묘화
         PrintPage(g)
+        g.Dispose()
 
         ' 파일에 출력
         ' Bmp로 출력하는것보다 Jpeg로 출력하는 것이 파일의 용량이 적어져 fax전송의 경우 처리가 가벼워진다.
         bmpA4.Save(strFileName, Imaging.ImageFormat.Jpeg)
+        bmpA4.Dispose()
     End Sub
 
     '============================================================
