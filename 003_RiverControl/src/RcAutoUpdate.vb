@@ -47,7 +47,7 @@ Public Class RcAutoUpdate
                     oProcess(0).Kill()
                     oProcess(0).WaitForExit(5000)
 
-                    While (oProcess(0).HasExited = False) Or (iResult < 5)
+                    While (oProcess(0).HasExited = False) And (iResult < 5)
                         System.Threading.Thread.Sleep(500)
 
                         iResult = iResult + 1
@@ -170,7 +170,7 @@ Public Class RcAutoUpdate
 
                                                 dtFileCreateDate = fiNewFile.LastWriteTime
 
-                                                If strVersion > strCurrentFileVersion And (strObjectType.ToLower = "exe" Or strObjectType.ToLower = "dll") Then
+                                                If fnIsNewerVersion(strVersion, strCurrentFileVersion) And (strObjectType.ToLower = "exe" Or strObjectType.ToLower = "dll") Then
                                                     blnApplyUpdate = True
                                                 Else
                                                     If IsDate(strMakeDate) = False Then
@@ -182,16 +182,18 @@ Public Class RcAutoUpdate
                                                 End If
                                             End If
                                         Else
-                                            If Directory.Exists(Application.StartupPath & "\" & strLocation & strObjectName) = False Then
-                                                Directory.CreateDirectory(Application.StartupPath & "\" & strLocation & strObjectName)
+                                            If Directory.Exists(Application.StartupPath & "\" & strLocation & "\" & strObjectName) = False Then
+                                                Directory.CreateDirectory(Application.StartupPath & "\" & strLocation & "\" & strObjectName)
                                             End If
                                         End If
                                     End If
                                 Catch ex As Exception
+                                    RcReport.fnErrorReportMyself(strFuncName & ":fnAutoUpdateCheck", ex, "업데이트 항목 확인")
                                 End Try
                             Next
                         End If
                     Catch ex As Exception
+                        RcReport.fnErrorReportMyself(strFuncName & ":fnAutoUpdateCheck", ex, "업데이트 목록 확인")
                     End Try
                 End If
             End If
@@ -250,5 +252,14 @@ Public Class RcAutoUpdate
         Else
             Return CStr(intResult)
         End If
+    End Function
+
+    Private Shared Function fnIsNewerVersion(strNew As String, strCur As String) As Boolean
+        Dim vNew As Version = Nothing
+        Dim vCur As Version = Nothing
+        If Version.TryParse(strNew, vNew) AndAlso Version.TryParse(strCur, vCur) Then
+            Return vNew > vCur
+        End If
+        Return strNew > strCur
     End Function
 End Class
