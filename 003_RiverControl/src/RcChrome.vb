@@ -148,6 +148,11 @@ Public Class RcChrome
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            Return boolResult
+        Finally
+            If fStream IsNot Nothing Then fStream.Close()
+            If DataStream IsNot Nothing Then DataStream.Close()
+            If Response IsNot Nothing Then Response.Close()
         End Try
 
         Try
