@@ -446,9 +446,10 @@ Public NotInheritable Class RcCombo
             ' 공통 옵션 설정
             If cboCombo.Items.Count > 0 Then
                 cboCombo.SelectedIndex = 0
+                cboCombo.Enabled = True
             Else
-                ' Enabled is only ever set to False here, never back to True. A control disabled
-                ' by an earlier empty result stays disabled after ports appear.
+                ' Disabled while the list is empty, and enabled again by a later call that finds
+                ' ports.
                 cboCombo.Enabled = False
             End If
             cboCombo.EndUpdate()
@@ -482,7 +483,7 @@ Public NotInheritable Class RcCombo
             If cboTarget.Items.Count > 0 Then
                 cboTarget.SelectedIndex = 0
             Else
-                ' Same rule as the serial port list: the control is disabled when no font
+                ' Unlike the serial port list, the control is disabled when no font
                 ' qualifies and is never re-enabled here.
                 cboTarget.Enabled = False
             End If
