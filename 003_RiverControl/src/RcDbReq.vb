@@ -88,7 +88,7 @@ Module RcDbReq
 
             ' GetResponse throws for error statuses, so those reach the Catch and its server
             ' switch.
-            Dim httpResp As Net.HttpWebResponse = httpReq.GetResponse
+            Using httpResp As Net.HttpWebResponse = httpReq.GetResponse
 
             If httpResp.StatusCode = Net.HttpStatusCode.OK Then
                 Dim responseStream As IO.Stream = httpResp.GetResponseStream()
@@ -106,12 +106,14 @@ Module RcDbReq
                     dtReturn = dsResult.Tables("item")
                 End If
             Else
+                httpResp.Close()
                 If URL_TYPE < 2 Then
                     URL_TYPE += 1
                     ' The retry rebuilds the query string with a fresh time against the next URL.
                     Return fnGetServerReqSelect(strProc, pa)
                 End If
             End If
+            End Using
         Catch ex As Exception
             If URL_TYPE < 2 Then
                 URL_TYPE += 1
