@@ -35,9 +35,9 @@ Public Class RcEmail
                 Return fnSendMailCDO(strPopServerURL, intPort, strUserID, strUserPWD, strTo, strSender, strSubject, strBody, strAttach, strSenderName, strToName, strToAdd, blnEnableSsl)
             Else
 
-                Dim myMessage As New MailMessage
+                Using myMessage As New MailMessage
                 Dim myCred As New System.Net.NetworkCredential(strUserID, strUserPWD)
-                Dim mySmtp As New SmtpClient(strPopServerURL, intPort)
+                Using mySmtp As New SmtpClient(strPopServerURL, intPort)
 
                 With mySmtp
                     .DeliveryMethod = Net.Mail.SmtpDeliveryMethod.Network
@@ -61,9 +61,8 @@ Public Class RcEmail
                 If strToAdd.Length > 0 Then
                     For Each tmpToAdd As String In strToAdd.Split(";")
                         ' The extra addresses go to Bcc. An empty entry, such as one left by a
-                        ' trailing ";", makes Add throw, and the send ends with that exception's
-                        ' message.
-                        myMessage.Bcc.Add(tmpToAdd)
+                        ' trailing ";", is skipped.
+                        If tmpToAdd.Length > 0 Then myMessage.Bcc.Add(tmpToAdd)
                     Next
                 End If
 
@@ -86,7 +85,7 @@ Public Class RcEmail
                                 End If
                             Catch ex As Exception
                                 strReturn = "첨부 파일을 읽을 수 없습니다."
-                                Return False
+                                Return strReturn
                             End Try
                         End If
                     Next
@@ -96,6 +95,9 @@ Public Class RcEmail
                 Else
                     strReturn = "이메일 주소를 확인하세요"
                 End If
+
+                End Using
+                End Using
 
             End If
 
@@ -161,7 +163,7 @@ Public Class RcEmail
                         End If
                     Catch ex As Exception
                         strReturn = "첨부 파일을 읽을 수 없습니다."
-                        Return False
+                        Return strReturn
                     End Try
                 End If
             Next
