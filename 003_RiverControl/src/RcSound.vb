@@ -30,10 +30,10 @@ Public Class RcSound
             If EffectThread.Name Is Nothing Then
                 EffectThread.Name = "Effect"
             End If
-            strCurrentFileName = strFileName
-            ' The flag is set by SoundOut, so while it is true no thread starts and only the
-            ' stored file name changes.
-            If blnPlayStatusTF = False Then
+            ' The flag is set by SoundOut, so while it is true, or the thread is still running,
+            ' no thread starts and the stored file name is kept.
+            If blnPlayStatusTF = False AndAlso Not EffectThread.IsAlive Then
+                strCurrentFileName = strFileName
                 EffectThread.Start()
             End If
         Catch ex As Exception
@@ -74,7 +74,7 @@ Public Class RcSound
             ' Reached only if the play call did not throw.
             blnPlayStatusTF = True
         Catch ex As Exception
-            Throw ex
+            blnPlayStatusTF = False
         End Try
     End Sub
 
