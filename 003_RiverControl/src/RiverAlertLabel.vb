@@ -42,7 +42,7 @@ Public Class RiverAlertLabel
                 colTargetColor = Color.Aquamarine
                 fnCallThread()
             Else
-                If CC IsNot Nothing AndAlso CC.ThreadState = ThreadState.Running Then
+                If CC IsNot Nothing AndAlso CC.IsAlive Then
                     CC.Abort()
                 End If
 
