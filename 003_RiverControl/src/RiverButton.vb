@@ -280,15 +280,19 @@ Public Class RiverButton
     ''' directly, so every mouse change and focus loss has to trigger a repaint.
     ''' </summary>
     Protected Overrides Sub OnMouseEnter(e As EventArgs)
+        MyBase.OnMouseEnter(e)
         Me.Invalidate()
     End Sub
     Protected Overrides Sub OnMouseLeave(e As EventArgs)
+        MyBase.OnMouseLeave(e)
         Me.Invalidate()
     End Sub
     Protected Overrides Sub OnMouseMove(mevent As System.Windows.Forms.MouseEventArgs)
+        MyBase.OnMouseMove(mevent)
         Me.Invalidate()
     End Sub
     Protected Overrides Sub OnLostFocus(e As EventArgs)
+        MyBase.OnLostFocus(e)
         Me.Invalidate()
     End Sub
     ''' <summary>
@@ -491,7 +495,9 @@ Public Class RiverButton
                 Next
 
                 e.Graphics.DrawString(ar(0), Me.Font, sb, r.Width / 2 + GapX, Math.Round(r.Height / 2) + GapY + 1 + IIf(over, 1, 0) - dif * 0.5, SF)
-                e.Graphics.DrawString(Tx, New Font(Me.Font.Name, Me.Font.Size * 0.7), sb, r.Width / 2 + GapX, Math.Round(r.Height / 2) + GapY + 1 + IIf(over, 1, 0) + dif, SF)
+                Using subFont As New Font(Me.Font.Name, Me.Font.Size * 0.7)
+                    e.Graphics.DrawString(Tx, subFont, sb, r.Width / 2 + GapX, Math.Round(r.Height / 2) + GapY + 1 + IIf(over, 1, 0) + dif, SF)
+                End Using
             Else
                 e.Graphics.DrawString(Tx, Me.Font, sb, r.Width / 2 + GapX, Math.Round(r.Height / 2) + GapY + 1 + IIf(over, 1, 0), SF)
             End If
@@ -634,6 +640,10 @@ Public Class RiverButton
 
         b.Dispose()
         pnW.Dispose()
+        pnG.Dispose()
+        pnBl.Dispose()
+        sbw.Dispose()
+        SF_Ear.Dispose()
         gg.Dispose()
         SF.Dispose()
         sb.Dispose()
@@ -749,7 +759,9 @@ Public Class RiverButton
                         tx = tx & ar(i)
                     Next
                     e.Graphics.DrawString(ar(0), Me.Font, sb, r.Width / 2 + GapX, Math.Round(r.Height / 2) + GapY + 1 + fix - dif * 0.5, SF)
-                    e.Graphics.DrawString(tx, New Font(Me.Font.Name, Me.Font.Size * 0.7), sb, r.Width / 2 + GapX, Math.Round(r.Height / 2) + GapY + 1 + fix + dif, SF)
+                    Using subFont As New Font(Me.Font.Name, Me.Font.Size * 0.7)
+                        e.Graphics.DrawString(tx, subFont, sb, r.Width / 2 + GapX, Math.Round(r.Height / 2) + GapY + 1 + fix + dif, SF)
+                    End Using
                 Else
                     e.Graphics.DrawString(tx, Me.Font, sb, r.Width / 2 + GapX, Math.Round(r.Height / 2) + GapY + 1 + fix, SF)
                 End If
@@ -769,6 +781,11 @@ Public Class RiverButton
 
         b.Dispose()
         pnW.Dispose()
+        pnG.Dispose()
+        pnBl.Dispose()
+        SF2.Dispose()
+        SF_Ear.Dispose()
+        sbw.Dispose()
         SF.Dispose()
         sb.Dispose()
     End Sub
@@ -840,7 +857,9 @@ Public Class RiverButton
                     Tx = Tx & ar(i)
                 Next
                 e.Graphics.DrawString(ar(0), Me.Font, sb, r.Width / 2 + GapX, Math.Round(r.Height / 2) + GapY + 1 + IIf(over, 1, 0) - dif * 0.5, SF)
-                e.Graphics.DrawString(Tx, New Font(Me.Font.Name, Me.Font.Size * 0.7), sb, r.Width / 2 + GapX, Math.Round(r.Height / 2) + GapY + 1 + IIf(over, 1, 0) + dif, SF)
+                Using subFont As New Font(Me.Font.Name, Me.Font.Size * 0.7)
+                    e.Graphics.DrawString(Tx, subFont, sb, r.Width / 2 + GapX, Math.Round(r.Height / 2) + GapY + 1 + IIf(over, 1, 0) + dif, SF)
+                End Using
             Else
                 e.Graphics.DrawString(Tx, Me.Font, sb, r.Width / 2 + GapX, Math.Round(r.Height / 2) + GapY + 1 + IIf(over, 1, 0), SF)
             End If
@@ -852,6 +871,7 @@ Public Class RiverButton
         pn.Dispose()
         SF.Dispose()
         sb.Dispose()
+        pnW.Dispose()
     End Sub
 
     Private Sub PaintPopup(e As PaintEventArgs)
@@ -996,6 +1016,8 @@ Public Class RiverButton
         pn.Dispose()
         SF.Dispose()
         sb.Dispose()
+        pnW.Dispose()
+        f.Dispose()
     End Sub
 
     Private Sub DrawBackImage(ByVal g As Graphics, ByVal r As Rectangle)
@@ -1018,10 +1040,14 @@ Public Class RiverButton
         End If
     End Sub
 
+    Private effectImage As Image
+
     Private Function fnSetImageOpacity(img As Image, opacity As Single) As Image
         ' img must not be Nothing, because its size is read before the Try. If drawing fails, the
         ' blank bitmap of the same size is returned.
         Dim bmp As New Bitmap(img.Width, img.Height)
+        If effectImage IsNot Nothing Then effectImage.Dispose()
+        effectImage = bmp
 
         Try
             Dim graphics As Graphics = Graphics.FromImage(bmp)
@@ -1034,6 +1060,8 @@ Public Class RiverButton
 
             imgAttribute.SetColorMatrix(colormatrix, ColorMatrixFlag.[Default], ColorAdjustType.Bitmap)
             graphics.DrawImage(img, New Rectangle(0, 0, bmp.Width, bmp.Height), 0, 0, img.Width, img.Height, GraphicsUnit.Pixel, imgAttribute)
+            imgAttribute.Dispose()
+            graphics.Dispose()
         Catch ex As Exception
         End Try
 
@@ -1042,6 +1070,8 @@ Public Class RiverButton
 
     Private Function fnSetImageHard(img As Image) As Image
         Dim bmp As New Bitmap(img.Width, img.Height)
+        If effectImage IsNot Nothing Then effectImage.Dispose()
+        effectImage = bmp
         Try
             Dim graphics As Graphics = Graphics.FromImage(bmp)
             Dim colormatrix As New ColorMatrix()
@@ -1056,6 +1086,8 @@ Public Class RiverButton
 
             imgAttribute.SetColorMatrix(colormatrix, ColorMatrixFlag.[Default], ColorAdjustType.Bitmap)
             graphics.DrawImage(img, New Rectangle(0, 0, bmp.Width, bmp.Height), 0, 0, img.Width, img.Height, GraphicsUnit.Pixel, imgAttribute)
+            imgAttribute.Dispose()
+            graphics.Dispose()
         Catch ex As Exception
         End Try
 
