@@ -220,7 +220,9 @@ Public Class RiverCombo
                     ' In the open list an unfocused placeholder is repainted on WhiteSmoke, over
                     ' the fill already drawn.
                     If blnDefaultTextColorTF And e.Index = 0 And (LiTEM(0).ToString = "0" Or LiTEM(0).ToString = "-1" Or LiTEM(0).ToString = "") Then
-                        e.Graphics.FillRectangle(New System.Drawing.SolidBrush(Drawing.Color.WhiteSmoke), rect)
+                        Using wsBRUSH As New System.Drawing.SolidBrush(Drawing.Color.WhiteSmoke)
+                            e.Graphics.FillRectangle(wsBRUSH, rect)
+                        End Using
                     End If
                 End If
             End If
@@ -228,6 +230,9 @@ Public Class RiverCombo
             rect.Width = rect.Width + 200
             e.Graphics.DrawString(LiTEM.ToString, Font, fBRUSH, rect, sf)
             e.DrawFocusRectangle()
+            aBRUSH.Dispose()
+            fBRUSH.Dispose()
+            sf.Dispose()
         End If
     End Sub
 
