@@ -686,6 +686,7 @@ Public Class RiverLsitView : Inherits System.Windows.Forms.ListView
             dr("ListName") = ""
             dr("Width") = ""
             dtFormWidth.Rows.Add(dr)
+            If dsFormSize.Tables.Contains("ListViewSize") Then dsFormSize.Tables.Remove("ListViewSize")
             dsFormSize.Tables.Add(dtFormWidth)
             dsFormSize.WriteXml(strXmlFileName)
         Catch ex As Exception
@@ -707,6 +708,7 @@ Public Class RiverLsitView : Inherits System.Windows.Forms.ListView
             If Not frmSearch.IsHandleCreated Then
                 frmSearch = New frmListViewSearch
             End If
+            RemoveHandler frmSearch.NextSearch, AddressOf ListNextSearch
             AddHandler frmSearch.NextSearch, AddressOf ListNextSearch
             Try
                 If FindForm() IsNot Nothing Then
@@ -744,7 +746,7 @@ Public Class RiverLsitView : Inherits System.Windows.Forms.ListView
             Next
 
             For i As Integer = intStartRow To intEndRow
-                For jidx As Integer = 0 To Columns.Count - 1
+                For jidx As Integer = 0 To Math.Min(Columns.Count - 1, Items(i).SubItems.Count - 1)
                     Dim ListItem As ListViewItem.ListViewSubItem = Items(i).SubItems(jidx)
                     If InStr(ListItem.Text, strKeyword) > 0 Then
                         intStartRow = i
@@ -872,6 +874,10 @@ Public Class RiverLsitView : Inherits System.Windows.Forms.ListView
 
             RaiseEvent evFliterComplite(Me, New System.EventArgs)
         Catch ex As Exception
+            If blnFilterUseTF = False Then
+                EndUpdate()
+                blnFilterUseTF = True
+            End If
             Throw ex
         Finally
         End Try
