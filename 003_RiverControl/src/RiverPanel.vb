@@ -115,7 +115,7 @@ Public Class RiverPanel
                 End If
                 e.Graphics.SmoothingMode = SmoothingMode.HighSpeed
                 FillRoundedRectangle(e.Graphics, rctDraw, intDiam, brushBG)
-                FillRoundedRectangle(e.Graphics, rctGradient, intDiam, brushGradient)
+                FillRoundedRectangle(e.Graphics, rctGradient, Math.Min(intDiam, Math.Min(rctGradient.Width, rctGradient.Height)), brushGradient)
                 e.Graphics.SmoothingMode = SmoothingMode.AntiAlias
                 DrawRoundedRectangle(e.Graphics, rctDraw, intDiam, penOutLine)
             End If
@@ -124,6 +124,7 @@ Public Class RiverPanel
             ' painted.
             RcReport.fnErrorReportMyself("RiverPanel", ex, "")
         Finally
+            brushTransparent.Dispose()
             brushBG.Dispose()
             penOutLine.Dispose()
             brushGradient.Dispose()
