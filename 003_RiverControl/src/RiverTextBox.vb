@@ -181,8 +181,8 @@ Partial Public Class RiverTextBox
                         If value.Split(".").Length = 1 Then
                             Me.Text = IIf(blnPlusTF, "+", "") & RcUserLib.fnFormatComma(value)
                         Else
-                            Me.Text = IIf(blnPlusTF, "+", "") & RcUserLib.fnFormatComma(value) & "." & _
-                                        value.Split(".")(1).Length
+                            Me.Text = IIf(blnPlusTF, "+", "") & RcUserLib.fnFormatComma(value.Split(".")(0)) & "." & _
+                                        value.Split(".")(1)
                         End If
                     End If
                 Else
@@ -417,7 +417,7 @@ Partial Public Class RiverTextBox
             Or InStr(Me.Name.ToLower, "url") > 0 Or InStr(Me.Name.ToLower, "homepage") > 0 _
             Then
             Me.ImeMode = Windows.Forms.ImeMode.Alpha
-        Else
+        ElseIf Not blnOnlyNumberTF Then
             Me.ImeMode = Windows.Forms.ImeMode.Inherit
         End If
         ' Runs after the reformatting above, so the whole new text is selected.
