@@ -390,6 +390,7 @@ Public Class TranPrint
         Dim printdialog As New PrintDialog
         Dim settings As New Printing.PrinterSettings()
         AddHandler printDoc.PrintPage, AddressOf pd_PrintPage
+        Call initPrint()
 
         Try
             If isPrintSettingTF Then
@@ -438,6 +439,8 @@ Public Class TranPrint
         myEncoderParameters.Param(0) = myEncoderParameter
 
         img.Save(strFileName, jgpEncoder, myEncoderParameters)
+        g.Dispose()
+        img.Dispose()
     End Sub
     ''' <summary>
     ''' Returns Nothing when no installed encoder matches.
@@ -852,7 +855,7 @@ Public Class TranPrint
                 If blnSplitPrintTF = False Then
                     '/* 비고 */
                     g.DrawString("비고", fnt_Header, Brushes.Black, XYPOS_X + 4, sngYPosCurrent + 6, strNear)
-                    rect = New RectangleF(XYPOS_X + 4, sngYPosCurrent + 10, sngWidth - 8, sngHeight - sngYPosCurrent + 10)
+                    rect = New RectangleF(XYPOS_X + 4, sngYPosCurrent + 10, sngWidth - 8, sngHeight - sngYPosCurrent)
                     g.DrawString(strEtcMemo, fnt_Contents, Brushes.Black, rect, strNearTop)
 
                     ' In portrait this puts the frame bottom at 287 mm, 10 mm above the page edge,
@@ -894,6 +897,7 @@ Public Class TranPrint
         Dim intLenNum As Integer, i As Integer, intDotNum As Integer
         Dim blTemp As Boolean = False, blNegative As Boolean = False
         Dim blFloat As Boolean = False
+        Dim blGroup As Boolean = False
 
         ' Works on the text form of the number. The loops read it left to right while i counts
         ' each character's distance from the right end, starting at 1.
@@ -933,13 +937,14 @@ Public Class TranPrint
                             strOutput = strOutput + "십"
                     End Select
                     blTemp = True
+                    blGroup = True
 
                 ElseIf blFloat = True Then
                     strOutput = strOutput + "영"
                 Else
-                    ' A zero in the integer part writes nothing but still reaches the group-unit
-                    ' check below.
-                    blTemp = True
+                    ' A zero in the integer part writes nothing and reaches the group-unit check
+                    ' below only when its group already has a nonzero digit.
+                    blTemp = blGroup
 
                 End If
 
@@ -950,12 +955,15 @@ Public Class TranPrint
                         Case 13
                             strOutput = strOutput + "조"
                             blTemp = False
+                            blGroup = False
                         Case 9
                             strOutput = strOutput + "억"
                             blTemp = False
+                            blGroup = False
                         Case 5
                             strOutput = strOutput + "만"
                             blTemp = False
+                            blGroup = False
                     End Select
                 End If
 
