@@ -14,15 +14,17 @@ Public Class WebDownloader
 
     Public Function fnDownLoad(ByVal DownFilePath As String, ByVal DownFileName As String) As Integer
 
-        Dim DestFileStream As FileStream                                'Local FileStream
+        Dim DestFileStream As FileStream = Nothing                      'Local FileStream
+        Dim DataResp As WebResponse = Nothing                           'Response
+        Dim PutStream As Stream = Nothing                               'Remote FileStream
         Dim DataBuffer(BUFFERSIZE) As Byte                              'Data Buffer
         Dim requestSize As Integer = 0                                  'Real read size
 
         Try
             ' DownFilePath must end with a separator, because the name is appended directly.
             Dim DataRq As WebRequest = WebRequest.Create(DownFilePath & DownFileName)   'Download file URL
-            Dim DataResp As WebResponse = DataRq.GetResponse()                          'Create response
-            Dim PutStream As Stream = DataResp.GetResponseStream                        'Remote FileStream
+            DataResp = DataRq.GetResponse()                                             'Create response
+            PutStream = DataResp.GetResponseStream                                      'Remote FileStream
 
             ' FileMode.Create overwrites any existing file. The KB folder must already exist, or
             ' the exception goes to the error report.
@@ -49,6 +51,9 @@ Public Class WebDownloader
             DataResp.Close()
             Threading.Thread.Sleep(50)
         Catch ex As Exception
+            If DestFileStream IsNot Nothing Then DestFileStream.Close()
+            If PutStream IsNot Nothing Then PutStream.Close()
+            If DataResp IsNot Nothing Then DataResp.Close()
             RcReport.fnErrorReportMyself("WebDownloader:fnDownLoad", ex, "")
         End Try
     End Function
