@@ -85,9 +85,9 @@ Public Class ListViewColumnSorter
             ' When both items carry a Tag, a String tag ranks its item last. This is returned
             ' before the direction is applied, so such rows stay at the bottom in both orders.
             If Not (listviewX.Tag Is Nothing Or listviewY.Tag Is Nothing) Then
-                If listviewX.Tag.GetType().ToString() = "System.String" Then
+                If listviewX.Tag.GetType().ToString() = "System.String" And listviewY.Tag.GetType().ToString() <> "System.String" Then
                     Return 1
-                ElseIf listviewY.Tag.GetType().ToString() = "System.String" Then
+                ElseIf listviewY.Tag.GetType().ToString() = "System.String" And listviewX.Tag.GetType().ToString() <> "System.String" Then
                     Return -1
                 End If
             End If
@@ -102,11 +102,11 @@ Public Class ListViewColumnSorter
 
             ' Commas and the two listed symbols are stripped first, so "1,200" and "300" compare
             ' as 1200 and 300. Numbers take priority over dates, and dates over case-insensitive
-            ' text. Equal numbers or dates give -1, not 0.
+            ' text. Equal numbers or dates give 0.
             If IsNumeric(CType(listviewX.SubItems(ColumnToSort).Text, String).Replace(",", "").Replace("\", "").Replace("원", "")) And IsNumeric(CType(listviewY.SubItems(ColumnToSort).Text, String).Replace(",", "").Replace("\", "").Replace("원", "")) Then
-                compareResult = IIf(CDbl(CType(listviewX.SubItems(ColumnToSort).Text, String).Replace(",", "").Replace("\", "").Replace("원", "")) > CDbl(CType(listviewY.SubItems(ColumnToSort).Text, String).Replace(",", "").Replace("\", "").Replace("원", "")), 1, -1)
+                compareResult = CDbl(CType(listviewX.SubItems(ColumnToSort).Text, String).Replace(",", "").Replace("\", "").Replace("원", "")).CompareTo(CDbl(CType(listviewY.SubItems(ColumnToSort).Text, String).Replace(",", "").Replace("\", "").Replace("원", "")))
             ElseIf IsDate(CType(listviewX.SubItems(ColumnToSort).Text, String)) And IsDate(CType(listviewY.SubItems(ColumnToSort).Text, String)) Then
-                compareResult = IIf(CDate(CType(listviewX.SubItems(ColumnToSort).Text, String)) > CDate(CType(listviewY.SubItems(ColumnToSort).Text, String)), 1, -1)
+                compareResult = CDate(CType(listviewX.SubItems(ColumnToSort).Text, String)).CompareTo(CDate(CType(listviewY.SubItems(ColumnToSort).Text, String)))
             Else
                 compareResult = ObjectCompare.Compare(CType(listviewX.SubItems(ColumnToSort).Text, String), CType(listviewY.SubItems(ColumnToSort).Text, String))
             End If
