@@ -147,8 +147,12 @@ Public Class frmInnoPayCancelReq
             Dim strMD As String = RcUserLib.fnGetMD5("YOUR_HASH_KEY" & strBankCode & txtAccountNumber.Text)
             Dim strCsidRet As String = RcUserLib.fnHttpWebReq("http://bankname.example/kb/getBankingName.aspx?mnrcvBnkCd=" & Uri.EscapeDataString(strBankCode) & "&mnrcvAcno=" & Uri.EscapeDataString(txtAccountNumber.Text) & "&hash=" & strMD, "", "POST", "UTF-8", "")
 
-            strResult = strCsidRet.Substring(0, 2)
-            strName = strCsidRet.Substring(2)
+            If strCsidRet.Length >= 2 Then
+                strResult = strCsidRet.Substring(0, 2)
+                strName = strCsidRet.Substring(2)
+            Else
+                strName = "예금주를 조회할 수 없습니다. 잠시 후 다시 시도하여 주세요."
+            End If
 
         Catch ex As Exception
             fnErrorReport(Me.Text, ex)
