@@ -132,6 +132,33 @@ Public Class MemberJobTests
         Assert.Equal("20,000원", summary("Uncollect"))
     End Sub
 
+    ' 납부 등록 of 헬스 3개월 with the member's sportswear rental (10,000 a month): the rental is charged
+    ' for each of the program's three months.
+    <Fact>
+    Public Sub PaymentChargesTheRentalForEveryMonthOfTheProgram()
+        sbLogin("fitowner")
+        Dim intMemberKey As Integer = fnMemberAdd(fnNewName())
+        Using frm As New GalnoZo.frmMemberProgramAdd(intMemberKey)
+            sbAnswering(AddressOf frm.Show)
+            frm.lvProduct.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "헬스 3개월").Selected = True
+            sbAnswering(Sub() sbClick(frm.btnOk))
+        End Using
+        Dim intWearKey As Integer = CInt(GalnoZo.DBCONN.fnGetExecProcScalar(0, "CS_USER_WEAR_INSERT", New SqlParameter("@UserKey", GalnoZo.VARS.VARS_LOGIN_USER_KEY),
+            New SqlParameter("@WearKey", 0), New SqlParameter("@WearName", "운동복 " & intMemberKey), New SqlParameter("@WearPrice", 10000), New SqlParameter("@WearDeposit", 0)))
+        GalnoZo.DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_WEAR_INSERT", New SqlParameter("@UserKey", GalnoZo.VARS.VARS_LOGIN_USER_KEY),
+            New SqlParameter("@MemberWearKey", 0), New SqlParameter("@MemberKey", intMemberKey), New SqlParameter("@WearKey", intWearKey),
+            New SqlParameter("@StartDate", Now), New SqlParameter("@EndDate", Now.AddMonths(3)), New SqlParameter("@WearPrice", 10000), New SqlParameter("@WearDeposit", 0))
+
+        Using frm As New GalnoZo.frmMemberPaymentAdd(intMemberKey)
+            sbAnswering(AddressOf frm.Show)
+            frm.cboMemberProgram.SelectedIndex = 1
+            frm.cboMemberWear.SelectedIndex = 1
+            sbAnswering(Sub() sbClick(frm.btnOk))
+        End Using
+        Assert.Contains(messages, Function(m) m.Contains("납부가 완료되었습니다."))
+        Assert.Equal(180000 + 3 * 10000, CInt(fnRow("CS_MEMBER_PAYMENT_SELECT_SUM", intMemberKey)("PayPrice")))
+    End Sub
+
     ' 수납자 left at the owner (the login's own name): the payment keeps it.
     <Fact>
     Public Sub PaymentKeepsTheOwnerAsReceiver()
