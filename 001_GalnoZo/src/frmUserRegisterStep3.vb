@@ -21,7 +21,7 @@ Public Class frmUserRegisterStep3
         Return fnGetMD5("ho" & txtUserPwd.Text & "use")
     End Function
     Public Function fnGetUserPwdMask() As String
-        Return txtUserPwd.Text.Substring(0, 2) & StrDup(txtUserPwd.Text.Length - 2, "●")
+        Return StrDup(6, "●")
     End Function
 
     Private Sub btnOk_Click(sender As Object, e As EventArgs) Handles btnOk.Click
