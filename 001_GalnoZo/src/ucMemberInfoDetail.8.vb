@@ -508,8 +508,8 @@ Partial Public Class ucMemberInfoDetail
     Private Sub lvMemberProgram_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lvMemberInfoProgram.SelectedIndexChanged
 
         ' intMemberDataKey is shared by the program, payment and reservation lists, so it holds
-        ' the key from whichever list last changed its selection. Program modify only checks it
-        ' against 0; program remove and the payment routines reload it from their own list first.
+        ' the key from whichever list last changed its selection. The program, payment and reservation
+        ' modify and remove routines reload it from their own list first.
         If lvMemberInfoProgram.SelectedItems.Count = 0 Then
             Me.intMemberDataKey = 0
 
@@ -560,6 +560,8 @@ Partial Public Class ucMemberInfoDetail
     End Sub
 
     Private Sub sbMemberProgramModify()
+
+        Call lvMemberProgram_SelectedIndexChanged(Me, EventArgs.Empty)
 
         If intMemberDataKey = 0 Then
             FUNC_MSGBOX.ShowMsg("수정할 프로그램을 먼저 선택하여 주세요.", MsgBoxStyle.Exclamation)
