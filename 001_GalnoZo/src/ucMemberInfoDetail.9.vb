@@ -14,12 +14,14 @@ Partial Public Class ucMemberInfoDetail
         sbMemberReserveModify()
     End Sub
     Private Sub sbMemberReserveModify()
+        Call lvMemberInfoReserve_SelectedIndexChanged(Me, EventArgs.Empty)
         If FUNC_RESERVE.fnMemberReserveModify(intMemberKey, intMemberDataKey) Then
             update_info_detail()
         End If
     End Sub
 
     Private Sub btnMemberReserveRemove_Click(sender As Object, e As EventArgs) Handles btnMemberReserveRemove.Click
+        Call lvMemberInfoReserve_SelectedIndexChanged(Me, EventArgs.Empty)
         ' Deletion needs a selected row. The same 0 check guards every modify, return and delete
         ' below.
         If intMemberDataKey = 0 Then
