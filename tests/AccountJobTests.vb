@@ -109,6 +109,20 @@ Public Class AccountJobTests
         Assert.Equal("새 피트니스", GalnoZo.VARS.VARS_LOGIN_COMPANY_TITLE)
     End Sub
 
+    ' 회원 가입 step 3 (frmUserRegisterStep3): a password typed before the id check; OK opens once the id is free.
+    <Fact>
+    Public Sub PasswordTypedBeforeTheIdCheckEnablesOk()
+        Using s3 As New GalnoZo.frmUserRegisterStep3
+            s3.Show()
+            s3.txtUserPwd.Text = "new1234"
+            s3.txtUserPwd2.Text = "new1234"
+            s3.txtUserId.Text = "idchk" & fnStamp()
+            sbAnswering(Sub() sbClick(s3.btnDupliCheck))
+            Assert.Contains(messages, Function(m) m.Contains("멋진 아이디입니다."))
+            Assert.True(s3.btnOk.Enabled)
+        End Using
+    End Sub
+
     ' 공지사항 수정 on the work screen (ucCommunityList → frmNoticeModify): the saved notice shows at once.
     <Fact>
     Public Sub CompanyNoticeShowsOnTheWorkScreen()
