@@ -7,6 +7,7 @@ Public Class ucMemberRuntimeStatus
     Dim intMemberKey As Integer = 0
     Dim selectMember As ucMemberItemRunTime
     Private FORM_LOAD_COMPLETE_TF As Boolean = False
+    Private blnReloadPending As Boolean = False
 
 
     Private Sub ucMemberRuntimeStatus_Load(sender As Object, e As EventArgs) Handles Me.Load
@@ -27,9 +28,10 @@ Public Class ucMemberRuntimeStatus
             Exit Sub
         End If
 
-        ' A refresh asked for while a load is running only requests cancellation and returns. No
-        ' second load is queued, so the running one decides what is shown.
+        ' A refresh asked for while a load is running requests cancellation and returns. A second
+        ' load is queued and starts once the running one has finished.
         If BackgroundWorker1.IsBusy Then
+            blnReloadPending = True
             BackgroundWorker1.CancelAsync()
             Exit Sub
         End If
@@ -59,6 +61,10 @@ Public Class ucMemberRuntimeStatus
 
         Call UpdateListPanel()
 
+        If blnReloadPending Then
+            blnReloadPending = False
+            Call update_list()
+        End If
     End Sub
 
     ''' <summary>
