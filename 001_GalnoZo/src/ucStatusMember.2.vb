@@ -12,6 +12,7 @@ Partial Public Class ucStatusMember
     Public WithEvents btnMemberPrint As RiverControl.RiverButtonTop
     Public WithEvents btnPrintReProgram As RiverControl.RiverButtonTop
     Public WithEvents btnPrintReReg As RiverControl.RiverButtonTop
+    Private blnReloadPending As Boolean = False
 
     Private Sub ucSms_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         btnMemberSms.Enabled = VARS_SMS_TF
@@ -42,10 +43,19 @@ Partial Public Class ucStatusMember
     Private Sub update_list()
         If FORM_LOAD_COMPLETE_TF = True Then
             ' RunWorkerAsync throws if the worker is still running, so a tab change during a load
-            ' is dropped rather than queued.
+            ' is queued and starts once that load has finished.
             If Not BackgroundWorker1.IsBusy() Then
                 BackgroundWorker1.RunWorkerAsync()
+            Else
+                blnReloadPending = True
             End If
+        End If
+    End Sub
+
+    Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If blnReloadPending Then
+            blnReloadPending = False
+            Call update_list()
         End If
     End Sub
 
