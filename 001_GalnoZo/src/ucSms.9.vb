@@ -21,11 +21,11 @@ Partial Public Class ucSms
             Dim strInfoText As String = ""
             If rsMessageDiv.Checked = True Then
 
-                ' An attached file always makes it MMS. Otherwise 80 or more bytes is LMS and
-                ' anything shorter is SMS. For example, 12 members at an LMS price of 30 cost 360.
+                ' An attached file always makes it MMS. Otherwise more than 80 bytes is LMS and
+                ' anything up to 80 is SMS. For example, 12 members at an LMS price of 30 cost 360.
                 If strMmsFileName.Length > 0 Then
                     intSendPrice = intSendPeople * intPriceMms
-                ElseIf intSmsByteCount >= 80 Then
+                ElseIf intSmsByteCount > 80 Then
                     intSendPrice = intSendPeople * intPriceLms
                 Else
                     intSendPrice = intSendPeople * intPriceSms
