@@ -194,7 +194,7 @@ Partial Public Class ucSms
             Dim intCash As Integer = 0
 
             ' The kind is worked out as sbContentsPriceCal prices it; strTransType only says 문자 or 카카오톡.
-            Select Case If(rsMessageDiv.Checked, If(strMmsFileName.Length > 0, "MMS", If(intSmsByteCount >= 80, "LMS", "SMS")), If(strKakaoTempCode.Length > 0, "TALK", "TALKF"))
+            Select Case If(rsMessageDiv.Checked, If(strMmsFileName.Length > 0, "MMS", If(intSmsByteCount > 80, "LMS", "SMS")), If(strKakaoTempCode.Length > 0, "TALK", "TALKF"))
                 Case "SMS"
                     intCash = (intSuccess * intPriceSms)
                 Case "LMS"
