@@ -129,6 +129,19 @@ Public Class GalnoZoFormsTests
         Assert.Equal(12, CInt(fnDetail(CInt(dt.Rows(0)("MemberKey")))("BirthMonth")))
     End Sub
 
+    ' A tab chosen while the first tab's list still loads gets its own list once that load ends.
+    <Fact>
+    Public Sub MemberListTabChosenDuringALoadIsLoaded()
+        Using host As New Form, uc As New GalnoZo.ucMemberList
+            host.Controls.Add(uc)
+            host.Show()
+            Assert.True(uc.BackgroundWorker1.IsBusy)
+            uc.TabControl1.SelectedTab = uc.TabPage1
+            sbWait(uc.BackgroundWorker1)
+            Assert.NotEmpty(uc.lvMember.Items)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub MemberListKeywordSearchAndMemberReservationsLoadThroughTheirHandlers()
         Dim strName As String = fnUnique("직장")

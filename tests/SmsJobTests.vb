@@ -163,6 +163,20 @@ Public Class SmsJobTests
         Assert.Equal(intBefore - 20, GalnoZo.FUNC_SMS.fnGetSmsMoney())
     End Sub
 
+    ' On the send tab an 80-byte text is a short message priced as SMS (20원), as fnSmsSend sends and charges it.
+    <Fact>
+    Public Sub EightyByteTextIsShownAndPricedAsSms()
+        sbLogin(140)
+        Using host As New Form With {.Size = New Size(1450, 750)}
+            Dim uc As GalnoZo.ucSms = fnShowSms(host, "tabSmsSend")
+            uc.chkAdverTF.Checked = False
+            uc.lvSmsMember.Items(0).Checked = True
+            uc.txtContents.Text = New String("a"c, 80)
+            Assert.Equal("단문 (80/80)", uc.txtSmsDiv.Text)
+            Assert.Equal("1명 (비용 20원)", uc.txtMemberCount.Text)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub SendWithAnEmptyMessageOrNoSenderNumberIsCaught()
         sbLogin(140)
