@@ -209,8 +209,8 @@ Public Class frmAutoUpdater
 #Region "폴더 생성"
     Private Sub InitFolder(strPath As String, strName As String)
         Try
-            If Not Directory.Exists(Application.StartupPath & "\" & strPath & strName) Then
-                Directory.CreateDirectory(Application.StartupPath & "\" & strPath & strName)
+            If Not Directory.Exists(Application.StartupPath & "\" & strPath & "\" & strName) Then
+                Directory.CreateDirectory(Application.StartupPath & "\" & strPath & "\" & strName)
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation)
