@@ -30,18 +30,20 @@ Public Class WebDownloader
             ' the exception goes to the error report.
             DestFileStream = New FileStream(Application.StartupPath + "\KB\" + DownFileName, FileMode.Create)   'Create local file
             intFileSize = 0
+            intReadByte = 0
 
             Do
 
                 requestSize = PutStream.Read(DataBuffer, OFFSET, BUFFERSIZE)            'Read Real bytes to Data Buffer
                 DestFileStream.Write(DataBuffer, OFFSET, requestSize)                   'Save content to file
-                ' Each non-empty read counts as one whole KB, rounded up. A 300-byte read adds 1,
-                ' and the final zero-byte read adds 0, so sizes are read counts rather than exact
-                ' kilobytes.
-                intFileSize += Math.Ceiling(requestSize / 1024)                         'Calculate save size
+                ' Sizes are the bytes read so far in whole KB, rounded up, so a short read adds
+                ' nothing until the bytes fill the next KB.
+                Dim intPrevSize As Integer = intFileSize
+                intReadByte += requestSize
+                intFileSize = Math.Ceiling(intReadByte / 1024)                          'Calculate save size
                 ' Never reset, so this total grows across every call.
-                intAllFileSize += Math.Ceiling(requestSize / 1024)
-                RaiseEvent DataReceived(Math.Ceiling(requestSize / 1024))               'Raised Event
+                intAllFileSize += intFileSize - intPrevSize
+                RaiseEvent DataReceived(intFileSize - intPrevSize)                      'Raised Event
                 ' Lets the form repaint while the download runs on the UI thread.
                 Application.DoEvents()                                                  'Process pending messages
             Loop While requestSize <> 0                                                 'No Read bytes (File End)
