@@ -135,6 +135,31 @@ Public Class ListDialogTests
         frm.btnNext_Click(Nothing, EventArgs.Empty)
         Assert.Equal({"홍길동|False"}, arrCalls.ToArray)
     End Sub
+
+    <Fact>
+    Public Sub SearchFromTheListSelectsTheFirstMatchPastShortRows()
+        Dim frmOwner As New Form
+        Dim lv As New RiverLsitView
+        frmOwner.Controls.Add(lv)
+        frmOwner.Show()
+        lv.Columns.Add("이름", 80)
+        lv.Columns.Add("메모", 80)
+        lv.Items.Add(New ListViewItem("가"))
+        lv.Items.Add(New ListViewItem({"나", "홍길동"}))
+        lv.Items.Add(New ListViewItem({"다", "홍길동"}))
+        ' Opened twice, as F3 pressed again while the box is open.
+        lv.mnuSearchList.PerformClick()
+        lv.mnuSearchList.PerformClick()
+        Dim frm As frmListViewSearch = CType(GetType(RiverLsitView).GetField("frmSearch", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(lv), frmListViewSearch)
+        Try
+            frm.txtKeyword.Text = "홍길동"
+            frm.btnNext_Click(Nothing, EventArgs.Empty)
+            Assert.Equal({"나"}, lv.SelectedItems.Cast(Of ListViewItem).Select(Function(i) i.Text).ToArray)
+        Finally
+            frm.Close()
+            frmOwner.Dispose()
+        End Try
+    End Sub
 End Class
 
 Public Class NameAuthWaitingTests
