@@ -1313,7 +1313,7 @@ Public Class frmConfigMessage
     End Sub
 
     Private Sub sbAutoTalkModify()
-        If intKey = 0 Then
+        If intKey = 0 Or lvTalk.SelectedItems.Count = 0 Then
             ShowMsg("수정할 알림톡 항목을 먼저 선택하여 주세요.", MsgBoxStyle.Exclamation)
             Exit Sub
         End If
