@@ -593,7 +593,7 @@ Partial Public Class ucCommunityList
             ' The refresh and the work-log entry happen only when the procedure reports more than
             ' zero rows changed. On zero the list stays as it was.
             If intResult > 0 Then
-                fnAddWorking(WORK_INSERT, "업무일지 상태 변경", 0)
+                fnAddWorking(WORK_UPDATE, "업무일지 상태 변경", 0)
                 update_list()
             End If
         Catch ex As Exception
