@@ -365,6 +365,31 @@ Public Class AccountJobTests
         End Using
     End Sub
 
+    ' 업무 › 업무일지: marking a log read is written to the work log as an update.
+    <Fact>
+    Public Sub BusinessLogStatusChangeIsLoggedAsUpdate()
+        Assert.True(fnLogin("statfit", "fit1234"))
+        Dim strDesc As String = "상태 변경 " & fnStamp()
+        Using frm As New GalnoZo.frmBizLogAdd
+            frm.Show()
+            frm.txtBizLogDesc.Text = strDesc
+            sbAnswering(Sub() sbClick(frm.btnOk))
+        End Using
+        Dim dt As DataTable = GalnoZo.DBCONN.fnGetExecProcSelect(0, "CS_BIZLOG_SELECT", New SqlParameter("@UserKey", GalnoZo.VARS.VARS_LOGIN_USER_KEY),
+                                New SqlParameter("@ReadLoginKey", 0), New SqlParameter("@Keyword", strDesc))
+        Dim dtmStart As DateTime = DateTime.Now.AddSeconds(-1)
+        Using frm As New GalnoZo.frmBizLogAdd(CInt(dt.Rows(0)("BizLogKey")))
+            frm.Show()
+            sbAnswering(Sub() sbClick(frm.btnRead))
+        End Using
+        Dim rows = GalnoZo.DBCONN.fnGetExecProcSelect(0, "CS_USER_WORKLOG_SELECT", New SqlParameter("@UserKey", GalnoZo.VARS.VARS_LOGIN_USER_KEY),
+                                New SqlParameter("@StartDate", Now.Date), New SqlParameter("@EndDate", Now.Date),
+                                New SqlParameter("@SearchKeyword", "업무일지 상태 변경")).Rows.Cast(Of DataRow)().
+                   Where(Function(r) CDate(r("WorkDate")) >= dtmStart).ToList()
+        Assert.NotEmpty(rows)
+        Assert.All(rows, Sub(r) Assert.Equal(GalnoZo.FUNC_WORKLOG.WORK_UPDATE, CInt(r("WorkDiv"))))
+    End Sub
+
     ' 회원 통계 › 월별 인원: March 2025 of the seed has two new members and two payments.
     <Fact>
     Public Sub MonthlyMemberStatisticsCountTheSeededMonth()
