@@ -3,7 +3,7 @@ Imports System.Reflection
 Imports Xunit
 
 ''' <summary>
-''' Account, lookup, work-tool, customer-centre and statistics jobs (gaps/jobs.md A4, A5, P1, L3, M, O) through the
+''' Account, lookup, work-tool, customer-centre and statistics jobs through the
 ''' program's own forms against the data server stand-in (stubs/DataServer/procs_account.sql) and its
 ''' seed: statfit / fit1234 (account 150: members and payments of March-April 2025), pwdfit / fit1234
 ''' (account 151, its password reset on each load).

@@ -3,7 +3,7 @@ Imports System.Reflection
 Imports Xunit
 
 ''' <summary>
-''' Member, program, payment and point jobs (gaps/jobs.md C4, C1, D1, E1, D6, C12) through the
+''' Member, program, payment and point jobs through the
 ''' program's own forms against the data server stand-in (stubs/DataServer/procs_members.sql) and its
 ''' seed: fitowner / fit1234 (account 100, no member limit), limitfit / fit1234 (account 102, paid
 ''' limit of 1 member, already reached). What a job left behind is read back with the procedures the

@@ -2,8 +2,8 @@ Imports System.Data.SqlClient
 Imports Xunit
 
 ''' <summary>
-''' Member-list tabs and the program pause, walked through the program's own forms and screens
-''' (gaps/jobs.md C3 [만기 예정] and [일괄 수정], D4) against the data server stand-in and its seeded
+''' Member-list tabs [만기 예정] and [일괄 수정] and the program pause, walked through the program's own
+''' forms and screens against the data server stand-in and its seeded
 ''' gym account 100: a member is registered, given 헬스 1개월 and paid, as a user would.
 ''' </summary>
 <Collection("DataServer")>

@@ -5,7 +5,7 @@ Imports RiverControl
 Imports Xunit
 
 ''' <summary>
-''' Printing and Excel export (gaps/jobs.md Q). The printer is the CUPS-PDF queue "PDF" that
+''' Printing and Excel export. The printer is the CUPS-PDF queue "PDF" that
 ''' stubs/cups/start.sh sets up (the fixture runs it; .ci/run runs it before the tests, so that the
 ''' text fix it installs for libgdiplus is in this process too). Printed documents land in /tmp/cups-pdf.
 ''' </summary>

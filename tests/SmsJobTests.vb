@@ -3,7 +3,7 @@ Imports System.Reflection
 Imports Xunit
 
 ''' <summary>
-''' Messaging jobs (gaps/jobs.md N) through the program's own code (FUNC_SMS, the credit-purchase forms,
+''' Messaging jobs through the program's own code (FUNC_SMS, the credit-purchase forms,
 ''' RcSms) against the data server stand-in and its messaging accounts (stubs/DataServer/seed_sms.sql,
 ''' reset on each load): 140 with 1,000원, sender 0214000000 and members 1401/1402; 141 with 30원 and
 ''' sender 0214100000. Prices: SMS 20원, LMS 50원, 알림톡 15원.

@@ -1,4 +1,4 @@
-' Stands in for the outside message gateways the program reaches (gaps/server.md (c) 8, 10, 11, 14), called by
+' Stands in for the outside message gateways the program reaches, called by
 ' Program.fnRoute before the static files:
 ' - the SMS/ARS gateway: GET sms-gateway.example/Service/ARS/ArsRequest.aspx (the voice call is recorded, not made);
 ' - the Kakao agency API: GET bizmsg.example/Service/BizTalk/<Page>.aspx, JSON {code, message, data};

@@ -1,4 +1,4 @@
-' Stands in for the outside HTTP servers the program reaches (gaps/server.md §0 and (c)), run by start.sh:
+' Stands in for the outside HTTP servers the program reaches, run by start.sh:
 ' - the data service: POST /Service/App/V3_SelectData.aspx on the hosts DBREQ, RcDbReq and frmAutoUpdater name.
 '   Field p is the AES-encrypted query string (qry=proc&auth=..&time=..&name=value...); the named procedure
 '   runs on MariaDB and the answer is an XML DataSet with an inline schema: table item (the rows) and table

@@ -1,5 +1,5 @@
--- Stand-in procedures on the path from start to the main window (gaps/server.md §0 'Calls made just
--- to reach the main window'). The data server (Program.vb) calls each with every parameter it
+-- Stand-in procedures on the path from start to the main window.
+-- The data server (Program.vb) calls each with every parameter it
 -- declares: parameter p_X takes the request's field X, and a field the request left out is NULL.
 -- Filters treat NULL (and the code's own "all" values) as no filter.
 

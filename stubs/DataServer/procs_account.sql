@@ -1,7 +1,7 @@
 -- Stand-in procedures for the account and its staff logins, the settings and lookup lists, the work
 -- tools (notice, plans, business log, memos), the vendor's customer centre, the card terminal, the
--- service billing, the vendor's infrastructure, and the statistics the status screens draw
--- (gaps/server.md (b)). Tables in schema_account.sql; the login path itself is procs.sql's.
+-- service billing, the vendor's infrastructure, and the statistics the status screens draw.
+-- Tables in schema_account.sql; the login path itself is procs.sql's.
 -- As in procs.sql: parameter p_X is the request's field X, NULL when the request left it out.
 -- Billing stays unpaid here: nothing marks a payment paid, and no procedure grants a licence.
 

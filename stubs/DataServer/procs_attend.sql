@@ -1,7 +1,7 @@
 -- Stand-in procedures for attendance (check-in at the kiosk, the card reader and by hand), lockers,
 -- sportswear, coaching, body composition and reservations, the settings the kiosk forms read and the
 -- set-up lists these jobs use (locker banks, wear kinds, coaching templates, reservation rooms and
--- slots) (gaps/server.md (b)). Tables in schema_attend.sql; members and programs are schema.sql's,
+-- slots). Tables in schema_attend.sql; members and programs are schema.sql's,
 -- their status functions procs_members.sql's, the message queue procs_sms.sql's.
 -- As in procs.sql: parameter p_X is the request's field X, NULL when the request left it out.
 -- A program is valid today when it has started and procs_members.sql's fnProgramStatus finds it

@@ -1,4 +1,4 @@
--- Stand-in procedures for members, member programs, payments and points (gaps/server.md (b)), and the
+-- Stand-in procedures for members, member programs, payments and points, and the
 -- member insert/update of frmMemberAddFit / frmMemberModify. Called by the data server (Program.vb)
 -- with every parameter declared: p_X takes the request's field X, a field left out is NULL.
 -- NULL and the code's "all" values ('' / "0" / "-1") filter nothing.

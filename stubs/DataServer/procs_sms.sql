@@ -1,5 +1,4 @@
--- Stand-in procedures for messaging (gaps/server.md (b) 'SMS / Kakao / fax / push / sender numbers / auto
--- messages'), with the account procedures those jobs read (balance and prices, phishing and advert
+-- Stand-in procedures for messaging, with the account procedures those jobs read (balance and prices, phishing and advert
 -- counters) and the SMS credit purchase (billing: it stays unpaid). Tables: schema_sms.sql.
 -- A message is stored with its state (Result -1 = queued) and is never sent out. Sends are charged from
 -- account.SmsMoney by kind (msg_price). Result codes of CS_SMS_SEND / CS_TALK_SEND / CS_SMS_FAX_SEND are

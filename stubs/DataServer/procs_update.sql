@@ -1,4 +1,4 @@
--- Stand-in procedures for the updaters (gaps/server.md (b) 'server/infra'): the update allowance that
+-- Stand-in procedures for the updaters: the update allowance that
 -- GalnoZo's start-up check reads (RcAutoUpdate) and the per-file update log JaldaNor posts after each
 -- file. Tables CO_CALROFEN.project and CO_CALROFEN.update_log are schema_account.sql's; the GALNOZO row
 -- is seed_update.sql's. As in procs.sql: parameter p_X is the request's field X, NULL when left out.

@@ -1,7 +1,7 @@
--- Stand-in for the data service's databases (gaps/server.md (b2)): the tenant database `galnozo`
+-- Stand-in for the data service's databases: the tenant database `galnozo`
 -- (procedures called without a prefix) and the vendor databases the code names as prefixes
 -- (CO_CALROFEN.., CO_PG..). Loaded by start.sh on every start: every statement is idempotent.
--- Other issues add their tables in schema_*.sql files beside this one.
+-- Other tables are in the schema_*.sql files beside this one.
 
 CREATE DATABASE IF NOT EXISTS galnozo CHARACTER SET utf8mb4 COLLATE utf8mb4_general_ci;
 CREATE DATABASE IF NOT EXISTS CO_CALROFEN CHARACTER SET utf8mb4 COLLATE utf8mb4_general_ci;
@@ -206,7 +206,7 @@ CREATE TABLE IF NOT EXISTS member_attend (
 
 USE CO_CALROFEN;
 
--- Direct SQL Server logins: kept empty so every call takes the HTTP path (server.md §0).
+-- Direct SQL Server logins: kept empty so every call takes the HTTP path.
 CREATE TABLE IF NOT EXISTS server (
   ServerKey INT PRIMARY KEY, ConnId VARCHAR(200) NOT NULL, ConnPwd VARCHAR(200) NOT NULL,
   ServerAddr VARCHAR(200) NOT NULL, ConnDb VARCHAR(100) NOT NULL

@@ -1,6 +1,6 @@
 -- Stand-in tables for the account, its staff logins and settings, the lookup lists, the work tools
 -- (notice, plans, business log, memos), the card terminal, InnoPay, the vendor's customer centre and
--- the vendor's infrastructure rows (gaps/server.md (b) and (b2)), beside schema.sql. Loaded by
+-- the vendor's infrastructure rows, beside schema.sql. Loaded by
 -- start.sh after schema.sql; every statement is idempotent. Statistics keep nothing here: the
 -- procedures in procs_account.sql count and sum the rows of the member and payment tables.
 

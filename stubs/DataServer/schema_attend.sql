@@ -1,5 +1,5 @@
 -- Stand-in tables for attendance, lockers, sportswear, coaching, body composition and reservations
--- (gaps/server.md (b2)), beside schema.sql. Loaded by start.sh after schema.sql; idempotent.
+-- beside schema.sql. Loaded by start.sh after schema.sql; idempotent.
 -- member_attend is schema.sql's table, given here the columns the attendance screens read.
 -- member.KioskPwd / PhotoRegDate and member_card (b2) are the kiosk's and card reader's look-up keys.
 

@@ -1,4 +1,4 @@
--- Stand-in columns for members, member programs, payments and points (gaps/server.md (b) and (b2)),
+-- Stand-in columns for members, member programs, payments and points,
 -- beside schema.sql. Loaded by start.sh after schema.sql; idempotent.
 -- Nothing here stores an answer: point balances, unpaid sums, end dates and member status are
 -- worked out from these rows by the procedures in procs_members.sql.

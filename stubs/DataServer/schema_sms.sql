@@ -1,5 +1,4 @@
--- Messaging tables of the stand-in (gaps/server.md (b) 'SMS / Kakao / fax / push / sender numbers / auto
--- messages', (b2) 'Messaging'): the message gateway's queues (CO_SMS, CO_SMS_FAX), the push queue
+-- Messaging tables of the stand-in: the message gateway's queues (CO_SMS, CO_SMS_FAX), the push queue
 -- (CO_NOTIFY) and the account's own message settings (galnozo). Nothing here is ever sent out: a message
 -- is a row with its state. Loaded by start.sh after schema.sql; every statement is idempotent.
 

@@ -1,5 +1,5 @@
 #!/bin/bash
-# Stands in for the vendor's update server's files (gaps/ext.md §4.3-§4.4), called by start.sh: copies the
+# Stands in for the vendor's update server's files, called by start.sh: copies the
 # built GalnoZo.exe and RiverControl.dll into www/www.updates.example/Service/Update/GalnoZo/ and writes
 # the project XML www/www.updates.example/Service/UpdateList/GalnoZo.xml that RcAutoUpdate (GalnoZo's start)
 # and JaldaNor read, listing each file with the FileVersion of the build, so nothing is newer.
