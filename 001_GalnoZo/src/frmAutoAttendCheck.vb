@@ -343,7 +343,7 @@ Public Class frmAutoAttendCheck
     ''' KeyPreview lets this form see keystrokes from a keyboard-wedge barcode reader before any
     ''' child control does. Enter submits the buffer, Esc discards it.
     ''' </summary>
-    Private Sub frmMainMdi_KeyPress(sender As Object, e As KeyPressEventArgs) Handles MyBase.KeyPress
+    Private Sub frmAutoAttendCheck_KeyPress(sender As Object, e As KeyPressEventArgs) Handles MyBase.KeyPress
         Try
             If e.KeyChar = Chr(13) Then
                 ' An empty buffer makes fnReceiveSerialDataReal return at once.

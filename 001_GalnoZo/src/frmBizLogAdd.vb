@@ -17,7 +17,7 @@ Public Class frmBizLogAdd
         intBizLogKey = BizLogKey
     End Sub
 
-    Private Sub frmPrivateMemoAdd_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmBizLogAdd_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' A new entry has nothing to mark as read, so the read button is hidden.
         If intBizLogKey > 0 Then
             UpdateList_BizLog()

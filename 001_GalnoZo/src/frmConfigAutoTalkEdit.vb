@@ -13,7 +13,7 @@ Public Class frmConfigAutoTalkEdit : Inherits frm00ShowDialog
         intTalkType = TalkType
     End Sub
 
-    Private Sub frmConfigAutoSmsEdit_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmConfigAutoTalkEdit_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Call FUNC_COMBO.fnSetAutoComboSmsSender(cboSender, "발신번호") '발신번호 콤보박스
         cboSendTime.Items.Add(New RiverControl.RcCode("오전 10시", "10"))
         cboSendTime.Items.Add(New RiverControl.RcCode("오전 11시", "11"))

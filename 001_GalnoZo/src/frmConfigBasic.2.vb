@@ -1,7 +1,7 @@
 Partial Public Class frmConfigBasic
     Inherits frm00ShowDialog
 
-    Private Sub frmServiceInfo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmConfigBasic_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             Cursor = Cursors.WaitCursor
             ' The category list is filled only for login user key 0 or when admin permission is

@@ -13,7 +13,7 @@ Public Class frmConfigCatalog
         strSeedMenu = SeedMenu
     End Sub
 
-    Private Sub frmConfigAppPoint_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmConfigCatalog_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Try
             Me.Cursor = Cursors.WaitCursor
 

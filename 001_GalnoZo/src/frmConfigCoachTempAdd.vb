@@ -28,7 +28,7 @@ Public Class frmConfigCoachTempAdd
     ''' Order matters. update_day selects the last day, which fires update_step. update_coaching
     ''' then overwrites the day and step with the stored ones.
     ''' </summary>
-    Private Sub frmMemberCoachingAdd_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub frmConfigCoachTempAdd_Load(sender As Object, e As EventArgs) Handles Me.Load
 
         '------------------------------------------------------------------------------------
 

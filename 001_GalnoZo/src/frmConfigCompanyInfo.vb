@@ -20,7 +20,7 @@ Public Class frmConfigCompanyInfo
 
     End Sub
 
-    Private Sub frmSystemCompanyInfo_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmConfigCompanyInfo_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
     End Sub
 

@@ -22,7 +22,7 @@ Public Class frmConfigMessage
 
     '-------------------------#01 초기화------------------------------
     '   (1) Sub New()                       --Public
-    '   (2) frmServiceInfo_Load             --Private
+    '   (2) frmConfigMessage_Load           --Private
     '-----------------------------------------------------------------
 
     '-------------------------#02 화면제어----------------------------
@@ -98,7 +98,7 @@ Public Class frmConfigMessage
         Me.strSeedMenu = SeedMenu
     End Sub
 
-    Private Sub frmServiceInfo_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmConfigMessage_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             Me.Cursor = Cursors.WaitCursor
 

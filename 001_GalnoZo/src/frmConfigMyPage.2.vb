@@ -19,7 +19,7 @@ Partial Public Class frmConfigMyPage
         strSeedMenu = SeedMenu
     End Sub
 
-    Private Sub frmServiceInfo_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmConfigMyPage_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             Me.Cursor = Cursors.WaitCursor
 

@@ -14,7 +14,7 @@ Public Class frmConfigProductAdd
         intProductKey = InProductKey
     End Sub
 
-    Private Sub frmConfigSubjectAdd_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub frmConfigProductAdd_Load(sender As Object, e As EventArgs) Handles Me.Load
         Call FUNC_COMBO.fnSetAutoComboProductGroup(cboProductGroup, "프로그램 그룹 선택")
 
         ' A key above zero means edit mode. The default constructor leaves the key at 0, which

@@ -22,7 +22,7 @@ Public Class frmConfigSenderNumAdd
         Me.blnExpireModeTF = ExpireModeTF
     End Sub
 
-    Private Sub frmMobileAuth_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub frmConfigSenderNumAdd_Load(sender As Object, e As EventArgs) Handles Me.Load
         If strPhoneDiv.ToUpper.Equals("ARS") Then
             txtPhoneDiv.Text = "ARS"
             txtPhone.fnSetAreaNumberType = rcPhoneBox.NumberType.WIDE

@@ -35,7 +35,7 @@ Public Class frmConfigSenderNumDocAdd
     ''' </summary>
     ''' <param name="sender">sender</param>
     ''' <param name="e">EventArgs</param>
-    Private Sub frmKsNetRegComDiv1_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub frmConfigSenderNumDocAdd_Load(sender As Object, e As EventArgs) Handles Me.Load
         update_info()
     End Sub
 

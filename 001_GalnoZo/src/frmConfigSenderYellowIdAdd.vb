@@ -10,7 +10,7 @@ Public Class frmConfigSenderYellowIdAdd
     Dim strSenderKey As String = ""
 
 #Region " Form Load "
-    Private Sub frmMobileAuth_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmConfigSenderYellowIdAdd_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         update_category()
     End Sub
 

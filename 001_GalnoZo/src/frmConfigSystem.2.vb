@@ -13,7 +13,7 @@ Partial Public Class frmConfigSystem
         strSeedMenu = SeedMenu
     End Sub
 
-    Private Sub frmServiceInfo_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmConfigSystem_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             Me.Cursor = Cursors.WaitCursor
             Dim NewItem As ListViewItem

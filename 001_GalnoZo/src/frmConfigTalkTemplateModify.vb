@@ -29,7 +29,7 @@ Public Class frmConfigTalkTemplateModify
     ''' The variable list is filled before the template is read; the template read can call the
     ''' messaging service and block the form while it waits.
     ''' </summary>
-    Private Sub frmConfigTalkTemplateAdd_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmConfigTalkTemplateModify_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         update_kakao_vars()
         update_kakao_template()
     End Sub

@@ -23,7 +23,7 @@ Public Class frmConfigWearAdd
 		intLockerKey = InLockerKey
 	End Sub
 
-	Private Sub frmConfigLockerAdd_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+	Private Sub frmConfigWearAdd_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
 		If intLockerKey > 0 Then
 			update_info()

@@ -89,7 +89,7 @@ Partial Public Class frmKiosk
     End Sub
 
 #Region "영역 : Move"
-    Private Sub frmLogin_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles pnlHeadMove.MouseDown
+    Private Sub pnlHeadMove_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles pnlHeadMove.MouseDown
         If e.Button = Windows.Forms.MouseButtons.Left Then
             Call ReleaseCapture()
             ' Releasing capture first lets Windows take the mouse; wParam 2 is HTCAPTION, so a

@@ -2,7 +2,7 @@ Public Class frmMemberAttendAddAll
 
     Dim FORM_LOAD_COMPLETE_TF As Boolean = False
 
-    Private Sub frmMemberAttendAdd_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmMemberAttendAddAll_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         rdoAttendType.fnSetOnText = VARS_ATTEND.VARS_ATTEND_IN_NAME
         rdoAttendType.fnSetOffText = VARS_ATTEND.VARS_ATTEND_OUT_NAME

@@ -15,7 +15,7 @@ Public Class frmMemberAuth
         intMemberKey = InMemberKey
     End Sub
 
-    Private Sub frmMemberPointAdd_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmMemberAuth_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         '발신번호 콤보 세팅
         FUNC_COMBO.fnSetAutoComboSmsSender(cboSender, "")
         ' Sending is disabled when no sender number is registered.

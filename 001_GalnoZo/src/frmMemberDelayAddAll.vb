@@ -1,5 +1,5 @@
 Public Class frmMemberDelayAddAll
-    Private Sub frmMemberProgramDelayAdd_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmMemberDelayAddAll_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
     End Sub
 

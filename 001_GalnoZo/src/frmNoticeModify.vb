@@ -3,7 +3,7 @@ Imports RiverControl
 
 Public Class frmNoticeModify
 
-    Private Sub frmPrivateMemoAdd_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmNoticeModify_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         cboFontSize.Items.Add(New RcCode("작게", 11))
         cboFontSize.Items.Add(New RcCode("보통", 13))
         cboFontSize.Items.Add(New RcCode("크게", 16))

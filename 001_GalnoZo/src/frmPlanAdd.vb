@@ -29,7 +29,7 @@ Public Class frmPlanAdd
         strSeedDate = SeedDate
     End Sub
 
-    Private Sub frmPrivateMemoAdd_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub frmPlanAdd_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
         If intPlanKey > 0 Then
             Call UpdateList_Plan()

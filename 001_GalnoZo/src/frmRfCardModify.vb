@@ -30,7 +30,7 @@ Public Class frmRfCardModify
 
     End Sub
 
-    Private Sub frmMemberCardModify_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmRfCardModify_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         txtNewCard.Text = ""
         ' Focus goes to the new-card box so the reader's input lands there.

@@ -6,7 +6,7 @@ Public Class frmUserPwdConfirm
     ''' </summary>
     ''' <param name="sender">Object</param>
     ''' <param name="e">EventArgs</param>
-    Private Sub frmUserPwdModify_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmUserPwdConfirm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         txtUserId.Text = VARS_LOGIN_USER_ID
     End Sub
 

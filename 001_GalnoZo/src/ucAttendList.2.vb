@@ -19,7 +19,7 @@ Partial Public Class ucAttendList
     Public WithEvents btnAttendBoardCall As RiverControl.RiverButtonTop
     Public WithEvents btnCouponCall As RiverControl.RiverButtonTop
 
-    Private Sub ucSms_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub ucAttendList_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
 
         ' Each source combo must be filled before it is copied, so the matching filters on the
@@ -68,7 +68,7 @@ Partial Public Class ucAttendList
     ''' run's state until this is called again.
     ''' </summary>
     Private Sub update_list()
-        ' Does nothing until ucSms_Load sets the flag, so nothing runs while the filter combos are
+        ' Does nothing until ucAttendList_Load sets the flag, so nothing runs while the filter combos are
         ' still being filled.
         If FORM_LOAD_COMPLETE_TF = False Then Return
 

@@ -33,7 +33,7 @@ Partial Public Class ucBodyList : Inherits uc00UserControl
         ' Changing tabs resets this key to 0.
         intMemberKey = InMemberKey
     End Sub
-    Private Sub ucMemberInfo_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub ucBodyList_Load(sender As Object, e As EventArgs) Handles Me.Load
         Call FUNC_COMBO.fnSetAutoComboMemberStatus(cboMemberStatus, "회원 등록 상태", 1)
         Call FUNC_COMBO.fnSetAutoComboCopy(cboMemberStatus, cboMemberStatus3)
         Call FUNC_COMBO.fnSetAutoComboGroup(cboMemberGroup, "그룹 선택") ' 회원그룹적용

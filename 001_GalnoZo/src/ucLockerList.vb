@@ -16,7 +16,7 @@ Public Class ucLockerList
         Me.UpdateStyles()
     End Sub
 
-    Private Sub ucMemberInfo_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub ucLockerList_Load(sender As Object, e As EventArgs) Handles Me.Load
         FUNC_COMBO.fnSetAutoComboLocker(cboLocker, "")
         FUNC_COMBO.fnSetAutoComboLocker(cboLocker2, "사물함 구분")
 

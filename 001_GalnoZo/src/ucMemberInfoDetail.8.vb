@@ -172,7 +172,7 @@ Partial Public Class ucMemberInfoDetail
 
     End Sub
 
-    Private Sub btnMemberPointInit_Click(sender As Object, e As EventArgs) Handles btnMemberPointAdd.Click
+    Private Sub btnMemberPointAdd_Click(sender As Object, e As EventArgs) Handles btnMemberPointAdd.Click
         Call sbMemberPointAdd()
     End Sub
     Private Sub sbMemberPointAdd()
@@ -595,7 +595,7 @@ Partial Public Class ucMemberInfoDetail
 
     End Sub
 
-    Private Sub btnMemberPaymentRemove_Click(sender As Object, e As EventArgs) Handles btnMemberProgramRemove.Click
+    Private Sub btnMemberProgramRemove_Click(sender As Object, e As EventArgs) Handles btnMemberProgramRemove.Click
 
         Call lvMemberProgram_SelectedIndexChanged(Me, EventArgs.Empty)
 
@@ -701,7 +701,7 @@ Partial Public Class ucMemberInfoDetail
 
     End Sub
 
-    Private Sub btnMemberPaymentRemove_Click_1(sender As Object, e As EventArgs) Handles btnMemberPaymentRemove.Click
+    Private Sub btnMemberPaymentRemove_Click(sender As Object, e As EventArgs) Handles btnMemberPaymentRemove.Click
 
         Call lvMemberPayment_SelectedIndexChanged(Me, EventArgs.Empty)
 

@@ -14,7 +14,7 @@ Public Class ucMemberItemRunTime
 
     Public Event Selected(ByVal sender As ucMemberItemRunTime)
 
-    Private Sub ucCounselItem_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub ucMemberItemRunTime_Load(sender As Object, e As EventArgs) Handles Me.Load
         ' Painting goes through one buffer inside WM_PAINT, so the stacked transparent labels
         ' redraw without flicker.
         Me.SetStyle(ControlStyles.OptimizedDoubleBuffer, True)

@@ -57,7 +57,7 @@ Partial Public Class ucMemberList
     End Sub
 
 
-    Private Sub ucMemberInfo_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub ucMemberList_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         '회원상태
         fnSetAutoComboMemberStatus(Me.cboMemberStatus, "회원 등록 상태", 1)

@@ -506,7 +506,7 @@ Partial Public Class ucPaymentList
 
 
     End Sub
-    Private Sub btnCounselExcel_Click(sender As Object, e As EventArgs) Handles btnPaymentExcel.Click
+    Private Sub btnPaymentExcel_Click(sender As Object, e As EventArgs) Handles btnPaymentExcel.Click
 
         Call RiverControl.RcExcel.fnExcelOutput(lvPaymentPaymentList, "납부현황", My.MySettings.Default.CONFIG_EXCEL_CODEPAGE)
 

@@ -63,7 +63,7 @@ Partial Public Class ucPaymentList
         sbKtCall(RcCode.fnCtype(lvPaymentUnPay.SelectedItems(0).Tag).fnCode("Mobile"))
 
     End Sub
-    Private Sub btnCashCreditCall_Click(sender As Object, e As EventArgs) Handles btnRefundCall.Click
+    Private Sub btnRefundCall_Click(sender As Object, e As EventArgs) Handles btnRefundCall.Click
         If lvPaymentRefund.SelectedItems.Count = 0 Then
             FUNC_MSGBOX.ShowMsg("회원을 먼저 선택하여주세요.", MsgBoxStyle.Exclamation)
             Exit Sub

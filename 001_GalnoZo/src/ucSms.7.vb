@@ -597,12 +597,12 @@ Partial Public Class ucSms
             FUNC_MSGBOX.ShowMsg("번호를 수정할 SMS 내역을 선택하여 주세요.", MsgBoxStyle.Exclamation)
         Else
             Dim intMember As Integer = RcCode.fnCtype(lvSmsTalkList.SelectedItems(0).Tag).fnCode("MemberKey")
-            Dim intResult As String = RcCode.fnCtype(lvSmsTalkList.SelectedItems(0).Tag).fnCode("Result")
+            Dim strResult As String = RcCode.fnCtype(lvSmsTalkList.SelectedItems(0).Tag).fnCode("Result")
             If intMember = 0 Then
                 FUNC_MSGBOX.ShowMsg("번호를 수정할 수 없는 전송 내역입니다.", MsgBoxStyle.Exclamation)
             Else
                 ' Here Result is compared as text, so both "6" and "06" are accepted.
-                If (intResult = "6" Or intResult = "06" Or intResult = "1000") Then
+                If (strResult = "6" Or strResult = "06" Or strResult = "1000") Then
                     If FUNC_MSGBOX.ShowMsg("전송 실패된 SMS 내역의 번호를 수정하는 기능입니다. 회원 정보를 변경하시겠습니까?", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = DialogResult.No Then
                         Exit Sub
                     End If

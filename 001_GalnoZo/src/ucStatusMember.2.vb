@@ -14,7 +14,7 @@ Partial Public Class ucStatusMember
     Public WithEvents btnPrintReReg As RiverControl.RiverButtonTop
     Private blnReloadPending As Boolean = False
 
-    Private Sub ucSms_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub ucStatusMember_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         btnMemberSms.Enabled = VARS_SMS_TF
         btnSecedeSms.Enabled = VARS_SMS_TF
         btnSmsReProgram.Enabled = VARS_SMS_TF

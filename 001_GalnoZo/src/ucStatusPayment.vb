@@ -12,7 +12,7 @@ Public Class ucStatusPayment
     Dim FORM_LOAD_COMPLETE_TF As Boolean = False
     Private blnReloadPending As Boolean = False
 
-    Private Sub ucPaymentList_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub ucStatusPayment_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         calPayment.fnSetDate = Now()
         btnPaymentExcel.Enabled = VARS_EXCEL_TF
         btnPaymentPrint.Enabled = VARS_PRINT_TF

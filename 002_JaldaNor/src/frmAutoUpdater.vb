@@ -134,7 +134,7 @@ Public Class frmAutoUpdater
 #End Region
 
 #Region "드래그 이동 관련"
-    Private Sub frmLogin_MouseDown(sender As Object, e As MouseEventArgs) Handles Me.MouseDown
+    Private Sub frmAutoUpdater_MouseDown(sender As Object, e As MouseEventArgs) Handles Me.MouseDown
         If e.Button = MouseButtons.Left Then
             ReleaseCapture()
             Call SendMessage(Me.Handle.ToInt32, WM_NCLBUTTONDOWN, HTCAPTION, 0)
