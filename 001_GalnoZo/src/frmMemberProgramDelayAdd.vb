@@ -139,7 +139,7 @@ Public Class frmMemberProgramDelayAdd
 
 
                 If intDelayKey = 0 Then
-                    FUNC_WORKLOG.fnAddWorking(FUNC_WORKLOG.WORK_INSERT, strMsg + " 등록(" + strProgram + ")", CInt(intMemberKey))
+                    FUNC_WORKLOG.fnAddWorking(FUNC_WORKLOG.WORK_INSERT, strMsg + " 등록(" + strProgram + ")", intMemberKey)
                     FUNC_MSGBOX.ShowMsg(strMsg + " 등록이 완료되었습니다.", MsgBoxStyle.Information)
 
                     ' Notices go out only for new entries and never in test mode. A PUSH_DELAY_TF
@@ -159,7 +159,7 @@ Public Class frmMemberProgramDelayAdd
                     End If
 
                 Else
-                    FUNC_WORKLOG.fnAddWorking(FUNC_WORKLOG.WORK_INSERT, strMsg + " 수정(" + strProgram + ")", CInt(intMemberKey))
+                    FUNC_WORKLOG.fnAddWorking(FUNC_WORKLOG.WORK_INSERT, strMsg + " 수정(" + strProgram + ")", intMemberKey)
                     FUNC_MSGBOX.ShowMsg(strMsg + " 수정이 완료되었습니다.", MsgBoxStyle.Information)
                 End If
 

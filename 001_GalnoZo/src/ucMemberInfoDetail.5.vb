@@ -417,7 +417,7 @@ Partial Public Class ucMemberInfoDetail
 
                 ' Defaults are set before the query, so a member without an active locker shows
                 ' the "미등록" label with Tag 0 instead of the previous member's locker.
-                txtLockerInfo.Tag = CInt(0)
+                txtLockerInfo.Tag = 0
                 txtLockerInfo.Text = "미등록"
                 txtLockerInfo.ForeColor = Color.Gray
                 If dtMember.Rows.Count > 0 Then
@@ -438,7 +438,7 @@ Partial Public Class ucMemberInfoDetail
 
                 ' Same as the locker: defaults first, with Tag 0 when there is no active rental
                 ' wear.
-                txtWearInfo.Tag = CInt(0)
+                txtWearInfo.Tag = 0
                 txtWearInfo.Text = "미사용"
                 txtWearInfo.ForeColor = Color.Gray
                 If dtMember.Rows.Count > 0 Then

@@ -136,7 +136,7 @@ Public Class ucStatusPayment
                         Next
                     End If
 
-                    lvItem = lvStatusPayment.Items.Add("", CInt(0))
+                    lvItem = lvStatusPayment.Items.Add("", 0)
                     lvItem.UseItemStyleForSubItems = False
                     lvItem.Tag = CInt(dr.Item("RegDay"))
 
@@ -196,7 +196,7 @@ Public Class ucStatusPayment
             calPayment.fnItemClear()
             If dt.Rows.Count > 0 Then
                 For Each dr As DataRow In dt.Rows
-                    calPayment.fnItemAdd(CInt(dr.Item("PayDay")), "", CInt(0), fnFormatComma(dr.Item("PayPrice").ToString), "", -1, Color.OrangeRed, Color.White)
+                    calPayment.fnItemAdd(CInt(dr.Item("PayDay")), "", 0, fnFormatComma(dr.Item("PayPrice").ToString), "", -1, Color.OrangeRed, Color.White)
 
                     ' The running total only grows when a list row has a Tag equal to PayDay, so
                     ' payment days with no list row are left out of it. It matches the day-by-day

@@ -354,9 +354,9 @@ Private Sub SmartUpdateUpdate()
     Try
         strCPUInfo = CType(Microsoft.Win32.Registry.LocalMachine.OpenSubKey("HARDWARE\DESCRIPTION\System\CentralProcessor\0").GetValue("ProcessorNameString", ""), String).ToString
 
-        pcName = SystemInformation.ComputerName.Trim().ToString '//컴퓨터 이름
-        osVer = System.Environment.OSVersion.ToString().Trim.ToString '//OS 버전
-        ramVer = System.Environment.WorkingSet.ToString().Trim.ToString
+        pcName = SystemInformation.ComputerName.Trim() '//컴퓨터 이름
+        osVer = System.Environment.OSVersion.ToString().Trim '//OS 버전
+        ramVer = System.Environment.WorkingSet.ToString().Trim
         macAddress = fnGetMacAddress() '//MAC Address
         ipAddress = fnGetIPAddress() '//IP Address       
         ipAddressReal = fnGetIPAddressOutside() '//IP Address       
@@ -375,7 +375,7 @@ Private Sub SmartUpdateUpdate()
             strName = info.SubItems.Item(0).Text
             strVersion = info.SubItems.Item(1).Text
             strPath = info.SubItems.Item(2).Text
-            intSize = CInt(info.SubItems.Item(3).Text.ToString.Replace("KB", "").ToString)
+            intSize = CInt(info.SubItems.Item(3).Text.ToString.Replace("KB", ""))
             blnBetaTF = CBool(info.SubItems.Item(4).Text)
             If strPath.Length > 0 Then
                 strTargetFile = Application.StartupPath & "\" & strPath & "\" & strName
