@@ -94,7 +94,7 @@ Partial Public Class frmKiosk
             Call ReleaseCapture()
             ' Releasing capture first lets Windows take the mouse; wParam 2 is HTCAPTION, so a
             ' press on the header panel starts the normal title-bar drag of the whole form.
-            Call SendMessage(Me.Handle.ToInt32, WM_NCLBUTTONDOWN, 2, 0)
+            Call SendMessage(Me.Handle.ToInt32, WM_NCLBUTTONDOWN, HTCAPTION, 0)
             Dim temp1x As Integer = Me.Location.X
             Dim temp1y As Integer = Me.Location.Y
             Dim temp2x As Integer = Me.Location.X

@@ -31,8 +31,8 @@ Public Class frmMemberAttendAdd
         rdoAttendType.fnSetOffText = VARS_ATTEND.VARS_ATTEND_OUT_NAME
 
         ' The SMS option is checked and enabled only if auto-SMS slot 11 or 12 is in use.
-        chkSmsSendTF.Checked = (VARS_AUTOSMS.SMS(11).UseTF Or VARS_AUTOSMS.SMS(12).UseTF)
-        chkSmsSendTF.Enabled = (VARS_AUTOSMS.SMS(11).UseTF Or VARS_AUTOSMS.SMS(12).UseTF)
+        chkSmsSendTF.Checked = (VARS_AUTOSMS.SMS(SMS_TYPE_ATTEND_IN).UseTF Or VARS_AUTOSMS.SMS(SMS_TYPE_ATTEND_OUT).UseTF)
+        chkSmsSendTF.Enabled = (VARS_AUTOSMS.SMS(SMS_TYPE_ATTEND_IN).UseTF Or VARS_AUTOSMS.SMS(SMS_TYPE_ATTEND_OUT).UseTF)
 
         update_member_program()
 

@@ -8,8 +8,8 @@ Public Class frmMemberAttendAddAll
         rdoAttendType.fnSetOffText = VARS_ATTEND.VARS_ATTEND_OUT_NAME
 
         ' Ticked and enabled only if SMS entry 11 or 12 is in use; otherwise it stays locked off.
-        chkSmsSendTF.Checked = VARS_AUTOSMS.SMS(11).UseTF Or VARS_AUTOSMS.SMS(12).UseTF
-        chkSmsSendTF.Enabled = VARS_AUTOSMS.SMS(11).UseTF Or VARS_AUTOSMS.SMS(12).UseTF
+        chkSmsSendTF.Checked = VARS_AUTOSMS.SMS(SMS_TYPE_ATTEND_IN).UseTF Or VARS_AUTOSMS.SMS(SMS_TYPE_ATTEND_OUT).UseTF
+        chkSmsSendTF.Enabled = VARS_AUTOSMS.SMS(SMS_TYPE_ATTEND_IN).UseTF Or VARS_AUTOSMS.SMS(SMS_TYPE_ATTEND_OUT).UseTF
 
         FORM_LOAD_COMPLETE_TF = True
     End Sub

@@ -46,7 +46,7 @@ Public Class frmMemberPaymentAdd
         cboPaymentUserName.Text = VARS_LOGIN_USER_NAME
 
         '자동 문자
-        Me.chkSmsTF.Checked = VARS_AUTOSMS.SMS(4).UseTF Or VARS_AUTOSMS.SMS(21).UseTF
+        Me.chkSmsTF.Checked = VARS_AUTOSMS.SMS(SMS_TYPE_PAYMENT_ADD).UseTF Or VARS_AUTOSMS.SMS(SMS_TYPE_PAYMENT_ADD_RECEIPT).UseTF
 
         ' Receipt printing is available only when the terminal link is valid.
         chkPrintTF.Checked = VAR_KSNET_VALID_TF

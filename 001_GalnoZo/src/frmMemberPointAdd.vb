@@ -27,8 +27,8 @@ Public Class frmMemberPointAdd
         End If
         ' Index 13 is the template paired with the accrual notice and index 14 with the usage
         ' notice, as set in rsPointDiv_CheckedChanged.
-        chkSmsSendTF.Checked = VARS_AUTOSMS.SMS(13).UseTF
-        chkSmsSendTF.Enabled = VARS_AUTOSMS.SMS(13).UseTF
+        chkSmsSendTF.Checked = VARS_AUTOSMS.SMS(SMS_TYPE_POINT_PLUS).UseTF
+        chkSmsSendTF.Enabled = VARS_AUTOSMS.SMS(SMS_TYPE_POINT_PLUS).UseTF
 
         Call update_member()
         If intMemberPointKey > 0 Then
@@ -271,13 +271,13 @@ Public Class frmMemberPointAdd
 
         If rsPointDiv.Checked = True Then
             chkSmsSendTF.fnGetText = "포인트 적립 알림"
-            chkSmsSendTF.Checked = VARS_AUTOSMS.SMS(13).UseTF
-            chkSmsSendTF.Enabled = VARS_AUTOSMS.SMS(13).UseTF
+            chkSmsSendTF.Checked = VARS_AUTOSMS.SMS(SMS_TYPE_POINT_PLUS).UseTF
+            chkSmsSendTF.Enabled = VARS_AUTOSMS.SMS(SMS_TYPE_POINT_PLUS).UseTF
 
         Else
             chkSmsSendTF.fnGetText = "포인트 사용 알림"
-            chkSmsSendTF.Checked = VARS_AUTOSMS.SMS(14).UseTF
-            chkSmsSendTF.Enabled = VARS_AUTOSMS.SMS(14).UseTF
+            chkSmsSendTF.Checked = VARS_AUTOSMS.SMS(SMS_TYPE_POINT_MINUS).UseTF
+            chkSmsSendTF.Enabled = VARS_AUTOSMS.SMS(SMS_TYPE_POINT_MINUS).UseTF
 
         End If
 
