@@ -48,7 +48,7 @@ Partial Public Class frmConfigAttend
     End Sub
 
     ''' <summary>
-    ''' The keys are the values the kiosk reads (frmKiosk.3.vb update_config). Voice: 0 plays nothing
+    ''' The keys are the values the kiosk reads (frmKiosk.Keypad.vb update_config). Voice: 0 plays nothing
     ''' (saved as ""), 1 the bundled mp3\in01.mp3 (out01, over01, noinput01, noresult01), -1 the
     ''' gym's own file. Background: 1-5 the bundled images, 8 and 9 plain colours, 0 the gym's image.
     ''' </summary>
