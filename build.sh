@@ -4,7 +4,7 @@ set -euo pipefail
 cd "$(dirname "$0")"
 dotnet build GalnoZo.slnx -nologo -v q -clp:ErrorsOnly
 # The native stand-ins (stubs/ksnetcomm, stubs/user32), mapped by <dllmap> in each exe's config.
-for d in 001_GalnoZo/src/bin/Debug 002_JaldaNor/src/bin/Debug tests/bin/Debug; do
+for d in GalnoZo/bin/Debug JaldaNor/bin/Debug tests/bin/Debug; do
   gcc -shared -fPIC -O2 -o $d/libksnetcomm.so stubs/ksnetcomm/ksnetcomm.c
   gcc -shared -fPIC -O2 -o $d/libuser32stub.so stubs/user32/user32.c
 done

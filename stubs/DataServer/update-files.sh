@@ -4,9 +4,9 @@
 # the project XML www/www.updates.example/Service/UpdateList/GalnoZo.xml that RcAutoUpdate (GalnoZo's start)
 # and JaldaNor read, listing each file with the FileVersion of the build, so nothing is newer.
 # DS_UPDATE_NEWER=1 lists GalnoZo.exe one version up (the same bytes): GalnoZo's start then launches JaldaNor.
-# GALNOZO_BIN names another build folder (default 001_GalnoZo/src/bin/Debug).
+# GALNOZO_BIN names another build folder (default GalnoZo/bin/Debug).
 here=$(cd "$(dirname "$0")" && pwd)
-bin=${GALNOZO_BIN:-$here/../../001_GalnoZo/src/bin/Debug}
+bin=${GALNOZO_BIN:-$here/../../GalnoZo/bin/Debug}
 files=$here/www/www.updates.example/Service/Update/GalnoZo
 mkdir -p "$files"
 rows=""
