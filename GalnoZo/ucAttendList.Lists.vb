@@ -30,6 +30,10 @@ Partial Public Class ucAttendList
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         pnlProgress.Visible = False
+        If blnReloadAfterCancel Then
+            blnReloadAfterCancel = False
+            update_list()
+        End If
     End Sub
 
     ''' <summary>

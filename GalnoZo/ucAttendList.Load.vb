@@ -64,8 +64,7 @@ Partial Public Class ucAttendList
 
     ''' <summary>
     ''' Starts a background refresh of the attendance list, or cancels the one already running. A
-    ''' refresh requested while the worker is busy is not queued, so the list shows the cancelled
-    ''' run's state until this is called again.
+    ''' refresh requested while the worker is busy runs once the cancelled run completes.
     ''' </summary>
     Private Sub update_list()
         ' Does nothing until ucAttendList_Load sets the flag, so nothing runs while the filter combos are
@@ -73,8 +72,9 @@ Partial Public Class ucAttendList
         If FORM_LOAD_COMPLETE_TF = False Then Return
 
         If BackgroundWorker1.IsBusy Then
-            ' The request is dropped rather than restarted. CancelAsync throws unless
+            ' The request runs again when the cancelled run completes. CancelAsync throws unless
             ' WorkerSupportsCancellation is True.
+            blnReloadAfterCancel = True
             BackgroundWorker1.CancelAsync()
             Exit Sub
         Else

@@ -59,5 +59,6 @@ Partial Public Class ucAttendList
     ''' to True sees False.
     ''' </summary>
     Private FORM_LOAD_COMPLETE_TF As Boolean
+    Private blnReloadAfterCancel As Boolean
 
 End Class

@@ -24,6 +24,7 @@ Partial Public Class ucBodyList : Inherits uc00UserControl
     Private intMemberKey As Integer = 0
     Private intMemberDataKey As Integer = 0
     Private FORM_LOAD_COMPLETE_TF As Boolean = False
+    Private blnReloadAfterCancel As Boolean
 
     Public Sub New()
         InitializeComponent()
@@ -85,9 +86,10 @@ Partial Public Class ucBodyList : Inherits uc00UserControl
         ' Loads are ignored until Load has filled the combos and set the flag, so anything that
         ' runs during setup cannot start a half-configured reload.
         If FORM_LOAD_COMPLETE_TF = True Then
-            ' A call made while a load is running only asks that load to cancel. It does not start
-            ' a new one, so the caller gets no reload from this call.
+            ' A call made while a load is running asks that load to cancel, and a new load starts
+            ' once it completes.
             If BackgroundWorker1.IsBusy = True Then
+                blnReloadAfterCancel = True
                 BackgroundWorker1.CancelAsync()
             Else
                 ' Reset the progress display before showing it, so a new run does not open on the
@@ -125,6 +127,10 @@ Partial Public Class ucBodyList : Inherits uc00UserControl
         ' This runs after success, failure or cancellation, so the progress panel hides whenever a
         ' run ends.
         pnlProgress.Visible = False
+        If blnReloadAfterCancel Then
+            blnReloadAfterCancel = False
+            update_list()
+        End If
         ' The member UpdateList_Member selects again raises no SelectedIndexChanged (RiverLsitView drops it
         ' inside BeginUpdate), so a new measurement or another period reaches that member's list here.
         If TabControl1.SelectedTab.Name = TabPage1.Name AndAlso lvMember.SelectedItems.Count > 0 Then UpdateList_MemberBody()

@@ -4,6 +4,7 @@ Imports RiverControl
 Public Class ucCustomerCenter
 
     Dim intNoticeKey As Integer = 0
+    Dim blnReloadAfterCancel As Boolean
     Dim intBoardDivKey As Integer = 0
     Dim intBoardArticleKey As Integer = 0
 
@@ -50,6 +51,7 @@ Public Class ucCustomerCenter
     Private Sub update_list()
         If FORM_LOAD_COMPLETE_TF = True Then
             If BackgroundWorker1.IsBusy = True Then
+                blnReloadAfterCancel = True
                 BackgroundWorker1.CancelAsync()
             Else
                 ProgressBar1.Value = 0
@@ -85,6 +87,10 @@ Public Class ucCustomerCenter
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         pnlProgress.Visible = False
+        If blnReloadAfterCancel Then
+            blnReloadAfterCancel = False
+            update_list()
+        End If
     End Sub
 
     Private Sub TabControl1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TabControl1.SelectedIndexChanged

@@ -15,6 +15,7 @@ Partial Public Class ucMemberInfoDetail
     Dim dtMember As New DataTable   '회원정보
     Dim dtData As New DataTable     '데이터정보
     Dim FORM_LOAD_COMPLETE_TF As Boolean = False
+    Dim blnReloadAfterCancel As Boolean
     Dim blnMemberMemoModifyTF As Boolean = False
 
     Public Sub New()

@@ -25,15 +25,22 @@ Partial Public Class ucMemberInfoDetail
         If FORM_LOAD_COMPLETE_TF = False Then Exit Sub
         If intMemberKey = 0 Then Exit Sub
 
-        ' While a load is running, this only requests cancellation through CancellationPending and
-        ' starts no new run, so the newly selected tab is loaded by this call only when the worker
-        ' is idle.
+        ' While a load is running, this requests cancellation through CancellationPending, and the
+        ' newly selected tab or member is loaded once that run completes.
         If BackgroundWorker1.IsBusy Then
+            blnReloadAfterCancel = True
             BackgroundWorker1.CancelAsync()
         Else
             BackgroundWorker1.RunWorkerAsync()
         End If
 
+    End Sub
+
+    Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If blnReloadAfterCancel Then
+            blnReloadAfterCancel = False
+            update_info_detail()
+        End If
     End Sub
 
     Private Sub BackgroundWorker1_DoWork(sender As Object, e As DoWorkEventArgs) Handles BackgroundWorker1.DoWork
