@@ -127,13 +127,13 @@ Partial Public Class ucBodyList : Inherits uc00UserControl
         ' This runs after success, failure or cancellation, so the progress panel hides whenever a
         ' run ends.
         pnlProgress.Visible = False
+        ' The member UpdateList_Member selects again raises no SelectedIndexChanged (RiverLsitView drops it
+        ' inside BeginUpdate), so a new measurement or another period reaches that member's list here.
+        If TabControl1.SelectedTab.Name = TabPage1.Name AndAlso lvMember.SelectedItems.Count > 0 Then UpdateList_MemberBody()
         If blnReloadAfterCancel Then
             blnReloadAfterCancel = False
             update_list()
         End If
-        ' The member UpdateList_Member selects again raises no SelectedIndexChanged (RiverLsitView drops it
-        ' inside BeginUpdate), so a new measurement or another period reaches that member's list here.
-        If TabControl1.SelectedTab.Name = TabPage1.Name AndAlso lvMember.SelectedItems.Count > 0 Then UpdateList_MemberBody()
     End Sub
     Private Sub TabControl1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TabControl1.SelectedIndexChanged
         ' Clear the picked member and data keys so the newly shown tab does not act on a selection
