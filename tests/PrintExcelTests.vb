@@ -173,29 +173,34 @@ Public Class MemberListPrintExcelTests
     <Fact>
     Public Sub PlanMonthPrintsToThePdfPrinter()
         Dim strTitle As String = "P" & Guid.NewGuid.ToString("N").Substring(0, 6)
-        GalnoZo.DBCONN.fnGetExecProcScalar(0, "CS_USER_PLAN_INSERT", New SqlClient.SqlParameter("@UserKey", GalnoZo.VARS.VARS_LOGIN_USER_KEY),
+        Dim intPlanKey As Integer = GalnoZo.DBCONN.fnGetExecProcScalar(0, "CS_USER_PLAN_INSERT", New SqlClient.SqlParameter("@UserKey", GalnoZo.VARS.VARS_LOGIN_USER_KEY),
             New SqlClient.SqlParameter("@PlanKey", 0), New SqlClient.SqlParameter("@LoginKey", GalnoZo.VARS.VARS_LOGIN_LOGINUSER_KEY),
             New SqlClient.SqlParameter("@PlanDate", Today.AddHours(9)), New SqlClient.SqlParameter("@DayAllTF", False), New SqlClient.SqlParameter("@PlanTitle", strTitle),
             New SqlClient.SqlParameter("@PlanMemo", ""), New SqlClient.SqlParameter("@ImportantTF", False), New SqlClient.SqlParameter("@CompleteTF", False), New SqlClient.SqlParameter("@ShareTF", True))
-        Using host As New Form With {.Width = 1300, .Height = 800}
-            Dim uc As New GalnoZo.ucCommunityList With {.Dock = DockStyle.Fill}
-            host.Controls.Add(uc)
-            host.Show()
-            Do
-                Application.DoEvents()
-            Loop While uc.BackgroundWorker1.IsBusy
-            Dim arrBefore As String() = Directory.GetFiles(PDF_DIR, "*.pdf")
-            sbAnswering(Sub() sbClick(uc.btnPlanPrint),
-                        Function(f)
-                            If Not TypeOf f Is PrintPreviewDialog Then Return False
-                            sbPressPreviewPrint(CType(f, PrintPreviewDialog))
-                            f.Close()
-                            Return True
-                        End Function)
-            Dim strPdf As String = fnWaitPdfText(arrBefore)
-            Assert.NotNull(strPdf)
-            Assert.Contains(strTitle, strPdf)
-        End Using
+        Try
+            Using host As New Form With {.Width = 1300, .Height = 800}
+                Dim uc As New GalnoZo.ucCommunityList With {.Dock = DockStyle.Fill}
+                host.Controls.Add(uc)
+                host.Show()
+                Do
+                    Application.DoEvents()
+                Loop While uc.BackgroundWorker1.IsBusy
+                Dim arrBefore As String() = Directory.GetFiles(PDF_DIR, "*.pdf")
+                sbAnswering(Sub() sbClick(uc.btnPlanPrint),
+                            Function(f)
+                                If Not TypeOf f Is PrintPreviewDialog Then Return False
+                                sbPressPreviewPrint(CType(f, PrintPreviewDialog))
+                                f.Close()
+                                Return True
+                            End Function)
+                Dim strPdf As String = fnWaitPdfText(arrBefore)
+                Assert.NotNull(strPdf)
+                Assert.Contains(strTitle, strPdf)
+            End Using
+        Finally
+            ' A day cell shows four plans, so plans left by an earlier run would hide this one.
+            GalnoZo.DBCONN.fnGetExecProcScalar(0, "CS_USER_PLAN_DELETE", New SqlClient.SqlParameter("@UserKey", GalnoZo.VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@PlanKey", intPlanKey))
+        End Try
     End Sub
 End Class
 
