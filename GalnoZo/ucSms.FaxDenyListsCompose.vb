@@ -109,9 +109,10 @@ Partial Public Class ucSms
                     item.SubItems.Add(dr("FaxTitle").ToString())
 
                     Dim strResult As String = dr("Rlst").ToString().Trim()
-                    ' Rlst "-" or "0" shows the state text and colour. Any other value shows the
-                    ' result text and colour.
+                    ' Rlst "-" or "0" shows the state text and colour and counts as waiting. Any
+                    ' other value shows the result text and colour.
                     If strResult = "-" OrElse strResult = "0" Then
+                        intWait += 1
                         ' FromArgb(Integer) reads the value as packed ARGB, so a stored colour
                         ' with a zero alpha byte draws invisible text.
                         item.SubItems.Add(dr("StateText").ToString()).ForeColor = Color.FromArgb(CInt(dr("StatusColor")))

@@ -151,6 +151,13 @@ Public Class SmsJobTests
             Assert.True(client.FileExists(GalnoZo.VARS_FTP.FtpWorkDirFax & strDoc) AndAlso client.Download(bytes, GalnoZo.VARS_FTP.FtpWorkDirFax & strDoc))
             Assert.Equal(IO.File.ReadAllBytes(strFile), bytes)
         End Using
+        ' 팩스 현황 counts the queued fax as waiting.
+        Using host As New Form With {.Size = New Size(1450, 750)}
+            Dim uc As GalnoZo.ucSms = fnShowSms(host, "tabFaxList")
+            Dim intWait As Integer = uc.lvSmsFaxList.Items.Cast(Of ListViewItem).Count(Function(i) i.SubItems(5).Text = "대기")
+            Assert.True(intWait > 0)
+            Assert.Equal(String.Format("대기 {0:#,0}건", intWait), uc.statusFax.Controls(3).Text)
+        End Using
     End Sub
 
     ' FUNC_SMS counts bytes in Encoding.Default, Korean Windows' code page 949 (start.sh runs mono with it):
