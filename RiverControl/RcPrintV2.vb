@@ -468,13 +468,18 @@ Public Class RcPrintV2
             Else
                 ev.HasMorePages = False
                 ' Resets the paging state after the last page, so printing again from the preview
-                ' starts at page 1. recNo and allCount are recomputed from the list.
+                ' starts at page 1. recNo and allCount are recomputed from the list, or set to the
+                ' one blank page in form mode, as InintPrint does.
                 allCount = 0
                 intPageLine = 0
                 pageCount = 1
                 currNo = 0
                 recNo = lvList.Items.Count - 1
                 allCount = Math.Floor(recNo / intPagePerLine) + 1
+                If BlnModeFormTF Then
+                    recNo = 1
+                    allCount = 1
+                End If
             End If
         Catch ex As Exception
             RcReport.fnErrorReportMyself("PridtList:RealPrint", ex, "")

@@ -308,4 +308,35 @@ Public Class RcPrintV2LayoutTests
         ' 이름 (80) and 연락처 (120) share the 277 mm of the landscape table.
         Assert.Equal(277 / 200, CSng(fnField(objPrint, "IntListToA4Rate")), 4)
     End Sub
+
+    ' 양식지: an empty list printed as a blank form, then printed again from the preview, keeps its grid.
+    <Fact>
+    Public Sub BlankFormPrintedAgainFromThePreviewKeepsItsGrid()
+        Dim objPrint As New RcPrintV2(fnList(0), "회원목록", "", "", "", "0명", "테스트", True)
+        Dim intInk As New List(Of Integer)
+        sbAnswering(Sub() objPrint.sbPrintDocument(),
+                    Function(f)
+                        If TypeOf f Is PrintPreviewDialog Then
+                            Dim doc As Drawing.Printing.PrintDocument = CType(f, PrintPreviewDialog).Document
+                            Dim ctlOld As Drawing.Printing.PrintController = doc.PrintController
+                            For i As Integer = 1 To 2
+                                Dim ctlPreview As New Drawing.Printing.PreviewPrintController
+                                doc.PrintController = ctlPreview
+                                doc.Print()
+                                Dim bmp As Bitmap = CType(ctlPreview.GetPreviewPageInfo.Single.Image, Bitmap)
+                                intInk.Add(Enumerable.Range(0, bmp.Width * bmp.Height \ 16).Count(Function(n) bmp.GetPixel(n * 16 Mod bmp.Width, n * 16 \ bmp.Width).GetBrightness < 0.5))
+                            Next
+                            doc.PrintController = ctlOld
+                            f.Close()
+                            Return True
+                        ElseIf Not TypeOf f Is frmPrintConfig Then
+                            f.DialogResult = DialogResult.Yes
+                            Return True
+                        End If
+                        Return False
+                    End Function)
+        Assert.Equal(2, intInk.Count)
+        Assert.True(intInk(0) > 0)
+        Assert.Equal(intInk(0), intInk(1))
+    End Sub
 End Class
