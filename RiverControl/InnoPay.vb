@@ -318,9 +318,9 @@ Public Class InnoPay
                 ret.result = True
                 ret.resultCode = responseBody("resultCode").ToString
                 ret.resultMsg = responseBody("resultMsg").ToString
-                ' The cancel password is stored on any HTTP 200, whatever resultCode says. It is
-                ' never stored on another status code or an exception.
-                If blnSavePwdTF Then
+                ' The cancel password is stored only when resultCode reports the cancel done
+                ' (2001 or 2211, as the caller reads it).
+                If blnSavePwdTF AndAlso (ret.resultCode = "2001" Or ret.resultCode = "2211") Then
                     RcDbConn.fnGetExecProcScalarMsg("CO_PG..CS_MERCHANT_UPDATE_PWD",
                                                 New SqlClient.SqlParameter("@ProjectKey", intProjectKey),
                                                 New SqlClient.SqlParameter("@UserKey", intUserKey),
