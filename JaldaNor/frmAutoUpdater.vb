@@ -187,6 +187,10 @@ Public Class frmAutoUpdater
                         strObjectVersion = drUpdateData("Version").ToString
                         strObjectDate = drUpdateData("MakeDate").ToString
 
+                        ' Location and name come from the downloaded list, so they must stay inside the program folder.
+                        If Not Path.GetFullPath(Application.StartupPath & "\" & strObjectLocation & "\" & strObjectName).StartsWith(Path.GetFullPath(Application.StartupPath & "\"), StringComparison.OrdinalIgnoreCase) Then
+                            Throw New IOException("Invalid update path: " & strObjectLocation & "\" & strObjectName)
+                        End If
                         If strObjectType = "F" Then
                             InitFolder(strObjectLocation, strObjectName)
                         Else

@@ -182,6 +182,10 @@ Public Class RcAutoUpdate
                                                 End If
                                             End If
                                         Else
+                                            ' The folder named by the downloaded list must stay inside the program folder.
+                                            If Not Path.GetFullPath(Application.StartupPath & "\" & strLocation & "\" & strObjectName).StartsWith(Path.GetFullPath(Application.StartupPath & "\"), StringComparison.OrdinalIgnoreCase) Then
+                                                Throw New IOException("Invalid update path: " & strLocation & "\" & strObjectName)
+                                            End If
                                             If Directory.Exists(Application.StartupPath & "\" & strLocation & "\" & strObjectName) = False Then
                                                 Directory.CreateDirectory(Application.StartupPath & "\" & strLocation & "\" & strObjectName)
                                             End If
