@@ -282,10 +282,9 @@ Public Class frmFaxSend
                 client.Connect()
 
                 Dim strExt As String = System.IO.Path.GetExtension(strFileName)
-                ' Only the last decimal digit of the fax index goes into the remote name. For
-                ' example, index 1234 gives suffix 4 in the folder for the current yyyyMM, and
-                ' Overwrite replaces any file already there.
-                Dim actStatus = client.UploadFile(strFileName, $"{VARS_FTP.FtpWorkDirFax}/{Now.ToString("yyyyMM")}/efit_{VARS_LOGIN_USER_KEY}_{intFaxIdx Mod 10}{strExt}", FtpRemoteExists.Overwrite, True, FtpVerify.None, uploadProgress)
+                ' The fax index goes into the remote name, so each queued fax keeps its own file in
+                ' the folder for the current yyyyMM.
+                Dim actStatus = client.UploadFile(strFileName, $"{VARS_FTP.FtpWorkDirFax}/{Now.ToString("yyyyMM")}/efit_{VARS_LOGIN_USER_KEY}_{intFaxIdx}{strExt}", FtpRemoteExists.Overwrite, True, FtpVerify.None, uploadProgress)
 
                 ' The send is queued only after a successful upload; a failure shows a message and
                 ' leaves the record created above.
@@ -336,7 +335,7 @@ Public Class frmFaxSend
             Dim intRet As Integer = fnGetExecProcScalar(-1, "CS_SMS_FAX_SEND",
                                                                New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                New SqlClient.SqlParameter("@FaxIdx", intFaxIdx),
-                                                               New SqlClient.SqlParameter("@FileName", $"{Now.ToString("yyyyMM")}/efit_{VARS_LOGIN_USER_KEY}_{intFaxIdx Mod 10}{strExt}"),
+                                                               New SqlClient.SqlParameter("@FileName", $"{Now.ToString("yyyyMM")}/efit_{VARS_LOGIN_USER_KEY}_{intFaxIdx}{strExt}"),
                                                                New SqlClient.SqlParameter("@FileNameReal", strFileName),
                                                                New SqlClient.SqlParameter("@FaxNumber", strFaxNumber),
                                                                New SqlClient.SqlParameter("@Sender", fnCtype(cboSender.SelectedItem).fnCode("SenderNumber").ToString),

@@ -126,30 +126,43 @@ Public Class SmsJobTests
         Assert.Contains(messages, Function(m) m.Contains("템플릿 등록 신청이 완료되었습니다."))
     End Sub
 
-    ' 회원 정보 → 팩스 전송: the queued fax names the file that was uploaded.
+    ' 회원 정보 → 팩스 전송: the queued fax names the file that was uploaded, and keeps it when a later fax's index
+    ' ends in the same digit (other gyms' faxes take the nine keys between).
     <Fact>
     Public Sub QueuedFaxNamesTheUploadedFile()
         sbLogin(140)
         GalnoZo.VARS.VARS_LOGIN_NAME_AUTH_TF = True
         GalnoZo.VARS_FTP.initFtpInfo()
-        Dim strFile As String = IO.Path.Combine(IO.Path.GetTempPath(), "fax" & Guid.NewGuid().ToString("N") & ".png")
-        Using bmp As New Bitmap(20, 20)
-            bmp.SetPixel(1, 1, Color.FromArgb(Environment.TickCount Or &HFF000000))
-            bmp.Save(strFile, Imaging.ImageFormat.Png)
-        End Using
-        Dim strTitle As String = "팩스 " & Guid.NewGuid().ToString("N").Substring(0, 6)
-        Using frm As New GalnoZo.frmFaxSend(1401, "김문자", "0214001401", strTitle, strFile)
-            sbAnswering(AddressOf frm.Show)
-            sbAnswering(Sub() sbClick(frm.btnOk))
-        End Using
-        Dim dt As DataTable = GalnoZo.DBCONN.fnGetExecProcSelect(2, "CO_SMS_FAX..USP_Fax_SELECT_FOR_List",
-                                New SqlParameter("@ProgramCode", "GalnoZo"), New SqlParameter("@CompanyKey", 140), New SqlParameter("@UserIdx", 140))
-        Dim strDoc As String = dt.Select().Single(Function(r) r("FaxTitle").ToString() = strTitle)("TR_DOCNAME").ToString()
+        Dim arrFiles As New List(Of String)
+        Dim arrDocs As New List(Of String)
+        For intFax = 1 To 2
+            Dim strFile As String = IO.Path.Combine(IO.Path.GetTempPath(), "fax" & Guid.NewGuid().ToString("N") & ".png")
+            Using bmp As New Bitmap(20, 20)
+                bmp.SetPixel(1, 1, Color.FromArgb(Environment.TickCount + intFax Or &HFF000000))
+                bmp.Save(strFile, Imaging.ImageFormat.Png)
+            End Using
+            Dim strTitle As String = "팩스 " & Guid.NewGuid().ToString("N").Substring(0, 6)
+            Using frm As New GalnoZo.frmFaxSend(1401, "김문자", "0214001401", strTitle, strFile)
+                sbAnswering(AddressOf frm.Show)
+                sbAnswering(Sub() sbClick(frm.btnOk))
+            End Using
+            Dim dt As DataTable = GalnoZo.DBCONN.fnGetExecProcSelect(2, "CO_SMS_FAX..USP_Fax_SELECT_FOR_List",
+                                    New SqlParameter("@ProgramCode", "GalnoZo"), New SqlParameter("@CompanyKey", 140), New SqlParameter("@UserIdx", 140))
+            arrFiles.Add(strFile)
+            arrDocs.Add(dt.Select().Single(Function(r) r("FaxTitle").ToString() = strTitle)("TR_DOCNAME").ToString())
+            For i = 1 To If(intFax = 1, 9, 0)
+                GalnoZo.DBCONN.fnGetExecProcScalar(2, "CO_SMS_FAX..USP_Fax_Send_FOR_FileName", New SqlParameter("@ProgramCode", "GalnoZo"),
+                                                   New SqlParameter("@CompanyKey", 141), New SqlParameter("@UserIdx", 141),
+                                                   New SqlParameter("@MemberIdx", 0), New SqlParameter("@MemberName", ""))
+            Next
+        Next
         Using client As New FluentFTP.FtpClient(GalnoZo.VARS_FTP.FtpHostnameFax, GalnoZo.VARS_FTP.FtpPortFax,
                                                 GalnoZo.VARS_FTP.FtpUsernameFax, GalnoZo.VARS_FTP.FtpPasswordFax)
-            Dim bytes As Byte() = Nothing
-            Assert.True(client.FileExists(GalnoZo.VARS_FTP.FtpWorkDirFax & strDoc) AndAlso client.Download(bytes, GalnoZo.VARS_FTP.FtpWorkDirFax & strDoc))
-            Assert.Equal(IO.File.ReadAllBytes(strFile), bytes)
+            For i = 0 To 1
+                Dim bytes As Byte() = Nothing
+                Assert.True(client.FileExists(GalnoZo.VARS_FTP.FtpWorkDirFax & arrDocs(i)) AndAlso client.Download(bytes, GalnoZo.VARS_FTP.FtpWorkDirFax & arrDocs(i)))
+                Assert.Equal(IO.File.ReadAllBytes(arrFiles(i)), bytes)
+            Next
         End Using
         ' 팩스 현황 counts the queued fax as waiting.
         Using host As New Form With {.Size = New Size(1450, 750)}
