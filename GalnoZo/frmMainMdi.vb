@@ -904,6 +904,9 @@ Public Class frmMainMdi
             TimerSmsCheck.Stop()
             If frmAutoAttendCheck.Visible Then frmAutoAttendCheck.Close()
             If frmKiosk.Visible Then frmKiosk.Close()
+            ' The caller-ID control logs out with the user; the next login's sbCidInit adds a new one.
+            If axKt IsNot Nothing Then axKt.Logout() : axKt.Dispose() : axKt = Nothing
+            If axLG IsNot Nothing Then axLG.Dispose() : axLG = Nothing
 
             Dim arrScreens(pnlMainContainer.Controls.Count - 1) As Control
             pnlMainContainer.Controls.CopyTo(arrScreens, 0)

@@ -121,4 +121,50 @@ Public Class LoginTests
             GalnoZo.My.MySettings.Default.CONFIG_ATTEND_NOTIFY_TF = False
         End Try
     End Sub
+
+    ' 로그아웃, then the next login: the KT caller-ID control (stubs/CallerId, registered as regsvr32 registers it) logs
+    ' out and leaves with the first login, and the next login's control is the only one.
+    <Fact>
+    Public Sub LoggingInAgainKeepsOneCallerIdControl()
+        fnLogin("fitowner", "fit1234").Dispose()
+        Dim blnRegistered As Boolean = RiverControl.RcUserLib.fnOcxTF("KTPCBiz").Length > 0
+        If Not blnRegistered Then Microsoft.Win32.Registry.ClassesRoot.CreateSubKey("KTPCBiz.KTPCBizX\CLSID").SetValue("", "{00000000-0000-0000-0000-0000000000A1}")
+        CallerId.CidAccounts.Add("cidrelogin", "pw", "0212345678")
+        Dim settings = GalnoZo.My.MySettings.Default
+        settings.CONFIG_CID_USEDIV = "A" : settings.CONFIG_CID_ID = "cidrelogin" : settings.CONFIG_CID_PW = "pw"
+        ' Every dialog is answered OK (the tutorial shows one form again and again), and the login dialog logs in once.
+        Dim blnTyped As Boolean = False
+        Dim tmr As New Timer With {.Interval = 100}
+        AddHandler tmr.Tick, Sub()
+                                 For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
+                                     Dim frm = TryCast(f, GalnoZo.frmLogin)
+                                     If frm Is Nothing Then
+                                         If f.Modal Then f.DialogResult = DialogResult.OK
+                                     ElseIf Not blnTyped Then
+                                         blnTyped = True
+                                         frm.txtUserId.Text = "fitowner"
+                                         frm.txtUserPwd.Text = "fit1234"
+                                         frm.BeginInvoke(Sub() sbClick(frm.btnLogin))
+                                     End If
+                                 Next
+                             End Sub
+        tmr.Start()
+        Try
+            Using mdi As New GalnoZo.frmMainMdi
+                mdi.Show()
+                sbWait(mdi.BackgroundWorker1)
+                Dim ctlFirst As Control = mdi.Controls("KTCID")
+                GetType(GalnoZo.frmMainMdi).GetMethod("sbCallLogout", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(mdi, Nothing)
+                sbWait(mdi.BackgroundWorker1)
+                Assert.True(ctlFirst.IsDisposed)
+                Assert.Equal(1, mdi.Controls.Cast(Of Control).Count(Function(c) c.Name = "KTCID"))
+                Assert.True(GalnoZo.VARS_CID.VAR_CID_OPEN)
+            End Using
+        Finally
+            tmr.Dispose()
+            settings.CONFIG_CID_USEDIV = "Z" : settings.CONFIG_CID_ID = "" : settings.CONFIG_CID_PW = ""
+            settings.Save()
+            If Not blnRegistered Then Microsoft.Win32.Registry.ClassesRoot.DeleteSubKeyTree("KTPCBiz.KTPCBizX")
+        End Try
+    End Sub
 End Class

@@ -139,6 +139,10 @@ Namespace Global.AxKTPCBizLib
             Return _Ocx.Login(nServerType, sApiKey, sId, sPwd)
         End Function
 
+        Public Function Logout() As Integer
+            Return _Ocx.Logout()
+        End Function
+
         Public Function LoginKickOut() As Integer
             Return _Ocx.LoginKickOut()
         End Function
