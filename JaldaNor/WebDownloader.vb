@@ -45,6 +45,8 @@ Public Class WebDownloader
                 RaiseEvent DataReceived(intFileSize - intPrevSize)
                 Application.DoEvents()
             Loop While iReadByte <> 0
+            ' A connection dropped part way can end the stream early without an exception.
+            If wReq.ContentLength >= 0 AndAlso intReadByte <> wReq.ContentLength Then Throw New IO.IOException("Incomplete download: " & DownFileName)
 
             fs.Close()
             wStream.Close()
@@ -53,6 +55,8 @@ Public Class WebDownloader
 
         Catch ex As Exception
             fnErrorReport("WebDownloader::fnDownLoad", ex)
+            ' A download that fails part way leaves no partial file for the caller to apply.
+            If fs IsNot Nothing Then fs.Close() : IO.File.Delete(fs.Name)
         Finally
             If fs IsNot Nothing Then fs.Close()
             If wStream IsNot Nothing Then wStream.Close()

@@ -47,6 +47,8 @@ Public Class WebDownloader
                 ' Lets the form repaint while the download runs on the UI thread.
                 Application.DoEvents()                                                  'Process pending messages
             Loop While requestSize <> 0                                                 'No Read bytes (File End)
+            ' A connection dropped part way can end the stream early without an exception.
+            If DataResp.ContentLength >= 0 AndAlso intReadByte <> DataResp.ContentLength Then Throw New IOException("Incomplete download: " & DownFileName)
 
             DestFileStream.Close()
             PutStream.Close()
@@ -54,6 +56,8 @@ Public Class WebDownloader
             Threading.Thread.Sleep(50)
         Catch ex As Exception
             If DestFileStream IsNot Nothing Then DestFileStream.Close()
+            ' A download that fails part way leaves no partial file for the caller to run.
+            If DestFileStream IsNot Nothing Then File.Delete(DestFileStream.Name)
             If PutStream IsNot Nothing Then PutStream.Close()
             If DataResp IsNot Nothing Then DataResp.Close()
             RcReport.fnErrorReportMyself("WebDownloader:fnDownLoad", ex, "")
