@@ -806,9 +806,9 @@ Public Class TranPrint
                 g.DrawString("총합계", fnt_Header, brush_Black, rect, strCenter)
                 g.DrawLine(pen_Line, XYPOS_X + (20), sngYPosCurrent, XYPOS_X + (20), sngYPosCurrent + (1 * 8))
                 rect = New RectangleF(XYPOS_X + (20), sngYPosCurrent, 25, 8)
-                ' The grand total adds the discount sum on top of supply plus tax. Example: supply
-                ' 100,000, tax 10,000 and discount 5,000 print 115,000.
-                g.DrawString(RcUserLib.fnFormatComma(intTotalSum + intTotalVat + intTotalSale), fnt_Contents, Brushes.Black, rect, strFar)
+                ' The grand total takes the discount sum off supply plus tax. Example: supply
+                ' 100,000, tax 10,000 and discount 5,000 print 105,000.
+                g.DrawString(RcUserLib.fnFormatComma(intTotalSum + intTotalVat - intTotalSale), fnt_Contents, Brushes.Black, rect, strFar)
 
                 rect = New RectangleF(XYPOS_X + (45), sngYPosCurrent, 21, 8)
                 g.FillRectangle(brush_Back, rect)
